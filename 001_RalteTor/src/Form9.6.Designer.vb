@@ -1,0 +1,55 @@
+Partial Class Form9
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Numlandgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Numlandy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numlandx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Numabslandgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Numabslandy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabslandx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsstadtgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Numeabsstadty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numeabsstadtx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsstrgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Numabsstry As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsstrx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsnamegroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Numabsnamey As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsnamex As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsfirmagroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Numabsfirmay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsfirmax As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents Numabsbankgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Numabsbanky As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsbankx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsinternetgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form9
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Numabsinternety As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsinternetx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsemailgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Numabsemaily As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsemailx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsfaxgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Numabsfaxy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsfaxx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabstelgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Numabstely As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabstelx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents Numabskundenrgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Numabskundenry As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabskundenrx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsbicgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Numabsbicy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsbicx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsibangroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Numabsibany As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsibanx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabskontogroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Numabskontoy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabskontox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsblzgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Numabsblzy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabsblzx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents Numabsdatumgroesse As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form9
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Numabstext2groesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Numabstext2y As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabstext2x As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents Numabstext1groesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Numabstext1y As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabstext1x As System.Windows.Forms.NumericUpDown
+    Friend WithEvents abstb1 As System.Windows.Forms.TextBox
+    Friend WithEvents abstb2 As System.Windows.Forms.TextBox
+    Friend WithEvents abstb3 As System.Windows.Forms.TextBox
+    Friend WithEvents abstb4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox25 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents numabslieferbedgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Numabslieferbedy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabslieferbedx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents cbartikeldaten As System.Windows.Forms.CheckBox
+    Friend WithEvents artikeldatengroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Numrgdaten As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Doc As IDEALSoftware.VpeStandard.VpeControl
+    Friend WithEvents CheckBox28 As System.Windows.Forms.CheckBox
+    Friend WithEvents Numabskundennummergroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Numabskundennummery As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numabskundennummerx As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents cbgesamtbetrag As System.Windows.Forms.CheckBox
+    Friend WithEvents cbgesamtsteuer As System.Windows.Forms.CheckBox
+    Friend WithEvents cbgesamtnetto As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbeinzelsteuer As System.Windows.Forms.CheckBox
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox29 As System.Windows.Forms.CheckBox
+    Friend WithEvents numvatgroesse As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents numvaty As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,61 @@
+Partial Class ucuebersicht
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DbDataSet As RalteTor.dbDataSet
+    Friend WithEvents auftragzweiBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents auftragzweiTableAdapter As RalteTor.dbDataSetTableAdapters.auftragzweiTableAdapter
+    Friend WithEvents TableAdapterManager As RalteTor.dbDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents auftragzweiDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents auftragzweiBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents DateTimePicker10 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblanzahl As System.Windows.Forms.Label
+    Friend WithEvents cbangebot As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cblieferschein As System.Windows.Forms.CheckBox
+    Friend WithEvents cbauftragsbestätigung As System.Windows.Forms.CheckBox
+    Friend WithEvents cbgutschrift As System.Windows.Forms.CheckBox
+    Friend WithEvents cbrechnung As System.Windows.Forms.CheckBox
+    Friend WithEvents cbkostenvoranschlag As System.Windows.Forms.CheckBox
+    Friend WithEvents cbbestellung As System.Windows.Forms.CheckBox
+    Friend WithEvents AuftragzweiBindingSource3 As System.Windows.Forms.BindingSource
+    Friend WithEvents DbDataSet4 As RalteTor.dbDataSet4
+    Friend WithEvents AuftragzweiBindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents AuftragzweiTableAdapter1 As RalteTor.dbDataSet4TableAdapters.auftragzweiTableAdapter
+    Friend WithEvents cbmahnung As System.Windows.Forms.CheckBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents globalekundensuche As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents cbauswahlb As System.Windows.Forms.ComboBox
+    Friend WithEvents tbb As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cbauswahla As System.Windows.Forms.ComboBox
+    Friend WithEvents tba As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents lbloffenerechnung As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lbloffenerbetrag As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+
+End Class
