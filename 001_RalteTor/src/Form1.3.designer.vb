@@ -43,6 +43,7 @@ Partial Class Form1
     Friend WithEvents Ucartikelstatistik1 As RalteTor.ucartikelstatistik
     Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
     Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox21 As New System.Windows.Forms.PictureBox With {.Name = "PictureBox21", .Image = My.Resources.Resources.world_256, .Location = New System.Drawing.Point(17, 420), .Size = New System.Drawing.Size(105, 109), .SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom}
     Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents Uclieferanten1 As RalteTor.uclieferanten

@@ -556,7 +556,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Shows the online view.
     ''' </summary>
-    Private Sub PictureBox21_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PictureBox21_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox21.Click
         Try
             Uckundenverwaltung1.Visible = False
             Ucartikelverwaltung2.Visible = False

@@ -220,6 +220,7 @@ Partial Class Form1
         Me.VNavPane1.Controls.Add(Me.VNavPaneItem4)
         Me.VNavPane1.Controls.Add(Me.VNavPaneItem5)
         Me.VNavPane1.Controls.Add(Me.VNavPaneItem9)
+        Me.VNavPane1.Controls.Add(Me.VNavPaneItem8)
         Me.VNavPane1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.VNavPane1.Items.Add(Me.VNavPaneItem1)
         Me.VNavPane1.Items.Add(Me.VNavPaneItem7)
@@ -229,6 +230,7 @@ Partial Class Form1
         Me.VNavPane1.Items.Add(Me.VNavPaneItem4)
         Me.VNavPane1.Items.Add(Me.VNavPaneItem5)
         Me.VNavPane1.Items.Add(Me.VNavPaneItem9)
+        Me.VNavPane1.Items.Add(Me.VNavPaneItem8)
         Me.VNavPane1.Location = New System.Drawing.Point(0, 0)
         Me.VNavPane1.Name = "VNavPane1"
         Me.VNavPane1.Size = New System.Drawing.Size(151, 707)
@@ -742,6 +744,7 @@ Partial Class Form1
         Me.VNavPaneItem9.ItemPanel.Controls.Add(Me.Label24)
         Me.VNavPaneItem9.ItemPanel.Controls.Add(Me.PictureBox15)
         Me.VNavPaneItem9.ItemPanel.Controls.Add(Me.Label17)
+        Me.VNavPaneItem9.ItemPanel.Controls.Add(Me.PictureBox21)
         Me.VNavPaneItem9.ItemPanel.Location = New System.Drawing.Point(1, 40)
         Me.VNavPaneItem9.ItemPanel.Name = "ItemPanel"
         Me.VNavPaneItem9.ItemPanel.Size = New System.Drawing.Size(149, 0)

@@ -3,7 +3,9 @@ Imports System.Windows.Forms.Calendar
 Partial Public Class uckalender
     Inherits System.Windows.Forms.UserControl
 
+#If False Then ' doppelt, gilt uckalender.vb
     Private Const MINUTES_BY_DAY As Integer = 24 * 60
+#End If
 
     ''' <summary>
     ''' Looks up the id of the selected appointment by its start and end timestamps and its text.

@@ -10,10 +10,12 @@ Imports Ionic.Zip
 Partial Public Class uckalender
     Inherits System.Windows.Forms.UserControl
 
+#If False Then ' doppelt, gilt uckalender.vb
     ''' <summary>
     ''' 1440 minutes; the reminder menu items multiply it for their day-based lead times.
     ''' </summary>
     Private Const MINUTES_BY_DAY As Integer = 24 * 60
+#End If
 
     Private Sub kalenderparameter(ByVal name As String, ByVal wert As String)
         Dim para As System.Data.Common.DbParameter = cmd.CreateParameter()

@@ -1,0 +1,3 @@
+Public Class netzwerktest
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class reparaturfreischalten
+    Inherits System.Windows.Forms.Form
+End Class
