@@ -1,6 +1,6 @@
 Imports RalteTor
 
-<Collection("DataDirectory")>
+<Collection("Datenbank")>
 Public Class DataSets16Tests
     ' a db.sdf made from the shipped script in a folder of its own; the adapters find it through |DataDirectory|
     Private Shared Sub NeueDb()

@@ -3,9 +3,7 @@ Imports System.IO
 
 Namespace BonPrinterUtilities
 
-    ''' <summary>
-    ''' Baut den ESC/POS-Datenstrom eines Kassenbons im Speicher auf.
-    ''' </summary>
+    ' Baut den ESC/POS-Datenstrom eines Kassenbons im Speicher auf.
     Public Class EscPosPrinter
 
         Public Enum Alignment
@@ -89,9 +87,7 @@ Namespace BonPrinterUtilities
 
     End Class
 
-    ''' <summary>
-    ''' Gibt Bytes unverändert als einen Druckauftrag an den benannten Drucker (CUPS: lp -o raw).
-    ''' </summary>
+    ' Gibt Bytes unverändert als einen Druckauftrag an den benannten Drucker (CUPS: lp -o raw).
     Public Class RawPrinter
         Implements IDisposable
 

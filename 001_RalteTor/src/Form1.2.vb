@@ -103,8 +103,8 @@ Partial Public Class Form1
         Try
             Dim dateiname As String = mypath & "uc2.ini"
             Dim datei As New System.IO.StreamWriter(dateiname, False)
-            For i As Integer = 0 To Uckundenverwaltung1.DataGridView1.ColumnCount - 1
-                datei.WriteLine(Uckundenverwaltung1.DataGridView1.Columns(i).Width)
+            For i As Integer = 0 To Ucartikelverwaltung2.DataGridView1.ColumnCount - 1
+                datei.WriteLine(Ucartikelverwaltung2.DataGridView1.Columns(i).Width)
             Next
             datei.Close()
         Catch ex As Exception
@@ -211,7 +211,7 @@ Partial Public Class Form1
                     If pw.debug = True Then log("f1#122:: zipfile initialisiert")
                     ' The password is set before any AddFile call, so every entry added afterwards
                     ' is encrypted with it.
-                    zip1.Password = "YOUR_BACKUP_ZIP_PASSWORD"
+                    zip1.Password = "<ZIP_PASSWORD>"
                     If pw.debug = True Then log("f1#122:: zip-Passwort gesetzt")
                     For Each ThisFile As System.IO.FileInfo In fileInfos
                         ' An empty directory name puts each database at the root of the zip.

@@ -173,7 +173,7 @@ FileIO.RecycleOption.DeletePermanently)
                             End If
                             ' Set before any AddFile, so every entry added below is written with
                             ' this password.
-                            zip.Password = "YOUR_ZIP_PASSWORD"
+                            zip.Password = "<ZIP_PASSWORD>"
                             If pw.debug = True Then
                                 log("f1#122:: zip-Passwort gesetzt")
                             End If

@@ -28,7 +28,7 @@ Partial Public Class Form9
 
         Return ""
     End Function
-    Private Sub Form9_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form9_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Stops the timer first so no Tick runs while the form is closing.
         Timer1.Enabled = False
 

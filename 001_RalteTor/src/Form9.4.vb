@@ -21,7 +21,7 @@ Partial Public Class Form9
     ''' element. A query that returns no row leaves the controls at their designer values. If
     ''' several rows come back, the last non-null value wins.
     ''' </summary>
-    Private Sub Form9_Load(sender As Object, e As EventArgs)
+    Private Sub Form9_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If My.Forms.pw.debug = True Then log("F3#23:: lade F9")
         ' The wait cursor covers the long run of sequential queries and is reset at the end of
         ' this method.

@@ -520,10 +520,10 @@ Public Class Formauswertung
         Dim dc1 As IntPtr = gr.GetHdc
         Dim dc2 As IntPtr = mGraphics.GetHdc
         ' BitBlt copies the pixels currently drawn in the form's client area.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
         gr.ReleaseHdc(dc1)
         gr.Dispose()
         mGraphics.ReleaseHdc(dc2)
+        mGraphics.CopyFromScreen(Me.PointToScreen(Me.ClientRectangle.Location), Point.Empty, Me.ClientRectangle.Size)
         mGraphics.Dispose()
 
 

@@ -198,7 +198,7 @@ Public Class Kategorien
             MsgBox("Bitte Namen angeben.")
             Exit Sub
         End If
-        If tbumb.Text.Contains("'") Then
+        If tbkat.Text.Contains("'") Then
             MsgBox("Bitte kein  '  im Namen.")
             Exit Sub
         End If

@@ -256,6 +256,7 @@ Public Class Meldebestand
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        pw.ueberschrift = Me.Text & vbNewLine
         PrintDGV.Print_DataGridView(DataGridView1)
     End Sub
 End Class

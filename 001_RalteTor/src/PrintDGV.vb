@@ -17,7 +17,8 @@ Public Module PrintDGV
     End Sub
 
     Private Sub SeiteDrucken(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-        Dim rand As Rectangle = e.MarginBounds
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim rand As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
         Dim spalten = tabelle.Columns.Cast(Of DataGridViewColumn)().Where(Function(s) s.Visible).OrderBy(Function(s) s.DisplayIndex).ToList()
         Dim gesamtbreite As Single = Math.Max(1, spalten.Sum(Function(s) s.Width))
         Dim y As Single = rand.Top
@@ -39,7 +40,7 @@ Public Module PrintDGV
         End Using
     End Sub
 
-    Private Sub ZeileDrucken(ByVal g As Graphics, ByVal texte As IEnumerable(Of String), ByVal spalten As List(Of DataGridViewColumn), ByVal gesamtbreite As Single, ByVal rand As Rectangle, ByRef y As Single, ByVal hoehe As Single, ByVal schrift As Font)
+    Private Sub ZeileDrucken(ByVal g As Graphics, ByVal texte As IEnumerable(Of String), ByVal spalten As List(Of DataGridViewColumn), ByVal gesamtbreite As Single, ByVal rand As RectangleF, ByRef y As Single, ByVal hoehe As Single, ByVal schrift As Font)
         Dim x As Single = rand.Left
         Dim i As Integer = 0
         For Each inhalt In texte

@@ -19,9 +19,9 @@ Namespace SendFileTo
         Public Sub SendMailPopup(ByVal betreff As String, ByVal text As String)
             Dim args As String = "--utf8 --subject " & Q(betreff) & " --body " & Q(text)
             For Each datei In anhaenge
-                args &= " --attach " & Q(datei)
+                args &= " --attach " & Q(datei.Replace("\", "/"))
             Next
-            For Each adresse In empfaenger
+            For Each adresse In empfaenger.Where(Function(a) a <> "")
                 args &= " " & Q(adresse)
             Next
             Using mail As Process = Process.Start(New ProcessStartInfo("xdg-email", args) With {.UseShellExecute = False})

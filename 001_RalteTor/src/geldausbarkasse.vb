@@ -19,6 +19,7 @@ Public Class geldausbarkasse
     Public reader2 As System.Data.Common.DbDataReader
     Public cmd2 As System.Data.Common.DbCommand
     Public lokaleid As String = ""
+    Protected vorzeichen As Integer = -1, buchungsart As String = "Barentnahme"
     Private Sub geldausbarkasse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The cashier name is taken as text from the main form. It becomes @kassierer in both
         ' inserts and both lookups, so the balance chain is kept per name text.
@@ -142,9 +143,9 @@ Public Class geldausbarkasse
         AddTextParameter(cmd, "@grund", grund)
 
         ' This is the amount as a negative number, e.g. 40.00 gives -40.
-        Dim minus As Double = Convert.ToDouble(0 - NumericUpDown1.Value)
+        Dim minus As Double = Convert.ToDouble(vorzeichen * NumericUpDown1.Value)
         Try
-            cmd.CommandText = "insert into kassenbestand (datum, kassierername,kassenzunahme, kassenentnahme, pid,grund) values (@datum,@kassierer, '0', '" & minus & "',@pid,@grund) "
+            cmd.CommandText = "insert into kassenbestand (datum, kassierername,kassenzunahme, kassenentnahme, pid,grund) values (@datum,@kassierer, '" & Math.Max(minus, 0) & "', '" & Math.Min(minus, 0) & "',@pid,@grund) "
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
@@ -256,11 +257,11 @@ Public Class geldausbarkasse
             con2.Close()
         End Try
         ' New balance = last balance minus the amount, e.g. 250.00 - 40.00 = 210.00.
-        letzterbarbestand = letzterbarbestand + Convert.ToDouble(0 - NumericUpDown1.Value)
+        letzterbarbestand = letzterbarbestand + minus
         Form1.UcPOSEinstellungen1.Label15.Text = letzterbarbestand.ToString("N2")
         ' Only the cash-book row gets the prefix. The kassenbestand row above was written with the
         ' reason as entered.
-        grund = "Barentnahme: " & grund
+        grund = buchungsart & ": " & grund
         cmd.Parameters("@grund").Value = grund
         para2.ParameterName = "@kasseauf"
         para2.Value = kasseaufd
@@ -268,7 +269,7 @@ Public Class geldausbarkasse
         ' 'Barentnahme' is one of the kassenbonnummer values shown by the list query below.
         ' zahlart 'Bar' makes this row the next "latest cash entry" for the lookup by kassierer
         ' and pid.
-        cmd.CommandText = "insert into kassenbuch (datum, kassenbonnummer,Artikel,preis,anzahl,gesamtnetto,gesamtbrutto,gesamtsteuer1,gesamtsteuer2,gesamtsteuer3,kasseaufdate, kassierer,zahlart,kassenbestand,pid) values (@datum,'Barentnahme',@grund,'" & (0 - NumericUpDown1.Value) & "','0','0','0','0','0','0',@kasseauf,@kassierer, " & " 'Bar','" & letzterbarbestand & "',@pid) "
+        cmd.CommandText = "insert into kassenbuch (datum, kassenbonnummer,Artikel,preis,anzahl,gesamtnetto,gesamtbrutto,gesamtsteuer1,gesamtsteuer2,gesamtsteuer3,kasseaufdate, kassierer,zahlart,kassenbestand,pid) values (@datum,'" & buchungsart & "',@grund,'" & (vorzeichen * NumericUpDown1.Value) & "','0','0','0','0','0','0',@kasseauf,@kassierer, " & " 'Bar','" & letzterbarbestand & "',@pid) "
         con.Open()
         Try
             cmd.ExecuteNonQuery()

@@ -3,6 +3,6 @@ Public Class info
 
     Private Sub info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Text = "Info"
-        Controls.Add(New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, .Text = My.Application.Info.AssemblyName & " " & My.Application.Info.Version.ToString()})
+        Controls.Add(New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, .Text = Form1.Text & vbNewLine & Form1.Start2.Label2.Text})
     End Sub
 End Class

@@ -494,6 +494,8 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
         cbeinheit.Text = ""
         tbean.Text = ""
         cbkat.Text = ""
+        tbmeldebestand.Text = ""
+        cbkeinwarenbestandabziehen.Checked = False
         ' An empty field runs no query and leaves the panel green.
         If TextBox1.Text = "" Then Exit Sub
         Try
@@ -572,6 +574,8 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
                 If Not IsDBNull(reader2("ean")) Then
                     tbean.Text = reader2("ean")
                 End If
+                If Not IsDBNull(reader2("meldebestand")) Then tbmeldebestand.Text = reader2("meldebestand")
+                If Not IsDBNull(reader2("keinwarenbestandabziehen")) Then cbkeinwarenbestandabziehen.Checked = reader2("keinwarenbestandabziehen") <> ""
 
 
             End While

@@ -14,7 +14,7 @@ Partial Public Class ucauftrag
     Public sAppPath As String
     Public dbfile As String
     Private land As String = ""
-    Private bild As String = ""
+    Private artikelbild As String = ""
     Private _lbl29vis As Boolean
     Private lay As Dictionary(Of String, Dictionary(Of String, String))
     Private wb As Dictionary(Of String, String)
@@ -129,7 +129,7 @@ Partial Public Class ucauftrag
         End Try
     End Function
 
-    Private Function text(ByVal v As Object) As String
+    Private Function txt(ByVal v As Object) As String
         If v Is Nothing OrElse IsDBNull(v) Then Return ""
         Return CStr(v)
     End Function
@@ -137,7 +137,7 @@ Partial Public Class ucauftrag
     Private Function wert(ByVal r As DataGridViewRow, ByVal spalte As String) As String
         Try
             Dim drv As DataRowView = TryCast(r.DataBoundItem, DataRowView)
-            If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(spalte) Then Return text(drv(spalte))
+            If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(spalte) Then Return txt(drv(spalte))
         Catch ex As Exception
         End Try
         Return ""
@@ -242,7 +242,7 @@ Partial Public Class ucauftrag
         cbeinheit.Text = wert(r, "einheit")
         tbean.Text = wert(r, "ean")
         cbwarengruppe.Text = wert(r, "kategorie")
-        bild = wert(r, "Bild")
+        artikelbild = wert(r, "Bild")
         If zahl(TextBox1.Text) = 0 Then TextBox1.Text = "1"
     End Sub
 
@@ -269,7 +269,7 @@ Partial Public Class ucauftrag
         Dim geldrabatt As Double = Math.Round(preis * anzahl * prorab / 100, 2)
         Dim netto As Double = Math.Round(preis * anzahl, 2) - geldrabatt
         Dim geldsteuer As Double = Math.Round(netto * steuer / 100, 2)
-        DataGridView2.Rows.Add(DataGridView2.Rows.Count, ArtikelnummerTextBox.Text, ArtikelTextBox.Text, BeschreibungTextBox.Text, preis, anzahl, steuer, geldsteuer, netto, netto + geldsteuer, prorab, geldrabatt, bild, cbeinheit.Text, tbean.Text, cbwarengruppe.Text)
+        DataGridView2.Rows.Add(DataGridView2.Rows.Count, ArtikelnummerTextBox.Text, ArtikelTextBox.Text, BeschreibungTextBox.Text, preis, anzahl, steuer, geldsteuer, netto, netto + geldsteuer, prorab, geldrabatt, artikelbild, cbeinheit.Text, tbean.Text, cbwarengruppe.Text)
         summen()
         ArtikelnummerTextBox.Text = ""
         tbean.Text = ""
@@ -277,7 +277,7 @@ Partial Public Class ucauftrag
         BeschreibungTextBox.Text = ""
         PreisgruppeTextBox.Text = ""
         TextBox1.Text = "1"
-        bild = ""
+        artikelbild = ""
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -329,7 +329,7 @@ Partial Public Class ucauftrag
         DataGridView2.DataSource = Nothing
         DataGridView2.Rows.Clear()
         land = ""
-        bild = ""
+        artikelbild = ""
         TextBox1.Text = "1"
         RabattTextBox.Text = (0).ToString("#,###0.00")
         lbl29vis = False
@@ -413,12 +413,6 @@ Partial Public Class ucauftrag
         zwei.Add("bezahlt", False)
         zwei.Add("projektnummer", tbprojekt.Text)
         zwei.Add("mitarbeiter", mitarbeiter)
-        For Each k In New String(,) {{"anrede", cbanrede.Text}, {"kundennummer", KundennummerTextBox.Text}, {"vat", vattextbox.Text},
-                {"auftragspraefix", lblauftragspraefix.Text}, {"projektnummer", tbprojekt.Text}, {"cbprojektnummer", cbprojekt.Checked.ToString},
-                {"cbauftragszusammenfassung", cbauftragszusammenfassung.Checked.ToString}, {"tbzusatztext", tbzusatztext.Text},
-                {"tbschlusstext", tbschlusstext.Text}, {"sg1", CStr(CInt(sg1.Value))}, {"sg2", CStr(CInt(sg2.Value))},
-                {"leeresextratextfeld", leeresextratextfeld.Text}, {"mobil", tbmobil.Text}}.Cast(Of String).Select(Function(x, i) i).Where(Function(i) i Mod 2 = 0)
-        Next
         Dim extra(,) As String = {{"anrede", cbanrede.Text}, {"kundennummer", KundennummerTextBox.Text}, {"vat", vattextbox.Text},
                 {"auftragspraefix", lblauftragspraefix.Text}, {"projektnummer", tbprojekt.Text}, {"cbprojektnummer", cbprojekt.Checked.ToString},
                 {"cbauftragszusammenfassung", cbauftragszusammenfassung.Checked.ToString}, {"tbzusatztext", tbzusatztext.Text},
@@ -430,9 +424,9 @@ Partial Public Class ucauftrag
 
         For Each r As DataGridViewRow In DataGridView2.Rows
             Dim z As New Dictionary(Of String, Object)(kopf)
-            z("artikelnummer") = text(r.Cells(1).Value)
-            z("artikel") = text(r.Cells(2).Value)
-            z("beschreibung") = text(r.Cells(3).Value)
+            z("artikelnummer") = txt(r.Cells(1).Value)
+            z("artikel") = txt(r.Cells(2).Value)
+            z("beschreibung") = txt(r.Cells(3).Value)
             z("npreis") = CStr(zahl(r.Cells(4).Value))
             z("anzahl") = CStr(zahl(r.Cells(5).Value))
             z("prosteuer") = CStr(zahl(r.Cells(6).Value))
@@ -440,16 +434,16 @@ Partial Public Class ucauftrag
             z("bpreis") = CStr(zahl(r.Cells(9).Value))
             z("prorabatt") = CStr(zahl(r.Cells(10).Value))
             z("geldrabatt") = CStr(zahl(r.Cells(11).Value))
-            z("bild") = text(r.Cells(12).Value)
-            z("einheit") = text(r.Cells(13).Value)
-            z("ean") = If(text(r.Cells(14).Value) = "", CObj(DBNull.Value), text(r.Cells(14).Value))
-            z("kategorie") = text(r.Cells(15).Value)
+            z("bild") = txt(r.Cells(12).Value)
+            z("einheit") = txt(r.Cells(13).Value)
+            z("ean") = If(txt(r.Cells(14).Value) = "", CObj(DBNull.Value), txt(r.Cells(14).Value))
+            z("kategorie") = txt(r.Cells(15).Value)
             einfuegen("auftrag", z)
             ' Stock leaves with a new invoice, unless the article says keinwarenbestandabziehen.
-            If art = "Rechnung" AndAlso Not ueberschreiben AndAlso text(r.Cells(1).Value) <> "" Then
-                Dim a = zeile("select * from artikel where Artikelnummer = @p0", text(r.Cells(1).Value))
+            If art = "Rechnung" AndAlso Not ueberschreiben AndAlso txt(r.Cells(1).Value) <> "" Then
+                Dim a = zeile("select * from artikel where Artikelnummer = @p0", txt(r.Cells(1).Value))
                 If a.Count > 0 AndAlso feld(a, "keinwarenbestandabziehen") = "" Then
-                    ausfuehren("UPDATE artikel SET Warenbestand = @p0 where Artikelnummer = @p1", CStr(zahl(feld(a, "Warenbestand")) - zahl(r.Cells(5).Value)), text(r.Cells(1).Value))
+                    ausfuehren("UPDATE artikel SET Warenbestand = @p0 where Artikelnummer = @p1", CStr(zahl(feld(a, "Warenbestand")) - zahl(r.Cells(5).Value)), txt(r.Cells(1).Value))
                 End If
             End If
         Next
@@ -550,6 +544,11 @@ Partial Public Class ucauftrag
             If pw.debug = True Then log("ucauftrag:: Ausdruck: " & wo & " " & ex.Message)
         End Try
         con.Close()
+        ' Rows missing from the layout table get a plain position (mm), so the document still shows its data.
+        For Each s In "#3=20,50;#4=20,55;#5=20,60;#6=20,65;#7=20,70;#23=130,80;#24=20,85;#41=130,85;#40=50,140;pos=20,0;menge=30,0;einzelpreissteuer=120,0;einzelpreis=135,0;#35=165,0".Split(";"c)
+            Dim t() As String = s.Split("="c, ","c)
+            If Not lay.ContainsKey(t(0)) Then lay(t(0)) = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {{"lix", t(1)}, {"liy", t(2)}, {"cb", "True"}}
+        Next
         wb = zeile("select * from woerterbuch where ID = '1'")
         Dim datum As Date = DateTimePicker1.Value
 
@@ -610,9 +609,9 @@ Partial Public Class ucauftrag
         Next
 
         ' Lines: headers at y 10, positions below, x from the column rows and the text column from row 40.
-        Dim tx As Double = If(lay.ContainsKey("#40"), zahl(lf("#40", "lix")) / 10, 3.5)
-        Dim tb As Double = If(lay.ContainsKey("#40"), zahl(lf("#40", "liy")) / 20, 8)
-        If Not lay.ContainsKey("#40") Then lay("#40") = New Dictionary(Of String, String) From {{"lix", "35"}, {"liy", "160"}, {"cb", "True"}}
+        Dim tx As Double = zahl(lf("#40", "lix")) / 10
+        Dim tb As Double = zahl(lf("#40", "liy")) / 20
+        If tb <= 0 Then tb = 7
         Dim abstand As Double = If(zahl(lf("zeilenabstand", "lix")) > 0, zahl(lf("zeilenabstand", "lix")) / 10, 0.5)
         Dim seite As Integer = 1
         Dim y As Double = 10
@@ -633,19 +632,19 @@ Partial Public Class ucauftrag
                 y += 0.6
             End If
             schrift("#40")
-            Dim unten As Double = Doc.Write(tx, y, tx + tb, VpeControl.VFREE, text(r.Cells(2).Value))
-            If text(r.Cells(3).Value) <> "" And an("artikeldatenbeschreibung") Then
+            Dim unten As Double = Doc.Write(tx, y, tx + tb, VpeControl.VFREE, txt(r.Cells(2).Value))
+            If txt(r.Cells(3).Value) <> "" And an("artikeldatenbeschreibung") Then
                 schrift("artikeldatenbeschreibung")
-                unten = Doc.Write(tx, unten, tx + tb, VpeControl.VFREE, text(r.Cells(3).Value))
+                unten = Doc.Write(tx, unten, tx + tb, VpeControl.VFREE, txt(r.Cells(3).Value))
             End If
             Doc.TextBold = False
-            If text(r.Cells(13).Value) <> "Textzeile" Then
+            If txt(r.Cells(13).Value) <> "Textzeile" Then
                 schrift("pos")
                 spalte("pos", 1, y, CStr(r.Index + 1), False)
-                spalte("menge", 1.5, y, text(r.Cells(5).Value), True)
-                spalte("kategorie", 3, y, text(r.Cells(15).Value), False)
-                spalte("artnr", 2.5, y, text(r.Cells(1).Value), False)
-                spalte("einheit", 2, y, text(r.Cells(13).Value), False)
+                spalte("menge", 1.5, y, txt(r.Cells(5).Value), True)
+                spalte("kategorie", 3, y, txt(r.Cells(15).Value), False)
+                spalte("artnr", 2.5, y, txt(r.Cells(1).Value), False)
+                spalte("einheit", 2, y, txt(r.Cells(13).Value), False)
                 spalte("einzelpreissteuer", 1.5, y, zahl(r.Cells(6).Value).ToString("#,###0.00"), True)
                 spalte("einzelpreis", 2.7, y, zahl(r.Cells(4).Value).ToString("#,###0.00"), True)
                 If zahl(r.Cells(10).Value) <> 0 Then spalte("#31", 1.5, y, zahl(r.Cells(10).Value) & "%", True)

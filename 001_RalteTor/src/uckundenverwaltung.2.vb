@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class uckundenverwaltung
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub PLZTextBox_TextChanged_1(sender As System.Object, e As System.EventArgs)
+    Private Sub PLZTextBox_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles PLZTextBox.TextChanged
 
         ' An empty postcode leaves Button4 in whatever state it had. Any other text enables
         ' copying the address into the delivery address.
@@ -125,7 +125,7 @@ Partial Public Class uckundenverwaltung
         Button1.Enabled = False
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
     End Sub
 
@@ -295,7 +295,7 @@ Partial Public Class uckundenverwaltung
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
         tbvat.Text = ""
         KundennummerTextBox.Text = ""
@@ -448,7 +448,7 @@ Partial Public Class uckundenverwaltung
 
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         If KundennummerTextBox.Text = "" Then
             MsgBox("Zu löschen erst einen Kunden auswählen.")
         Else
@@ -555,7 +555,7 @@ Partial Public Class uckundenverwaltung
         End Try
     End Sub
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         Application.DoEvents()
 
         Dim sAppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
@@ -588,7 +588,7 @@ Partial Public Class uckundenverwaltung
         ' Form2 is shown even if loading failed, in which case it keeps whatever it showed before.
         Form2.Show()
     End Sub
-    Private Sub Button4_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click_1(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         LAStrasseTextBox.Text = StrasseTextBox.Text
         LAHausnummerTextBox.Text = HausnummerTextBox.Text
         LAStadtTextBox.Text = StadtTextBox.Text

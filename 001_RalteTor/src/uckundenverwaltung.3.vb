@@ -15,7 +15,7 @@ Partial Public Class uckundenverwaltung
     ''' Every field the loop below can fill is cleared first, because a column that is NULL is
     ''' skipped. Otherwise that field would keep the previous customer's value.
     ''' </summary>
-    Private Sub DataGridView1_CellMouseClick1(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub DataGridView1_CellMouseClick1(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
         tbvat.Text = ""
         KundennummerTextBox.Text = ""
         FirmaTextBox.Text = ""
@@ -141,7 +141,7 @@ Partial Public Class uckundenverwaltung
     ''' <summary>
     ''' Runs only after the user answers Yes. Any other answer changes nothing.
     ''' </summary>
-    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         If MsgBox("Wollen Sie wirklich alle Kunden aus der Datenbank löschen??", MsgBoxStyle.YesNo, "Alle Kunden löschen?") = MsgBoxResult.Yes Then
             Dim pfad As String
             pfad = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
@@ -228,11 +228,11 @@ Partial Public Class uckundenverwaltung
         End If
     End Sub
 
-    Private Sub GroupBox1_Enter(sender As Object, e As EventArgs)
+    Private Sub GroupBox1_Enter(sender As Object, e As EventArgs) Handles GroupBox1.Enter
 
     End Sub
 
-    Private Sub RabattTextBox_TextChanged(sender As Object, e As EventArgs)
+    Private Sub RabattTextBox_TextChanged(sender As Object, e As EventArgs) Handles RabattTextBox.TextChanged
 
     End Sub
 
@@ -270,7 +270,7 @@ Partial Public Class uckundenverwaltung
         Return bResult
     End Function
 
-    Private Sub KundenBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub KundenBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KundenBindingSource.CurrentChanged
 
     End Sub
 

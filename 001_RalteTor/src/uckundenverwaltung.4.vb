@@ -35,7 +35,7 @@ Partial Public Class uckundenverwaltung
     ''' Saves the entry fields as a new customer or, after confirmation, over the selected one. It
     ''' then refreshes the customer grids and clears the form.
     ''' </summary>
-    Private Sub btnkundenspeichern_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub btnkundenspeichern_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnkundenspeichern.Click
         Dim tboxnull As String = ""
         ' An empty number or postcode aborts before any database access.
         If KundennummerTextBox.Text = "" Then
@@ -469,7 +469,7 @@ Partial Public Class uckundenverwaltung
     ''' Lets through only the digits 0 to 9 (codes 48 to 57) and backspace (code 8); every other
     ''' typed character is swallowed.
     ''' </summary>
-    Private Sub KundennummerTextBox_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub KundennummerTextBox_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles KundennummerTextBox.KeyPress
         Dim tastenwert As Integer
         tastenwert = Asc(e.KeyChar)
         If tastenwert < 48 Or tastenwert > 57 Then
@@ -480,13 +480,13 @@ Partial Public Class uckundenverwaltung
         End If
     End Sub
 
-    Private Sub KundennummerTextBox_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub KundennummerTextBox_TextChanged(sender As Object, e As System.EventArgs) Handles KundennummerTextBox.TextChanged
     End Sub
 
-    Private Sub DataGridView1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
     End Sub
 
-    Private Sub DataGridView1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DataGridView1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
     End Sub
 
 End Class

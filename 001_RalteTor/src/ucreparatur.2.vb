@@ -19,7 +19,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class ucreparatur
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub ucreparatur_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub ucreparatur_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim netzteil As String
         netzteil = ""

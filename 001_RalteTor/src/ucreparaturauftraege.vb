@@ -258,7 +258,7 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
                     Form1.Ucreparatur1.tbfirma.Text = reader("firma")
                 End If
                 If Not IsDBNull(reader("hausnummer")) Then
-                    Form1.Ucauftragzwei.HausnummerTextBox.Text = reader("hausnummer")
+                    Form1.Ucreparatur1.tbhausnr.Text = reader("hausnummer")
                 End If
                 If Not IsDBNull(reader("name")) Then
                     Form1.Ucreparatur1.tbname.Text = reader("name")

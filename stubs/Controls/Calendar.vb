@@ -52,12 +52,12 @@ Namespace System.Windows.Forms.Calendar
         Public Property PatternColor As Color = Color.Empty
         Public Property Image As Image
         Public Property ImageAlign As CalendarItemImageAlign = CalendarItemImageAlign.East
-        Public Property Selected As Boolean
+        Friend Property Selected As Boolean
 
         Public Sub New(calendar As Calendar)
             Me.Calendar = calendar
         End Sub
-        Public Sub New(calendar As Calendar, startDate As Date, endDate As Date, text As String)
+        Friend Sub New(calendar As Calendar, startDate As Date, endDate As Date, text As String)
             Me.Calendar = calendar
             Me.StartDate = startDate
             Me.EndDate = endDate
@@ -421,6 +421,11 @@ Namespace System.Windows.Forms.Calendar
             TimeUnitsOffset = _versatz
         End Sub
 
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            TimeUnitsOffset = _versatz
+        End Sub
+
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             Select Case e.KeyCode
@@ -519,7 +524,7 @@ Namespace System.Windows.Forms.Calendar
         Public Property ItemPadding As New Padding(2)
         Public Property MaxSelectionCount As Integer = 42
         Public Property SelectionMode As MonthViewSelection = MonthViewSelection.Manual
-        Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
+        Private ReadOnly FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
         Private _selStart As Date = Date.Today, _selEnde As Date = Date.Today, _ansicht As Date = New Date(Date.Today.Year, Date.Today.Month, 1)
         Private _anker As Date, _zieht As Boolean
 

@@ -72,8 +72,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class DataPoint
-        Public Property XValue As Object
-        Public Property YValue As Double
+        Friend Property XValue As Object
+        Friend Property YValue As Double
     End Class
 
     Public Class DataPointCollection

@@ -32,7 +32,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property Panel2 As New KryptonSplitterPanel
         Public Property ContainerBackStyle As PaletteBackStyle
         Public Property SeparatorStyle As SeparatorStyle
-        Public Property SplitterWidth As Integer = 5
+        Private Const SplitterWidth As Integer = 5
         Private _abstand As Integer = 100, _zieht As Boolean
 
         Public Sub New()

@@ -20,7 +20,7 @@ Namespace VIBlend.WinForms.Controls
             BackColor = Color.White
         End Sub
 
-        Public Property SelectedItem As vNavPaneItem
+        Friend Property SelectedItem As vNavPaneItem
             Get
                 Return _offen
             End Get

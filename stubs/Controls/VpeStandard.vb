@@ -66,18 +66,14 @@ Namespace IDEALSoftware.VpeStandard
         Public Property PageHeight As Double = 29.7
         Public Property nTopMargin As Double = 1
         Public Property nBottomMargin As Double = 28.7
-        Public Property nLeftMargin As Double = 1
         Public Property nRightMargin As Double = 20
         Public Property FontName As String = "Arial"
         Public Property FontSize As Single = 10
         Public Property TextBold As Boolean
-        Public Property TextItalic As Boolean
         Public Property TextUnderline As Boolean
-        Public Property TextStrikeOut As Boolean
-        Public Property TextAlignment As TextAlignment
         Public Property PenSize As Double = 0.03
-        Public Property PenColor As Color = Color.Black
-        Public Property TextColor As Color = Color.Black
+        Private TextItalic, TextStrikeOut As Boolean, TextAlignment As TextAlignment
+        Private ReadOnly PenColor As Color = Color.Black, TextColor As Color = Color.Black
 
         Friend Seiten As New List(Of List(Of Action(Of Graphics, Single)))
         Private _vorschau As Form
@@ -188,7 +184,7 @@ Namespace IDEALSoftware.VpeStandard
             Return y2
         End Function
 
-        Public ReadOnly Property PageCount As Integer
+        Friend ReadOnly Property PageCount As Integer
             Get
                 Return Seiten.Count
             End Get
@@ -215,7 +211,7 @@ Namespace IDEALSoftware.VpeStandard
             _vorschau.Show()
         End Sub
 
-        Public Function PrintDoc() As Boolean
+        Friend Function PrintDoc() As Boolean
             Dim nr = 0
             Using pd As New PrintDocument
                 pd.DocumentName = Text

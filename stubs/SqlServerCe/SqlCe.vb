@@ -347,8 +347,9 @@ Namespace System.Data.SqlServerCe
     Public Class SqlCeDataReader
         Inherits DbDataReader
         Private ReadOnly _r As SqliteDataReader
-        Friend Sub New(r As SqliteDataReader)
-            _r = r
+        Private ReadOnly _cmd As SqliteCommand
+        Friend Sub New(cmd As SqliteCommand, behavior As CommandBehavior)
+            _cmd = cmd : _r = cmd.ExecuteReader(behavior)
         End Sub
         Public Overrides ReadOnly Property Depth As Integer
             Get
@@ -387,6 +388,7 @@ Namespace System.Data.SqlServerCe
         End Property
         Public Overrides Sub Close()
             _r.Close()
+            _cmd.Dispose()
         End Sub
         Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
             Return Convert.ToBoolean(GetValue(ordinal))

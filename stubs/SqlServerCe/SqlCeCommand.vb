@@ -101,7 +101,7 @@ Namespace System.Data.SqlServerCe
             Return ExecuteReader(CommandBehavior.Default)
         End Function
         Public Shadows Function ExecuteReader(behavior As CommandBehavior) As SqlCeDataReader
-            Return New SqlCeDataReader(Erstellen().ExecuteReader(behavior))
+            Return New SqlCeDataReader(Erstellen(), behavior)
         End Function
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
             Return ExecuteReader(behavior)

@@ -1,0 +1,218 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class uckundenimport
+    Inherits System.Windows.Forms.UserControl
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.tbdateiname = New System.Windows.Forms.TextBox()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.tbline1 = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.tbline2 = New System.Windows.Forms.TextBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.lblanzahldatensätze = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.ComboBox4 = New System.Windows.Forms.ComboBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.tbline3 = New System.Windows.Forms.TextBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.ComboBox3 = New System.Windows.Forms.ComboBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.ComboBox5 = New System.Windows.Forms.ComboBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.ComboBox6 = New System.Windows.Forms.ComboBox()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.ComboBox7 = New System.Windows.Forms.ComboBox()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.ComboBox8 = New System.Windows.Forms.ComboBox()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.ComboBox9 = New System.Windows.Forms.ComboBox()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.ComboBox10 = New System.Windows.Forms.ComboBox()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.RadioButton1 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton2 = New System.Windows.Forms.RadioButton()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ComboBox32 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox20 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox11 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox13 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox14 = New System.Windows.Forms.ComboBox()
+        Me.cbmobil = New System.Windows.Forms.ComboBox()
+        Me.ComboBox15 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox16 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox18 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox19 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox17 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox12 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox21 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox22 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox23 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox24 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox26 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox27 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox33 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox25 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox28 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox30 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox31 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox29 = New System.Windows.Forms.ComboBox()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.SuspendLayout()
+        setzen(Me.Label1, Me, 10, 10, 0, "Kundendatenimport", True)
+        setzen(Me.Label2, Me, 10, 53, 0, "Datei:", True)
+        setzen(Me.tbdateiname, Me, 110, 50, 500, "", True)
+        setzen(Me.Button3, Me, 620, 48, 130, "Datei auswählen...", True)
+        setzen(Me.Label3, Me, 10, 83, 0, "1. Zeile:", True)
+        setzen(Me.tbline1, Me, 110, 80, 800, "", True)
+        setzen(Me.Label4, Me, 10, 109, 0, "2. Zeile:", True)
+        setzen(Me.tbline2, Me, 110, 106, 800, "", True)
+        setzen(Me.Label7, Me, 10, 137, 0, "Datensätze:", True)
+        setzen(Me.lblanzahldatensätze, Me, 110, 137, 0, "0", True)
+        setzen(Me.Label5, Me, 170, 137, 0, "Import ab Zeile:", True)
+        setzen(Me.ComboBox1, Me, 260, 134, 45, "", True)
+        setzen(Me.Label6, Me, 320, 137, 0, "Trennzeichen:", True)
+        setzen(Me.ComboBox2, Me, 400, 134, 45, "", True)
+        setzen(Me.Label9, Me, 460, 137, 0, "Trennzeichen je Zeile:", True)
+        setzen(Me.Label10, Me, 580, 137, 0, "", True)
+        setzen(Me.Label14, Me, 620, 137, 0, "Textbegrenzer:", True)
+        setzen(Me.ComboBox4, Me, 705, 134, 45, "", True)
+        setzen(Me.Label15, Me, 10, 167, 0, "Spalten:", True)
+        setzen(Me.tbline3, Me, 110, 164, 800, "", True)
+        setzen(Me.Label16, Me, 915, 167, 0, "( | trennt)", True)
+        setzen(Me.Label13, Me, 10, 197, 0, "Feldzuordnung:", True)
+        setzen(Me.Label11, Me, 10, 228, 0, "Firma", False)
+        setzen(Me.ComboBox3, Me, 110, 225, 250, "", False)
+        setzen(Me.Label12, Me, 365, 228, 0, "", False)
+        setzen(Me.Label17, Me, 10, 255, 0, "Nachname", False)
+        setzen(Me.ComboBox5, Me, 110, 252, 250, "", False)
+        setzen(Me.Label18, Me, 365, 255, 0, "", False)
+        setzen(Me.Label19, Me, 10, 282, 0, "Vorname", False)
+        setzen(Me.ComboBox6, Me, 110, 279, 250, "", False)
+        setzen(Me.Label20, Me, 365, 282, 0, "", False)
+        setzen(Me.Label21, Me, 10, 309, 0, "Straße", False)
+        setzen(Me.ComboBox7, Me, 110, 306, 250, "", False)
+        setzen(Me.Label22, Me, 365, 309, 0, "", False)
+        setzen(Me.Label23, Me, 10, 336, 0, "Hausnummer", False)
+        setzen(Me.ComboBox8, Me, 110, 333, 250, "", False)
+        setzen(Me.Label24, Me, 365, 336, 0, "", False)
+        setzen(Me.Label25, Me, 10, 363, 0, "PLZ", False)
+        setzen(Me.ComboBox9, Me, 110, 360, 250, "", False)
+        setzen(Me.Label26, Me, 365, 363, 0, "", False)
+        setzen(Me.Label27, Me, 10, 390, 0, "Stadt", False)
+        setzen(Me.ComboBox10, Me, 110, 387, 250, "", False)
+        setzen(Me.Label28, Me, 365, 390, 0, "", False)
+        setzen(Me.TabControl1, Me, 420, 195, 590, "", False)
+        Me.TabControl1.Height = 255
+        Me.TabPage1.Text = "weitere Felder"
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        setzen(Me.RadioButton1, Me, 10, 425, 0, "Nur neue Kunden hinzufügen", False)
+        setzen(Me.RadioButton2, Me, 10, 448, 0, "Neue Daten überschreiben (vorhandene Kundennummern aktualisieren)", False)
+        setzen(Me.Label29, Me, 10, 480, 0, "Fortschritt:", False)
+        setzen(Me.ProgressBar1, Me, 110, 477, 500, "", False)
+        setzen(Me.Label31, Me, 620, 480, 0, "0", False)
+        setzen(Me.Label30, Me, 660, 480, 0, "von", False)
+        setzen(Me.Label32, Me, 690, 480, 0, "", False)
+        setzen(Me.Button1, Me, 110, 508, 110, "Import starten", False)
+        setzen(Me.Button2, Me, 230, 508, 110, "Abbrechen", False)
+        feld(Me.ComboBox32, "Kundennummer", 8, 10)
+        feld(Me.ComboBox20, "Anrede", 8, 37)
+        feld(Me.ComboBox11, "Land", 8, 64)
+        feld(Me.ComboBox13, "Zusatz", 8, 91)
+        feld(Me.ComboBox14, "Telefon", 8, 118)
+        feld(Me.cbmobil, "Handy", 8, 145)
+        feld(Me.ComboBox15, "Fax", 8, 172)
+        feld(Me.ComboBox16, "eMail", 8, 199)
+        feld(Me.ComboBox18, "Internet", 200, 10)
+        feld(Me.ComboBox19, "LA Straße", 200, 37)
+        feld(Me.ComboBox17, "LA Hausnr.", 200, 64)
+        feld(Me.ComboBox12, "LA PLZ", 200, 91)
+        feld(Me.ComboBox21, "LA Stadt", 200, 118)
+        feld(Me.ComboBox22, "LA Land", 200, 145)
+        feld(Me.ComboBox23, "LA Zusatz", 200, 172)
+        feld(Me.ComboBox24, "Preisgruppe", 200, 199)
+        feld(Me.ComboBox26, "Rabatt", 392, 10)
+        feld(Me.ComboBox27, "Zahlungsbed.", 392, 37)
+        feld(Me.ComboBox33, "Skonto", 392, 64)
+        feld(Me.ComboBox25, "Sonstiges", 392, 91)
+        feld(Me.ComboBox28, "Bank", 392, 118)
+        feld(Me.ComboBox30, "BLZ", 392, 145)
+        feld(Me.ComboBox31, "Kontonummer", 392, 172)
+        feld(Me.ComboBox29, "Bearbeitung", 392, 199)
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold)
+        Me.RadioButton1.Checked = True
+        Me.ComboBox1.Items.AddRange(New Object() {"1", "2"})
+        Me.ComboBox2.Items.AddRange(New Object() {";", ",", "|", ":"})
+        Me.ComboBox4.Items.AddRange(New Object() {"""", "'"})
+        Me.OpenFileDialog1.Filter = "Textdateien (*.csv;*.txt)|*.csv;*.txt|Alle Dateien (*.*)|*.*"
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.Name = "uckundenimport"
+        Me.Size = New System.Drawing.Size(1017, 707)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    Private Sub setzen(ByVal c As Control, ByVal eltern As Control, ByVal x As Integer, ByVal y As Integer, ByVal breite As Integer, ByVal text As String, ByVal sichtbar As Boolean)
+        c.Location = New System.Drawing.Point(x, y)
+        If breite > 0 Then c.Width = breite Else c.AutoSize = True
+        c.Text = text
+        c.Visible = sichtbar
+        eltern.Controls.Add(c)
+    End Sub
+
+    Private Sub feld(ByVal c As ComboBox, ByVal text As String, ByVal x As Integer, ByVal y As Integer)
+        setzen(New System.Windows.Forms.Label(), Me.TabPage1, x, y + 3, 0, text, True)
+        setzen(c, Me.TabPage1, x + 82, y, 100, "", True)
+    End Sub
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblanzahldatensätze As System.Windows.Forms.Label
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+End Class

@@ -1,0 +1,216 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Data.SqlServerCe
+Imports RalteTor
+
+' Bildschirme Lieferanten, Benutzerverwaltung/Anmeldung, Boneinstellungen, Stammdaten, Artikelimport (issue 12).
+' Meldungen (MsgBox) beantwortet ein Timer mit "Ja" und merkt sich ihren Text.
+<Collection("Datenbank")>
+Public Class Screens12Tests
+    Implements IDisposable
+    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
+    Private Const Bonordner As String = "/var/spool/bondrucker"
+    Private ReadOnly meldungen As New List(Of String)
+    Private ReadOnly uhr As New Timer With {.Interval = 100}
+    Private ReadOnly fenster As New List(Of Form)
+
+    Public Sub New()
+        Dim src = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
+            src = Path.GetDirectoryName(src.TrimEnd("/"c))
+        Loop
+        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
+            File.Delete(Path.Combine(Programmordner, datei))
+        Next
+        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")))
+            p.StandardInput.Close()
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+        End Using
+        AddHandler uhr.Tick,
+            Sub()
+                For Each fo In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                    meldungen.Add(CStr(fo.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fo)))
+                    fo.DialogResult = DialogResult.Yes
+                Next
+            End Sub
+        uhr.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        uhr.Dispose()
+        For Each f In fenster
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Function Zeige(Of T As Control)(ByVal uc As T) As T
+        Dim f As New Form With {.Size = New Size(1100, 800)}
+        fenster.Add(f)
+        f.Controls.Add(uc)
+        f.Show()
+        Application.DoEvents()
+        Return uc
+    End Function
+
+    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
+        Dim p = o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        If p IsNot Nothing Then Return p.GetValue(o)
+        Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
+    End Function
+
+    Private Shared Sub Setze(ByVal o As Object, ByVal name As String, ByVal text As String)
+        CType(Teil(o, name), Control).Text = text
+    End Sub
+
+    Private Shared Sub Klick(ByVal o As Object, ByVal name As String)
+        CType(Teil(o, name), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Zeilenklick(ByVal uc As Object, ByVal zeile As Integer)
+        uc.GetType().GetMethod("DataGridView1_CellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc, {Nothing, New DataGridViewCellEventArgs(0, zeile)})
+    End Sub
+
+    ' Standardinstanz aus My.Forms des Programms (Form1, importfehler, ...)
+    Private Shared Function Standard(ByVal name As String) As Object
+        Dim forms = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Return forms.GetType().GetProperty(name).GetValue(forms)
+    End Function
+
+    Private Shared Function Wert(ByVal sql As String) As Object
+        Using con As New SqlCeConnection("Data Source=" & Path.Combine(Programmordner, "db.sdf"))
+            con.Open()
+            Return New SqlCeCommand(sql, con).ExecuteScalar()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub LieferantWirdGespeichertUndNachNeustartGezeigt()
+        Dim uc = Zeige(New uclieferanten())
+        Setze(uc, "tbfirma", "Holzhandel Berg GmbH")
+        Setze(uc, "tbort", "Kassel")
+        Klick(uc, "btnspeichern")
+        Dim neu = Zeige(New uclieferanten())
+        Dim grid = CType(Teil(neu, "DataGridView1"), DataGridView)
+        Assert.Equal(1, grid.Rows.Count)
+        Assert.Equal("Holzhandel Berg GmbH", grid.Rows(0).Cells("firma").Value)
+        Assert.Equal("1", grid.Rows(0).Cells("lieferantennummer").Value)
+    End Sub
+
+    <Fact>
+    Public Sub LieferantAendernUndLoeschen()
+        Wert("insert into lieferanten (firma, ort, lieferantennummer) values ('Stahl AG', 'Bonn', '7')")
+        Dim uc = Zeige(New uclieferanten())
+        Zeilenklick(uc, 0)
+        Assert.Equal("Bonn", CType(Teil(uc, "tbort"), TextBox).Text)
+        Setze(uc, "tbort", "Köln")
+        Klick(uc, "btnspeichern")
+        Assert.Equal("Köln", Wert("select ort from lieferanten where firma = 'Stahl AG'"))
+        Assert.Equal(1L, Wert("select count(*) from lieferanten"))
+        Klick(uc, "btnloeschen")
+        Assert.Equal(0L, Wert("select count(*) from lieferanten"))
+    End Sub
+
+    <Fact>
+    Public Sub BenutzerAnlegenAnmeldenUndRechtEntziehen()
+        Dim bv = Zeige(New benutzerverwaltung())
+        Klick(bv, "btnneu")
+        Setze(bv, "tbusers", "kasse1")
+        Setze(bv, "tbpasswort", "geheim")
+        CType(Teil(bv, "cbimportexport"), CheckBox).Checked = True
+        Klick(bv, "btnspeichern")
+        Assert.Equal("1", Wert("select importexport from users where users = 'kasse1'"))
+        Assert.Equal("geheim", Wert("select kassiererpasswort from kassierer where kassierername = 'kasse1'"))
+
+        Dim f1 = CType(Standard("Form1"), Form)
+        f1.Show()
+        Application.DoEvents()
+        Dim lbluser = CType(Teil(Teil(f1, "Start2"), "lbluser"), Label)
+        Dim an = CType(Standard("anmeldung"), Form)
+        an.Show()
+        Application.DoEvents()
+        Setze(an, "cbbenutzer", "kasse1")
+        Setze(an, "tbpasswort", "falsch")
+        Klick(an, "Button1")
+        Assert.Equal("Admin", lbluser.Text)
+        Assert.Contains("Benutzername oder Passwort ist falsch.", meldungen)
+        Setze(an, "tbpasswort", "geheim")
+        Klick(an, "Button1")
+        Assert.Equal("kasse1", lbluser.Text)
+        Assert.Equal("kasse1", CType(Teil(f1, "tsslbluser"), ToolStripItem).Text)
+
+        Dim nav = CType(Teil(f1, "PictureBox3"), PictureBox)
+        Dim klickNav = Sub() GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(nav, {EventArgs.Empty})
+        klickNav()
+        Assert.True(CType(Teil(f1, "Ucartikelimport2"), Control).Visible)
+        Zeilenklick(bv, 1)
+        CType(Teil(bv, "cbimportexport"), CheckBox).Checked = False
+        Klick(bv, "btnspeichern")
+        CType(Teil(f1, "Ucartikelimport2"), Control).Visible = False
+        meldungen.Clear()
+        klickNav()
+        Assert.False(CType(Teil(f1, "Ucartikelimport2"), Control).Visible)
+        Assert.Contains("Sie haben für diesen Programmpunkt keine Berechtigung.", meldungen)
+    End Sub
+
+    <Fact>
+    Public Sub BonzeileErscheintAufDemNaechstenBon()
+        Dim be = Zeige(New boneinstellungen())
+        CType(Teil(be, "DataGridView1"), DataGridView).Rows(0).Cells(1).Value = "Baeckerei Kruse"
+        Klick(be, "Button1")
+        Assert.Equal("Baeckerei Kruse", Wert("select text from bondruck where id = 1"))
+        Wert("INSERT INTO kasselokalspeicher (kassierer, kasseauf, kasseaufdate, kassezu, kassezudate, pid) VALUES ('Admin', '1', '2026-12-01 08:00:00', '1', '2026-12-01 18:00:00', '1')")
+        Dim vorher = Directory.GetFiles(Bonordner)
+        Dim uc = Zeige(New ucPOSEinstellungen())
+        Setze(uc, "ComboBox1", "Bondrucker")
+        Klick(uc, "Button7")
+        Dim bon As String = Nothing
+        For i = 1 To 300
+            Dim neu = Directory.GetFiles(Bonordner, "*.bin").Except(vorher).FirstOrDefault()
+            If neu IsNot Nothing AndAlso New FileInfo(neu).Length > 0 Then
+                Threading.Thread.Sleep(500)
+                bon = Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(neu))
+                Exit For
+            End If
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Contains("Baeckerei Kruse", bon)
+    End Sub
+
+    <Fact>
+    Public Sub StammdatenWerdenGespeichert()
+        Dim uc = Zeige(New uceinstellungen())
+        Setze(uc, "tbfirma", "Muster & Söhne KG")
+        Setze(uc, "tbustid", "DE123456789")
+        CType(Teil(uc, "cbsichtbarpos"), CheckBox).Checked = False
+        Klick(uc, "btnspeichern")
+        Assert.Equal("Muster & Söhne KG", Wert("select firma from einstellungen where ID = '4'"))
+        Assert.Equal("False", Wert("select sichtbarpos from einstellungen where ID = '4'"))
+        Dim neu = Zeige(New uceinstellungen())
+        Assert.Equal("DE123456789", CType(Teil(neu, "tbustid"), TextBox).Text)
+        Assert.False(CType(Teil(neu, "cbsichtbarpos"), CheckBox).Checked)
+    End Sub
+
+    <Fact>
+    Public Sub ArtikelAusCsvImportiertFehlzeileImFehlerprotokoll()
+        Dim csv = Path.Combine(Path.GetTempPath(), "artikel12.csv")
+        File.WriteAllText(csv, "Artikel;Nummer;Preis;Gruppe" & vbCrLf & """Schraube; verzinkt"";5001;0,10;Kleinteile" & vbCrLf & "Mutter;5002;0,05;Kleinteile" & vbCrLf & "Duebel;5003;0,08;Kleinteile" & vbCrLf & "Kaputt;5004" & vbCrLf, Text.Encoding.Default)
+        Dim uc = Zeige(New ucartikelimport())
+        uc.dateiwaehlen(csv)
+        Setze(uc, "ComboBox1", "2")
+        Setze(uc, "ComboBox2", ";")
+        Setze(uc, "ComboBox4", """")
+        For Each z In {"cbartikel", "cbartikelnummer", "cbpreisgruppe", "cbkategorie"}.Select(Function(n, i) New With {n, i})
+            Dim cb = CType(Teil(uc, z.n), ComboBox)
+            cb.Text = cb.Items(z.i)
+        Next
+        Klick(uc, "Button1")
+        Assert.Equal(3L, Wert("select count(*) from artikel"))
+        Assert.Equal("Schraube; verzinkt", Wert("select Artikel from artikel where Artikelnummer = 5001"))
+        Assert.Equal("19", Wert("select Steuergruppe from artikel where Artikelnummer = 5003"))
+        Assert.Contains("Spalte fehlt", CType(Teil(Standard("importfehler"), "tberror"), TextBox).Text)
+    End Sub
+
+End Class
