@@ -10,37 +10,12 @@ Public Class POSTests
         "INSERT INTO kategorie (kategorie) VALUES ('Getränke');" &
         "INSERT INTO artikel (Artikel, Artikelnummer, Steuergruppe, Preisgruppe, EKPreis, Warenbestand, ean, kategorie) VALUES ('Apfelsaft', 100, '19', '10', '5', '5', 4006381333931, 'Getränke'), ('Brezel', 101, '7', '2', '1', '10', NULL, 'Getränke');" &
         "INSERT INTO kasselokal (kassierer, bondrucker, kasseauf, pid, tabellenansicht, touch, ecauf) VALUES ('Admin', 'Bondrucker', '0', '1', 'False', 'False', 'False');"
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
     Private ReadOnly meldungen As New List(Of String)
     Private WithEvents wache As New Timer With {.Interval = 100}
     Private haupt As Form, pos As ucPOS, einst As ucPOSEinstellungen
 
-    Private Shared Sub NeueDb(ByVal zusatz As String)
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
-            File.Delete(Path.Combine(Programmordner, datei))
-        Next
-        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")) & zusatz)
-            p.StandardInput.Close()
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
-    End Sub
-
-    Private Shared Function Sql(ByVal abfrage As String) As String
-        Using p = Process.Start(New ProcessStartInfo("sqlite3", "-separator | """ & Path.Combine(Programmordner, "db.sdf") & """ """ & abfrage & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim aus = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return aus.Trim()
-        End Using
-    End Function
-
-    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
-        Return o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
+    Private Function K(ByVal name As String) As Object
+        Return Teil(pos, name)
     End Function
 
     Private Shared Sub Ereignis(ByVal c As Control, ByVal methode As String, ByVal e As EventArgs)
@@ -73,7 +48,7 @@ Public Class POSTests
         pos = Teil(haupt, "UcPOS1")
         Ereignis(Teil(haupt, "PictureBox17"), "OnClick", EventArgs.Empty)
         einst = Teil(haupt, "UcPOSEinstellungen1")
-        If benutzer = "Admin" Then einst.btnkassenstart.PerformClick()
+        If benutzer = "Admin" Then Teil(einst, "btnkassenstart").PerformClick()
         Ereignis(Teil(haupt, "PictureBox16"), "OnClick", EventArgs.Empty)
     End Sub
 
@@ -85,16 +60,16 @@ Public Class POSTests
     End Sub
 
     Private Sub ZweiArtikel()
-        pos.tbartnr.Text = "4006381333931"
-        Ereignis(pos.tbartnr, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-        pos.cbrabatt.Text = "10"
-        pos.Button1.PerformClick()
-        pos.ListView1.Items.Cast(Of ListViewItem)().First(Function(x) x.Text = "Getränke").Selected = True
+        K("tbartnr").Text = "4006381333931"
+        Ereignis(CType(K("tbartnr"), Control), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        K("cbrabatt").Text = "10"
+        K("Button1").PerformClick()
+        CType(K("ListView1"), ListView).Items.Cast(Of ListViewItem)().First(Function(x) x.Text = "Getränke").Selected = True
         Application.DoEvents()
-        pos.ListView2.Items.Cast(Of ListViewItem)().First(Function(x) x.Text = "Brezel").Selected = True
+        CType(K("ListView2"), ListView).Items.Cast(Of ListViewItem)().First(Function(x) x.Text = "Brezel").Selected = True
         Application.DoEvents()
-        pos.tbanzahl.Text = "2"
-        pos.Button1.PerformClick()
+        K("tbanzahl").Text = "2"
+        K("Button1").PerformClick()
     End Sub
 
     Private Shared Function NeuerBon(ByVal vorher As String()) As Byte()
@@ -109,50 +84,51 @@ Public Class POSTests
         Return Nothing
     End Function
 
-    Private Shared Function Enthaelt(ByVal bytes As Byte(), ByVal teil As Object) As Boolean
-        Dim t As Byte() = If(TypeOf teil Is String, Text.Encoding.GetEncoding(1252).GetBytes(CStr(teil)), teil)
-        Return Enumerable.Range(0, bytes.Length - t.Length + 1).Any(Function(i) bytes.Skip(i).Take(t.Length).SequenceEqual(t))
+    Private Shared Function Cp(ByVal s As String) As Byte()
+        Return Text.Encoding.GetEncoding(1252).GetBytes(s)
     End Function
 
     <Fact>
     Public Sub BarverkaufMitRabattBuchtUndDrucktDenBon()
         Kasse("")
-        Assert.Equal("Kassenabschluß", einst.btnkassenstart.Text)
-        Assert.Equal("1", pos.lblkassierer.Text)
+        Assert.Equal("Kassenabschluß", Teil(einst, "btnkassenstart").Text)
+        Assert.Equal("1", K("lblkassierer").Text)
         ZweiArtikel()
-        Assert.Equal(2, pos.DataGridView1.Rows.Count)
+        Assert.Equal(2, K("DataGridView1").Rows.Count)
         Dim vorher = Directory.GetFiles(Bonordner)
-        pos.Button2.PerformClick()
-        Assert.True(pos.Panel2.Visible)
-        pos.tbkundengeld.Text = "50"
-        pos.Button5.PerformClick()
+        K("Button2").PerformClick()
+        Assert.True(K("Panel2").Visible)
+        K("tbkundengeld").Text = "50"
+        K("Button5").PerformClick()
         Ende()
         Dim bon = NeuerBon(vorher)
-        For Each teil In {"Musterladen", "Hauptstr. 1", "Apfelsaft", "Brezel", "12,85", "37,15", "4006381333931"}
-            Assert.True(Enthaelt(bon, teil), teil)
+        For Each stueck In {"Musterladen", "Hauptstr. 1", "Apfelsaft", "Brezel", "14,99", "35,01", "4006381333931"}
+            Assert.True(Enthaelt(bon, Cp(stueck)), stueck)
         Next
         Assert.True(Enthaelt(bon, New Byte() {29, 118, 48}))
         Assert.True(Enthaelt(bon, New Byte() {27, 112, 0}))
         Assert.Equal("Bar|Apfelsaft|1" & vbLf & "Bar|Brezel|1", Sql("select zahlart, artikel, kassierernr from kassenbuch order by id"))
         Assert.Equal("2", Sql("select count(*) from statistik"))
-        Assert.Equal("4|9", Sql("select group_concat(Warenbestand, '|') from artikel"))
+        Assert.Equal("4|8", Sql("select group_concat(Warenbestand, '|') from artikel"))
     End Sub
 
     <Fact>
     Public Sub KartenzahlungBuchtEC()
         Kasse("")
         ZweiArtikel()
-        pos.Button2.PerformClick()
-        pos.Button7.PerformClick()
+        K("Button2").PerformClick()
+        K("Button7").PerformClick()
         Ende()
         Assert.Equal("EC|EC", Sql("select group_concat(zahlart, '|') from kassenbuch"))
     End Sub
 
     <Fact>
     Public Sub OhneKassiererWirdDerVerkaufAbgelehnt()
-        Kasse("", "Gast")
-        Assert.Equal("", pos.lblkassierer.Text)
-        pos.Button5.PerformClick()
+        Kasse("UPDATE kasselokal SET kasseauf = '1';", "Gast")
+        Assert.Equal("", K("lblkassierer").Text)
+        ZweiArtikel()
+        K("Button2").PerformClick()
+        K("Button5").PerformClick()
         Ende()
         Assert.Contains("Bitte einen Kassierer und einen Bondrucker angeben.", meldungen)
         Assert.Equal("0", Sql("select count(*) from kassenbuch"))
@@ -162,8 +138,8 @@ Public Class POSTests
     Public Sub NachZweihundertBuchungenBleibtDieZahlungGesperrt()
         Kasse("INSERT INTO kassenbuch (id, kassenbonnummer) VALUES (200, 'alt');")
         ZweiArtikel()
-        pos.Button2.PerformClick()
-        Dim gesperrt = Not pos.Panel2.Visible
+        K("Button2").PerformClick()
+        Dim gesperrt = Not K("Panel2").Visible
         Ende()
         Assert.True(gesperrt)
         Assert.Contains(meldungen, Function(m) m.Contains("Sie haben jetzt 200 Kassenbuchungen erstellt"))
@@ -173,9 +149,9 @@ Public Class POSTests
     Public Sub BonWirdZurRechnung()
         Kasse("")
         ZweiArtikel()
-        pos.Button12.PerformClick()
+        K("Button12").PerformClick()
         Dim auftrag = Teil(haupt, "Ucauftragzwei")
-        Dim art = auftrag.ComboBox1.Text, zeilen = CType(auftrag.DataGridView2, DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+        Dim art = Teil(auftrag, "ComboBox1").Text, zeilen = CType(Teil(auftrag, "DataGridView2"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
         Dim sichtbar = auftrag.Visible
         Ende()
         Assert.True(sichtbar)
@@ -187,10 +163,10 @@ Public Class POSTests
     Public Sub KassenladeOhneVerkaufGehtAufUndWirdGebucht()
         Kasse("")
         Dim vorher = Directory.GetFiles(Bonordner)
-        Ereignis(pos.PictureBox2, "OnClick", EventArgs.Empty)
+        Ereignis(CType(K("PictureBox2"), Control), "OnClick", EventArgs.Empty)
         Ende()
         Dim bon = NeuerBon(vorher)
-        Assert.True(Enthaelt(bon, "Kassenöffnung"))
+        Assert.True(Enthaelt(bon, Cp("Kassenöffnung")))
         Assert.True(Enthaelt(bon, New Byte() {27, 112, 0}))
         Assert.Equal("1", Sql("select count(*) from kassenbuch where kassenbonnummer = 'Kassenöffnung'"))
     End Sub

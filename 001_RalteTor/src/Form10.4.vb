@@ -77,10 +77,11 @@ Partial Public Class Form10
             For i As Integer = 1 To 3
                 If w(i) = "" Then w(i) = DBNull.Value
             Next
-            If Not abfrageok("select id from formular where name = @p0", w(0)) Then
-                schritt("Formular - " & w(0) & " - anlegen", "INSERT INTO formular (name,lix,liy,rex,rey,fett,groesse,cb,text) VALUES (@p0,@p1,@p2,'0','0','0',@p3,@p4,NULL)", w)
+            Dim name As String = w(0)
+            If Not abfrageok("select id from formular where name = @p0", name) Then
+                schritt("Formular - " & name & " - anlegen", "INSERT INTO formular (name,lix,liy,rex,rey,fett,groesse,cb,text) VALUES (@p0,@p1,@p2,'0','0','0',@p3,@p4,NULL)", w)
                 For Each art As String In arten
-                    schritt("Formular " & art & " - " & w(0) & " - anlegen", "INSERT INTO formular" & art & " SELECT * FROM formular WHERE name = @p0", w(0))
+                    schritt("Formular " & art & " - " & name & " - anlegen", "INSERT INTO formular" & art & " SELECT * FROM formular WHERE name = @p0", name)
                 Next
             End If
         Next

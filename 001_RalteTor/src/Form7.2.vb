@@ -6,10 +6,10 @@ Imports System.Data.SqlServerCe
 Imports MySql.Data.MySqlClient
 Imports System.Data.ODBC
 
-Partial Public Class Form7
-    Inherits System.Windows.Forms.Form
+Partial Public Class ucuebersicht
+    Inherits System.Windows.Forms.UserControl
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Dim auftragsart As String = ""
         Try
             ' CurrentRow is Nothing when no row is selected, and an empty cell has no Value.

@@ -523,6 +523,7 @@ Public Class Formauswertung
         gr.ReleaseHdc(dc1)
         gr.Dispose()
         mGraphics.ReleaseHdc(dc2)
+        Application.DoEvents()
         mGraphics.CopyFromScreen(Me.PointToScreen(Me.ClientRectangle.Location), Point.Empty, Me.ClientRectangle.Size)
         mGraphics.Dispose()
 

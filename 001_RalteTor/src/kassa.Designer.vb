@@ -10,8 +10,8 @@ Partial Class kassa
         Me.SuspendLayout()
         Me.UcPOS1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UcPOS1.Name = "UcPOS1"
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(1024, 740)
         Me.Controls.Add(Me.UcPOS1)
         Me.Name = "kassa"

@@ -458,7 +458,6 @@ Partial Public Class ucPOS
         If Form1.tsslbluser.Text <> "Admin" Then
             Me.lblkassierername.Text = Form1.tsslbluser.Text
         End If
-        lblkassierername_TextChanged(Nothing, Nothing)
 
         'überprüfen ob Artikel Listview
         Dim check As Boolean = False

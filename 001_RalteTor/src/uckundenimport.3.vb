@@ -6,9 +6,12 @@ Partial Public Class uckundenimport
     Public abr As Integer = 0
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Dim zeilen() As String = File.ReadAllLines(OpenFileDialog1.FileName, System.Text.Encoding.Default)
-        tbdateiname.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then dateiwaehlen(OpenFileDialog1.FileName)
+    End Sub
+
+    Public Sub dateiwaehlen(ByVal datei As String)
+        Dim zeilen() As String = File.ReadAllLines(datei, System.Text.Encoding.Default)
+        tbdateiname.Text = datei
         tbline1.Text = If(zeilen.Length > 0, zeilen(0), "")
         tbline2.Text = If(zeilen.Length > 1, zeilen(1), "")
         lblanzahldatensätze.Text = zeilen.Length

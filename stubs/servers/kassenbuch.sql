@@ -1,4 +1,5 @@
--- Schema of the online cash-book database the stand-in endpoint (StubServers.exe) answers from; columns as uconline.vb reads them.
+-- Schema of the online cash-book database the stand-in endpoint (StubServers.exe) answers from; columns as uconline.vb reads them (amounts as the
+-- web form stored them, in German number format, which uconline parses with CDbl).
 CREATE TABLE IF NOT EXISTS `user` (
   `id` INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   `firma` VARCHAR(100) NOT NULL,
@@ -16,10 +17,10 @@ CREATE TABLE IF NOT EXISTS `daten` (
   `von` VARCHAR(100) NULL,
   `nach` VARCHAR(100) NULL,
   `km` INT NULL,
-  `einzahlung` DECIMAL(10,2) NULL,
-  `wechselgeld` DECIMAL(10,2) NULL,
-  `steuer` DECIMAL(10,2) NULL,
-  `einnahme` DECIMAL(10,2) NULL,
-  `entnahme` DECIMAL(10,2) NULL,
+  `einzahlung` VARCHAR(20) NULL,
+  `wechselgeld` VARCHAR(20) NULL,
+  `steuer` VARCHAR(20) NULL,
+  `einnahme` VARCHAR(20) NULL,
+  `entnahme` VARCHAR(20) NULL,
   `abgerechnet` VARCHAR(10) NOT NULL DEFAULT 'nein'
 ) DEFAULT CHARSET=utf8mb4;
