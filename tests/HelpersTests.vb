@@ -7,27 +7,6 @@ Imports RalteTor
 <Collection("Datenbank")>
 Public Class HelpersTests
     Private Const Bonordner As String = "/var/spool/bondrucker"
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
-
-    Private Shared Sub NeueDb(ByVal zusatz As String)
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
-            File.Delete(Path.Combine(Programmordner, datei))
-        Next
-        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")) & zusatz)
-            p.StandardInput.Close()
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
-    End Sub
-
-    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
-        Return o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
-    End Function
 
     Private Shared Function NeueDatei(ByVal ordner As String, ByVal vorher As String(), ByVal muster As String) As String
         For i = 1 To 300
@@ -39,10 +18,6 @@ Public Class HelpersTests
             Threading.Thread.Sleep(100)
         Next
         Return Nothing
-    End Function
-
-    Private Shared Function Enthaelt(ByVal bytes As Byte(), ByVal teil As Byte()) As Boolean
-        Return Enumerable.Range(0, bytes.Length - teil.Length + 1).Any(Function(i) bytes.Skip(i).Take(teil.Length).SequenceEqual(teil))
     End Function
 
     <Fact>

@@ -172,6 +172,17 @@ Public Class POSTests
     End Sub
 
     <Fact>
+    Public Sub KasseImEigenenFenster()
+        Kasse("")
+        Ereignis(Teil(haupt, "PictureBox18"), "OnClick", EventArgs.Empty)
+        Dim fenster = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = "kassa")
+        Dim gruppen = CType(Teil(Teil(fenster, "UcPOS1"), "ListView1"), ListView).Items.Cast(Of ListViewItem)().Select(Function(x) x.Text).ToList()
+        fenster.Close()
+        Ende()
+        Assert.Contains("Getränke", gruppen)
+    End Sub
+
+    <Fact>
     Public Sub BareinlageErhoehtDenKassenbestand()
         Kasse("INSERT INTO kassenbuch (kassenbonnummer, kassierer, zahlart, kassenbestand, pid) VALUES ('5', 'Admin', 'Bar', '100', '1');")
         Dim einlage As New geldinbarkasse()

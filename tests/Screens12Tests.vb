@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Data.SqlServerCe
 Imports RalteTor
 
 ' Bildschirme Lieferanten, Benutzerverwaltung/Anmeldung, Boneinstellungen, Stammdaten, Artikelimport (issue 12).
@@ -8,26 +7,13 @@ Imports RalteTor
 <Collection("Datenbank")>
 Public Class Screens12Tests
     Implements IDisposable
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
     Private Const Bonordner As String = "/var/spool/bondrucker"
     Private ReadOnly meldungen As New List(Of String)
     Private ReadOnly uhr As New Timer With {.Interval = 100}
     Private ReadOnly fenster As New List(Of Form)
 
     Public Sub New()
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
-            File.Delete(Path.Combine(Programmordner, datei))
-        Next
-        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")))
-            p.StandardInput.Close()
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
+        NeueDb()
         AddHandler uhr.Tick,
             Sub()
                 For Each fo In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
@@ -36,9 +22,16 @@ Public Class Screens12Tests
                 Next
             End Sub
         uhr.Start()
+        AddHandler Application.ThreadException, AddressOf Ausnahme
+    End Sub
+
+    ' Ohne Handler beendet Mono bei einer Ausnahme in der Nachrichtenschleife (anderer Bildschirme von Form1) das Programm samt Testfenstern.
+    Private Sub Ausnahme(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Console.WriteLine(e.Exception)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, AddressOf Ausnahme
         uhr.Dispose()
         For Each f In fenster
             f.Dispose()
@@ -52,12 +45,6 @@ Public Class Screens12Tests
         f.Show()
         Application.DoEvents()
         Return uc
-    End Function
-
-    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
-        Dim p = o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        If p IsNot Nothing Then Return p.GetValue(o)
-        Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
     End Function
 
     Private Shared Sub Setze(ByVal o As Object, ByVal name As String, ByVal text As String)
@@ -79,13 +66,6 @@ Public Class Screens12Tests
         Return forms.GetType().GetProperty(name).GetValue(forms)
     End Function
 
-    Private Shared Function Wert(ByVal sql As String) As Object
-        Using con As New SqlCeConnection("Data Source=" & Path.Combine(Programmordner, "db.sdf"))
-            con.Open()
-            Return New SqlCeCommand(sql, con).ExecuteScalar()
-        End Using
-    End Function
-
     <Fact>
     Public Sub LieferantWirdGespeichertUndNachNeustartGezeigt()
         Dim uc = Zeige(New uclieferanten())
@@ -101,16 +81,16 @@ Public Class Screens12Tests
 
     <Fact>
     Public Sub LieferantAendernUndLoeschen()
-        Wert("insert into lieferanten (firma, ort, lieferantennummer) values ('Stahl AG', 'Bonn', '7')")
+        NeueDb("insert into lieferanten (firma, ort, lieferantennummer) values ('Stahl AG', 'Bonn', '7');")
         Dim uc = Zeige(New uclieferanten())
         Zeilenklick(uc, 0)
         Assert.Equal("Bonn", CType(Teil(uc, "tbort"), TextBox).Text)
         Setze(uc, "tbort", "Köln")
         Klick(uc, "btnspeichern")
-        Assert.Equal("Köln", Wert("select ort from lieferanten where firma = 'Stahl AG'"))
-        Assert.Equal(1L, Wert("select count(*) from lieferanten"))
+        Assert.Equal("Köln", Sql("select ort from lieferanten where firma = 'Stahl AG'"))
+        Assert.Equal("1", Sql("select count(*) from lieferanten"))
         Klick(uc, "btnloeschen")
-        Assert.Equal(0L, Wert("select count(*) from lieferanten"))
+        Assert.Equal("0", Sql("select count(*) from lieferanten"))
     End Sub
 
     <Fact>
@@ -121,8 +101,8 @@ Public Class Screens12Tests
         Setze(bv, "tbpasswort", "geheim")
         CType(Teil(bv, "cbimportexport"), CheckBox).Checked = True
         Klick(bv, "btnspeichern")
-        Assert.Equal("1", Wert("select importexport from users where users = 'kasse1'"))
-        Assert.Equal("geheim", Wert("select kassiererpasswort from kassierer where kassierername = 'kasse1'"))
+        Assert.Equal("1", Sql("select importexport from users where users = 'kasse1'"))
+        Assert.Equal("geheim", Sql("select kassiererpasswort from kassierer where kassierername = 'kasse1'"))
 
         Dim f1 = CType(Standard("Form1"), Form)
         f1.Show()
@@ -160,8 +140,8 @@ Public Class Screens12Tests
         Dim be = Zeige(New boneinstellungen())
         CType(Teil(be, "DataGridView1"), DataGridView).Rows(0).Cells(1).Value = "Baeckerei Kruse"
         Klick(be, "Button1")
-        Assert.Equal("Baeckerei Kruse", Wert("select text from bondruck where id = 1"))
-        Wert("INSERT INTO kasselokalspeicher (kassierer, kasseauf, kasseaufdate, kassezu, kassezudate, pid) VALUES ('Admin', '1', '2026-12-01 08:00:00', '1', '2026-12-01 18:00:00', '1')")
+        Assert.Equal("Baeckerei Kruse", Sql("select text from bondruck where id = 1"))
+        Sql("INSERT INTO kasselokalspeicher (kassierer, kasseauf, kasseaufdate, kassezu, kassezudate, pid) VALUES ('Admin', '1', '2026-12-01 08:00:00', '1', '2026-12-01 18:00:00', '1')")
         Dim vorher = Directory.GetFiles(Bonordner)
         Dim uc = Zeige(New ucPOSEinstellungen())
         Setze(uc, "ComboBox1", "Bondrucker")
@@ -186,8 +166,8 @@ Public Class Screens12Tests
         Setze(uc, "tbustid", "DE123456789")
         CType(Teil(uc, "cbsichtbarpos"), CheckBox).Checked = False
         Klick(uc, "btnspeichern")
-        Assert.Equal("Muster & Söhne KG", Wert("select firma from einstellungen where ID = '4'"))
-        Assert.Equal("False", Wert("select sichtbarpos from einstellungen where ID = '4'"))
+        Assert.Equal("Muster & Söhne KG", Sql("select firma from einstellungen where ID = '4'"))
+        Assert.Equal("False", Sql("select sichtbarpos from einstellungen where ID = '4'"))
         Dim neu = Zeige(New uceinstellungen())
         Assert.Equal("DE123456789", CType(Teil(neu, "tbustid"), TextBox).Text)
         Assert.False(CType(Teil(neu, "cbsichtbarpos"), CheckBox).Checked)
@@ -207,9 +187,9 @@ Public Class Screens12Tests
             cb.Text = cb.Items(z.i)
         Next
         Klick(uc, "Button1")
-        Assert.Equal(3L, Wert("select count(*) from artikel"))
-        Assert.Equal("Schraube; verzinkt", Wert("select Artikel from artikel where Artikelnummer = 5001"))
-        Assert.Equal("19", Wert("select Steuergruppe from artikel where Artikelnummer = 5003"))
+        Assert.Equal("3", Sql("select count(*) from artikel"))
+        Assert.Equal("Schraube; verzinkt", Sql("select Artikel from artikel where Artikelnummer = 5001"))
+        Assert.Equal("19", Sql("select Steuergruppe from artikel where Artikelnummer = 5003"))
         Assert.Contains("Spalte fehlt", CType(Teil(Standard("importfehler"), "tberror"), TextBox).Text)
     End Sub
 

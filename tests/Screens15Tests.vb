@@ -1,6 +1,6 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Globalization
+Imports CultureInfo = System.Globalization.CultureInfo
 Imports System.Data.SqlServerCe
 Imports System.Windows.Forms.Calendar
 Imports MySql.Data.MySqlClient
@@ -317,9 +317,9 @@ Public Class Screens15Tests
         Dim s = Standard("sms")
         Assert.Equal("01701112233", Inhalt(s, "tbnummer"))
         Klick(s, "Button1")
-        Dim nachricht = Nachricht(vorher)
-        Assert.Contains("dest=01701112233", nachricht)
-        Assert.Contains("body=Hallo, Ihr Reparaturauftrag Nr. " & grid.Rows(0).Cells(0).Value.ToString() & " zu Ihrem Gerät Notebook X200 ist fertig", nachricht)
+        Dim text = Nachricht(vorher)
+        Assert.Contains("dest=01701112233", text)
+        Assert.Contains("body=Hallo, Ihr Reparaturauftrag Nr. " & grid.Rows(0).Cells(0).Value.ToString() & " zu Ihrem Gerät Notebook X200 ist fertig", text)
     End Sub
 
 End Class

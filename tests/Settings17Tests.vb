@@ -108,6 +108,10 @@ Public Class Settings17Tests
             con.Open()
             Call New MySql.Data.MySqlClient.MySqlCommand("DROP DATABASE IF EXISTS raltetor", con).ExecuteNonQuery()
         End Using
+        Directory.CreateDirectory(AppDomain.CurrentDomain.BaseDirectory & "sicherung")
+        For Each skript In Directory.GetFiles(Path.Combine(Quellordner(), "001_RalteTor/src/sicherung"), "*.sql")
+            File.Copy(skript, AppDomain.CurrentDomain.BaseDirectory & "sicherung/" & Path.GetFileName(skript), True)
+        Next
         Dim ne = CType(Teil(Forms, "netzwerkeinstellungen"), Form)
         ne.Show()
         Application.DoEvents()

@@ -7,7 +7,8 @@ Partial Class Form11
         Me.SuspendLayout()
         Me.Ucbackup1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Ucbackup1.Name = "Ucbackup1"
-        Me.ClientSize = New System.Drawing.Size(1024, 736)
+        Me.ClientSize = New System.Drawing.Size(1150, 760)
+        Me.AutoScroll = True
         Me.Controls.Add(Me.Ucbackup1)
         Me.Name = "Form11"
         Me.Text = "Datensicherung ausführen"

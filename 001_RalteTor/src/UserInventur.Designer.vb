@@ -400,6 +400,7 @@ Partial Class UserInventur
         Me.InventurDataGridView.AutoGenerateColumns = False
         Me.InventurDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.InventurDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.Steuer, Me.VKPreis, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn17, Me.lieferantennummer})
+        Me.InventurDataGridView.DataMember = ""
         Me.InventurDataGridView.DataSource = Me.InventurBindingSource2
         Me.InventurDataGridView.Location = New System.Drawing.Point(42, 314)
         Me.InventurDataGridView.Name = "InventurDataGridView"

@@ -627,9 +627,8 @@ Partial Public Class UserInventur
                                     ' The year is the combo box text. KeyPress lets digits, '.'
                                     ' and backspace through, but pasted text bypasses that filter.
                                     AddParam(cmd, "@jahr", cbjahr.Text)
-                                    ' The count row always gets "0" as its EAN, whatever tbean
-                                    ' holds.
-                                    AddParam(cmd, "@ean", "0")
+                                    ' The count row gets "0" as its EAN when none was entered.
+                                    AddParam(cmd, "@ean", If(tbean.Text = "", "0", tbean.Text))
 
 
                                     Dim lastid As Integer

@@ -974,4 +974,4 @@ INSERT INTO formularmahnung SELECT * FROM formular;
 INSERT INTO users (users, gruppe, passwort, kassenbuch, boneinstellungen, importexport, stammdaten, allgemeines, auswertung, smsrep, bearbeitbar, artikelstatistik, backupp)
 VALUES ('Admin', 'Admin', '', '1', '1', '1', '1', '1', '1', '1', '1', '1', '1');
 INSERT INTO kassierer (kassierername, kassierer, kassiererpasswort, kassierpasswort) VALUES ('Admin', 'Admin', '', '');
-INSERT INTO bondruck (text, fett, unterstrichen, links, extrabreit, pid) VALUES ('eurdrucken', '0', '0', '0', '0', '0');
+INSERT INTO bondruck (id, text, fett, unterstrichen, links, extrabreit, pid) VALUES (14, 'eurdrucken', '0', '0', '0', '0', '0');

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Data.Common
 Imports System.Data.SqlServerCe
 
-' Startformular: hält die Programmeinstellungen (einstellungen, ID 4) und öffnet Form1.
+' Startformular: liest beim Erzeugen die Programmeinstellungen (einstellungen, ID 4) und öffnet Form1.
 Public Class pw
     Inherits System.Windows.Forms.Form
 
@@ -20,7 +20,7 @@ Public Class pw
     Public warengruppeauswahl As String
     Public pause As Boolean
 
-    Private Sub pw_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub New()
         Dim sAppPath As String = Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
         If Not sAppPath.EndsWith("\") Then sAppPath &= "\"
         Dim con As DbConnection = New SqlCeConnection("Data Source=" & sAppPath & "db.sdf ; Database Password='YOUR_DB_PASSWORD'")

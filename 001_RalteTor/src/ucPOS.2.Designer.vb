@@ -1120,7 +1120,7 @@ Partial Class ucPOS
         Me.Label6.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(290, 611)
+        Me.Label6.Location = New System.Drawing.Point(262, 611)
         Me.Label6.Name = "Label6"
         Me.Label6.Text = "Gesamt:"
         '

@@ -63,7 +63,7 @@ Partial Class ucartikelstatistik
         Me.GroupBox1.Controls.Add(Me.DateTimePicker2)
         Me.GroupBox1.Location = New System.Drawing.Point(44, 55)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(420, 60)
+        Me.GroupBox1.Size = New System.Drawing.Size(520, 60)
         Me.GroupBox1.TabIndex = 4
         Me.GroupBox1.Text = "Zeitraum"
         '
@@ -78,16 +78,15 @@ Partial Class ucartikelstatistik
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.DateTimePicker1.Location = New System.Drawing.Point(50, 23)
         Me.DateTimePicker1.Name = "DateTimePicker1"
-        Me.DateTimePicker1.Size = New System.Drawing.Size(130, 20)
+        Me.DateTimePicker1.Size = New System.Drawing.Size(200, 20)
         Me.DateTimePicker1.TabIndex = 6
         '
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(205, 27)
+        Me.Label2.Location = New System.Drawing.Point(265, 27)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(24, 13)
         Me.Label2.TabIndex = 7
@@ -95,10 +94,9 @@ Partial Class ucartikelstatistik
         '
         'DateTimePicker2
         '
-        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.DateTimePicker2.Location = New System.Drawing.Point(240, 23)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(300, 23)
         Me.DateTimePicker2.Name = "DateTimePicker2"
-        Me.DateTimePicker2.Size = New System.Drawing.Size(130, 20)
+        Me.DateTimePicker2.Size = New System.Drawing.Size(200, 20)
         Me.DateTimePicker2.TabIndex = 8
         '
         'GroupBox2
@@ -116,7 +114,7 @@ Partial Class ucartikelstatistik
         Me.GroupBox2.Controls.Add(Me.cbart)
         Me.GroupBox2.Location = New System.Drawing.Point(44, 130)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(420, 310)
+        Me.GroupBox2.Size = New System.Drawing.Size(520, 310)
         Me.GroupBox2.TabIndex = 9
         Me.GroupBox2.Text = "Auswertung anzeigen"
         '

@@ -122,11 +122,12 @@ Partial Class ucuebersicht
         Me.GroupBox1.Text = "Anzeigen"
         Dim arten() As System.Windows.Forms.CheckBox = {Me.cbangebot, Me.cbrechnung, Me.cbgutschrift, Me.cbbestellung, Me.cblieferschein, Me.cbkostenvoranschlag, Me.cbauftragsbestätigung, Me.cbmahnung}
         Dim arttexte() As String = {"Angebot", "Rechnung", "Gutschrift", "Bestellung", "Lieferschein", "Kostenvoranschlag", "Auftragsbestätigung", "Mahnung"}
+        Dim artx() As Integer = {8, 100, 240, 385}
         For i As Integer = 0 To 7
             arten(i).Name = "cb" & arttexte(i).ToLower()
             arten(i).Text = arttexte(i)
-            arten(i).Location = New System.Drawing.Point(8 + (i Mod 4) * 115, 18 + (i \ 4) * 22)
-            arten(i).Size = New System.Drawing.Size(115, 20)
+            arten(i).AutoSize = True
+            arten(i).Location = New System.Drawing.Point(artx(i Mod 4), 18 + (i \ 4) * 22)
         Next
         '
         'Label36, globalekundensuche, Button4, Button5, cbinfo, cbsammel
@@ -149,7 +150,7 @@ Partial Class ucuebersicht
         Me.Button5.Text = "wiederkehrende Zahlungen"
         Me.Button5.UseVisualStyleBackColor = True
         Me.cbinfo.AutoSize = True
-        Me.cbinfo.Location = New System.Drawing.Point(488, 90)
+        Me.cbinfo.Location = New System.Drawing.Point(590, 105)
         Me.cbinfo.Name = "cbinfo"
         Me.cbinfo.Text = "Kundeninfo"
         Me.cbsammel.AutoSize = True
@@ -161,9 +162,9 @@ Partial Class ucuebersicht
         'GroupBox2
         '
         Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label9, Me.cbauswahla, Me.tba, Me.Label10, Me.cbauswahlb, Me.tbb, Me.Label11, Me.Button2})
-        Me.GroupBox2.Location = New System.Drawing.Point(726, 30)
+        Me.GroupBox2.Location = New System.Drawing.Point(722, 30)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(286, 90)
+        Me.GroupBox2.Size = New System.Drawing.Size(240, 90)
         Me.GroupBox2.Text = "Filter"
         Me.Label9.AutoSize = True
         Me.Label9.Location = New System.Drawing.Point(6, 20)
@@ -171,25 +172,25 @@ Partial Class ucuebersicht
         Me.Label9.Text = "1."
         Me.cbauswahla.Location = New System.Drawing.Point(24, 17)
         Me.cbauswahla.Name = "cbauswahla"
-        Me.cbauswahla.Size = New System.Drawing.Size(120, 21)
-        Me.tba.Location = New System.Drawing.Point(150, 17)
+        Me.cbauswahla.Size = New System.Drawing.Size(105, 21)
+        Me.tba.Location = New System.Drawing.Point(133, 17)
         Me.tba.Name = "tba"
-        Me.tba.Size = New System.Drawing.Size(128, 20)
+        Me.tba.Size = New System.Drawing.Size(100, 20)
         Me.Label10.AutoSize = True
         Me.Label10.Location = New System.Drawing.Point(6, 45)
         Me.Label10.Name = "Label10"
         Me.Label10.Text = "2."
         Me.cbauswahlb.Location = New System.Drawing.Point(24, 42)
         Me.cbauswahlb.Name = "cbauswahlb"
-        Me.cbauswahlb.Size = New System.Drawing.Size(120, 21)
-        Me.tbb.Location = New System.Drawing.Point(150, 42)
+        Me.cbauswahlb.Size = New System.Drawing.Size(105, 21)
+        Me.tbb.Location = New System.Drawing.Point(133, 42)
         Me.tbb.Name = "tbb"
-        Me.tbb.Size = New System.Drawing.Size(128, 20)
+        Me.tbb.Size = New System.Drawing.Size(100, 20)
         Me.Label11.AutoSize = True
         Me.Label11.Location = New System.Drawing.Point(6, 70)
         Me.Label11.Name = "Label11"
         Me.Label11.Text = "Spalte / enthält"
-        Me.Button2.Location = New System.Drawing.Point(198, 65)
+        Me.Button2.Location = New System.Drawing.Point(153, 65)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(80, 22)
         Me.Button2.Text = "Filtern"
@@ -265,9 +266,9 @@ Partial Class ucuebersicht
         Me.Label3.Name = "Label3"
         Me.Label13.AutoSize = True
         Me.Label13.ForeColor = System.Drawing.SystemColors.ControlDarkDark
-        Me.Label13.Location = New System.Drawing.Point(590, 126)
+        Me.Label13.Location = New System.Drawing.Point(560, 128)
         Me.Label13.Name = "Label13"
-        Me.Label13.Text = "INFO: Rechte Maustaste oder Doppelklick: bearbeiten, drucken, löschen." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Klick auf das Feld ""bezahlt"": Zahlung erfassen."
+        Me.Label13.Text = "Rechte Maustaste / Doppelklick: bearbeiten, drucken, löschen" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Klick auf das Feld ""bezahlt"": Zahlung erfassen."
         '
         'Label18
         '

@@ -36,7 +36,7 @@ Namespace SpreadsheetLight
             End If
             For Each row As DataRow In dt.Rows
                 For c As Integer = 0 To dt.Columns.Count - 1
-                    If Not IsDBNull(row(c)) Then ws.Cell(r, spalte + c).Value = row(c)
+                    If Not IsDBNull(row(c)) Then ws.Cell(r, spalte + c).SetValue(row(c))
                 Next
                 r += 1
             Next
