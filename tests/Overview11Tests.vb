@@ -7,8 +7,8 @@ Imports RalteTor
 Public Class Overview11Tests
     Implements IDisposable
     Private Const Belege As String =
-        "INSERT INTO auftrag (rechnungsnummer, art, firma, nachname, artikel, npreis, anzahl, prosteuer, geldsteuer, rechnungsdatum) VALUES " &
-        "('7', 'Rechnung', 'Kunde GmbH', 'Muster', 'Beratung', '10', '2', '19', '4', '2026-03-02 10:00:00'), ('3', 'Angebot', 'Anders AG', 'Berg', 'Schrank', '50', '1', '19', '9', '2026-03-01 10:00:00');" &
+        "INSERT INTO auftrag (rechnungsnummer, art, firma, nachname, artikel, npreis, anzahl, prosteuer, geldsteuer, geldrabatt, rechnungsdatum) VALUES " &
+        "('7', 'Rechnung', 'Kunde GmbH', 'Muster', 'Beratung', '10', '2', '19', '4', '0', '2026-03-02 10:00:00'), ('3', 'Angebot', 'Anders AG', 'Berg', 'Schrank', '50', '1', '19', '9', '0', '2026-03-01 10:00:00');" &
         "INSERT INTO auftragzwei (rechnungsnummer, art, firma, nachname, gesamtnetto, gesamtsteuer, rechnungsdatum, bezahlt) VALUES " &
         "('7', 'Rechnung', 'Kunde GmbH', 'Muster', '20', '4', '2026-03-02 10:00:00', 0), ('3', 'Angebot', 'Anders AG', 'Berg', '50', '9', '2026-03-01 10:00:00', 0);"
     Private Shared ReadOnly Forms As Object = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
@@ -60,8 +60,9 @@ Public Class Overview11Tests
     End Function
 
     Private Function Zeile(ByVal nr As String) As DataGridViewRow
-        Dim r = K("auftragzweiDataGridView").Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(1).Value) = nr)
-        K("auftragzweiDataGridView").CurrentCell = r.Cells(1)
+        Dim g As DataGridView = K("auftragzweiDataGridView")
+        Dim r = g.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(1).Value) = nr)
+        g.CurrentCell = r.Cells(1)
         Return r
     End Function
 

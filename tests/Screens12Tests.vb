@@ -133,6 +133,8 @@ Public Class Screens12Tests
         klickNav()
         Assert.False(CType(Teil(f1, "Ucartikelimport2"), Control).Visible)
         Assert.Contains("Sie haben für diesen Programmpunkt keine Berechtigung.", meldungen)
+        lbluser.Text = "Admin"
+        CType(Teil(f1, "tsslbluser"), ToolStripItem).Text = "Admin"
     End Sub
 
     <Fact>

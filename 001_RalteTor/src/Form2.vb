@@ -286,6 +286,7 @@ Public Class Form2
                     If IsDBNull(reader("kreditrahmen")) = False Then Form1.Uckundenverwaltung1.tbkreditrahmen.Text = reader("kreditrahmen")
                     If IsDBNull(reader("baustelle")) = False Then Form1.Uckundenverwaltung1.tbbaustelle.Text = reader("baustelle")
                     If IsDBNull(reader("bemerkung")) = False Then Form1.Uckundenverwaltung1.tbbemerkung.Text = reader("bemerkung")
+                    If IsDBNull(reader("skonto")) = False Then Form1.Uckundenverwaltung1.tbskonto.Text = reader("skonto")
                 End While
                 reader.Close()
                 con.Close()

@@ -883,8 +883,8 @@ CREATE TABLE [smstext] (
   [id] INTEGER PRIMARY KEY AUTOINCREMENT,
   [text] nvarchar(4000) COLLATE NOCASE
 );
-INSERT INTO einstellungen (ID, kdnrstart, rgnrstart, gutschriftstart, Angebotstart, lieferscheinstart, auftragsbestaetigungsstart, bestellung, kostenvoranschlag, mahnungstart, reparaturstart, lieferantennrstart, kurzbezeichnung, waehrung, steuersatz1, steuersatz2, steuersatz3, landesformat, sqlauswahl, lokaleid)
-VALUES ('4', '10000', '1', '1', '1', '1', '1', '1', '1', '1', '1', '1', 'Musterfirma', '€', '19', '7', '0', 'de-DE', 'sqlce', '1');
+INSERT INTO einstellungen (ID, kdnrstart, rgnrstart, gutschriftstart, Angebotstart, lieferscheinstart, auftragsbestaetigungsstart, bestellung, kostenvoranschlag, mahnungstart, reparaturstart, lieferantennrstart, kurzbezeichnung, waehrung, steuersatz1, steuersatz2, steuersatz3, landesformat, sqlauswahl, lokaleid, autobackupzeit)
+VALUES ('4', '10000', '1', '1', '1', '1', '1', '1', '1', '1', '1', '1', 'Musterfirma', '€', '19', '7', '0', 'de-DE', 'sqlce', '1', '2000-01-01 18:00:00');
 INSERT INTO woerterbuch (id, Rechnung, Angebot, Auftragsbestaetigung, Lieferschein, Gutschrift, Bestellung, Kostenvoranschlag, Mahnung, Nr, Telefon, Fax, eMail, Internet, Bank, BIC, IBAN, Kontoinhaber, Steuernummer, USTID, Seite, KdNr, VAT, Projektnr, POS, Menge, Text, MwSt, Preis, Gesamt, gesamtNetto, zzgl, Gesamtbetrag, Rabatt, Datum, mitarbeiter, kategorie, artnr, einzelpreis)
 VALUES (1, 'Rechnung', 'Angebot', 'Auftragsbestätigung', 'Lieferschein', 'Gutschrift', 'Bestellung', 'Kostenvoranschlag', 'Mahnung', 'Nr.', 'Telefon', 'Fax', 'E-Mail', 'Internet', 'Bank', 'BIC', 'IBAN', 'Kontoinhaber', 'Steuernummer', 'USt-IdNr.', 'Seite', 'Kd-Nr.', 'VAT', 'Projekt-Nr.', 'Pos', 'Menge', 'Text', 'MwSt', 'Preis', 'Gesamt', 'Gesamt netto', 'zzgl.', 'Gesamtbetrag', 'Rabatt', 'Datum', 'Mitarbeiter: ', 'Kategorie', 'Art-Nr', 'E-Preis');
 INSERT INTO formular (id,name,lix,liy,rex,rey,fett,groesse,cb,text) VALUES

@@ -50,4 +50,9 @@ Public Class pw
         Form1.Show()
     End Sub
 
+    ' Closing the start form (Form1's closing closes it) ends the program; under Mono the message loop would go on.
+    Private Sub pw_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Environment.Exit(0)
+    End Sub
+
 End Class

@@ -126,6 +126,8 @@ Public Class ucartikelimport
                 MsgBox("Import durch Benutzer abgebrochen.")
                 Exit For
             End If
+            Label31.Text = i + 1
+            ProgressBar1.Value = i + 1
             If ComboBox1.Text = "2" And i = 0 Then Continue For
             Dim satz() As String = zerlegen(zeilen(i))
             Dim werte As New Dictionary(Of String, Object)
@@ -165,8 +167,6 @@ Public Class ucartikelimport
                 errcount += 1
                 importfehler.tberror.AppendText(i & " !!! Hinzufügen fehlerhaft: " & zeilen(i) & " (" & ex.Message & ")" & vbCrLf)
             End Try
-            Label31.Text = i + 1
-            ProgressBar1.Value = i + 1
         Next
         Button2.Visible = False
         Try

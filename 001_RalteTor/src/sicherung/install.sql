@@ -671,8 +671,8 @@ CREATE TABLE `zahlungsbedingungen` (
   `ID` BIGINT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   `Feld1` text
 ) DEFAULT CHARSET=utf8mb4;
-INSERT INTO `einstellungen` (`ID`,`kdnrstart`,`rgnrstart`,`gutschriftstart`,`Angebotstart`,`lieferscheinstart`,`auftragsbestaetigungsstart`,`bestellung`,`kostenvoranschlag`,`mahnungstart`,`reparaturstart`,`kurzbezeichnung`,`waehrung`,`steuersatz1`,`steuersatz2`,`steuersatz3`,`landesformat`,`sqlauswahl`,`lokaleid`) VALUES
-('4','10000','1','1','1','1','1','1','1','1','1','Musterfirma','€','19','7','0','de-DE','sqlce','1');
+INSERT INTO `einstellungen` (`ID`,`kdnrstart`,`rgnrstart`,`gutschriftstart`,`Angebotstart`,`lieferscheinstart`,`auftragsbestaetigungsstart`,`bestellung`,`kostenvoranschlag`,`mahnungstart`,`reparaturstart`,`kurzbezeichnung`,`waehrung`,`steuersatz1`,`steuersatz2`,`steuersatz3`,`landesformat`,`sqlauswahl`,`lokaleid`,`autobackupzeit`) VALUES
+('4','10000','1','1','1','1','1','1','1','1','1','Musterfirma','€','19','7','0','de-DE','sqlce','1','2000-01-01 18:00:00');
 INSERT INTO `woerterbuch` (`id`,`Rechnung`,`Angebot`,`Auftragsbestaetigung`,`Lieferschein`,`Gutschrift`,`Bestellung`,`Kostenvoranschlag`,`Mahnung`,`Nr`,`Telefon`,`Fax`,`eMail`,`Internet`,`Bank`,`BIC`,`IBAN`,`Kontoinhaber`,`Steuernummer`,`USTID`,`Seite`,`KdNr`,`VAT`,`Projektnr`,`POS`,`Menge`,`Text`,`MwSt`,`Preis`,`Gesamt`,`gesamtNetto`,`zzgl`,`Gesamtbetrag`,`Rabatt`,`Datum`) VALUES
 (1,'Rechnung','Angebot','Auftragsbestätigung','Lieferschein','Gutschrift','Bestellung','Kostenvoranschlag','Mahnung','Nr.','Telefon','Fax','E-Mail','Internet','Bank','BIC','IBAN','Kontoinhaber','Steuernummer','USt-IdNr.','Seite','Kd-Nr.','VAT','Projekt-Nr.','Pos','Menge','Text','MwSt','Preis','Gesamt','Gesamt netto','zzgl.','Gesamtbetrag','Rabatt','Datum');
 INSERT INTO `formular` (`id`,`name`,`lix`,`liy`,`rex`,`rey`,`fett`,`groesse`,`cb`,`text`) VALUES
@@ -698,8 +698,8 @@ INSERT INTO `formular` (`id`,`name`,`lix`,`liy`,`rex`,`rey`,`fett`,`groesse`,`cb
 (20,NULL,'75','272','0','0','0','8','True',NULL),
 (21,NULL,'75','276','0','0','0','8','True',NULL),
 (22,NULL,'75','280','0','0','0','8','True',NULL),
-(23,NULL,'140','95','0','0','0','10','True',NULL),
-(24,NULL,'140','100','0','0','0','10','True',NULL),
+(23,NULL,'140','90','0','0','0','10','True',NULL),
+(24,NULL,'20','90','0','0','0','10','True',NULL),
 (25,NULL,'140','272','0','0','0','8','True',NULL),
 (26,NULL,'140','276','0','0','0','8','True',NULL),
 (27,NULL,'20','230','0','0','0','10','False',''),
@@ -715,8 +715,8 @@ INSERT INTO `formular` (`id`,`name`,`lix`,`liy`,`rex`,`rey`,`fett`,`groesse`,`cb
 (37,NULL,'0','0','0','0','0','10','True',NULL),
 (38,NULL,'0','0','0','0','0','10','True',NULL),
 (39,NULL,'20','255','0','0','0','10','True',NULL),
-(40,NULL,'120','0','0','0','0','10','True',NULL),
-(41,NULL,'140','105','0','0','0','10','True',NULL),
+(40,NULL,'65','140','0','0','0','10','True',NULL),
+(41,NULL,'140','95','0','0','0','10','True',NULL),
 (43,NULL,'140','110','0','0','0','10','False',NULL),
 (44,NULL,'140','115','0','0','0','10','False',NULL),
 (NULL,'abstrennzeichen',' - ',NULL,'0','0','0',NULL,'False',NULL),
