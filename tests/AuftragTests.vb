@@ -116,7 +116,6 @@ Public Class AuftragTests
             f.Show()
             Application.DoEvents()
             Teil(Of TextBox)(uc, "rechnungsnummertb").Text = "7"
-            uc.lbl29vis = True
             Teil(Of TextBox)(uc, "ArtikelTextBox").Text = "neu"
             Teil(Of TextBox)(uc, "PreisgruppeTextBox").Text = "5"
             Teil(Of ComboBox)(uc, "SteuergruppeComboBox").Text = "7"

@@ -87,6 +87,49 @@ Public Class Settings17Tests
     End Sub
 
     <Fact>
+    Public Sub ZahlungsbedingungErscheintImAuftragseditor()
+        NeueDb("")
+        CType(Teil(Forms, "pw"), pw).sqlauswahl = "sqlce"
+        Dim haupt = Teil(Forms, "Form1")
+        Dim liste As New List(Of String)
+        Using t = Meldungen(liste), f As New Form(), uc As New ucallg()
+            f.Controls.Add(uc)
+            f.Show()
+            Application.DoEvents()
+            CType(Teil(uc, "TextBox1"), TextBox).Text = "14 Tage netto"
+            CType(Teil(uc, "Button1"), Button).PerformClick()
+        End Using
+        Assert.Equal("14 Tage netto", Sql("select Feld1 from zahlungsbedingungen"))
+        Assert.Contains("14 Tage netto", CType(Teil(Teil(haupt, "Ucauftragzwei"), "ZahlungsbedingungenComboBox"), ComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub OnlineSicherungKommtEntschluesseltZurueck()
+        NeueDb("UPDATE einstellungen SET c = 'True', d = 'sicherung', e = 'sicherung', passwortschl = 'geheim' WHERE ID = '4';")
+        ' The test host's BaseDirectory has no trailing slash: the download lands in <base>/sicherung, the decode reads <base>sicherung.
+        Dim ordner = AppDomain.CurrentDomain.BaseDirectory & "sicherung/"
+        Directory.CreateDirectory(ordner)
+        Directory.CreateDirectory(AppDomain.CurrentDomain.BaseDirectory & "/sicherung")
+        Process.Start("ln", "-sf """ & AppDomain.CurrentDomain.BaseDirectory & "/sicherung/onlinesicherunglokals.zip"" """ & ordner & "onlinesicherunglokals.zip""").WaitForExit()
+        File.Delete(ordner & "onlinesicherunglokal.zip")
+        Dim inhalt = Text.Encoding.UTF8.GetBytes("Sicherung " & Now.Ticks)
+        File.WriteAllBytes(ordner & "test17.zip", inhalt)
+        Call New clsCryptography().Encode(ordner & "test17.zip", ordner & "test17.zip.sylerix", "geheim", clsCryptography.ALGO.RIJNDAEL, 4096)
+        Using sftp As New Renci.SshNet.SftpClient("securestore.datenhafen.example", 2222, "sicherung", "sicherung"), datei = File.OpenRead(ordner & "test17.zip.sylerix")
+            sftp.Connect()
+            sftp.UploadFile(datei, "raltetorlokal.zip", True)
+        End Using
+        Dim liste As New List(Of String)
+        Using t = Meldungen(liste), f As New Form(), uc As New ucbackup()
+            f.Controls.Add(uc)
+            f.Show()
+            Application.DoEvents()
+            uc.GetType().GetMethod("Button6_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc, {Nothing, EventArgs.Empty})
+        End Using
+        Assert.Equal(inhalt, File.ReadAllBytes(ordner & "onlinesicherunglokal.zip"))
+    End Sub
+
+    <Fact>
     Public Sub WiederkehrendenAuftragStoppen()
         NeueDb("INSERT INTO auftragzwei (rechnungsnummer, art, firma, wz, wztage, wzerledigt, wznexttermin) VALUES ('5', 'Rechnung', 'Kunde', '1', '30', '0', '2020-01-01 00:00:00');")
         Dim liste As New List(Of String)
@@ -128,6 +171,7 @@ Public Class Settings17Tests
             inst.Close()
         End Using
         ne.Close()
+        CType(Teil(Forms, "pw"), pw).sqlauswahl = "sqlce"
         Assert.Equal("mysql", Sql("select sqlauswahl from einstellungen"))
         Using con As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=3307;Uid=rt;Pwd=rtpw;SslMode=None;Database=raltetor")
             con.Open()

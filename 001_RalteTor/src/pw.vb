@@ -50,6 +50,16 @@ Public Class pw
         Form1.Show()
     End Sub
 
+    ' Mono's Application.Exit (Application.Restart after a company switch or a restore) closes this start form first, which ends
+    ' the message loop before Form1 has asked and backed up; so Form1 closes first, as on .NET, and closes this form then.
+    Private Sub pw_FormClosing(ByVal sender As System.Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+        Dim f1 As Form = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
+        If e.CloseReason = CloseReason.ApplicationExitCall AndAlso f1 IsNot Nothing Then
+            e.Cancel = True
+            f1.BeginInvoke(New MethodInvoker(AddressOf f1.Close))
+        End If
+    End Sub
+
     ' Closing the start form (Form1's closing closes it) ends the program; under Mono the message loop would go on.
     Private Sub pw_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
         Environment.Exit(0)

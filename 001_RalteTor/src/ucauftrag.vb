@@ -386,8 +386,8 @@ Partial Public Class ucauftrag
         Dim art As String = ComboBox1.Text
         Dim einst = zeile("select * from einstellungen where ID = '4'")
         Dim nr As String = rechnungsnummertb.Text
-        ' Label29 is shown by the loaders when the original's number and date are kept.
-        Dim ueberschreiben As Boolean = Label29.Visible AndAlso nr <> ""
+        ' Only the edit loaders (Form7) fill the read-only number; a new document (Button6) has none.
+        Dim ueberschreiben As Boolean = nr <> ""
         If ueberschreiben Then
             ausfuehren("delete from auftrag where art = @p0 AND rechnungsnummer = @p1", art, nr)
             ausfuehren("delete from auftragzwei where art = @p0 AND rechnungsnummer = @p1", art, nr)

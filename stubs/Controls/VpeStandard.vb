@@ -251,7 +251,7 @@ Namespace IDEALSoftware.VpeStandard
         Public Sub New(doc As VpeControl)
             _doc = doc
             Text = doc.Text
-            Size = New Size(900, 1000)
+            Size = New Size(900, Math.Min(1000, Screen.PrimaryScreen.WorkingArea.Height))
             StartPosition = FormStartPosition.CenterScreen
             Dim leiste As New ToolStrip
             If doc.tbPrint Then leiste.Items.Add("Drucken", Nothing, Sub() _doc.PrintDoc())

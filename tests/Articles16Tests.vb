@@ -1,0 +1,313 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Data.SqlServerCe
+Imports RalteTor
+
+' Artikelverwaltung, Warengruppen, Meldebestand, Inventur, Datenexport, Listenfenster (issue 16).
+' Meldungen beantwortet ein Timer mit "Ja"; Eingabe- und Speicherdialoge füllt er mit den Werten aus "antworten".
+<Collection("Datenbank")>
+Public Class Articles16Tests
+    Implements IDisposable
+    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
+    Private ReadOnly meldungen As New List(Of String)
+    Private ReadOnly antworten As New Dictionary(Of String, String)
+    Private ReadOnly uhr As New Timer With {.Interval = 100}
+    Private ReadOnly fenster As New List(Of Form)
+
+    Public Sub New()
+        Dim src = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
+            src = Path.GetDirectoryName(src.TrimEnd("/"c))
+        Loop
+        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
+            File.Delete(Path.Combine(Programmordner, datei))
+        Next
+        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")))
+            p.StandardInput.Close()
+            p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+        End Using
+        AddHandler uhr.Tick, AddressOf Beantworten
+        uhr.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        uhr.Dispose()
+        For Each f In fenster
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Sub Beantworten(sender As Object, e As EventArgs)
+        For Each fo In Application.OpenForms.Cast(Of Form)().ToList()
+            If fo.GetType().Name = "MessageBoxForm" Then
+                meldungen.Add(CStr(fo.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fo)))
+                fo.DialogResult = DialogResult.Yes
+            ElseIf antworten.ContainsKey(fo.Text) Then
+                Dim knopf = fo.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Contains("Save") OrElse b.Text = "OK")
+                Dim feld = CType(fo.Controls.OfType(Of TextBox)().FirstOrDefault(), Control)
+                If feld Is Nothing Then feld = Alle(fo).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                feld.Text = antworten(fo.Text)
+                If fo.GetType() Is GetType(Form) Then fo.DialogResult = DialogResult.OK Else Alle(fo).OfType(Of Button)().First(Function(b) b.Text.Contains("Save")).PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Alle(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Alle(k)))
+    End Function
+
+    Private Function Zeige(Of T As Control)(ByVal uc As T) As T
+        Dim f As New Form With {.Size = New Size(1100, 800)}
+        fenster.Add(f)
+        f.Controls.Add(uc)
+        f.Show()
+        Application.DoEvents()
+        Return uc
+    End Function
+
+    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
+        Dim p = o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        If p IsNot Nothing Then Return p.GetValue(o)
+        Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
+    End Function
+
+    Private Shared Sub Setze(ByVal o As Object, ByVal name As String, ByVal text As String)
+        CType(Teil(o, name), Control).Text = text
+    End Sub
+
+    Private Shared Function Inhalt(ByVal o As Object, ByVal name As String) As String
+        Return CType(Teil(o, name), Control).Text
+    End Function
+
+    Private Shared Sub Klick(ByVal o As Object, ByVal name As String)
+        CType(Teil(o, name), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Zeile(ByVal o As Object, ByVal grid As String, ByVal handler As String, ByVal nr As Integer)
+        Dim g = CType(Teil(o, grid), DataGridView)
+        g.CurrentCell = g.Rows(nr).Cells(1)
+        Dim m = o.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim arg As Object = New DataGridViewCellEventArgs(1, nr)
+        If m.GetParameters()(1).ParameterType Is GetType(DataGridViewCellMouseEventArgs) Then arg = New DataGridViewCellMouseEventArgs(1, nr, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        m.Invoke(o, {Nothing, arg})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Standard(ByVal name As String) As Object
+        Dim forms = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Return forms.GetType().GetProperty(name).GetValue(forms)
+    End Function
+
+    Private Shared Function Wert(ByVal sql As String) As Object
+        Using con As New SqlCeConnection("Data Source=" & Path.Combine(Programmordner, "db.sdf"))
+            con.Open()
+            Return New SqlCeCommand(sql, con).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub ZweiArtikel()
+        Wert("insert into artikel (Artikel, Artikelnummer, Steuergruppe, Preisgruppe, EKPreis, Warenbestand, ean, kategorie, meldebestand) values ('Hammer', 1, '19', '10', '4', '3', 4006381333931, 'Werkzeug', '5')")
+        Wert("insert into artikel (Artikel, Artikelnummer, Steuergruppe, Preisgruppe, EKPreis, Warenbestand, ean, kategorie, meldebestand) values ('Zange', 2, '19', '7', '3', '10', 4006381333955, 'Werkzeug', '2')")
+    End Sub
+
+    <Fact>
+    Public Sub ArtikelAnlegenAendernKopierenLoeschen()
+        Dim uc = Zeige(New ucartikelverwaltung())
+        Setze(uc, "ArtikelTextBox", "Hammer")
+        Setze(uc, "SteuergruppeComboBox", "19")
+        Setze(uc, "PreisgruppeComboBox", "10")
+        Setze(uc, "cbkat", "Werkzeug")
+        Setze(uc, "WarenbestandTextBox", "3")
+        Setze(uc, "tbmeldebestand", "5")
+        Klick(uc, "Button1")
+        Assert.Equal("Werkzeug", Wert("select kategorie from artikel where Artikelnummer = 1 and Preisgruppe = '10' and meldebestand = '5'"))
+        Zeile(uc, "DataGridView1", "DataGridView1_CellClick", 0)
+        Setze(uc, "PreisgruppeComboBox", "12")
+        Klick(uc, "Button1")
+        Assert.Equal("12", Wert("select Preisgruppe from artikel where Artikel = 'Hammer'"))
+        Zeile(uc, "DataGridView1", "DataGridView1_CellClick", 0)
+        Klick(uc, "Button13")
+        Setze(uc, "ArtikelTextBox", "Fäustel")
+        Klick(uc, "Button1")
+        Assert.Equal(2L, Wert("select Artikelnummer from artikel where Artikel = 'Fäustel' and Preisgruppe = '12'"))
+        Zeile(uc, "DataGridView1", "DataGridView1_CellClick", 0)
+        Klick(uc, "Button3")
+        Assert.Equal(1L, Wert("select count(*) from artikel"))
+        Assert.Contains("Artikel wurde gelöscht.", meldungen)
+    End Sub
+
+    <Fact>
+    Public Sub WareneingangPerEanErhoehtBestandUndLaesstMeldebestand()
+        ZweiArtikel()
+        Dim uc = Zeige(New ucartikelverwaltung())
+        Setze(uc, "tbmeldebestand", "")
+        Klick(uc, "Button9")
+        Setze(uc, "TextBox1", "4006381333931")
+        Setze(uc, "TextBox2", "4")
+        Klick(uc, "Button11")
+        Assert.Equal("7", Wert("select Warenbestand from artikel where Artikel = 'Hammer'"))
+        Assert.Equal("5", Wert("select meldebestand from artikel where Artikel = 'Hammer'"))
+    End Sub
+
+    <Fact>
+    Public Sub ArtikelnummernWerdenNeuVergeben()
+        ZweiArtikel()
+        Wert("update artikel set Artikelnummer = 17 where Artikel = 'Zange'")
+        Dim uc = Zeige(New ucartikelverwaltung())
+        antworten("Artikelnummern beginnen bei?") = "100"
+        uc.GetType().GetMethod("Button7_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc, {Nothing, EventArgs.Empty})
+        Assert.Equal(101L, Wert("select Artikelnummer from artikel where Artikel = 'Zange'"))
+        Assert.Equal("Werkzeug", Wert("select kategorie from artikel where Artikelnummer = 100"))
+        Assert.Contains("Artikelnummern erneuern wurde durchgeführt.", meldungen)
+    End Sub
+
+    <Fact>
+    Public Sub MeldebestandListetArtikelUnterMindestbestandUndDruckt()
+        ZweiArtikel()
+        Dim ordner = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(ordner)
+        Dim vorher = Directory.GetFiles(ordner)
+        Dim f = CType(Standard("Meldebestand"), Form)
+        f.Show()
+        Klick(f, "Button1")
+        Dim grid = CType(Teil(f, "DataGridView1"), DataGridView)
+        Assert.Equal(1, grid.Rows.Count)
+        Assert.Equal("Hammer", grid.Rows(0).Cells(1).Value)
+        Klick(f, "Button3")
+        f.Close()
+        Assert.Equal("Artikel mit weniger Bestand als Meldebestand" & vbNewLine, Teil(Standard("pw"), "ueberschrift"))
+        Dim pdf As String = Nothing
+        For i = 1 To 300
+            pdf = Directory.GetFiles(ordner, "*.pdf").Except(vorher).FirstOrDefault()
+            If pdf IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.NotNull(pdf)
+    End Sub
+
+    <Fact>
+    Public Sub WarengruppeUmbenennenUndKeinApostrophBeimAnlegen()
+        ZweiArtikel()
+        Wert("insert into kategorie (kategorie) values ('Werkzeug')")
+        Dim f = CType(Standard("Kategorien"), Form)
+        f.Show()
+        Application.DoEvents()
+        Setze(f, "tbkat", "Bob's")
+        Klick(f, "Button2")
+        Assert.Contains("Bitte kein  '  im Namen.", meldungen)
+        Setze(f, "cbkatumb", "Werkzeug")
+        Setze(f, "tbumb", "Handwerkzeug")
+        Klick(f, "Button3")
+        f.Close()
+        Assert.Equal(1L, Wert("select count(*) from kategorie"))
+        Assert.Equal("Handwerkzeug", Wert("select kategorie from kategorie"))
+        Assert.Equal(2L, Wert("select count(*) from artikel where kategorie = 'Handwerkzeug'"))
+    End Sub
+
+    <Fact>
+    Public Sub InventurZaehlenLoeschenExportierenVergleichenKopieren()
+        ZweiArtikel()
+        Dim uc = Zeige(New UserInventur())
+        CType(Teil(uc, "cbjahr"), ComboBox).SelectedItem = "2024"
+        Setze(uc, "tbartikelnummer", "1")
+        Setze(uc, "tbwarenbestand", "6")
+        Klick(uc, "Button2")
+        Setze(uc, "tbean", "4006381333955")
+        Setze(uc, "tbwarenbestand", "9")
+        Klick(uc, "Button2")
+        Assert.Equal(2L, Wert("select count(*) from inventur where Jahr = '2024'"))
+        Assert.Equal("9", Wert("select Warenbestand from artikel where Artikel = 'Zange'"))
+
+        Dim xlsx = Path.Combine(Path.GetTempPath(), "inventur16.xlsx")
+        File.Delete(xlsx)
+        antworten("Save As") = xlsx
+        Klick(uc, "btnRun")
+        Using wb As New ClosedXML.Excel.XLWorkbook(xlsx)
+            Dim ws = wb.Worksheet(1)
+            Assert.Equal("Zange", ws.Cell(2, 2).GetString())
+            Assert.Equal("Hammer", ws.Cell(3, 2).GetString())
+            Assert.Equal("6", ws.Cell(3, 9).GetString())
+        End Using
+
+        Wert("insert into artikel (Artikel, Artikelnummer, Warenbestand, EKPreis, ean) values ('Säge', 3, '2', '8', 4006381333962)")
+        Klick(uc, "Button5")
+        Dim vergleich = CType(Teil(Standard("inventurvergleich"), "DataGridView1"), DataGridView)
+        Assert.Equal({"Säge"}, vergleich.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+
+        Dim f6 = CType(Standard("Form6"), Form)
+        Setze(f6, "Label3", "2025")
+        f6.Show()
+        Setze(f6, "ComboBox1", "2024")
+        Klick(f6, "Button1")
+        Assert.Equal(2L, Wert("select count(*) from inventur where Jahr = '2025'"))
+
+        Zeile(uc, "InventurDataGridView", "InventurDataGridView_CellClick", 0)
+        Klick(uc, "Button3")
+        Assert.Equal(3L, Wert("select count(*) from inventur"))
+    End Sub
+
+    <Fact>
+    Public Sub KundenUndArtikelAlsTextDateiExportiert()
+        ZweiArtikel()
+        Wert("insert into kunden (Firma, Nachname, Stadt, Kundennummer) values ('Holz Berg GmbH', 'Berg', 'Kassel', '1001')")
+        Dim uc = Zeige(New UCexport())
+        Dim datei = Path.Combine(Path.GetTempPath(), "export16.txt")
+        For Each art In {"Kundendaten", "Artikeldaten"}
+            Setze(uc, "ComboBox1", art)
+            Setze(uc, "TextBox1", datei)
+            Klick(uc, "Button1")
+            Dim zeilen = File.ReadAllLines(datei)
+            If art = "Kundendaten" Then
+                Assert.Equal(2, zeilen.Length)
+                Assert.StartsWith("""1"";""Holz Berg GmbH"";""Berg"";", zeilen(1))
+            Else
+                Assert.Equal(3, zeilen.Length)
+                Assert.Equal("""2"";""Zange"";""2"";"""";""19"";""7"";"""";"""";""3"";""10"";"""";""4006381333955"";""Werkzeug"";""2""", zeilen(2))
+            End If
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ListenfensterUebernehmenZeileInsBearbeitungsfenster()
+        ZweiArtikel()
+        Wert("insert into kunden (Kundennummer, Firma, Nachname, Vorname, Strasse, Hausnummer, PLZ, Stadt, Land, Zusatz, Telefon, Fax, eMail, Internet, LAStrasse, LAHausnummer, LAPLZ, LAStadt, LALand, LAZusatz, Preisgruppe, Rabatt, Zahlungsbedingungen, Sonstiges, letzterAuftrag, angelegt, Bank, BLZ, Kontonummer, skonto) " &
+             "values ('1001', 'Holz Berg GmbH', 'Berg', 'Anna', 'Waldweg', '3', '34117', 'Kassel', '', '', '', '', '', '', '', '', '', '', '', '', '1', '0', '', '', '2026-01-05 00:00:00', '2026-01-05 00:00:00', '', '', '', '3')")
+        Dim f1 = CType(Standard("Form1"), Form)
+        f1.Show()
+        Dim artikel = CType(Teil(f1, "Ucartikelverwaltung2"), Control)
+        artikel.Visible = True
+        Application.DoEvents()
+        Klick(artikel, "Button5")
+        Dim f3 = CType(Standard("Form3"), Form)
+        Zeile(f3, "DataGridView1", "DataGridView1_CellMouseClick", 1)
+        Assert.Equal("Zange", Inhalt(artikel, "ArtikelTextBox"))
+        Assert.Equal("2", Inhalt(artikel, "tbmeldebestand"))
+        f3.Close()
+
+        Dim kunden = CType(Teil(f1, "Uckundenverwaltung1"), Control)
+        kunden.Visible = True
+        Application.DoEvents()
+        Klick(kunden, "Button3")
+        Dim f2 = CType(Standard("Form2"), Form)
+        Dim g2 = CType(Teil(f2, "DataGridView2"), DataGridView)
+        g2.CurrentCell = g2.Rows(0).Cells(1)
+        f2.GetType().GetMethod("DataGridView2_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f2, {Nothing, New KeyEventArgs(Keys.Down)})
+        f2.Close()
+        Assert.Equal("Holz Berg GmbH", Inhalt(kunden, "FirmaTextBox"))
+        Assert.Equal("Berg", Inhalt(kunden, "NachnameTextBox"))
+    End Sub
+
+    <Fact>
+    Public Sub BruttopreisWirdAlsNettoInsAuftragsfensterUebernommen()
+        Dim auftrag = Teil(Standard("Form1"), "Ucauftragzwei")
+        Setze(auftrag, "SteuergruppeComboBox", "19")
+        Dim f = CType(Standard("bruttoeingeben"), Form)
+        f.Show()
+        Setze(f, "TextBox1", "119")
+        Klick(f, "Button1")
+        Assert.Equal("100", Inhalt(auftrag, "PreisgruppeTextBox"))
+    End Sub
+End Class
