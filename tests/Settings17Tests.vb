@@ -65,6 +65,23 @@ Public Class Settings17Tests
     End Sub
 
     <Fact>
+    Public Sub Form9KopiertLayoutInAndereArt()
+        NeueDb("UPDATE formular SET lix = '77' WHERE id = 1;")
+        CType(Teil(Forms, "pw"), pw).sqlauswahl = "sqlce"
+        Dim liste As New List(Of String)
+        Using t = Meldungen(liste), f As New Form9()
+            f.Show()
+            Application.DoEvents()
+            CType(Teil(f, "cbkopie"), ComboBox).Text = "Mahnung"
+            CType(Teil(f, "Button4"), Button).PerformClick()
+            Application.DoEvents()
+        End Using
+        Assert.Empty(liste)
+        Assert.Equal("77", Sql("select lix from formularmahnung where id = 1"))
+        Assert.Equal(Sql("select count(*) from formular"), Sql("select count(*) from formularmahnung"))
+    End Sub
+
+    <Fact>
     Public Sub FirmaAnlegenLegtArchivMitVorlageAn()
         NeueDb("")
         Directory.CreateDirectory(Path.Combine(Programmordner, "sicherung"))
