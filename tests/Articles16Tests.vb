@@ -28,6 +28,8 @@ Public Class Articles16Tests
             p.StandardOutput.ReadToEnd()
             p.WaitForExit()
         End Using
+        ' Mono's file dialogs open on ~/Desktop and stop with a message where it is missing.
+        Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Desktop"))
         AddHandler uhr.Tick, AddressOf Beantworten
         uhr.Start()
     End Sub

@@ -40,7 +40,8 @@ Public Class Finance13Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         uhr.Dispose()
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+        ' Form1 stays: closing it asks "beenden?" and ends the program.
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) Not TypeOf x Is Form1 AndAlso Not TypeOf x Is pw).ToList()
             f.Close()
         Next
     End Sub

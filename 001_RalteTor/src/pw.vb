@@ -62,7 +62,7 @@ Public Class pw
 
     ' Closing the start form (Form1's closing closes it) ends the program; under Mono the message loop would go on.
     Private Sub pw_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
-        Environment.Exit(0)
+        If Reflection.Assembly.GetEntryAssembly() Is GetType(pw).Assembly Then Environment.Exit(0)
     End Sub
 
 End Class
