@@ -388,7 +388,11 @@ Partial Public Class ucauftrag
         Dim nr As String = rechnungsnummertb.Text
         ' Only the edit loaders (Form7) fill the read-only number; a new document (Button6) has none.
         Dim ueberschreiben As Boolean = nr <> ""
+        Dim bezahlt As Boolean = False
         If ueberschreiben Then
+            ' A document saved back (or printed again from the overview) keeps its payment.
+            Dim alt As String = feld(zeile("select * from auftragzwei where art = @p0 AND rechnungsnummer = @p1", art, nr), "bezahlt")
+            bezahlt = alt <> "" AndAlso CBool(alt)
             ausfuehren("delete from auftrag where art = @p0 AND rechnungsnummer = @p1", art, nr)
             ausfuehren("delete from auftragzwei where art = @p0 AND rechnungsnummer = @p1", art, nr)
         Else
@@ -410,7 +414,7 @@ Partial Public Class ucauftrag
             {"zahlungsbedingungen", ZahlungsbedingungenComboBox.Text}, {"lieferart", cbLieferart.Text}, {"skonto", cbskonto.Text},
             {"gesamtnetto", CStr(netto)}, {"gesamtsteuer", CStr(steuer)}, {"rechnungsbetrag", CStr(netto + steuer)}}
         Dim zwei As New Dictionary(Of String, Object)(kopf)
-        zwei.Add("bezahlt", False)
+        zwei.Add("bezahlt", bezahlt)
         zwei.Add("projektnummer", tbprojekt.Text)
         zwei.Add("mitarbeiter", mitarbeiter)
         Dim extra(,) As String = {{"anrede", cbanrede.Text}, {"kundennummer", KundennummerTextBox.Text}, {"vat", vattextbox.Text},
