@@ -8,26 +8,12 @@ Imports RalteTor
 <Collection("Datenbank")>
 Public Class Articles16Tests
     Implements IDisposable
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
     Private ReadOnly meldungen As New List(Of String)
     Private ReadOnly antworten As New Dictionary(Of String, String)
     Private ReadOnly uhr As New Timer With {.Interval = 100}
-    Private ReadOnly fenster As New List(Of Form)
 
     Public Sub New()
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
-            File.Delete(Path.Combine(Programmordner, datei))
-        Next
-        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")))
-            p.StandardInput.Close()
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
+        NeueDb()
         ' Mono's file dialogs open on ~/Desktop and stop with a message where it is missing.
         Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Desktop"))
         AddHandler uhr.Tick, AddressOf Beantworten
@@ -36,9 +22,7 @@ Public Class Articles16Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         uhr.Dispose()
-        For Each f In fenster
-            f.Dispose()
-        Next
+        FensterZu()
     End Sub
 
     Private Sub Beantworten(sender As Object, e As EventArgs)
@@ -56,38 +40,6 @@ Public Class Articles16Tests
         Next
     End Sub
 
-    Private Shared Function Alle(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Alle(k)))
-    End Function
-
-    Private Function Zeige(Of T As Control)(ByVal uc As T) As T
-        Dim f As New Form With {.Size = New Size(1100, 800)}
-        fenster.Add(f)
-        f.Controls.Add(uc)
-        f.Show()
-        Application.DoEvents()
-        Return uc
-    End Function
-
-    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
-        Dim p = o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        If p IsNot Nothing Then Return p.GetValue(o)
-        Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
-    End Function
-
-    Private Shared Sub Setze(ByVal o As Object, ByVal name As String, ByVal text As String)
-        CType(Teil(o, name), Control).Text = text
-    End Sub
-
-    Private Shared Function Inhalt(ByVal o As Object, ByVal name As String) As String
-        Return CType(Teil(o, name), Control).Text
-    End Function
-
-    Private Shared Sub Klick(ByVal o As Object, ByVal name As String)
-        CType(Teil(o, name), Button).PerformClick()
-        Application.DoEvents()
-    End Sub
-
     Private Shared Sub Zeile(ByVal o As Object, ByVal grid As String, ByVal handler As String, ByVal nr As Integer)
         Dim g = CType(Teil(o, grid), DataGridView)
         g.CurrentCell = g.Rows(nr).Cells(1)
@@ -97,18 +49,6 @@ Public Class Articles16Tests
         m.Invoke(o, {Nothing, arg})
         Application.DoEvents()
     End Sub
-
-    Private Shared Function Standard(ByVal name As String) As Object
-        Dim forms = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name).GetValue(forms)
-    End Function
-
-    Private Shared Function Wert(ByVal sql As String) As Object
-        Using con As New SqlCeConnection("Data Source=" & Path.Combine(Programmordner, "db.sdf"))
-            con.Open()
-            Return New SqlCeCommand(sql, con).ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub ZweiArtikel()
         Wert("insert into artikel (Artikel, Artikelnummer, Steuergruppe, Preisgruppe, EKPreis, Warenbestand, ean, kategorie, meldebestand) values ('Hammer', 1, '19', '10', '4', '3', 4006381333931, 'Werkzeug', '5')")
@@ -169,8 +109,7 @@ Public Class Articles16Tests
     <Fact>
     Public Sub MeldebestandListetArtikelUnterMindestbestandUndDruckt()
         ZweiArtikel()
-        Dim ordner = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Directory.CreateDirectory(ordner)
+        Dim ordner = Pdfordner()
         Dim vorher = Directory.GetFiles(ordner)
         Dim f = CType(Standard("Meldebestand"), Form)
         f.Show()
@@ -181,13 +120,7 @@ Public Class Articles16Tests
         Klick(f, "Button3")
         f.Close()
         Assert.Equal("Artikel mit weniger Bestand als Meldebestand" & vbNewLine, Teil(Standard("pw"), "ueberschrift"))
-        Dim pdf As String = Nothing
-        For i = 1 To 300
-            pdf = Directory.GetFiles(ordner, "*.pdf").Except(vorher).FirstOrDefault()
-            If pdf IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.NotNull(pdf)
+        Assert.NotNull(NeueDatei(ordner, vorher, "*.pdf"))
     End Sub
 
     <Fact>

@@ -5,28 +5,6 @@ Imports RalteTor
 
 <Collection("Datenbank")>
 Public Class AuftragTests
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(ucauftrag).Assembly.Location)
-
-    Private Shared Sub NeueDb(ByVal zusatz As String)
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
-            File.Delete(Path.Combine(Programmordner, datei))
-        Next
-        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")) & zusatz)
-            p.StandardInput.Close()
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
-    End Sub
-
-    Private Shared Function Teil(Of T)(ByVal o As Object, ByVal name As String) As T
-        Return CType(o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o), T)
-    End Function
-
     Private Shared Function Abfrage(ByVal sql As String) As DataTable
         Dim dt As New DataTable
         Using con As New SqlCeConnection("Data Source=" & Path.Combine(Programmordner, "db.sdf"))
@@ -37,25 +15,10 @@ Public Class AuftragTests
         Return dt
     End Function
 
-    ' Closes the message boxes the editor shows and keeps their captions.
-    Private Shared Function Meldungen(ByVal liste As List(Of String)) As Timer
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each fo In Application.OpenForms.Cast(Of Form).ToList()
-                                   If fo.GetType().Name.Contains("MessageBox") Then
-                                       liste.Add(fo.Text)
-                                       fo.Close()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
     Private Shared Sub Klick(ByVal uc As ucauftrag, ByVal reiter As Integer, ByVal knopf As String)
-        Teil(Of TabControl)(uc, "TabControl1").SelectedIndex = reiter
+        CType(Teil(uc, "TabControl1"), TabControl).SelectedIndex = reiter
         Application.DoEvents()
-        Teil(Of Button)(uc, knopf).PerformClick()
+        CType(Teil(uc, knopf), Button).PerformClick()
         Application.DoEvents()
     End Sub
 
@@ -67,16 +30,16 @@ Public Class AuftragTests
             f.Controls.Add(uc)
             f.Show()
             Application.DoEvents()
-            Teil(Of TextBox)(uc, "FirmaTextBox").Text = "Kunde GmbH"
-            Teil(Of TextBox)(uc, "NachnameTextBox").Text = "Muster"
-            Teil(Of TabControl)(uc, "TabControl1").SelectedIndex = 1
+            CType(Teil(uc, "FirmaTextBox"), TextBox).Text = "Kunde GmbH"
+            CType(Teil(uc, "NachnameTextBox"), TextBox).Text = "Muster"
+            CType(Teil(uc, "TabControl1"), TabControl).SelectedIndex = 1
             uc.GetType().GetMethod("ArtikelDataGridView_CellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc, {Nothing, New DataGridViewCellEventArgs(0, 0)})
-            Teil(Of TextBox)(uc, "TextBox1").Text = "2"
+            CType(Teil(uc, "TextBox1"), TextBox).Text = "2"
             Klick(uc, 1, "Button1")
-            Teil(Of ComboBox)(uc, "cbeinheit").Text = "Textzeile"
-            Teil(Of TextBox)(uc, "ArtikelTextBox").Text = "Lieferung frei Haus"
+            CType(Teil(uc, "cbeinheit"), ComboBox).Text = "Textzeile"
+            CType(Teil(uc, "ArtikelTextBox"), TextBox).Text = "Lieferung frei Haus"
             Klick(uc, 1, "Button1")
-            Assert.Equal((23.8).ToString("#,###0.00"), Teil(Of TextBox)(uc, "tbrgbetrag").Text)
+            Assert.Equal((23.8).ToString("#,###0.00"), CType(Teil(uc, "tbrgbetrag"), TextBox).Text)
             Klick(uc, 2, "Button5")
         End Using
         Dim zeilen = Abfrage("select * from auftrag where art = 'Rechnung' order by ID")
@@ -100,7 +63,7 @@ Public Class AuftragTests
             f.Controls.Add(uc)
             f.Show()
             Application.DoEvents()
-            Teil(Of TextBox)(uc, "FirmaTextBox").Text = "Kunde GmbH"
+            CType(Teil(uc, "FirmaTextBox"), TextBox).Text = "Kunde GmbH"
             Klick(uc, 2, "Button5")
         End Using
         Assert.Single(liste)
@@ -115,10 +78,10 @@ Public Class AuftragTests
             f.Controls.Add(uc)
             f.Show()
             Application.DoEvents()
-            Teil(Of TextBox)(uc, "rechnungsnummertb").Text = "7"
-            Teil(Of TextBox)(uc, "ArtikelTextBox").Text = "neu"
-            Teil(Of TextBox)(uc, "PreisgruppeTextBox").Text = "5"
-            Teil(Of ComboBox)(uc, "SteuergruppeComboBox").Text = "7"
+            CType(Teil(uc, "rechnungsnummertb"), TextBox).Text = "7"
+            CType(Teil(uc, "ArtikelTextBox"), TextBox).Text = "neu"
+            CType(Teil(uc, "PreisgruppeTextBox"), TextBox).Text = "5"
+            CType(Teil(uc, "SteuergruppeComboBox"), ComboBox).Text = "7"
             Klick(uc, 1, "Button1")
             Klick(uc, 2, "Button5")
         End Using

@@ -5,26 +5,9 @@ Imports RalteTor
 Public Class DataSetTests
     Private Const Cs As String = "Data Source=|DataDirectory|\db.sdf;Password=x;Persist Security Info=True"
 
-    Private Shared Sub NeueDb()
-        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "dbtest" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(dir)
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.File.Exists(IO.Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = IO.Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        Dim psi As New ProcessStartInfo("sqlite3", dir & "/db.sdf") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}
-        Using p = Process.Start(psi)
-            p.StandardInput.Write(IO.File.ReadAllText(IO.Path.Combine(src, "001_RalteTor/src/db.sql")))
-            p.StandardInput.Close()
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
-        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-    End Sub
-
     <Fact>
     Public Sub ArtikelAdapterSpeichertUndLiest()
-        NeueDb()
+        NeueDbImOrdner("dbtest")
         Dim ds As New dbDataSet()
         Dim ta As New dbDataSetTableAdapters.artikelTableAdapter()
         ta.Fill(ds.artikel)
@@ -43,7 +26,7 @@ Public Class DataSetTests
 
     <Fact>
     Public Sub UsersAenderungUeberUpdateAll()
-        NeueDb()
+        NeueDbImOrdner("dbtest")
         Dim ds As New dbDataSet()
         Dim ta As New dbDataSetTableAdapters.usersTableAdapter()
         ta.Fill(ds.users)
@@ -55,7 +38,7 @@ Public Class DataSetTests
 
     <Fact>
     Public Sub FormFillsLiefernZeilen()
-        NeueDb()
+        NeueDbImOrdner("dbtest")
         Using con As New SqlCeConnection(Cs)
             con.Open()
             Dim cmd As New SqlCeCommand("insert into kunden (Kundennummer, Firma, PLZ) values (1001, 'Muster GmbH', 'A-1010')", con)

@@ -2,26 +2,9 @@ Imports RalteTor
 
 <Collection("Datenbank")>
 Public Class DataSets16Tests
-    ' a db.sdf made from the shipped script in a folder of its own; the adapters find it through |DataDirectory|
-    Private Shared Sub NeueDb()
-        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "ds16" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(dir)
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until IO.File.Exists(IO.Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = IO.Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        Dim psi As New ProcessStartInfo("sqlite3", dir & "/db.sdf") With {.UseShellExecute = False, .RedirectStandardInput = True}
-        Using p = Process.Start(psi)
-            p.StandardInput.Write(IO.File.ReadAllText(IO.Path.Combine(src, "001_RalteTor/src/db.sql")))
-            p.StandardInput.Close()
-            p.WaitForExit()
-        End Using
-        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-    End Sub
-
     <Fact>
     Public Sub KassenbuchAdapterSpeichertAendertUndLiest()
-        NeueDb()
+        NeueDbImOrdner("ds16")
         Dim ds As New dbDataSet4()
         Dim ta As New dbDataSet4TableAdapters.kassenbuchTableAdapter()
         ta.Fill(ds.kassenbuch)

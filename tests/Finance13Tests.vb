@@ -8,34 +8,14 @@ Imports RalteTor
 <Collection("Datenbank")>
 Public Class Finance13Tests
     Implements IDisposable
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
     Private ReadOnly meldungen As New List(Of String)
-    Private ReadOnly uhr As New Timer With {.Interval = 100}
+    Private ReadOnly uhr As Timer
     Private ReadOnly heute As String = Now.ToString("yyyy-MM-dd HH:mm:ss")
 
     Public Sub New()
-        Dim src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        For Each datei In {"db.sdf", "db.sdf-wal", "db.sdf-shm"}
-            File.Delete(Path.Combine(Programmordner, datei))
-        Next
-        Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, "db.sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-            p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/db.sql")))
-            p.StandardInput.Close()
-            p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-        End Using
+        NeueDb()
         AppDomain.CurrentDomain.SetData("DataDirectory", Programmordner)
-        AddHandler uhr.Tick,
-            Sub()
-                For Each fo In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                    meldungen.Add(CStr(fo.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fo)))
-                    fo.DialogResult = DialogResult.Yes
-                Next
-            End Sub
-        uhr.Start()
+        uhr = Antworten(meldungen)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -62,27 +42,6 @@ Public Class Finance13Tests
             a.Fill(dt)
         End Using
         Return dt
-    End Function
-
-    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
-        Return o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
-    End Function
-
-    Private Shared Sub Klick(ByVal o As Object, ByVal knopf As String)
-        CType(Teil(o, knopf), Button).PerformClick()
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function Zeige(Of T As Control)(ByVal c As T) As T
-        If TypeOf c Is Form Then
-            CType(CObj(c), Form).Show()
-        Else
-            Dim f As New Form With {.Size = New Size(1100, 800)}
-            f.Controls.Add(c)
-            f.Show()
-        End If
-        Application.DoEvents()
-        Return c
     End Function
 
     Private Shared Function Offen(ByVal typ As String) As Form

@@ -6,20 +6,6 @@ Imports RalteTor
 ' Mail: xdg-email an stubs/Mail/mailablage; Drucken: cups-pdf als Standarddrucker (siehe .ci/run).
 <Collection("Datenbank")>
 Public Class HelpersTests
-    Private Const Bonordner As String = "/var/spool/bondrucker"
-
-    Private Shared Function NeueDatei(ByVal ordner As String, ByVal vorher As String(), ByVal muster As String) As String
-        For i = 1 To 300
-            Dim neu = Directory.GetFiles(ordner, muster).Except(vorher).FirstOrDefault()
-            If neu IsNot Nothing AndAlso New FileInfo(neu).Length > 0 Then
-                Threading.Thread.Sleep(500)
-                Return neu
-            End If
-            Threading.Thread.Sleep(100)
-        Next
-        Return Nothing
-    End Function
-
     <Fact>
     Public Sub TagesabschlussGehtAlsRohdruckAnDenBondrucker()
         NeueDb("INSERT INTO kasselokalspeicher (kassierer, kasseauf, kasseaufdate, kassezu, kassezudate, pid) VALUES ('Admin', '1', '2026-12-01 08:00:00', '1', '2026-12-01 18:00:00', '1');")
@@ -42,12 +28,23 @@ Public Class HelpersTests
     Public Sub WarengruppenstatistikPerMailMitCsvAnhang()
         NeueDb("UPDATE einstellungen SET kboemailsteuerberater = 'steuer@kanzlei.example' WHERE ID = '4';")
         Dim ablage = Path.Combine(Path.GetTempPath(), "mailablage" & Guid.NewGuid().ToString("N"))
+        ' xdg-email without a desktop environment opens mailto: through xdg-open with the x-scheme-handler/mailto default of mimeapps.list.
+        Dim xdg = Directory.CreateDirectory(Path.Combine(ablage & "xdg", "applications")).Parent.FullName
+        File.WriteAllText(Path.Combine(xdg, "mimeapps.list"), "[Default Applications]" & vbLf & "x-scheme-handler/mailto=mailablage.desktop" & vbLf)
+        File.WriteAllText(Path.Combine(xdg, "applications", "mailablage.desktop"), File.ReadAllText(Path.Combine(Quellordner(), "stubs/Mail/mailablage.desktop")).Replace("Exec=mailablage", "Exec=" & Path.Combine(Quellordner(), "stubs/Mail/mailablage")))
         Environment.SetEnvironmentVariable("MAILABLAGE", ablage)
-        Using f As New stawarengruppe()
-            f.Show()
-            CType(Teil(f, "DataGridView1"), DataGridView).Rows.Add("Getränke", "10", "11,90", "5", "0", "3", "5")
-            CType(Teil(f, "PerEmailVersendenToolStripMenuItem"), ToolStripMenuItem).PerformClick()
-        End Using
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", xdg)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", xdg)
+        Try
+            Using f As New stawarengruppe()
+                f.Show()
+                CType(Teil(f, "DataGridView1"), DataGridView).Rows.Add("Getränke", "10", "11,90", "5", "0", "3", "5")
+                CType(Teil(f, "PerEmailVersendenToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Nothing)
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", Nothing)
+        End Try
         Dim nachricht = Directory.GetDirectories(ablage).Single()
         Assert.Contains("To: steuer@kanzlei.example", File.ReadAllText(Path.Combine(nachricht, "nachricht.txt")))
         Assert.Contains("""Getränke"";""10""", File.ReadAllText(Path.Combine(nachricht, "statistikrabatt.txt")))
@@ -56,9 +53,8 @@ Public Class HelpersTests
     <Fact>
     Public Sub WarengruppenstatistikWirdGedruckt()
         NeueDb("")
-        Dim pdfOrdner = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Directory.CreateDirectory(pdfOrdner)
-        Dim vorher = Directory.GetFiles(pdfOrdner)
+        Dim ordner = Pdfordner()
+        Dim vorher = Directory.GetFiles(ordner)
         Using f As New stawarengruppe()
             f.Show()
             Dim tabelle = CType(Teil(f, "DataGridView1"), DataGridView)
@@ -67,7 +63,7 @@ Public Class HelpersTests
             Next
             CType(Teil(f, "DruckenToolStripMenuItem"), ToolStripMenuItem).PerformClick()
         End Using
-        Assert.NotNull(NeueDatei(pdfOrdner, vorher, "*.pdf"))
+        Assert.NotNull(NeueDatei(ordner, vorher, "*.pdf"))
     End Sub
 
     <Fact>
@@ -87,22 +83,13 @@ Public Class HelpersTests
     <Fact>
     Public Sub ProgrammStartetUeberPwMitForm1()
         NeueDb("")
-        Dim forms = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Dim startform = CType(Teil(forms, "pw"), pw)
-        startform.Show()
-        Dim haupt = CType(Teil(forms, "Form1"), Form)
-        For i = 1 To 300
-            If haupt.Visible Then Exit For
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Next
+        Dim haupt = Programmstart()
+        Dim startform = CType(Standard("pw"), pw)
         Assert.True(haupt.Visible)
         Assert.False(startform.Visible)
         Assert.Equal("sqlce", startform.sqlauswahl)
         Assert.Contains("Musterfirma", haupt.Text)
-        CObj(Teil(haupt, "Start2")).beenden = "definitiv"
-        haupt.Close()
-        Application.DoEvents()
+        Programmende(haupt)
         Assert.True(startform.IsDisposed)
     End Sub
 End Class

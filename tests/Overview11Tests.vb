@@ -11,9 +11,8 @@ Public Class Overview11Tests
         "('7', 'Rechnung', 'Kunde GmbH', 'Muster', 'Beratung', '10', '2', '19', '4', '0', '2026-03-02 10:00:00'), ('3', 'Angebot', 'Anders AG', 'Berg', 'Schrank', '50', '1', '19', '9', '0', '2026-03-01 10:00:00');" &
         "INSERT INTO auftragzwei (rechnungsnummer, art, firma, nachname, gesamtnetto, gesamtsteuer, rechnungsdatum, bezahlt) VALUES " &
         "('7', 'Rechnung', 'Kunde GmbH', 'Muster', '20', '4', '2026-03-02 10:00:00', 0), ('3', 'Angebot', 'Anders AG', 'Berg', '50', '9', '2026-03-01 10:00:00', 0);"
-    Private Shared ReadOnly Forms As Object = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
     Private ReadOnly meldungen As New List(Of String)
-    Private WithEvents wache As New Timer With {.Interval = 100}
+    Private ReadOnly wache As Timer = Antworten(meldungen, True)
     Private ReadOnly kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly haupt As Form, ue As ucuebersicht
 
@@ -33,17 +32,8 @@ Public Class Overview11Tests
             f.Close()
         Next
         wache.Stop()
-        CObj(Teil(haupt, "Start2")).beenden = "definitiv"
-        haupt.Close()
-        Application.DoEvents()
+        Programmende(haupt)
         Threading.Thread.CurrentThread.CurrentCulture = kultur
-    End Sub
-
-    Private Sub wache_Tick(sender As Object, e As EventArgs) Handles wache.Tick
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-            meldungen.Add(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
-            f.DialogResult = If(f.GetType().GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f) = MessageBoxButtons.YesNo, DialogResult.Yes, DialogResult.OK)
-        Next
     End Sub
 
     Private Shared Sub Ereignis(ByVal c As Object, ByVal methode As String, Optional ByVal e As EventArgs = Nothing)

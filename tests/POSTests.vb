@@ -5,13 +5,12 @@ Imports RalteTor
 ' Bondrucker: CUPS-Rohdruckwarteschlange "Bondrucker" (stubs/Bondrucker/bonspeicher) mit Ablage /var/spool/bondrucker (siehe .ci/run).
 <Collection("Datenbank")>
 Public Class POSTests
-    Private Const Bonordner As String = "/var/spool/bondrucker"
     Private Const Waren As String = "DELETE FROM bondruck; INSERT INTO bondruck (id, text, fett, unterstrichen, links, extrabreit, pid) VALUES (1, 'Musterladen', '0', '0', '0', '0', '0'), (2, 'Hauptstr. 1', '0', '0', '0', '0', '0'), (13, '', '1', '0', '0', '0', '0');" &
         "INSERT INTO kategorie (kategorie) VALUES ('Getränke');" &
         "INSERT INTO artikel (Artikel, Artikelnummer, Steuergruppe, Preisgruppe, EKPreis, Warenbestand, ean, kategorie) VALUES ('Apfelsaft', 100, '19', '10', '5', '5', 4006381333931, 'Getränke'), ('Brezel', 101, '7', '2', '1', '10', NULL, 'Getränke');" &
         "INSERT INTO kasselokal (kassierer, bondrucker, kasseauf, pid, tabellenansicht, touch, ecauf) VALUES ('Admin', 'Bondrucker', '0', '1', 'False', 'False', 'False');"
     Private ReadOnly meldungen As New List(Of String)
-    Private WithEvents wache As New Timer With {.Interval = 100}
+    Private ReadOnly wache As Timer = Antworten(meldungen, True)
     Private haupt As Form, pos As ucPOS, einst As ucPOSEinstellungen
 
     Private Function K(ByVal name As String) As Object
@@ -23,26 +22,11 @@ Public Class POSTests
         Application.DoEvents()
     End Sub
 
-    ' Beantwortet Meldungen (MsgBox) mit Ja/OK und merkt sich ihren Text.
-    Private Sub wache_Tick(sender As Object, e As EventArgs) Handles wache.Tick
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-            meldungen.Add(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
-            f.DialogResult = If(f.GetType().GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f) = MessageBoxButtons.YesNo, DialogResult.Yes, DialogResult.OK)
-        Next
-    End Sub
-
     ' Startet das Programm wie pw es tut, oeffnet die Kasse und startet sie in den POS-Einstellungen.
     Private Sub Kasse(ByVal zusatz As String, Optional ByVal benutzer As String = "Admin")
         NeueDb(Waren & zusatz)
         wache.Start()
-        Dim forms = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        CType(Teil(forms, "pw"), Form).Show()
-        haupt = CType(Teil(forms, "Form1"), Form)
-        For i = 1 To 300
-            If haupt.Visible Then Exit For
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        Next
+        haupt = Programmstart()
         CType(Teil(haupt, "tsslbluser"), ToolStripItem).Text = benutzer
         Ereignis(Teil(haupt, "PictureBox16"), "OnClick", EventArgs.Empty)
         pos = Teil(haupt, "UcPOS1")
@@ -54,9 +38,7 @@ Public Class POSTests
 
     Private Sub Ende()
         wache.Stop()
-        CObj(Teil(haupt, "Start2")).beenden = "definitiv"
-        haupt.Close()
-        Application.DoEvents()
+        Programmende(haupt)
     End Sub
 
     Private Sub ZweiArtikel()
@@ -71,18 +53,6 @@ Public Class POSTests
         K("tbanzahl").Text = "2"
         K("Button1").PerformClick()
     End Sub
-
-    Private Shared Function NeuerBon(ByVal vorher As String()) As Byte()
-        For i = 1 To 300
-            Dim neu = Directory.GetFiles(Bonordner, "*.bin").Except(vorher).FirstOrDefault()
-            If neu IsNot Nothing AndAlso New FileInfo(neu).Length > 0 Then
-                Threading.Thread.Sleep(300)
-                Return File.ReadAllBytes(neu)
-            End If
-            Threading.Thread.Sleep(100)
-        Next
-        Return Nothing
-    End Function
 
     Private Shared Function Cp(ByVal s As String) As Byte()
         Return Text.Encoding.GetEncoding(1252).GetBytes(s)
@@ -101,7 +71,7 @@ Public Class POSTests
         K("tbkundengeld").Text = "50"
         K("Button5").PerformClick()
         Ende()
-        Dim bon = NeuerBon(vorher)
+        Dim bon = File.ReadAllBytes(NeueDatei(Bonordner, vorher, "*.bin"))
         For Each stueck In {"Musterladen", "Hauptstr. 1", "Apfelsaft", "Brezel", "14,99", "35,01", "4006381333931"}
             Assert.True(Enthaelt(bon, Cp(stueck)), stueck)
         Next
@@ -165,7 +135,7 @@ Public Class POSTests
         Dim vorher = Directory.GetFiles(Bonordner)
         Ereignis(CType(K("PictureBox2"), Control), "OnClick", EventArgs.Empty)
         Ende()
-        Dim bon = NeuerBon(vorher)
+        Dim bon = File.ReadAllBytes(NeueDatei(Bonordner, vorher, "*.bin"))
         Assert.True(Enthaelt(bon, Cp("Kassenöffnung")))
         Assert.True(Enthaelt(bon, New Byte() {27, 112, 0}))
         Assert.Equal("1", Sql("select count(*) from kassenbuch where kassenbonnummer = 'Kassenöffnung'"))

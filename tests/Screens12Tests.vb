@@ -7,21 +7,12 @@ Imports RalteTor
 <Collection("Datenbank")>
 Public Class Screens12Tests
     Implements IDisposable
-    Private Const Bonordner As String = "/var/spool/bondrucker"
     Private ReadOnly meldungen As New List(Of String)
-    Private ReadOnly uhr As New Timer With {.Interval = 100}
-    Private ReadOnly fenster As New List(Of Form)
+    Private ReadOnly uhr As Timer
 
     Public Sub New()
         NeueDb()
-        AddHandler uhr.Tick,
-            Sub()
-                For Each fo In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                    meldungen.Add(CStr(fo.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fo)))
-                    fo.DialogResult = DialogResult.Yes
-                Next
-            End Sub
-        uhr.Start()
+        uhr = Antworten(meldungen)
         AddHandler Application.ThreadException, AddressOf Ausnahme
     End Sub
 
@@ -33,27 +24,7 @@ Public Class Screens12Tests
     Public Sub Dispose() Implements IDisposable.Dispose
         RemoveHandler Application.ThreadException, AddressOf Ausnahme
         uhr.Dispose()
-        For Each f In fenster
-            f.Dispose()
-        Next
-    End Sub
-
-    Private Function Zeige(Of T As Control)(ByVal uc As T) As T
-        Dim f As New Form With {.Size = New Size(1100, 800)}
-        fenster.Add(f)
-        f.Controls.Add(uc)
-        f.Show()
-        Application.DoEvents()
-        Return uc
-    End Function
-
-    Private Shared Sub Setze(ByVal o As Object, ByVal name As String, ByVal text As String)
-        CType(Teil(o, name), Control).Text = text
-    End Sub
-
-    Private Shared Sub Klick(ByVal o As Object, ByVal name As String)
-        CType(Teil(o, name), Button).PerformClick()
-        Application.DoEvents()
+        FensterZu()
     End Sub
 
     Private Shared Sub Zeilenklick(ByVal uc As Object, ByVal zeile As Integer)
@@ -61,11 +32,6 @@ Public Class Screens12Tests
     End Sub
 
     ' Standardinstanz aus My.Forms des Programms (Form1, importfehler, ...)
-    Private Shared Function Standard(ByVal name As String) As Object
-        Dim forms = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name).GetValue(forms)
-    End Function
-
     <Fact>
     Public Sub LieferantWirdGespeichertUndNachNeustartGezeigt()
         Dim uc = Zeige(New uclieferanten())
@@ -148,16 +114,7 @@ Public Class Screens12Tests
         Dim uc = Zeige(New ucPOSEinstellungen())
         Setze(uc, "ComboBox1", "Bondrucker")
         Klick(uc, "Button7")
-        Dim bon As String = Nothing
-        For i = 1 To 300
-            Dim neu = Directory.GetFiles(Bonordner, "*.bin").Except(vorher).FirstOrDefault()
-            If neu IsNot Nothing AndAlso New FileInfo(neu).Length > 0 Then
-                Threading.Thread.Sleep(500)
-                bon = Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(neu))
-                Exit For
-            End If
-            Threading.Thread.Sleep(100)
-        Next
+        Dim bon = Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(NeueDatei(Bonordner, vorher, "*.bin")))
         Assert.Contains("Baeckerei Kruse", bon)
     End Sub
 

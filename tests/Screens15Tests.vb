@@ -11,30 +11,14 @@ Imports RalteTor
 <Collection("Datenbank")>
 Public Class Screens15Tests
     Implements IDisposable
-    Private Shared ReadOnly Programmordner As String = Path.GetDirectoryName(GetType(pw).Assembly.Location)
     Private Shared ReadOnly Nachrichten As String = Path.Combine(If(Environment.GetEnvironmentVariable("STUB_RUN"), "/tmp/raltetor-stubs"), "sms")
-    Private ReadOnly src As String
     Private ReadOnly meldungen As New List(Of String)
     Private ReadOnly uhr As New Timer With {.Interval = 100}
-    Private ReadOnly fenster As New List(Of Form)
     Private ReadOnly kultur As CultureInfo = CultureInfo.DefaultThreadCurrentCulture
 
     Public Sub New()
-        src = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(src, "001_RalteTor/src/db.sql"))
-            src = Path.GetDirectoryName(src.TrimEnd("/"c))
-        Loop
-        For Each d In {"db", "plz"}
-            For Each datei In {".sdf", ".sdf-wal", ".sdf-shm"}
-                File.Delete(Path.Combine(Programmordner, d & datei))
-            Next
-            Using p = Process.Start(New ProcessStartInfo("sqlite3", Path.Combine(Programmordner, d & ".sdf")) With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-                p.StandardInput.Write(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/" & d & ".sql")))
-                p.StandardInput.Close()
-                p.StandardOutput.ReadToEnd()
-                p.WaitForExit()
-            End Using
-        Next
+        NeueDb()
+        NeueDb("", Nothing, "plz")
         ' wie auf einem deutschen PC: auch Hintergrund-Threads (SMS-/eMail-Erinnerung) lesen Datumsangaben deutsch
         CultureInfo.DefaultThreadCurrentCulture = New CultureInfo("de-DE")
         Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.DefaultThreadCurrentCulture
@@ -51,42 +35,12 @@ Public Class Screens15Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         uhr.Dispose()
-        For Each f In fenster
-            f.Dispose()
-        Next
+        FensterZu()
         CultureInfo.DefaultThreadCurrentCulture = kultur
     End Sub
 
-    Private Shared Function Alle(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Alle(k)))
-    End Function
-
-    Private Function Zeige(Of T As Control)(ByVal uc As T) As T
-        Dim f As New Form With {.Size = New Size(1100, 800)}
-        fenster.Add(f)
-        f.Controls.Add(uc)
-        f.Show()
-        Application.DoEvents()
-        Return uc
-    End Function
-
-    Private Shared Function Teil(ByVal o As Object, ByVal name As String) As Object
-        Dim p = o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        If p IsNot Nothing Then Return p.GetValue(o)
-        Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
-    End Function
-
-    Private Shared Function Inhalt(ByVal o As Object, ByVal name As String) As String
-        Return CType(Teil(o, name), Control).Text
-    End Function
-
     Private Shared Sub Setze(ByVal o As Object, ByVal name As String, ByVal wert As String)
         CType(Teil(o, name), Control).Text = wert
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Klick(ByVal o As Object, ByVal name As String)
-        CType(Teil(o, name), Button).PerformClick()
         Application.DoEvents()
     End Sub
 
@@ -101,18 +55,6 @@ Public Class Screens15Tests
         d.DynamicInvoke(c, e)
         Application.DoEvents()
     End Sub
-
-    Private Shared Function Standard(ByVal name As String) As Object
-        Dim forms = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Return forms.GetType().GetProperty(name).GetValue(forms)
-    End Function
-
-    Private Shared Function Wert(ByVal sql As String) As Object
-        Using con As New SqlCeConnection("Data Source=" & Path.Combine(Programmordner, "db.sdf"))
-            con.Open()
-            Return New SqlCeCommand(sql, con).ExecuteScalar()
-        End Using
-    End Function
 
     ' wartet auf die nächste Nachricht im Gateway-Ordner und gibt ihren Inhalt zurück
     Private Shared Function Nachricht(ByVal vorher As String()) As String
@@ -156,7 +98,7 @@ Public Class Screens15Tests
     Public Sub KundenimportImMySqlModusMitFehlzeileUndAbbruch()
         Dim db = "kunden15"
         Dim verbindung = "Server=127.0.0.1;Port=3307;Uid=rt;Pwd=rtpw;SslMode=None"
-        Dim schema = System.Text.RegularExpressions.Regex.Match(File.ReadAllText(Path.Combine(src, "001_RalteTor/src/sicherung/install.sql")), "CREATE TABLE `kunden` \([^;]*;").Value
+        Dim schema = System.Text.RegularExpressions.Regex.Match(File.ReadAllText(Path.Combine(Quellordner(), "001_RalteTor/src/sicherung/install.sql")), "CREATE TABLE `kunden` \([^;]*;").Value
         Using con As New MySqlConnection(verbindung)
             con.Open()
             Call New MySqlCommand("DROP DATABASE IF EXISTS " & db & "; CREATE DATABASE " & db & "; USE " & db & "; " & schema, con).ExecuteNonQuery()
@@ -265,18 +207,11 @@ Public Class Screens15Tests
 
     <Fact>
     Public Sub KalenderDruckenGibtPdf()
-        Dim ordner = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Directory.CreateDirectory(ordner)
+        Dim ordner = Pdfordner()
         Dim vorher = Directory.GetFiles(ordner)
         Dim uc = Zeige(New uckalender())
         Klick(uc, "Button1")
-        Dim pdf As String = Nothing
-        For i = 1 To 300
-            pdf = Directory.GetFiles(ordner, "*.pdf").Except(vorher).FirstOrDefault()
-            If pdf IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.NotNull(pdf)
+        Assert.NotNull(NeueDatei(ordner, vorher, "*.pdf"))
     End Sub
 
     <Fact>

@@ -4,23 +4,6 @@ Imports RalteTor
 
 <Collection("Datenbank")>
 Public Class Settings17Tests
-    Private Shared ReadOnly Forms As Object = GetType(pw).Assembly.GetType("RalteTor.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-
-    ' Closes the message boxes the forms show (answering neither Yes nor No) and records their captions.
-    Private Shared Function Meldungen(ByVal liste As List(Of String)) As Timer
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each fo In Application.OpenForms.Cast(Of Form).ToList()
-                                   If fo.GetType().Name.Contains("MessageBox") Then
-                                       liste.Add(fo.Text)
-                                       fo.Close()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
     <Fact>
     Public Sub Form10BringtAlteDatenbankAufDenStand()
         NeueDb("ALTER TABLE auftrag DROP COLUMN projektnummer; DELETE FROM formular WHERE name = 'falz1'; DELETE FROM formularmahnung WHERE name = 'falz1';" &
@@ -123,11 +106,7 @@ Public Class Settings17Tests
     <Fact>
     Public Sub OnlineSicherungKommtEntschluesseltZurueck()
         NeueDb("UPDATE einstellungen SET c = 'True', d = 'sicherung', e = 'sicherung', passwortschl = 'geheim' WHERE ID = '4';")
-        ' The test host's BaseDirectory has no trailing slash: the download lands in <base>/sicherung, the decode reads <base>sicherung.
-        Dim ordner = AppDomain.CurrentDomain.BaseDirectory & "sicherung/"
-        Directory.CreateDirectory(ordner)
-        Directory.CreateDirectory(AppDomain.CurrentDomain.BaseDirectory & "/sicherung")
-        Process.Start("ln", "-sf """ & AppDomain.CurrentDomain.BaseDirectory & "/sicherung/onlinesicherunglokals.zip"" """ & ordner & "onlinesicherunglokals.zip""").WaitForExit()
+        Dim ordner = Directory.CreateDirectory(Path.Combine(Programmordner, "sicherung")).FullName & "/"
         File.Delete(ordner & "onlinesicherunglokal.zip")
         Dim inhalt = Text.Encoding.UTF8.GetBytes("Sicherung " & Now.Ticks)
         File.WriteAllBytes(ordner & "test17.zip", inhalt)
@@ -168,9 +147,9 @@ Public Class Settings17Tests
             con.Open()
             Call New MySql.Data.MySqlClient.MySqlCommand("DROP DATABASE IF EXISTS raltetor", con).ExecuteNonQuery()
         End Using
-        Directory.CreateDirectory(AppDomain.CurrentDomain.BaseDirectory & "sicherung")
+        Directory.CreateDirectory(Path.Combine(Programmordner, "sicherung"))
         For Each skript In Directory.GetFiles(Path.Combine(Quellordner(), "001_RalteTor/src/sicherung"), "*.sql")
-            File.Copy(skript, AppDomain.CurrentDomain.BaseDirectory & "sicherung/" & Path.GetFileName(skript), True)
+            File.Copy(skript, Path.Combine(Programmordner, "sicherung", Path.GetFileName(skript)), True)
         Next
         Dim ne = CType(Teil(Forms, "netzwerkeinstellungen"), Form)
         ne.Show()
