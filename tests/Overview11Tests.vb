@@ -95,9 +95,12 @@ Public Class Overview11Tests
 
     <Fact>
     Public Sub DruckenDrucktDenBelegUeberDenAuftragseditor()
+        Sql("update auftragzwei set bezahlt = 1 where rechnungsnummer = '7'")
         Zeile("7")
         K("DruckenToolStripMenuItem").PerformClick()
         Assert.True(Vorschau())
+        ' printed again, it stays the same paid document
+        Assert.Equal("1|1", Sql("select count(*), max(bezahlt) from auftragzwei where art = 'Rechnung'"))
     End Sub
 
     <Fact>
