@@ -79,6 +79,7 @@ Public Class AuftragTests
             f.Show()
             Application.DoEvents()
             CType(Teil(uc, "rechnungsnummertb"), TextBox).Text = "7"
+            uc.lbl29vis = True
             CType(Teil(uc, "ArtikelTextBox"), TextBox).Text = "neu"
             CType(Teil(uc, "PreisgruppeTextBox"), TextBox).Text = "5"
             CType(Teil(uc, "SteuergruppeComboBox"), ComboBox).Text = "7"

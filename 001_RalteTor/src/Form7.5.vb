@@ -1,11 +1,9 @@
 Partial Public Class Form7
     Inherits System.Windows.Forms.Form
 
-    ' Druckvorschau: the document goes into the order editor as "weiterbearbeiten" loads it, then its "Speichern und Drucken" (as wiederkehrendezahlungen does).
+    ' Druckvorschau: the document goes into the order editor as "weiterbearbeiten" loads it, then is printed as it is stored, without saving.
     Private Sub DruckenToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DruckenToolStripMenuItem1.Click
         WeiterbearbeitenToolStripMenuItem_Click(sender, e)
-        Form1.Ucauftragzwei.TabControl1.SelectTab(2)
-        Application.DoEvents()
-        Form1.Ucauftragzwei.Button5.PerformClick()
+        Form1.Ucauftragzwei.ausdrucken()
     End Sub
 End Class

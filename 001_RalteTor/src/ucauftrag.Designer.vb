@@ -117,6 +117,9 @@ Partial Class ucauftrag
         Me.Label27 = New System.Windows.Forms.Label()
         Me.leeresextratextfeld = New System.Windows.Forms.TextBox()
         Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.cbwiederkehrend = New System.Windows.Forms.CheckBox()
+        Me.cbwztage = New System.Windows.Forms.ComboBox()
+        Me.Label35 = New System.Windows.Forms.Label()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.sg1 = New System.Windows.Forms.NumericUpDown()
         Me.tbzusatztext = New System.Windows.Forms.TextBox()
@@ -826,6 +829,9 @@ Partial Class ucauftrag
         Me.TabPage3.Controls.Add(Me.Label27)
         Me.TabPage3.Controls.Add(Me.leeresextratextfeld)
         Me.TabPage3.Controls.Add(Me.CheckBox4)
+        Me.TabPage3.Controls.Add(Me.cbwiederkehrend)
+        Me.TabPage3.Controls.Add(Me.cbwztage)
+        Me.TabPage3.Controls.Add(Me.Label35)
         Me.TabPage3.Controls.Add(Me.Label30)
         Me.TabPage3.Controls.Add(Me.sg1)
         Me.TabPage3.Controls.Add(Me.tbzusatztext)
@@ -935,6 +941,32 @@ Partial Class ucauftrag
         Me.CheckBox4.TabIndex = 7
         Me.CheckBox4.Text = "per E-Mail"
         Me.CheckBox4.UseVisualStyleBackColor = True
+        '
+        'cbwiederkehrend
+        '
+        Me.cbwiederkehrend.AutoSize = True
+        Me.cbwiederkehrend.Location = New System.Drawing.Point(10, 222)
+        Me.cbwiederkehrend.Name = "cbwiederkehrend"
+        Me.cbwiederkehrend.TabIndex = 16
+        Me.cbwiederkehrend.Text = "wiederkehrende Zahlung"
+        Me.cbwiederkehrend.UseVisualStyleBackColor = True
+        '
+        'Label35
+        '
+        Me.Label35.AutoSize = True
+        Me.Label35.Location = New System.Drawing.Point(10, 253)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Text = "Intervall in Wochen:"
+        '
+        'cbwztage
+        '
+        Me.cbwztage.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbwztage.Items.AddRange(New Object() {"1", "2", "4", "8", "13", "26", "52"})
+        Me.cbwztage.Location = New System.Drawing.Point(160, 250)
+        Me.cbwztage.Name = "cbwztage"
+        Me.cbwztage.Size = New System.Drawing.Size(60, 21)
+        Me.cbwztage.TabIndex = 17
+        Me.cbwztage.SelectedIndex = 2
         '
         'Label30
         '
@@ -1173,6 +1205,9 @@ Partial Class ucauftrag
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents leeresextratextfeld As System.Windows.Forms.TextBox
     Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbwiederkehrend As System.Windows.Forms.CheckBox
+    Friend WithEvents cbwztage As System.Windows.Forms.ComboBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents sg1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents tbzusatztext As System.Windows.Forms.TextBox

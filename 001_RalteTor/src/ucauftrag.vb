@@ -326,6 +326,7 @@ Partial Public Class ucauftrag
         cbausland.Checked = False
         cbprojekt.Checked = False
         cbauftragszusammenfassung.Checked = False
+        cbwiederkehrend.Checked = False
         DataGridView2.DataSource = Nothing
         DataGridView2.Rows.Clear()
         land = ""
@@ -386,13 +387,15 @@ Partial Public Class ucauftrag
         Dim art As String = ComboBox1.Text
         Dim einst = zeile("select * from einstellungen where ID = '4'")
         Dim nr As String = rechnungsnummertb.Text
-        ' Only the edit loaders (Form7) fill the read-only number; a new document (Button6) has none.
-        Dim ueberschreiben As Boolean = nr <> ""
+        ' The loaders show Label29 for a document saved back under its number (einstellungen.q); hidden, the loaded
+        ' document (and one the recurring list loads) is the base of a new document with the next number.
+        Dim ueberschreiben As Boolean = nr <> "" And Label29.Visible
         Dim bezahlt As Boolean = False
+        Dim alt As New Dictionary(Of String, String)
         If ueberschreiben Then
-            ' A document saved back (or printed again from the overview) keeps its payment.
-            Dim alt As String = feld(zeile("select * from auftragzwei where art = @p0 AND rechnungsnummer = @p1", art, nr), "bezahlt")
-            bezahlt = alt <> "" AndAlso CBool(alt)
+            ' A document saved back keeps its payment and its recurrence.
+            alt = zeile("select * from auftragzwei where art = @p0 AND rechnungsnummer = @p1", art, nr)
+            bezahlt = feld(alt, "bezahlt") <> "" AndAlso CBool(feld(alt, "bezahlt"))
             ausfuehren("delete from auftrag where art = @p0 AND rechnungsnummer = @p1", art, nr)
             ausfuehren("delete from auftragzwei where art = @p0 AND rechnungsnummer = @p1", art, nr)
         Else
@@ -417,6 +420,16 @@ Partial Public Class ucauftrag
         zwei.Add("bezahlt", bezahlt)
         zwei.Add("projektnummer", tbprojekt.Text)
         zwei.Add("mitarbeiter", mitarbeiter)
+        For Each s In {"wz", "wztage", "wzerledigt"}
+            If feld(alt, s) <> "" Then zwei(s) = feld(alt, s)
+        Next
+        If feld(alt, "wznexttermin") <> "" Then zwei("wznexttermin") = CDate(feld(alt, "wznexttermin"))
+        If cbwiederkehrend.Checked Then
+            ' As the list of recurring payments reads them: wztage in weeks, due one interval after the date, 52 weeks = 365 days.
+            zwei("wz") = "1"
+            zwei("wztage") = cbwztage.Text
+            zwei("wznexttermin") = DateTimePicker1.Value.AddDays(If(cbwztage.Text = "52", 365, CInt(cbwztage.Text) * 7))
+        End If
         Dim extra(,) As String = {{"anrede", cbanrede.Text}, {"kundennummer", KundennummerTextBox.Text}, {"vat", vattextbox.Text},
                 {"auftragspraefix", lblauftragspraefix.Text}, {"projektnummer", tbprojekt.Text}, {"cbprojektnummer", cbprojekt.Checked.ToString},
                 {"cbauftragszusammenfassung", cbauftragszusammenfassung.Checked.ToString}, {"tbzusatztext", tbzusatztext.Text},
@@ -461,6 +474,15 @@ Partial Public Class ucauftrag
             Catch ex As Exception
             End Try
         End If
+        Button6_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    ' Prints the document a loader put into the editor as it is stored (its number, date and staff), without saving it.
+    Public Sub ausdrucken()
+        verbinden()
+        Dim alt = zeile("select * from auftragzwei where art = @p0 AND rechnungsnummer = @p1", ComboBox1.Text, rechnungsnummertb.Text)
+        If feld(alt, "rechnungsdatum") <> "" Then DateTimePicker1.Value = CDate(feld(alt, "rechnungsdatum"))
+        drucken(ComboBox1.Text, rechnungsnummertb.Text, zeile("select * from einstellungen where ID = '4'"), feld(alt, "mitarbeiter"))
         Button6_Click(Nothing, EventArgs.Empty)
     End Sub
 

@@ -118,11 +118,9 @@ Partial Public Class ucuebersicht
         If MsgBox("Soll der ausgewählte Auftrag wirklich gelöscht werden?", MsgBoxStyle.YesNo, "Auftrag löschen?") = MsgBoxResult.Yes Then LöschenToolStripMenuItem_Click(sender, e)
     End Sub
 
-    ' Printing goes through the order editor: load the document, then its "Speichern und Drucken" (as wiederkehrendezahlungen does).
+    ' Printing goes through the order editor: load the document, then print it as it is stored, without saving.
     Private Sub DruckenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DruckenToolStripMenuItem.Click
         ToolStripMenuItem1_Click(sender, e)
-        Form1.Ucauftragzwei.TabControl1.SelectTab(2)
-        Application.DoEvents()
-        Form1.Ucauftragzwei.Button5.PerformClick()
+        Form1.Ucauftragzwei.ausdrucken()
     End Sub
 End Class

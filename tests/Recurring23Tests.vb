@@ -1,0 +1,103 @@
+Imports System.Reflection
+Imports RalteTor
+
+' Wiederkehrende Zahlungen (issue 23): im Auftragseditor markieren, aus der Liste als neuen Beleg erstellen; Drucken aus Übersicht und Form7 ändert nichts.
+<Collection("Datenbank")>
+Public Class Recurring23Tests
+    Implements IDisposable
+    Private Const Beleg As String =
+        "INSERT INTO auftrag (rechnungsnummer, art, firma, artikel, npreis, anzahl, prosteuer, geldsteuer, bpreis, geldrabatt, rechnungsdatum) VALUES ('7', 'Rechnung', 'Kunde GmbH', 'Wartung', '100', '1', '19', '19', '119', '0', '2026-03-02 10:00:00');" &
+        "INSERT INTO auftragzwei (rechnungsnummer, art, firma, gesamtnetto, gesamtsteuer, rechnungsbetrag, rechnungsdatum, bezahlt, wz, wztage, wznexttermin) VALUES ('7', 'Rechnung', 'Kunde GmbH', '100', '19', '119', '2026-03-02 10:00:00', 0, '1', '4', '2026-03-30 10:00:00');" &
+        "INSERT INTO rgnr (rgnr) VALUES ('7');"
+    Private ReadOnly meldungen As New List(Of String)
+    Private ReadOnly wache As Timer = Antworten(meldungen, True)
+    Private ReadOnly kultur As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private haupt As Form
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        wache.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "VpeVorschau" OrElse TypeOf x Is Form7 OrElse TypeOf x Is wiederkehrendezahlungen).ToList()
+            f.Close()
+        Next
+        wache.Stop()
+        If haupt IsNot Nothing Then Programmende(haupt)
+        FensterZu()
+        Threading.Thread.CurrentThread.CurrentCulture = kultur
+    End Sub
+
+    ' Form1 with the order overview shown, as its nav item opens it.
+    Private Function Uebersicht() As ucuebersicht
+        haupt = CType(Teil(Forms, "Form1"), Form)
+        haupt.Show()
+        Application.DoEvents()
+        Teil(haupt, "PictureBox9").GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Teil(haupt, "PictureBox9"), {EventArgs.Empty})
+        Application.DoEvents()
+        Return Teil(haupt, "Ucuebersicht2")
+    End Function
+
+    Private Shared Sub Waehle(ByVal g As DataGridView, ByVal spalte As Integer, ByVal wert As String)
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(spalte).Value) = wert).Cells(spalte)
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub RechnungMitWiederkehrenderZahlungErscheintFaelligInDerListe()
+        NeueDb("")
+        Dim uc = Zeige(New ucauftrag())
+        Setze(uc, "FirmaTextBox", "Kunde GmbH")
+        Setze(uc, "ArtikelTextBox", "Wartung")
+        Setze(uc, "PreisgruppeTextBox", "100")
+        Setze(uc, "SteuergruppeComboBox", "19")
+        Teil(uc, "TabControl1").SelectedIndex = 1
+        Klick(uc, "Button1")
+        Teil(uc, "TabControl1").SelectedIndex = 2
+        Teil(uc, "DateTimePicker1").Value = New Date(2026, 3, 2, 10, 0, 0)
+        Teil(uc, "cbwiederkehrend").Checked = True
+        Teil(uc, "cbwztage").Text = "4"
+        Klick(uc, "Button5")
+        Assert.Equal("1|1|4|2026-03-30 10:00:00", Sql("select rechnungsnummer, wz, wztage, wznexttermin from auftragzwei"))
+        Dim liste = Zeige(New wiederkehrendezahlungen())
+        Assert.Equal("1", CStr(Teil(liste, "DataGridView1").Rows(0).Cells(1).Value))
+    End Sub
+
+    <Fact>
+    Public Sub ErstellenUndAusdruckenErstelltNeueRechnungUndDasOriginalBleibtWiederkehrend()
+        NeueDb(Beleg)
+        Dim ue = Uebersicht()
+        Klick(ue, "Button5")
+        Dim liste As wiederkehrendezahlungen = Standard("wiederkehrendezahlungen")
+        Waehle(Teil(liste, "DataGridView1"), 1, "7")
+        Teil(liste, "AuftragErstellenUndAusdruckenToolStripMenuItem").PerformClick()
+        Application.DoEvents()
+        Assert.Equal("7|1|4|2026-04-27 10:00:00|2026-03-02" & vbLf & "8||||" & Now.ToString("yyyy-MM-dd"),
+                     Sql("select rechnungsnummer, wz, wztage, wznexttermin, substr(rechnungsdatum, 1, 10) from auftragzwei order by rechnungsnummer"))
+        Assert.Equal("7|Wartung" & vbLf & "8|Wartung", Sql("select rechnungsnummer, artikel from auftrag order by rechnungsnummer"))
+    End Sub
+
+    <Fact>
+    Public Sub DruckenAusUebersichtUndForm7AendertDieDatenbankNicht()
+        NeueDb(Beleg)
+        Const Alles As String = "select * from auftrag; select * from auftragzwei; select * from rgnr"
+        Dim vorher = Sql(Alles)
+        Dim ue = Uebersicht()
+        Waehle(Teil(ue, "auftragzweiDataGridView"), 1, "7")
+        Teil(ue, "DruckenToolStripMenuItem").PerformClick()
+        Application.DoEvents()
+        Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(x) x.GetType().Name = "VpeVorschau")
+        Assert.Equal(vorher, Sql(Alles))
+        Uebersicht()
+        Teil(ue, "ComboBox1").Text = "Rechnung"
+        Teil(ue, "DateTimePicker10").Value = New Date(2026, 3, 1)
+        Teil(ue, "DateTimePicker2").Value = New Date(2026, 3, 31)
+        Klick(ue, "Button1")
+        Dim f7 As Form7 = Standard("Form7")
+        Waehle(Teil(f7, "DGV"), 2, "7")
+        Teil(f7, "DruckenToolStripMenuItem1").PerformClick()
+        Application.DoEvents()
+        Assert.Equal(vorher, Sql(Alles))
+    End Sub
+End Class
