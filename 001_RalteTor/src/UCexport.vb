@@ -965,6 +965,11 @@ Public Class UCexport
                         Else
                             LAPLZ = ""
                         End If
+                        If Not IsDBNull(reader.Item("LAStadt")) Then
+                            LAStadt = reader.Item("LAStadt")
+                        Else
+                            LAStadt = ""
+                        End If
                         If Not IsDBNull(reader.Item("LALand")) Then
                             LALand = reader.Item("LALand")
                         Else

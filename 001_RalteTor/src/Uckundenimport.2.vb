@@ -30,9 +30,6 @@ Partial Public Class uckundenimport
         Dim errcount As Integer = 0 'Fehlerzähler, falls Datensatz nicht hinzugefügt/aktualisiert werden kann
 
         strDateiname = tbdateiname.Text.ToString
-        ' a78 lives outside the loop, so it carries the last found customer number from line to
-        ' line.
-        Dim a78 As String = ""
 
 
         ' Encoding.Default is the system ANSI code page. A file with a byte order mark is still
@@ -188,6 +185,7 @@ Partial Public Class uckundenimport
             For i = 0 To lblanzahldatensätze.Text - 1 Step 1 'Lies von 1. bis letztem Datensatz - startet bei 0 
                 Dim s1 As String = sr.ReadLine
                 Dim satz As String()
+                Dim a78 As String = ""
 
                 ' Order matters: the separator becomes |, then the ComboBox4 text is removed, then
                 ' the line is split on |. With "," and a quote sign, "Meier, GmbH",Berlin becomes
@@ -482,7 +480,7 @@ Partial Public Class uckundenimport
                             ' or not a number, it throws and the Catch below adds the line as a
                             ' new customer. A customer number like K100 therefore always goes to
                             ' the insert. a78 is set only when the select returns a non-null
-                            ' number, and it keeps that value for later lines.
+                            ' number.
                             rc = CInt(a78)
 
 
@@ -610,6 +608,7 @@ Partial Public Class uckundenimport
                             ' In add mode an empty customer number stops the whole import, not
                             ' only this line. Lines already added stay.
                             MsgBox("Bitte ordnen Sie dem Feld Kundennummer etwas zu.")
+                            con.Close()
                             Exit Sub
                         End If
 

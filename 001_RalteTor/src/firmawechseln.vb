@@ -143,7 +143,7 @@ Public Class firmawechseln
                 ' logo mit einpacken
                 Try
                     ' A missing logo is skipped rather than aborting the backup.
-                    zip.AddFile(pfad & "logo.bmp")
+                    zip.AddFile(pfad & "logo.bmp", "")
                 Catch ex As Exception
 
                 End Try
