@@ -62,6 +62,7 @@ Public Class Slips20bTests
         File.Copy(Path.Combine(Programmordner, "db.sdf"), Path.Combine(Programmordner, "sicherung", "db.sdf"), True)
         File.Copy(Path.Combine(Quellordner(), "001_RalteTor/src/sicherung/logo.bmp"), Path.Combine(Programmordner, "sicherung", "logo.bmp"), True)
         Dim logo = Path.Combine(Programmordner, "logo.bmp")
+        Dim blank = File.ReadAllBytes(Path.Combine(Programmordner, "sicherung", "logo.bmp"))
         Using b As New Bitmap(40, 20)
             b.SetPixel(1, 1, Color.Red)
             b.Save(logo, Imaging.ImageFormat.Bmp)
@@ -84,7 +85,7 @@ Public Class Slips20bTests
                 Next
             End Using
         Finally
-            File.Delete(logo)
+            File.WriteAllBytes(logo, blank)
             File.Delete(Path.Combine(Programmordner, "firma", "Erstfirma20b.zip"))
             File.Delete(Path.Combine(Programmordner, "firma", "Zweitfirma20b.zip"))
         End Try
