@@ -31,29 +31,34 @@ Public Module PrintDGV
             Dim zeilen = tabelle.Rows.Cast(Of DataGridViewRow)().Where(Function(z) z.Visible AndAlso Not z.IsNewRow).ToList()
             ZeileDrucken(e.Graphics, spalten.Select(Function(s) s.HeaderText), spalten, gesamtbreite, rand, y, zeilenhoehe, fett)
             e.Graphics.DrawLine(Pens.Black, rand.Left, y, rand.Right, y)
-            Do While naechsteZeile < zeilen.Count AndAlso y + zeilenhoehe <= rand.Bottom
+            Dim ersteZeile As Integer = naechsteZeile
+            Do While naechsteZeile < zeilen.Count
                 Dim zeile = zeilen(naechsteZeile)
-                ZeileDrucken(e.Graphics, spalten.Select(Function(s) CStr(zeile.Cells(s.Index).FormattedValue)), spalten, gesamtbreite, rand, y, zeilenhoehe, schrift)
+                Dim texte = spalten.Select(Function(s) CStr(zeile.Cells(s.Index).FormattedValue))
+                If naechsteZeile > ersteZeile AndAlso y + Umbruchhoehe(e.Graphics, texte, spalten, gesamtbreite, rand, zeilenhoehe, schrift) > rand.Bottom Then Exit Do
+                ZeileDrucken(e.Graphics, texte, spalten, gesamtbreite, rand, y, zeilenhoehe, schrift)
                 naechsteZeile += 1
             Loop
             e.HasMorePages = naechsteZeile < zeilen.Count
         End Using
     End Sub
 
+    ' Ein Text, der nicht in seine Spalte passt, wird in der Spalte umbrochen; die Zeile wächst mit ihm.
     Private Sub ZeileDrucken(ByVal g As Graphics, ByVal texte As IEnumerable(Of String), ByVal spalten As List(Of DataGridViewColumn), ByVal gesamtbreite As Single, ByVal rand As RectangleF, ByRef y As Single, ByVal hoehe As Single, ByVal schrift As Font)
         Dim x As Single = rand.Left
         Dim i As Integer = 0
+        hoehe = Umbruchhoehe(g, texte, spalten, gesamtbreite, rand, hoehe, schrift)
         For Each inhalt In texte
             Dim breite As Single = rand.Width * spalten(i).Width / gesamtbreite
-            Dim t As String = If(inhalt, "")
-            Do While t <> "" AndAlso g.MeasureString(t, schrift).Width > breite - 2
-                t = t.Substring(0, t.Length - 1)
-            Loop
-            g.DrawString(t, schrift, Brushes.Black, x + 1, y + 2)
+            g.DrawString(If(inhalt, ""), schrift, Brushes.Black, New RectangleF(x + 1, y + 2, breite - 2, hoehe))
             x += breite
             i += 1
         Next
         y += hoehe
     End Sub
+
+    Private Function Umbruchhoehe(ByVal g As Graphics, ByVal texte As IEnumerable(Of String), ByVal spalten As List(Of DataGridViewColumn), ByVal gesamtbreite As Single, ByVal rand As RectangleF, ByVal hoehe As Single, ByVal schrift As Font) As Single
+        Return texte.Select(Function(t, i) g.MeasureString(If(t, ""), schrift, New SizeF(rand.Width * spalten(i).Width / gesamtbreite - 2, rand.Height)).Height + 4).Concat({hoehe}).Max()
+    End Function
 
 End Module

@@ -33,6 +33,10 @@ Public Class anmeldung
         End If
         Form1.Start2.lbluser.Text = cbbenutzer.Text
         Form1.tsslbluser.Text = cbbenutzer.Text
+        ' wie beim Programmstart ist nur die Startseite offen; jeder Bereich prüft beim Öffnen die Rechte des neuen Benutzers
+        For Each bereich As Control In Form1.Start2.Parent.Controls
+            bereich.Visible = bereich Is Form1.Start2
+        Next
         Me.Close()
     End Sub
 
