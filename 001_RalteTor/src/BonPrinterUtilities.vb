@@ -36,7 +36,7 @@ Namespace BonPrinterUtilities
             Befehl(27, 97, CByte(ausrichtung))
         End Sub
 
-        Public Sub SetFontSize(ByVal breite As Integer, ByVal hoehe As Integer)
+        Public Sub SetFontSize(ByVal hoehe As Integer, ByVal breite As Integer)
             Befehl(29, 33, CByte(((breite And 7) << 4) Or (hoehe And 7)))
         End Sub
 

@@ -223,9 +223,9 @@ Partial Public Class ucuebersicht
                 If IsDBNull(reader("einheit")) = False Then
                     zielwert = reader("einheit")
                 End If
-                netto = CDbl(npreis) * multi + netto
+                netto = CDbl(npreis) * multi - CDbl(geldrabatt) + netto
                 ' The first column is the zero-based position of the line, taken from anzahzeilen.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(anzahzeilen, artikelnummer, artikel, beschreibung, npreis, anzahl, prosteuer, geldsteuer, CDbl(npreis) * multi, bpreis, prorabatt, geldrabatt, bild, zielwert)
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(anzahzeilen, artikelnummer, artikel, beschreibung, npreis, anzahl, prosteuer, geldsteuer, CDbl(npreis) * multi - CDbl(geldrabatt), bpreis, prorabatt, geldrabatt, bild, zielwert)
 
                 anzahzeilen = anzahzeilen + 1
             End While

@@ -232,9 +232,9 @@ Partial Public Class Form7
                 ' The net total subtracts the row's money discount once per row. For example,
                 ' npreis 10, menge 3 and geldrabatt 5 add 25.
                 gesamt = gesamt + (CDbl(npreis) * menge - CDbl(geldrabatt))
-                ' The first column is the zero-based row position. The ninth column subtracts the
-                ' discount per unit. For example, npreis 10, menge 3 and geldrabatt 2 give 24.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(anzahl, artikelnummer, artikel, beschreibung, npreis, anzahl1, prosteuer, geldsteuer, (CDbl(npreis) - CDbl(geldrabatt)) * menge, bpreis, prorabatt, geldrabatt, bild, einheit, ean)
+                ' The first column is the zero-based row position. The ninth column is the row's net
+                ' as added to gesamt above.
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(anzahl, artikelnummer, artikel, beschreibung, npreis, anzahl1, prosteuer, geldsteuer, CDbl(npreis) * menge - CDbl(geldrabatt), bpreis, prorabatt, geldrabatt, bild, einheit, ean)
                 anzahl += 1
             End While
 

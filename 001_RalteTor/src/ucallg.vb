@@ -690,7 +690,6 @@ Public Class ucallg
             Form1.Ucauftragzwei.cbeinheit.Items.Clear()
 
             System.Windows.Forms.Application.DoEvents()
-            Form1.Ucauftragzwei.ZahlungsbedingungenComboBox.Items.Clear()
             System.Windows.Forms.Application.DoEvents()
             cmd.CommandText = "select * from einheit order by einheit asc"
             con.Open()
@@ -750,7 +749,6 @@ Public Class ucallg
             Form1.Ucauftragzwei.cbeinheit.Items.Clear()
 
             System.Windows.Forms.Application.DoEvents()
-            Form1.Ucauftragzwei.ZahlungsbedingungenComboBox.Items.Clear()
             System.Windows.Forms.Application.DoEvents()
             cmd.CommandText = "select * from einheit order by einheit asc"
             con.Open()
