@@ -41,22 +41,27 @@ Public Class Slips20aTests
         Return Teil(haupt, "Ucuebersicht2")
     End Function
 
-    Private Shared Function Rechnungsbetrag() As Double
-        Return CDbl(Sql("select rechnungsbetrag from auftragzwei where rechnungsnummer = '1'"))
-    End Function
+    ' The loaded invoice saved again through the order editor as a new document keeps its totals.
+    Private Sub NeuGespeichertBehaeltDenRabatt()
+        Dim uc = Teil(haupt, "Ucauftragzwei")
+        CType(Teil(uc, "TabControl1"), TabControl).SelectTab(2)
+        Application.DoEvents()
+        Teil(uc, "Button5").PerformClick()
+        Assert.Equal(382.16, CDbl(Sql("select rechnungsbetrag from auftragzwei order by rowid desc limit 1")), 2)
+    End Sub
 
     <Fact>
-    Public Sub UebersichtDruckenBehaeltDenRabattDerZeile()
+    Public Sub UebersichtBearbeitenBehaeltDenRabattDerZeile()
         Start(Rechnung)
         Dim ue = Uebersicht()
         Dim g As DataGridView = Teil(ue, "auftragzweiDataGridView")
         g.CurrentCell = g.Rows(0).Cells(1)
-        Teil(ue, "DruckenToolStripMenuItem").PerformClick()
-        Assert.Equal(382.16, Rechnungsbetrag(), 2)
+        Teil(ue, "ToolStripMenuItem1").PerformClick()
+        NeuGespeichertBehaeltDenRabatt()
     End Sub
 
     <Fact>
-    Public Sub AuswertungDruckvorschauBehaeltDenRabattDerZeile()
+    Public Sub AuswertungWeiterbearbeitenBehaeltDenRabattDerZeile()
         Start(Rechnung)
         Dim ue = Uebersicht()
         Teil(ue, "ComboBox1").Text = "Rechnung"
@@ -65,8 +70,8 @@ Public Class Slips20aTests
         Teil(ue, "Button1").PerformClick()
         Dim f7 = CType(Teil(Forms, "Form7"), Form7)
         Teil(f7, "DGV").CurrentCell = Teil(f7, "DGV").Rows(0).Cells(2)
-        Teil(f7, "DruckenToolStripMenuItem1").PerformClick()
-        Assert.Equal(382.16, Rechnungsbetrag(), 2)
+        Teil(f7, "WeiterbearbeitenToolStripMenuItem").PerformClick()
+        NeuGespeichertBehaeltDenRabatt()
     End Sub
 
     <Fact>
