@@ -58,6 +58,14 @@ Partial Class uceinstellungen
         Me.tbkontonummer = New System.Windows.Forms.TextBox()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.tbFeld1 = New System.Windows.Forms.TextBox()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.tbsmsbenutzer = New System.Windows.Forms.TextBox()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.tbsmspasswort = New System.Windows.Forms.TextBox()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.tbsmsnummer = New System.Windows.Forms.TextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.tbemailbenutzer = New System.Windows.Forms.TextBox()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.cbsichtbarimport = New System.Windows.Forms.CheckBox()
         Me.cbsichtbarkalender = New System.Windows.Forms.CheckBox()
@@ -279,6 +287,47 @@ Partial Class uceinstellungen
         Me.tbFeld1.Name = "tbFeld1"
         Me.tbFeld1.Size = New System.Drawing.Size(170, 20)
         Me.tbFeld1.TabIndex = 40
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(600, 209)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(100, 13)
+        Me.Label22.TabIndex = 54
+        Me.Label22.Text = "SMS-Benutzer:"
+        Me.tbsmsbenutzer.Location = New System.Drawing.Point(700, 206)
+        Me.tbsmsbenutzer.Name = "tbsmsbenutzer"
+        Me.tbsmsbenutzer.Size = New System.Drawing.Size(170, 20)
+        Me.tbsmsbenutzer.TabIndex = 55
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(600, 235)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(100, 13)
+        Me.Label25.TabIndex = 56
+        Me.Label25.Text = "SMS-Passwort:"
+        Me.tbsmspasswort.Location = New System.Drawing.Point(700, 232)
+        Me.tbsmspasswort.Name = "tbsmspasswort"
+        Me.tbsmspasswort.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.tbsmspasswort.Size = New System.Drawing.Size(170, 20)
+        Me.tbsmspasswort.TabIndex = 57
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(600, 261)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(100, 13)
+        Me.Label26.TabIndex = 58
+        Me.Label26.Text = "SMS an Nummer:"
+        Me.tbsmsnummer.Location = New System.Drawing.Point(700, 258)
+        Me.tbsmsnummer.Name = "tbsmsnummer"
+        Me.tbsmsnummer.Size = New System.Drawing.Size(170, 20)
+        Me.tbsmsnummer.TabIndex = 59
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(600, 287)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(100, 13)
+        Me.Label27.TabIndex = 60
+        Me.Label27.Text = "Erinnerungs-E-Mail:"
+        Me.tbemailbenutzer.Location = New System.Drawing.Point(700, 284)
+        Me.tbemailbenutzer.Name = "tbemailbenutzer"
+        Me.tbemailbenutzer.Size = New System.Drawing.Size(170, 20)
+        Me.tbemailbenutzer.TabIndex = 61
         Me.Label23.AutoSize = True
         Me.Label23.Location = New System.Drawing.Point(600, 53)
         Me.Label23.Name = "Label23"
@@ -400,6 +449,14 @@ Partial Class uceinstellungen
         Me.Controls.Add(Me.tbkontonummer)
         Me.Controls.Add(Me.Label21)
         Me.Controls.Add(Me.tbFeld1)
+        Me.Controls.Add(Me.Label22)
+        Me.Controls.Add(Me.tbsmsbenutzer)
+        Me.Controls.Add(Me.Label25)
+        Me.Controls.Add(Me.tbsmspasswort)
+        Me.Controls.Add(Me.Label26)
+        Me.Controls.Add(Me.tbsmsnummer)
+        Me.Controls.Add(Me.Label27)
+        Me.Controls.Add(Me.tbemailbenutzer)
         Me.Controls.Add(Me.Label23)
         Me.Controls.Add(Me.cbsichtbarimport)
         Me.Controls.Add(Me.cbsichtbarkalender)
@@ -460,6 +517,14 @@ Partial Class uceinstellungen
     Friend WithEvents tbkontonummer As System.Windows.Forms.TextBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents tbFeld1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents tbsmsbenutzer As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents tbsmspasswort As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents tbsmsnummer As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents tbemailbenutzer As System.Windows.Forms.TextBox
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents cbsichtbarimport As System.Windows.Forms.CheckBox
     Friend WithEvents cbsichtbarkalender As System.Windows.Forms.CheckBox

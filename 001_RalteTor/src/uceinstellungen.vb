@@ -2,7 +2,7 @@ Imports System.Data.Common
 
 Public Class uceinstellungen
     Public con As DbConnection
-    Private ReadOnly spalten() As String = {"firma", "vorname", "nachname", "strasse", "hausnummer", "plz", "stadt", "land", "ansprechpartner", "kurzbezeichnung", "telefon", "fax", "email", "internet", "steuernummer", "ustid", "bank", "blz", "kontonummer", "Feld1"}
+    Private ReadOnly spalten() As String = {"firma", "vorname", "nachname", "strasse", "hausnummer", "plz", "stadt", "land", "ansprechpartner", "kurzbezeichnung", "telefon", "fax", "email", "internet", "steuernummer", "ustid", "bank", "blz", "kontonummer", "Feld1", "smsbenutzer", "smspasswort", "smsnummer", "emailbenutzer"}
     Private ReadOnly module_() As String = {"sichtbarimport", "sichtbarkalender", "sichtbarreparaturauftrag", "sichtbarpos", "sichtbarfinanz"}
 
     Private Sub uceinstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
