@@ -100,4 +100,24 @@ Public Class Recurring23Tests
         Application.DoEvents()
         Assert.Equal(vorher, Sql(Alles))
     End Sub
+
+    ' Issue 26: with no document chosen the loader's message stops printing too.
+    <Fact>
+    Public Sub DruckenOhneAuswahlDrucktNichts()
+        NeueDb(Beleg)
+        Dim ue = Uebersicht()
+        Teil(ue, "auftragzweiDataGridView").CurrentCell = Nothing
+        Teil(ue, "DruckenToolStripMenuItem").PerformClick()
+        Application.DoEvents()
+        Teil(ue, "ComboBox1").Text = "Rechnung"
+        Teil(ue, "DateTimePicker10").Value = New Date(2026, 3, 1)
+        Teil(ue, "DateTimePicker2").Value = New Date(2026, 3, 31)
+        Klick(ue, "Button1")
+        Dim f7 As Form7 = Standard("Form7")
+        Teil(f7, "DGV").CurrentCell = Nothing
+        Teil(f7, "DruckenToolStripMenuItem1").PerformClick()
+        Application.DoEvents()
+        Assert.Equal(2, meldungen.FindAll(Function(m) m.StartsWith("Bitte wählen Sie zuerst einen Auftrag aus")).Count)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(x) x.GetType().Name = "VpeVorschau")
+    End Sub
 End Class

@@ -116,4 +116,15 @@ Public Class Slips20aTests
         Assert.Equal("0", Sql("select count(*) from einheit where einheit = 'Karton'"))
         Assert.Contains("14 Tage netto", bedingungen.Items.Cast(Of Object).Select(Function(o) o.ToString()))
     End Sub
+
+    ' Issue 26: the article screen clears the editor's payment terms; the editor reads them again when it is shown.
+    <Fact>
+    Public Sub ArtikelbildschirmLaesstZahlungsbedingungenImAuftragseditor()
+        Start("INSERT INTO zahlungsbedingungen (Feld1) VALUES ('14 Tage 2% Skonto (<Skontobetrag>)');")
+        Ereignis(Teil(haupt, "PictureBox6"), "OnClick", EventArgs.Empty)
+        Ereignis(Teil(haupt, "PictureBox2"), "OnClick", EventArgs.Empty)
+        Ereignis(Teil(haupt, "PictureBox6"), "OnClick", EventArgs.Empty)
+        Dim bedingungen = CType(Teil(Teil(haupt, "Ucauftragzwei"), "ZahlungsbedingungenComboBox"), ComboBox)
+        Assert.Equal({"14 Tage 2% Skonto (<Skontobetrag>)"}, bedingungen.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+    End Sub
 End Class

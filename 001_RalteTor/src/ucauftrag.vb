@@ -209,6 +209,14 @@ Partial Public Class ucauftrag
         breiten(DataGridView2, "uc6-3.ini")
     End Sub
 
+    ' Other screens (article screen, start-up update) clear the payment terms; they are read again when the editor is shown.
+    Private Sub ucauftrag_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Visible AndAlso ZahlungsbedingungenComboBox.Items.Count = 0 Then
+            verbinden()
+            liste(ZahlungsbedingungenComboBox, "select Feld1 from zahlungsbedingungen")
+        End If
+    End Sub
+
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         If e.RowIndex < 0 Then Exit Sub
         Dim r As DataGridViewRow = DataGridView1.Rows(e.RowIndex)

@@ -121,6 +121,7 @@ Partial Public Class ucuebersicht
     ' Printing goes through the order editor: load the document, then print it as it is stored, without saving.
     Private Sub DruckenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DruckenToolStripMenuItem.Click
         ToolStripMenuItem1_Click(sender, e)
+        If DGV.CurrentRow Is Nothing OrElse DGV.CurrentRow.Cells(2).Value Is Nothing Then Exit Sub
         Form1.Ucauftragzwei.ausdrucken()
     End Sub
 End Class
