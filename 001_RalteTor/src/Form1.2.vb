@@ -293,7 +293,7 @@ Partial Public Class Form1
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         ' The same row is read again for the backup time and the values from columns d, e and c. A
@@ -327,7 +327,7 @@ Partial Public Class Form1
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         If pw.sqlauswahl = "sqlce" Then
@@ -422,6 +422,7 @@ Partial Public Class Form1
             con.Close()
             If pw.debug = True Then log("F1#97:: rechte Fensterposition aus DB geladen")
         Catch Ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             con.Close()
             If pw.debug = True Then log("F1#104:: FEHLER: beim rechte Fensterposition aus DB geladen. " & Ex.Message)
         End Try
