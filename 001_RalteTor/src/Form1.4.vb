@@ -52,6 +52,8 @@ Partial Public Class Form1
             Dim tempfilepath As String
             Dim backupzeitdb As Date
             Dim debugdb As Boolean
+            Dim altcmd = cmd
+            Dim altcon = con
 
             ' Ensures a trailing backslash so "db.sdf" is appended as a file name.
             sAppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
@@ -219,10 +221,9 @@ FileIO.RecycleOption.DeletePermanently)
                         End If
                         Try
 
-                            ' Without the overwrite flag, File.Copy fails when the target exists.
-                            ' The error is ignored, so an existing raltetorlokal.zip stays as it
-                            ' is.
-                            File.Copy(ZielPfad, AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetorlokal.zip")
+                            ' The overwrite flag replaces an existing raltetorlokal.zip with this
+                            ' backup.
+                            File.Copy(ZielPfad, AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetorlokal.zip", True)
                         Catch ex6 As Exception
 
 
@@ -232,6 +233,7 @@ FileIO.RecycleOption.DeletePermanently)
                         If pw.debug = True Then
                             log("f1#169:: FEHLER: zip-datei nicht erfolgreich gespeichert." & ex5.Message)
                         End If
+                        MsgBox("Fehler: automatisches lokales Backup konnte nicht erstellt werden. " & ex5.Message)
 
                     End Try
 
@@ -251,9 +253,8 @@ FileIO.RecycleOption.DeletePermanently)
                     If Not sAppPath.EndsWith("\") Then sAppPath &= "\"
 
                     cmd = New MySql.Data.MySqlClient.MySqlCommand
-                    ' Replaces the shared con and cmd fields. Later users of these fields, such as
-                    ' PictureBox11_Click, get this MySQL connection until something sets them
-                    ' again.
+                    ' Replaces the shared con and cmd fields for the backup. Their earlier objects
+                    ' are put back at the end of the tick.
                     con = New MySql.Data.MySqlClient.MySqlConnection("Data Source=" & pw.sqlserver & ";UID=" & pw.sqluid & ";Pwd=" & pw.sqlpasswort & ";Port=" & pw.sqlport & ";Protocol=" & pw.sqlprotocol & ";SslMode=" & pw.sqlsslmode & ";Connection Timeout=" & pw.sqltimeout & ";Database=" & pw.sqldb & ";")
                     cmd = New MySql.Data.MySqlClient.MySqlCommand(cmd.CommandText, con)
                     cmd.Connection = con
@@ -277,8 +278,8 @@ FileIO.RecycleOption.DeletePermanently)
                         Try
 
                             ' Same rule as the local copy: an existing raltetornetzwerk.sql is
-                            ' kept and the error is swallowed.
-                            File.Copy(Backupfilesql & ".sql", AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetornetzwerk.sql")
+                            ' replaced.
+                            File.Copy(Backupfilesql & ".sql", AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetornetzwerk.sql", True)
 
                         Catch ex6 As Exception
 
@@ -287,20 +288,25 @@ FileIO.RecycleOption.DeletePermanently)
 
                     Catch ex3 As Exception
                         con.Close()
+                        MsgBox("Fehler: automatisches Netzwerk Backup konnte nicht erstellt werden. " & ex3.Message)
 
                     End Try
                 Catch ex7 As Exception
+                    MsgBox("Fehler: automatisches Netzwerk Backup konnte nicht erstellt werden. " & ex7.Message)
 
                 End Try
+                Me.Cursor = Cursors.Default
 
             End If
             ' Runs after the local or network step even if that step failed, since their errors
-            ' are swallowed.
+            ' are caught.
             If autobackup = "1" Or autobackupnetz = "1" Then
 
                 onlinebackup()
 
             End If
+            cmd = altcmd
+            con = altcon
 
         End If
 
