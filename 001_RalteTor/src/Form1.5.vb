@@ -426,10 +426,13 @@ Partial Public Class Form1
                 ' If the connection fails, nothing is encrypted, uploaded or deleted.
                 sftp.Connect()
             Catch ex As Exception
+                RemoveHandler sftp.FileProgressEvent, New SFTP.TransferProgressChangedEventHandler(AddressOf FtpProgressEvent)
                 MsgBox(ex.Message)
                 Exit Sub
             End Try
 
+            Dim lokalHochgeladen As Boolean = False
+            Dim netzHochgeladen As Boolean = False
             Dim dt As String
             dt = Now
             dt = dt.Replace(":", "-")
@@ -461,10 +464,11 @@ Partial Public Class Form1
                         ' The remote name leaves off the .sylerix suffix, so the server's
                         ' raltetorlokal.zip holds the encrypted bytes, not a readable zip.
                         sftp.UploadFile((AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetorlokal.zip.sylerix"), "raltetorlokal.zip")
+                        lokalHochgeladen = True
                     End If
 
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
 
 
@@ -492,21 +496,22 @@ Partial Public Class Form1
                         ' As with the local backup, the remote raltetornetzwerk.sql holds the
                         ' encrypted content under the plain name.
                         sftp.UploadFile((AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetornetzwerk.sql.sylerix"), "raltetornetzwerk.sql")
+                        netzHochgeladen = True
                     End If
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             End If
             ' Detaching here keeps a later call from adding a second handler. VB compares
             ' delegates by target and method, so this new delegate matches the one added above.
             RemoveHandler sftp.FileProgressEvent, New SFTP.TransferProgressChangedEventHandler(AddressOf FtpProgressEvent)
 
-            ' Runs after both upload blocks, so the plain and encrypted files in sicherung are
-            ' removed once the upload step ends. File.Delete does not throw for a missing file. A
+            ' Runs after both upload blocks. A plain file in sicherung is removed only when its
+            ' upload succeeded; the encrypted copies are always removed. File.Delete does not throw for a missing file. A
             ' locked file throws and skips the deletes after it.
             Try
-                IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetorlokal.zip")
-                IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetornetzwerk.sql")
+                If lokalHochgeladen Then IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetorlokal.zip")
+                If netzHochgeladen Then IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetornetzwerk.sql")
                 IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetornetzwerk.sql.sylerix")
                 IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "sicherung\raltetorlokal.zip.sylerix")
 
