@@ -20,7 +20,7 @@ Partial Public Class Form10
     ''' Ctrl+Delete copies three local tables into the network database, in this order:
     ''' reparaturstart, reparaturauftrag, then reparatur. Each table has its own outer Try, so if
     ''' one table cannot be read locally, the next table is still copied. A local read failure
-    ''' writes nothing to the log.
+    ''' is written to the log.
     ''' </summary>
     Private Sub Form10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
@@ -163,6 +163,7 @@ Partial Public Class Form10
                     ' Reader is checked for Nothing because the failure may happen before
                     ' ExecuteReader returned.
                     If reader IsNot Nothing Then reader.Close()
+                    TextBox1.AppendText("Fehler(Reparaturstart): " + ex.Message + vbCrLf)
 
                 End Try
 
@@ -170,9 +171,9 @@ Partial Public Class Form10
 
 
 
-                ' These variables are reset only here, once before the reparaturauftrag pass.
-                ' Within that pass and the reparatur pass, a NULL column keeps the value from the
-                ' row read before it.
+                ' These variables are reset here before the reparaturauftrag pass, and again at the
+                ' start of every row in that pass and the reparatur pass, so a NULL column stays
+                ' empty.
                 artikelnummer = ""
                 artikel = ""
                 einheit = ""
@@ -221,6 +222,7 @@ Partial Public Class Form10
 
                     While reader.Read()
                         'Kopieren einfach Reparaturaufträge ohne Artikel
+                        artikelnummer = "" : artikel = "" : einheit = "" : beschreibung = "" : artikelbild = "" : preis = "" : anzahl = "" : mwst = "" : rabatt = "" : prabatt = "" : kundennummer = "" : firma = "" : Name = "" : vorname = "" : strasse = "" : hausnummer = "" : plz = "" : ort = "" : telefon = "" : email = "" : geraet = "" : seriennummer = "" : bemerkung = "" : zubehoer = "" : passwort = "" : schadensbeschreibung = "" : cbausgeliefertam = "" : datum = "" : lieferdatum = "" : auslieferdatum = "" : auftragsnummer = "" : angenommenvon = "" : gesamtnetto = "" : gesamtsteuer = "" : gesamtbrutto = "" : anrede = "" : reparaturmax = ""
 
                         If Not IsDBNull(reader("auftragsnummer")) Then
 
@@ -424,6 +426,8 @@ Partial Public Class Form10
                             anrede = reader("anrede")
                         End If
 
+                        If Not IsDBNull(reader("gesamtsteuer")) Then gesamtsteuer = reader("gesamtsteuer")
+
                         ' Failures here are logged per record, and the loop continues with the
                         ' next order.
                         Try
@@ -445,7 +449,7 @@ Partial Public Class Form10
                             cmd2.ExecuteNonQuery()
 
                             con2.Close()
-                            TextBox1.AppendText("Reparaturauftrag Datensatz kopiert: " + reparaturstartdatensatz + vbCrLf)
+                            TextBox1.AppendText("Reparaturauftrag Datensatz kopiert: " + auftragsnummer + vbCrLf)
 
                         Catch ex As Exception
                             con2.Close()
@@ -458,14 +462,15 @@ Partial Public Class Form10
                 Catch ex As Exception
                     con.Close()
                     If reader IsNot Nothing Then reader.Close()
+                    TextBox1.AppendText("Fehler (Reparaturauftrag): " + ex.Message + vbCrLf)
 
                 End Try
                 'sql reparatur kopieren
                 Try
                     Application.DoEvents()
-                    ' This pass reuses the variables from the reparaturauftrag pass without
-                    ' resetting them. A NULL column here therefore takes the last value seen in
-                    ' either table.
+                    ' This pass reuses the variables from the reparaturauftrag pass and resets
+                    ' them at the start of every row, so a NULL column here stays
+                    ' empty.
                     cmd.CommandText = "select * from reparatur"
                     con.Open()
                     reader = cmd.ExecuteReader
@@ -473,6 +478,7 @@ Partial Public Class Form10
 
                     While reader.Read()
                         'Kopieren einfach Reparaturaufträge ohne Artikel
+                        artikelnummer = "" : artikel = "" : einheit = "" : beschreibung = "" : artikelbild = "" : preis = "" : anzahl = "" : mwst = "" : rabatt = "" : prabatt = "" : kundennummer = "" : firma = "" : Name = "" : vorname = "" : strasse = "" : hausnummer = "" : plz = "" : ort = "" : telefon = "" : email = "" : geraet = "" : seriennummer = "" : bemerkung = "" : zubehoer = "" : passwort = "" : schadensbeschreibung = "" : cbausgeliefertam = "" : datum = "" : lieferdatum = "" : auslieferdatum = "" : auftragsnummer = "" : angenommenvon = "" : gesamtnetto = "" : gesamtsteuer = "" : gesamtbrutto = "" : anrede = "" : reparaturmax = ""
 
                         If Not IsDBNull(reader("auftragsnummer")) Then
 
@@ -664,6 +670,8 @@ Partial Public Class Form10
 
                         End If
 
+                        If Not IsDBNull(reader("gesamtsteuer")) Then gesamtsteuer = reader("gesamtsteuer")
+
                         Try
                             con2.Open()
 
@@ -680,7 +688,7 @@ Partial Public Class Form10
                             cmd2.ExecuteNonQuery()
 
                             con2.Close()
-                            TextBox1.AppendText("Reparatur Datensatz kopiert: " + reparaturstartdatensatz + vbCrLf)
+                            TextBox1.AppendText("Reparatur Datensatz kopiert: " + auftragsnummer + vbCrLf)
 
                         Catch ex As Exception
                             con2.Close()
@@ -693,6 +701,7 @@ Partial Public Class Form10
                 Catch ex As Exception
                     con.Close()
                     If reader IsNot Nothing Then reader.Close()
+                    TextBox1.AppendText("Fehler (Reparatur): " + ex.Message + vbCrLf)
 
                 End Try
 
