@@ -45,8 +45,10 @@ Partial Public Class Form10
         End If
 
         dbfile = sAppPath & "db.sdf"
+        Dim opened As Boolean = False
         Try
             con.Open()
+            opened = True
             ' LIKE treats % and _ in FieldName as wildcards; a plain name matches exactly.
             cmd.CommandText = "Select Count(COLUMN_NAME) FROM Information_Schema.Columns WHERE TABLE_NAME= @TableName AND Column_Name LIKE @FieldName "
             ' The command object is shared, so parameters left from an earlier query must go
@@ -69,6 +71,8 @@ Partial Public Class Form10
             Return False
         Catch ex As Exception
             Return False
+        Finally
+            If opened Then con.Close()
         End Try
 
     End Function
