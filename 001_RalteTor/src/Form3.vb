@@ -127,6 +127,8 @@ Public Class Form3
         ' Clears the editor first so fields whose column is DBNull end up empty rather than
         ' showing the previous article.
         Form1.Ucartikelverwaltung2.PictureBox1.Image = My.Resources.folder_delete_256
+        Form1.Ucartikelverwaltung2.SteuergruppeComboBox.Text = ""
+        Form1.Ucartikelverwaltung2.lblbruttowert.Text = ""
         Form1.Ucartikelverwaltung2.IDTextBox.Text = ""
         Form1.Ucartikelverwaltung2.ArtikelTextBox.Text = ""
         Form1.Ucartikelverwaltung2.ArtikelnummerTextBox.Text = ""
@@ -181,7 +183,7 @@ Public Class Form3
                         ' SteuergruppeComboBox, so Steuergruppe must be read before Preisgruppe.
                         ' Example: 10.00 net at 19 gives 10 * 1.19 = 11.90, shown as currency in
                         ' the current culture. A non-numeric rate throws and is swallowed, leaving
-                        ' lblbruttowert unchanged.
+                        ' lblbruttowert empty.
                         Form1.Ucartikelverwaltung2.lblbruttowert.Text = (CDbl(reader("Preisgruppe")) * (1 + CDbl(Form1.Ucartikelverwaltung2.SteuergruppeComboBox.Text) / 100)).ToString("c2")
                     Catch ex As Exception
                     End Try
@@ -220,6 +222,8 @@ Public Class Form3
                 log("F3#69:: Artikel aus DB geladen(Maus) und nach F1.Ucartikelverwaltung2 kopiert")
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If con IsNot Nothing AndAlso con.State <> System.Data.ConnectionState.Closed Then con.Close()
             MsgBox(ex.Message)
             If pw.debug = True Then
                 log("F3#74:: FEHLER: beim Artikel aus DB geladen(Maus) und nach F1.Ucartikelverwaltung2 kopiert " & ex.Message)
@@ -232,6 +236,8 @@ Public Class Form3
         ' Only Up/Down are handled. By KeyUp the grid has already moved CurrentRow to the new row.
         If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Up Then
             Form1.Ucartikelverwaltung2.PictureBox1.Image = My.Resources.folder_delete_256
+            Form1.Ucartikelverwaltung2.SteuergruppeComboBox.Text = ""
+            Form1.Ucartikelverwaltung2.lblbruttowert.Text = ""
             Form1.Ucartikelverwaltung2.IDTextBox.Text = ""
             Form1.Ucartikelverwaltung2.ArtikelTextBox.Text = ""
             Form1.Ucartikelverwaltung2.ArtikelnummerTextBox.Text = ""
@@ -281,6 +287,10 @@ Public Class Form3
                     End If
                     If Not IsDBNull(reader("Preisgruppe")) Then
                         Form1.Ucartikelverwaltung2.PreisgruppeComboBox.Text = reader("Preisgruppe")
+                        Try
+                            Form1.Ucartikelverwaltung2.lblbruttowert.Text = (CDbl(reader("Preisgruppe")) * (1 + CDbl(Form1.Ucartikelverwaltung2.SteuergruppeComboBox.Text) / 100)).ToString("c2")
+                        Catch ex As Exception
+                        End Try
                     End If
                     If Not IsDBNull(reader("Lieferantennummer")) Then
                         Form1.Ucartikelverwaltung2.LieferantennummerTextBox.Text = reader("Lieferantennummer")
@@ -315,6 +325,8 @@ Public Class Form3
                     log("F3#122:: Artikel aus DB geladen(Tastatur) und nach F1.Ucartikelverwaltung2 kopiert")
                 End If
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+                If con IsNot Nothing AndAlso con.State <> System.Data.ConnectionState.Closed Then con.Close()
                 MsgBox(ex.Message)
                 If pw.debug = True Then
                     log("F3#127:: FEHLER: beim Artikel aus DB geladen(Tastatur) und nach F1.Ucartikelverwaltung2 kopiert " & ex.Message)
@@ -355,6 +367,8 @@ Public Class Form3
                 System.IO.File.Delete(sAppPath3)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         text = ""
