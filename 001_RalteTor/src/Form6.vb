@@ -49,7 +49,7 @@ Public Class Form6
     Private Sub AddParameter(ByVal command As Common.DbCommand, ByVal name As String, ByVal value As Object)
         Dim parameter As Common.DbParameter = command.CreateParameter()
         parameter.ParameterName = name
-        parameter.Value = value
+        parameter.Value = If(value, DBNull.Value)
         command.Parameters.Add(parameter)
     End Sub
 
@@ -57,8 +57,8 @@ Public Class Form6
         ' Copies every inventur row of the year chosen in ComboBox1 into the year shown in Label3,
         ' then reloads the main window's stock-taking grid and closes the dialog.
         Dim nummer As String = ""
-        ' These values live across loop iterations and change only when a column is not NULL, so a
-        ' NULL column keeps the previous row's value, or "" on the first row.
+        ' These values are reset to Nothing for each row and change only when a column is not NULL,
+        ' so a NULL column is inserted as NULL.
         Dim artikel As String = ""
         Dim beschreibung As String = ""
         Dim steuer As String = ""
@@ -89,6 +89,7 @@ Public Class Form6
             con.Open()
             reader = cmd.ExecuteReader()
             While reader.Read()
+                artikel = Nothing : nummer = Nothing : beschreibung = Nothing : steuer = Nothing : preis = Nothing : lieferant = Nothing : bild = Nothing : ekpreis = Nothing : warenbestand = Nothing
                 ' Every column is carried as String; the provider converts it back to the column
                 ' type on insert.
                 If IsDBNull(reader("Artikel")) = False Then
@@ -150,6 +151,7 @@ Public Class Form6
                 Catch ex As Exception
                     MsgBox(ex.Message)
                     If pw.debug Then log("F6#106:: FEHLER: Inventurdaten aus Jahr " & ComboBox1.Text & " nicht ins aktuelle Inventur kopiert " & ex.Message)
+                    con2.Close()
                 End Try
 
             End While
@@ -161,6 +163,8 @@ Public Class Form6
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
 
         End Try
 
@@ -175,8 +179,8 @@ Public Class Form6
 
         Dim testdata As New DataSet
         testdata.Clear()
-        ' Fill opens and closes con if it is closed; the Close below handles a connection left
-        ' open by the failed path above.
+        ' Fill opens and closes con if it is closed; the Close below leaves con closed in any
+        ' case.
         myOleDbDataAdapter.Fill(testdata, "artikel")
         ' The grid binds to the "artikel" table name that Fill used.
         Form1.UserInventur2.InventurDataGridView.DataSource = testdata
