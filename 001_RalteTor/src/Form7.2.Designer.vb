@@ -127,8 +127,8 @@ Partial Class Form7
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.CheckFileExists = True
-        Me.SaveFileDialog1.DefaultExt = "*.txt"
+        Me.SaveFileDialog1.CheckFileExists = False
+        Me.SaveFileDialog1.DefaultExt = "txt"
         Me.SaveFileDialog1.FileName = "*.txt"
         Me.SaveFileDialog1.Title = "Daten exportieren"
         '
