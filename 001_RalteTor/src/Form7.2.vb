@@ -20,10 +20,12 @@ Partial Public Class ucuebersicht
             MsgBox("Bitte wählen Sie zuerst einen Auftrag aus, indem Sie mit der linken Maustaste darauf klicken.")
             Exit Sub
         End Try
-        ' Only the salutation and project fields are reset. Other fields are overwritten only when
+        ' The salutation, project and VAT fields are reset. Other fields are overwritten only when
         ' their column is not null.
         Form1.Ucauftragzwei.cbanrede.Text = ""
         Form1.Ucauftragzwei.tbprojekt.Text = ""
+        Form1.Ucauftragzwei.vattextbox.Text = ""
+        Form1.Ucauftragzwei.cbausland.Checked = False
         ' The grid is unbound first because Rows.Clear is not allowed on a data-bound
         ' DataGridView.
         Form1.Ucauftragzwei.DataGridView2.DataSource = Nothing
@@ -65,6 +67,20 @@ Partial Public Class ucuebersicht
             con.Open()
             reader = cmd.ExecuteReader()
             While reader.Read() = True
+                artikelnummer = ""
+                artikel = ""
+                beschreibung = ""
+                npreis = "0"
+                anzahl = ""
+                multi = 0
+                prosteuer = ""
+                geldsteuer = "0"
+                gesamtnetto = 0
+                bpreis = ""
+                prorabatt = ""
+                geldrabatt = "0"
+                bild = ""
+                zielwert = ""
                 If IsDBNull(reader("rechnungsnummer")) = False Then
                     Form1.Ucauftragzwei.rechnungsnummertb.Text = reader("rechnungsnummer")
                 End If
@@ -242,6 +258,8 @@ Partial Public Class ucuebersicht
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            con.Close()
         End Try
 
         Application.DoEvents()
@@ -309,6 +327,7 @@ Partial Public Class ucuebersicht
         dbfile = sAppPath & "db.sdf"
 
         '------------Löschen
+        Dim geloescht As Boolean = False
         Try
             Application.DoEvents()
             ' A message appears only if at least one line item row was removed.
@@ -324,6 +343,7 @@ Partial Public Class ucuebersicht
             cmd.CommandText = "delete from auftragzwei where art = '" & auftragsart.Replace("'", "''") & "' AND  rechnungsnummer = '" & DGV.CurrentRow.Cells(1).Value.ToString.Replace("'", "''") & "'"
 
             _isOK = cmd.ExecuteNonQuery()
+            geloescht = _isOK > 0
 
             con.Close()
         Catch ex As Exception
@@ -354,7 +374,9 @@ Partial Public Class ucuebersicht
         End Try
         ' The counter is lowered by one rather than recounted. The label text must parse as an
         ' integer, otherwise CInt throws outside any Try.
-        Form1.Ucuebersicht2.lblanzahl.Text = CInt(Form1.Ucuebersicht2.lblanzahl.Text) - 1
+        If geloescht Then
+            Form1.Ucuebersicht2.lblanzahl.Text = CInt(Form1.Ucuebersicht2.lblanzahl.Text) - 1
+        End If
 
     End Sub
 End Class
