@@ -30,6 +30,8 @@ Partial Public Class Form7
         ' previous document's values from showing through.
         Form1.Ucauftragzwei.cbanrede.Text = ""
         Form1.Ucauftragzwei.tbprojekt.Text = ""
+        Form1.Ucauftragzwei.vattextbox.Text = ""
+        Form1.Ucauftragzwei.cbausland.Checked = False
         ' DataSource must be detached first, because Rows.Clear throws on a data-bound grid.
         Form1.Ucauftragzwei.DataGridView2.DataSource = Nothing
         Form1.Ucauftragzwei.DataGridView2.Rows.Clear()
@@ -39,12 +41,12 @@ Partial Public Class Form7
 
         Dim artikel As String = ""
         Dim artikelnummer As String = ""
-        Dim geldsteuer As String = ""
+        Dim geldsteuer As String = "0"
         Dim prosteuer As String = ""
         Dim beschreibung As String = ""
         Dim npreis As String = ""
         Dim anzahl1 As String = ""
-        Dim geldrabatt As String = ""
+        Dim geldrabatt As String = "0"
         Dim prorabatt As String = ""
         Dim gesamtsteuer As Double = 0
         Dim brutto As Double = 0
@@ -87,6 +89,20 @@ Partial Public Class Form7
             reader = cmd.ExecuteReader
 
             While reader.Read()
+                artikelnummer = ""
+                ean = ""
+                artikel = ""
+                beschreibung = ""
+                npreis = "0"
+                anzahl1 = ""
+                menge = 0
+                prosteuer = ""
+                geldsteuer = "0"
+                bpreis = ""
+                prorabatt = ""
+                geldrabatt = "0"
+                bild = ""
+                einheit = ""
 
                 If Not IsDBNull(reader("rechnungsnummer")) Then
                     Form1.Ucauftragzwei.rechnungsnummertb.Text = CType(reader("rechnungsnummer"), String)
@@ -253,6 +269,8 @@ Partial Public Class Form7
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            con.Close()
         End Try
         Application.DoEvents()
 
