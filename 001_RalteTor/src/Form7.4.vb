@@ -46,7 +46,8 @@ Partial Public Class Form7
                 System.IO.File.Delete(sFile)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
@@ -166,7 +167,8 @@ Partial Public Class Form7
                 System.IO.File.Delete(sFile)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         'ggf. die Datei löschen
@@ -175,7 +177,8 @@ Partial Public Class Form7
                 System.IO.File.Delete(sFilexls)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' Lets the form repaint before the database loop.
@@ -183,7 +186,7 @@ Partial Public Class Form7
         'Datei erstellen
         Dim sw As New System.IO.StreamWriter(sFile, True)
         ' Sixteen quoted fields. The rows written below must keep exactly this order and count.
-        sw.WriteLine("""ID"";""Rechnungsnummer"";""Firma"";""Nachname"";""Vorname"";""Strasse"";""Hausnummer"";""PLZ"";""Ort"";""Land"";""Netto"";""MwSt"";""Brutto"";""bezahlt am"";""bezahlt mit"";""Rechnungsdatum""")
+        sw.WriteLine("""ID"";""Rechnungsnummer"";""Firma"";""Nachname"";""Vorname"";""Strasse"";""Hausnummer"";""PLZ"";""Ort"";""Land"";""Netto"";""MwSt"";""Brutto"";""Rechnungsdatum"";""bezahlt am"";""bezahlt mit""")
 
         Dim art As String = ""
         Dim rgnr As String = ""
@@ -206,6 +209,8 @@ Partial Public Class Form7
                 ' Every matching record produces one line: several matches give several lines,
                 ' none gives none.
                 While reader.Read()
+                    idWert = "" : rechnungsnummerWert = "" : firmaWert = "" : nachnameWert = "" : vornameWert = "" : strasseWert = ""
+                    hausnummer = "" : plzWert = "" : ortWert = "" : landWert = "" : nettoWert = 0 : steuer = 0 : rechnungsdatum = Nothing
                     If Not IsDBNull(reader("id")) Then idWert = reader("id")
                     If Not IsDBNull(reader("rechnungsnummer")) Then rechnungsnummerWert = reader("rechnungsnummer")
                     If Not IsDBNull(reader("firma")) Then firmaWert = reader("firma")
@@ -221,13 +226,14 @@ Partial Public Class Form7
                     ' The date is converted to its short string and back, so the time of day is
                     ' dropped and CStr later prints the date alone.
                     If Not IsDBNull(reader("rechnungsdatum")) Then rechnungsdatum = CDate(reader("rechnungsdatum")).ToShortDateString
+                    bez = 0
                     If Not IsDBNull(reader("bezahlt")) Then bez = reader("bezahlt")
                     gesamt = 0
                     ' 100 net plus 19 tax gives 119. Doubles are formatted with the current
                     ' culture, e.g. "19,5" under German settings, which is why ";" separates the
                     ' fields.
                     gesamt = nettoWert + steuer
-                    Dim datumbez As Date
+                    Dim datumbez As Date = Nothing
                     Dim bezalhtmit As String = ""
                     ' Payment details are looked up only for invoices marked as paid.
                     If bez <> 0 Then
@@ -252,7 +258,7 @@ Partial Public Class Form7
                             con2.Close()
 
                         Catch ex As Exception
-                            reader2.Close()
+                            If reader2 IsNot Nothing Then reader2.Close()
                             con2.Close()
                             ' After a payment lookup error the line is still written with whatever
                             ' payment values were read.
@@ -271,6 +277,8 @@ Partial Public Class Form7
                 reader.Close()
                 con.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
+                con.Close()
                 ' An error on any grid row ends the whole export: the list stays as far as
                 ' written, and no spreadsheet or mail follows.
                 MsgBox(ex.Message)
