@@ -180,7 +180,7 @@ Partial Public Class Form7
             ' This header has 17 columns. Each data line must keep the same order. Numbers and
             ' dates are written with the current culture, so a value may read 19,5 under German
             ' settings.
-            myStreamWriter.WriteLine("""ID"";""Rechnungsnummer"";""Firma"";""Nachname"";""Vorname"";""Strasse"";""Hausnummer"";""PLZ"";""Ort"";""Land"";""Netto"";""MwSt"";""Brutto"";""bezahlt am"";""bezahlt mit"";""Rechnungsdatum"";""Kundennummer""")
+            myStreamWriter.WriteLine("""ID"";""Rechnungsnummer"";""Firma"";""Nachname"";""Vorname"";""Strasse"";""Hausnummer"";""PLZ"";""Ort"";""Land"";""Netto"";""MwSt"";""Brutto"";""Rechnungsdatum"";""bezahlt am"";""bezahlt mit"";""Kundennummer""")
 
 
             Dim zz As String = ""
@@ -203,8 +203,8 @@ Partial Public Class Form7
                     con.Open()
                     reader = cmd.ExecuteReader()
 
-                    ' These variables are set once before the loop. A NULL column keeps the value
-                    ' from the previous record instead of going blank.
+                    ' These variables are set once before the loop. Apart from bezahlt, a NULL
+                    ' column keeps the value from the previous record instead of going blank.
                     Do While reader.Read()
                         If IsDBNull(reader("id")) = True Then
                         Else
@@ -276,11 +276,13 @@ Partial Public Class Form7
                         End If
 
                         If IsDBNull(reader("bezahlt")) = True Then
+                            bez = 0
                         Else
                             bez = reader("bezahlt")
                         End If
 
                         Try
+                            akdnr = ""
                             cmd2.CommandText = "select * from kunden where nachname =@nachname AND vorname =@vorname AND PLZ =@plz AND firma =@firma"
                             cmd2.Parameters.Clear()
                             AddParameter(cmd2, "@nachname", av)
@@ -293,7 +295,7 @@ Partial Public Class Form7
                             reader2 = cmd2.ExecuteReader()
 
                             ' If several customers match, the last Kundennummer read wins. If none
-                            ' match, akdnr keeps its earlier value.
+                            ' match, akdnr stays empty.
                             Do While reader2.Read()
                                 If IsDBNull(reader2("Kundennummer")) = True Then
                                 Else
@@ -303,8 +305,9 @@ Partial Public Class Form7
                             reader2.Close()
                             con2.Close()
                         Catch ex As Exception
-                            reader2.Close()
+                            If reader2 IsNot Nothing Then reader2.Close()
                             con2.Close()
+                            MsgBox(ex.Message)
                         End Try
                         bruttoges = 0
                         ' Gross is net plus tax, for example 100 + 19 = 119.
@@ -324,6 +327,7 @@ Partial Public Class Form7
                         If bez <> 0 Then
 
                             Try
+                                bezahltam = Nothing
                                 cmd2.CommandText = "select * from auftragbezahlt where rgnr =@rgnr  "
                                 cmd2.Parameters.Clear()
                                 AddParameter(cmd2, "@rgnr", abestnr)
@@ -346,7 +350,7 @@ Partial Public Class Form7
                                 reader2.Close()
                                 con2.Close()
                             Catch ex As Exception
-                                reader2.Close()
+                                If reader2 IsNot Nothing Then reader2.Close()
                                 con2.Close()
                                 ' A failed payment lookup only shows the message, and the record
                                 ' is still written.
@@ -368,6 +372,8 @@ Partial Public Class Form7
                     reader.Close()
                     con.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing Then reader.Close()
+                    con.Close()
                     MsgBox(ex.Message)
                     myStreamWriter.Close()
 
