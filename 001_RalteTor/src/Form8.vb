@@ -55,7 +55,7 @@ Public Class Form8
             reader.Close()
             con.Close()
         Catch ex As Exception
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             con.Close()
             MsgBox(ex.Message)
         End Try
