@@ -50,6 +50,10 @@ Partial Public Class Form9
             If cbformularauswahl.Text = "Mahnung" Then
                 ftabelle = "formularmahnung"
             End If
+            If ftabelle = "" Then
+                Me.Cursor = Cursors.Default
+                Exit Sub
+            End If
             ' At most one of these target blocks runs, because cbkopie.Text can equal only one
             ' name. Every block repeats the same delete-then-insert on its own table, so a change
             ' to one must be made in all eight.
