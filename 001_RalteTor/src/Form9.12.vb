@@ -230,11 +230,11 @@ Partial Public Class Form9
         Dim formulareinzelname As String = ""
         Dim loopzaehler As Integer = 0
 
-        ' The connection opens before the Try, and both exit paths close it together with the
+        ' The connection opens inside the Try, and both exit paths close it together with the
         ' reader.
-        con.Open()
 
         Try
+            con.Open()
             Do
                 ' A counter of 11 means the tenth field of the previous record has been handled,
                 ' so the next line is read as field 1 of a new record.
@@ -301,7 +301,7 @@ Partial Public Class Form9
                             cmd.CommandText = "UPDATE " + formularsuchname + " SET text = @wert   where name = @name"
                             cmd.ExecuteNonQuery()
                             If ReadLine <> "" Then
-                                i = 1
+                                i = 0
                             End If
                         End If
 
