@@ -29,8 +29,8 @@ Partial Public Class Form9
     ''' Writes the layout of every printable field into the table of the document type picked in
     ''' cbformularauswahl. Each field has its own Try with its own Open and Close, and there is no
     ''' transaction around them. A failing field is skipped, while the fields before and after it
-    ''' are still saved. Failures are only logged when pw.debug is set; otherwise the user sees no
-    ''' message.
+    ''' are still saved. Failures are logged when pw.debug is set, and the last one is shown to
+    ''' the user once all blocks have run.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The wait cursor is set first, and DoEvents lets it paint before the long run of
@@ -39,8 +39,9 @@ Partial Public Class Form9
         System.Windows.Forms.Application.DoEvents()
         ' Maps the German display name to the layout table. Text that matches none of the eight
         ' names stays unchanged and is used directly as the table name. If it names no table,
-        ' every statement below fails, and this only shows up in the debug log.
+        ' every statement below fails, and the message at the end reports it.
         Dim ablatrix As String = cbformularauswahl.Text
+        Dim fehler As String = ""
         If ablatrix = "Rechnung" Then
             ablatrix = "formular"
         ElseIf ablatrix = "Angebot" Then
@@ -89,6 +90,7 @@ Partial Public Class Form9
 
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2362:: FEHLER: beim abstrennzeichen in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -112,6 +114,7 @@ Partial Public Class Form9
 
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2362:: FEHLER: beim gesamtbetragvonlinks in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -135,6 +138,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim produktbild in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -166,6 +170,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2396:: FEHLER: beim logo in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -190,6 +195,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2427:: FEHLER: beim Absenderleiste in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -212,6 +218,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2455:: FEHLER: beim Empfängerfirma in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -231,6 +238,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2482:: FEHLER: beim Empfängername in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -251,6 +259,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2509:: FEHLER: beim Empfängerstrasse in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -271,6 +280,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2536:: FEHLER: beim Empfängerstadt in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -291,6 +301,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2563:: FEHLER: beim Empfängerland in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -313,6 +324,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2592:: FEHLER: beim absfirma in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -334,6 +346,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim absname in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -355,6 +368,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2653:: FEHLER: beim absstrasse in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -377,6 +391,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2682:: FEHLER: beim absort in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -398,6 +413,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2712:: FEHLER: beim absland in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -420,6 +436,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2742:: FEHLER: beim abstelefon in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -442,6 +459,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2771:: FEHLER: beim absfax in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -463,6 +481,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2802:: FEHLER: beim absemail in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -485,6 +504,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2832:: FEHLER: beim absinternet in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -506,6 +526,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2862:: FEHLER: beim absbank in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -528,6 +549,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2892:: FEHLER: beim absblz in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -549,6 +571,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2921:: FEHLER: beim abskontonummer in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -571,6 +594,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2952:: FEHLER: beim Seitenzahl in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -593,6 +617,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2982:: FEHLER: beim absbic in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -615,6 +640,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3012:: FEHLER: beim abskontoinhaber in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -637,6 +663,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3042:: FEHLER: beim absdatum in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -657,6 +684,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3072:: FEHLER: beim absrgnr in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -678,6 +706,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3103:: FEHLER: beim abssteuernr in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -699,6 +728,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3133:: FEHLER: beim absustid in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -725,6 +755,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3166:: FEHLER: beim abstext1 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -749,6 +780,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3199:: FEHLER: beim abstext2 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -772,6 +804,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3232:: FEHLER: beim abstext3 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -795,6 +828,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3265:: FEHLER: beim abstext4 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -812,6 +846,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3286:: FEHLER: beim netto in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -827,6 +862,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3306:: FEHLER: beim brutto in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -848,6 +884,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3337:: FEHLER: beim Zahlungsbedingungen in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -868,6 +905,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3367:: FEHLER: beim Lieferbedingungen in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -890,6 +928,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3398:: FEHLER: beim Rechnungsdaten in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -910,6 +949,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3428:: FEHLER: beim Kundennummer in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -936,6 +976,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3455:: FEHLER: beim rabatt in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -959,6 +1000,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#348:: FEHLER: beim gesamtnetto in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -980,6 +1022,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3512:: FEHLER: beim gesamtsteuer in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1002,6 +1045,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3541:: FEHLER: beim gesamtbetrag in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1024,6 +1068,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3570:: FEHLER: beim gesamtpreis pro zeile in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1046,6 +1091,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3599:: FEHLER: beim steuer pro zeile in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1075,6 +1121,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3637:: FEHLER: beim VAT in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1104,6 +1151,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3675:: FEHLER: beim Projektnummer in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1141,6 +1189,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3718:: FEHLER: beim leeresextratextfeld in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1182,6 +1231,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3761:: FEHLER: beim Falzmarken in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1208,6 +1258,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3790:: FEHLER: beim POS in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1230,6 +1281,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3818:: FEHLER: beim kategorie in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1252,6 +1304,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3818:: FEHLER: beim artnr in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1274,6 +1327,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3818:: FEHLER: beim Menge in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1300,6 +1354,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3846:: FEHLER: beim Einzelsteuer in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1324,6 +1379,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3873:: FEHLER: beim Einzelpreis in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1351,6 +1407,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3901:: FEHLER: beim Gesamtpreis pro Zeile in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1375,6 +1432,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3931:: FEHLER: beim Artikeldatenbeschreibung in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1397,6 +1455,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#3957:: FEHLER: beim Zeilenabstand und artikelanzahl in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1416,6 +1475,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4049:: FEHLER: beim kompletter Rahmen in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1436,6 +1496,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4073:: FEHLER: beim untere Linie in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1457,6 +1518,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim Schriftgröße Endbetrag in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1477,6 +1539,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim Schriftgröße Endbetrag in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1494,6 +1557,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4236:: FEHLER: beim Endbetrag unterstreichen in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1513,6 +1577,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4236:: FEHLER: beim einheittext in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1531,6 +1596,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim gesamtbruttounterstreichen in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1555,6 +1621,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim extralinie1 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1577,6 +1644,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim extralinie2 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1598,6 +1666,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim extralinie3 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1619,6 +1688,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim extralinie4 in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1637,6 +1707,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#4122:: FEHLER: beim Dynamisches Layout in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1659,6 +1730,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim absname in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1681,6 +1753,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim empfaengertelefon in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1703,6 +1776,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim empfaengermobil in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1724,6 +1798,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim Lochmarke in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1747,6 +1822,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim nureinzelpreis in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1782,6 +1858,7 @@ Partial Public Class Form9
             End If
         Catch ex As Exception
             con.Close()
+            fehler = ex.Message
             If pw.debug = True Then
                 log("F9#2622:: FEHLER: beim empfaengervat in DB einstellungen aktualisieren " & ex.Message)
             End If
@@ -1794,6 +1871,7 @@ Partial Public Class Form9
         ' Restores the normal cursor after all blocks have run, whether or not any of them failed,
         ' since every failure is caught inside its own block.
         System.Windows.Forms.Cursor.Current = Cursors.Default
+        If fehler <> "" Then MsgBox("Das Layout wurde nicht vollständig gespeichert: " & fehler)
     End Sub
 
 End Class
