@@ -56,6 +56,7 @@ Partial Public Class Form9
 
 
         Cursor.Current = Cursors.WaitCursor
+        Button2.Enabled = False
 
 
         ' Closing and reopening the document discards everything drawn on an earlier click. Each
@@ -3089,6 +3090,7 @@ Partial Public Class Form9
         Application.DoEvents()
         ' The wait cursor set at the start is reset before Preview opens the preview window.
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+        Button2.Enabled = True
         Doc.Preview()
 
     End Sub
