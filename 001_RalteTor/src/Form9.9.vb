@@ -346,7 +346,7 @@ Partial Public Class Form9
     Private Sub numartikelbeschreibungrandy_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numartikelbeschreibungrandy.ValueChanged
         ' Keeps the width set by numrgdatenrand and makes the height 1.5 times the input, e.g. 20
         ' gives 30 px. CInt rounds halves to even, so 5 gives 7.5 and then 8.
-        Me.Label152.MaximumSize = New Size(Label152.MaximumSize.Width, CInt(Convert.ToInt32(numartikelbeschreibungrandy.Value) * 1.5))
+        Me.Label152.MaximumSize = New Size(Label115.MaximumSize.Width, CInt(Convert.ToInt32(numartikelbeschreibungrandy.Value) * 1.5))
     End Sub
 
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
