@@ -105,7 +105,7 @@ Public Class Formauswertung
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
 
@@ -173,6 +173,8 @@ Public Class Formauswertung
 
             reader = cmd.ExecuteReader()
             While reader.Read()
+                nettobetrag = 0
+                rdatum = Nothing
 
                 If Not IsDBNull(reader("gesamtnetto")) Then
                     nettobetrag = reader("gesamtnetto")
@@ -182,10 +184,9 @@ Public Class Formauswertung
                     rdatum = reader("rechnungsdatum")
                 End If
 
-                ' Only dates after date1 and up to date2 count. Both picker values carry a time of
-                ' day. For example, with date1 at 10:00 on the first of the month, a record
-                ' stamped 00:00 that same day is left out. AddDays(0) adds nothing.
-                If rdatum > date1 And rdatum <= date2.AddDays(0) Then
+                ' Only dates from the start of date1's day up to date2 count. date2 carries a
+                ' time of day. AddDays(0) adds nothing.
+                If rdatum >= date1.Date And rdatum <= date2.AddDays(0) Then
                     Chart1.Series("Umsatz").Points.AddXY(rdatum, nettobetrag)
                     gesamtumsatz2 = gesamtumsatz2 + nettobetrag
 
@@ -258,6 +259,8 @@ Public Class Formauswertung
 
                 reader = cmd.ExecuteReader()
                 While reader.Read()
+                    nettobetrag = 0
+                    rechnungsdatum = Nothing
 
                     If Not IsDBNull(reader("gesamtnetto")) Then
                         nettobetrag = reader("gesamtnetto")
@@ -267,7 +270,7 @@ Public Class Formauswertung
                         rechnungsdatum = reader("rechnungsdatum")
                     End If
 
-                    If rechnungsdatum > date1 And rechnungsdatum <= date2.AddDays(0) Then
+                    If rechnungsdatum >= date1.Date And rechnungsdatum <= date2.AddDays(0) Then
                         Chart1.Series("Umsatz").Points.AddXY(rechnungsdatum, nettobetrag)
                         gesamtumsatz = gesamtumsatz + nettobetrag
 
@@ -358,6 +361,8 @@ Public Class Formauswertung
                 AddParameter("@art", cbauswahl.Text)
                 reader = cmd.ExecuteReader()
                 While reader.Read()
+                    nettobetrag = 0
+                    rechnungsdatum = Nothing
 
                     If Not IsDBNull(reader("gesamtnetto")) Then
                         nettobetrag = reader("gesamtnetto")
@@ -367,7 +372,7 @@ Public Class Formauswertung
                         rechnungsdatum = reader("rechnungsdatum")
                     End If
 
-                    If rechnungsdatum > date1 And rechnungsdatum <= date2.AddDays(0) Then
+                    If rechnungsdatum >= date1.Date And rechnungsdatum <= date2.AddDays(0) Then
                         Chart1.Series("Umsatz").Points.AddXY(rechnungsdatum, nettobetrag)
                         gesamtumsatz = gesamtumsatz + nettobetrag
 
@@ -515,6 +520,7 @@ Public Class Formauswertung
         Dim gr As Graphics = Me.CreateGraphics()
         ' The bitmap has the form's outer size, but BitBlt copies only the client area to its
         ' top-left corner. The border and title bar are not captured.
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(Me.Width, Me.Height, gr)
         Dim mGraphics As Graphics = Graphics.FromImage(formImage)
         Dim dc1 As IntPtr = gr.GetHdc
