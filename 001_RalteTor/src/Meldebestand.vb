@@ -164,11 +164,15 @@ Public Class Meldebestand
             cmd.CommandText = "select * from artikel "
             con.Open()
             reader = cmd.ExecuteReader
-            ' Only the stock and reorder values are reset for each row.
+            ' All article values are reset for each row.
             While reader.Read
                 suchmode = "1"
                 meldebestand = 0.0
                 warenbestand = 0.0
+                artikel = ""
+                artikelnummer = ""
+                ean = ""
+                lnumber = ""
 
                 If IsDBNull(reader("artikel")) = False Then
                     artikel = reader("artikel")
@@ -230,6 +234,7 @@ Public Class Meldebestand
                     Me.Cursor = Cursors.Default
                     Label1.Visible = False
                     Button2.Visible = False
+                    Exit While
                 End If
 
             End While
@@ -242,6 +247,7 @@ Public Class Meldebestand
             Me.Cursor = Cursors.Default
             Label1.Visible = False
             Button2.Visible = False
+            MessageBox.Show(ex.Message)
         End Try
 
         ' Resets the cursor and controls on every path, including after a cancel or an error.
