@@ -93,7 +93,8 @@ Public Class UCexport
                     ' just above do not change which database is read.
                     cmd.CommandText = "select * from artikel"
                     ' con must be closed on entry, because Open on an already open connection
-                    ' throws. Each branch closes it only after its loop completes normally.
+                    ' throws. Each branch closes it after its loop completes normally, and it is
+                    ' closed again once all branches have run.
                     con.Open()
                     reader = cmd.ExecuteReader
                     ' Inside a VB string literal "" produces one quote character, so the file line
@@ -119,7 +120,7 @@ Public Class UCexport
                             ' file. vbCrLf is replaced before vbCr and vbLf, so "a" & vbCrLf & "b"
                             ' becomes "a b" rather than "a  b". Only Artikel and Beschreibung get
                             ' this treatment; all other fields are written as read.
-                            Artikel = Artikel.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ")
+                            Artikel = Artikel.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ").Replace("""", """""")
                         Else
                             Artikel = ""
                         End If
@@ -132,7 +133,7 @@ Public Class UCexport
 
                         If Not IsDBNull(reader.Item("Beschreibung")) Then
                             Beschreibung = reader.Item("Beschreibung")
-                            Beschreibung = Beschreibung.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ")
+                            Beschreibung = Beschreibung.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ").Replace("""", """""")
                         Else
                             Beschreibung = ""
                         End If
@@ -1055,6 +1056,9 @@ Public Class UCexport
                 End Try
                 sWriter.Close()
             End If
+            sWriter.Close()
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If con IsNot Nothing Then con.Close()
         Catch ex As Exception
             ' Reached mainly when the StreamWriter cannot be created, for example because the path
             ' is invalid or not writable. Errors during reading are caught by the inner Try of
