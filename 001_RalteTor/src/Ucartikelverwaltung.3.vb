@@ -49,7 +49,7 @@ Partial Public Class ucartikelverwaltung
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         '==>Auswahl SqlCe oder MySql
         '==>SqlCe Datenbank öffnen
@@ -67,7 +67,7 @@ Partial Public Class ucartikelverwaltung
             '3. Datenbanktrabant 
             cmd3 = New SqlCeCommand
             con3 = New SqlCeConnection("Data Source=" & dbfile & " ; Database Password='DB_PASSWORD'")
-            cmd3 = New SqlCeCommand(cmd3.CommandText, con2)
+            cmd3 = New SqlCeCommand(cmd3.CommandText, con3)
 
             myOleDbSelectCommand2 = New SqlCeCommand
             myOleDbDataAdapter2 = New SqlCeDataAdapter
@@ -212,6 +212,7 @@ Partial Public Class ucartikelverwaltung
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
         '----
 
@@ -354,10 +355,13 @@ Partial Public Class ucartikelverwaltung
             Dim _fileReader As System.IO.StreamReader
             ' True makes the reader detect the encoding from a byte order mark.
             _fileReader = New System.IO.StreamReader(_filename, True)
-            For i = 0 To DataGridView1.ColumnCount - 1
-                DataGridView1.Columns(i).Width = _fileReader.ReadLine()
-            Next
-            _fileReader.Close()
+            Try
+                For i = 0 To DataGridView1.ColumnCount - 1
+                    DataGridView1.Columns(i).Width = _fileReader.ReadLine()
+                Next
+            Finally
+                _fileReader.Close()
+            End Try
         Catch ex As Exception
         End Try
 
