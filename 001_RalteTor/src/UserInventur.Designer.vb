@@ -873,7 +873,7 @@ Partial Class UserInventur
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.InitialDirectory = "Environment.GetFolderPath(Environment.SpecialFolder.Personal)"
+        Me.SaveFileDialog1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal)
         '
         'ArtikelTableAdapter1
         '
