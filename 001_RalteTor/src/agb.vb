@@ -34,8 +34,8 @@ Public Class agb
     Public cmd2 As DbCommand
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        con.Open()
         Try
+            con.Open()
             cmd.CommandText = "UPDATE einstellungen SET agb = @agb  where ID = 4" & ""
             ' cmd is a shared field, so stale parameters are cleared first to keep exactly one
             ' @agb.
@@ -148,9 +148,8 @@ Public Class agb
 
         Try
             Application.DoEvents()
-            ' No ID filter here. The textbox ends up with the last non-null agb read, not
-            ' necessarily the one from row 4, which is the row saving targets.
-            cmd.CommandText = "select * from einstellungen "
+            ' Only row 4 is read, which is the row saving targets.
+            cmd.CommandText = "select * from einstellungen where ID = 4"
             con.Open()
             reader = cmd.ExecuteReader()
             While reader.Read
