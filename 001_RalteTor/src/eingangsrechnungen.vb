@@ -60,7 +60,7 @@ Public Class eingangsrechnungen
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
 
         End Try
 
@@ -357,7 +357,7 @@ Public Class eingangsrechnungen
 
         Catch ex As Exception
             con2.Close()
-            reader2.Close()
+            If reader2 IsNot Nothing Then reader2.Close()
 
             MsgBox(ex.Message)
         End Try
@@ -433,9 +433,11 @@ Public Class eingangsrechnungen
             con.Close()
 
         Catch ex As Exception
-            ' A failed insert shows no message; the grid refresh and the field reset below still
-            ' run.
+            ' A failed insert shows the error and keeps the entered values; the grid refresh and
+            ' the field reset below are skipped.
             con.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
