@@ -72,7 +72,7 @@ Public Class kassenbuchonline
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         ' If sqlauswahl is neither "sqlce" nor "mysql", cmd and con stay the SQL CE objects from
@@ -142,7 +142,7 @@ Public Class kassenbuchonline
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         ' "alle" is added after the users read from onlineuser, and Button4_Click treats this text
         ' as "no user filter".
@@ -207,6 +207,11 @@ Public Class kassenbuchonline
             con.Open()
             reader = cmd.ExecuteReader()
             Do While reader.Read()
+                kassenbuchid = "" : benutzer = "" : fahrer = "" : text = "" : von = "" : nach = "" : km = ""
+                einzahlung = "" : wechselgeld = "" : steuer = "" : einnahme = "" : ausgabe = "" : datum = Nothing
+                If Not IsDBNull(reader("id")) = True Then
+                    kassenbuchid = reader("id").ToString()
+                End If
                 If Not IsDBNull(reader("benutzer")) = True Then
                     benutzer = reader("benutzer")
                 End If
@@ -311,6 +316,8 @@ Public Class kassenbuchonline
             lblausgaben.Text = "Ausgaben: " & summeausgaben.ToString("n2")
             lblkm.Text = "km: " & rowcount.ToString("n0")
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox("fehler1.." & ex.Message & vbCrLf & ex.StackTrace)
         End Try
     End Sub
@@ -506,7 +513,7 @@ Public Class kassenbuchonline
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         Dim email As New SendFileTo.MAPI
         email.AddAttachment(myfilename)
