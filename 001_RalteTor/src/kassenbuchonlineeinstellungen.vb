@@ -103,7 +103,7 @@ Public Class kassenbuchonlineeinstellungen
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         ' If sqlauswahl is neither "sqlce" nor "mysql", con and cmd stay on the local file, so the
@@ -179,7 +179,9 @@ Public Class kassenbuchonlineeinstellungen
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
+            Button1.Enabled = False
+            MsgBox(ex.Message)
         End Try
     End Sub
 
