@@ -65,8 +65,8 @@ Public Class sqlinstallation
 
                 cmd.Connection = con
 
-                con.Open()
                 Try
+                    con.Open()
 
                     ' MySqlBackup works through cmd's connection, which must already be open, so
                     ' Open comes before this.
@@ -121,8 +121,8 @@ Public Class sqlinstallation
 
                 cmd.Connection = con
 
-                con.Open()
                 Try
+                    con.Open()
 
                     Dim mb As New MySqlBackup(cmd)
                     ' The chosen path is imported as it is; no extension is added, unlike the
@@ -252,6 +252,7 @@ Public Class sqlinstallation
                                               & ";Pwd=" & pw.sqlpasswort & ";Port=" & pw.sqlport & ";Protocol=" & pw.sqlprotocol _
                                               & ";SslMode=" & pw.sqlsslmode & ";Database=" & pw.sqldb _
                                               & ";Connection Timeout=" & pw.sqltimeout & ";")
+            cmd = New MySqlCommand(cmd.CommandText, con)
             Application.DoEvents()
             dbfile = System.AppDomain.CurrentDomain.BaseDirectory & "sicherung\" & "install.sql"
             Try
@@ -277,7 +278,7 @@ Public Class sqlinstallation
                 End Try
 
                 Try
-                    con2.Close()
+                    con.Close()
                 Catch
 
                 End Try
@@ -294,8 +295,8 @@ Public Class sqlinstallation
                 Catch ex2 As Exception
                     con.Close()
                     Try
-                        ' cmd was last built on the connection without a Database. MySqlBackup
-                        ' uses the command's connection, not con, so cmd is rebound here first.
+                        ' MySqlBackup uses the command's connection, not con, so cmd is rebound
+                        ' to con here first.
                         cmd = New MySqlCommand(cmd.CommandText, con)
                         con.Open()
                         Dim mb As New MySqlBackup(cmd)
@@ -507,9 +508,8 @@ Public Class sqlinstallation
 
                     Application.DoEvents()
                     ' Row 4 of einstellungen holds the start values. If the column is NULL or the
-                    ' query throws, updatelastnamber keeps its old value. For this first table
-                    ' that is 0; for the later tables it is the previous table's start value,
-                    ' because it is never reset in between.
+                    ' query throws, updatelastnamber stays 0, since it is set back to 0 before
+                    ' each later table.
                     cmd.CommandText = "select * from einstellungen where id ='4'"
                     con.Open()
                     reader = cmd.ExecuteReader
@@ -554,6 +554,7 @@ Public Class sqlinstallation
                 Try
                     currentnumber.Clear()
                     Application.DoEvents()
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from rgnr "
 
                     con.Open()
@@ -626,6 +627,7 @@ Public Class sqlinstallation
                     ' auftragsbestnr, lieferscheinnr, angebotnr and gutschriftnr keep their
                     ' counter in a column named rgnr. Only the table and the einstellungen column
                     ' differ.
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from auftragsbestnr "
 
                     con.Open()
@@ -696,6 +698,7 @@ Public Class sqlinstallation
                 Try
                     currentnumber.Clear()
                     Application.DoEvents()
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from lieferscheinnr "
 
                     con.Open()
@@ -770,6 +773,7 @@ Public Class sqlinstallation
                 Try
                     currentnumber.Clear()
                     Application.DoEvents()
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from angebotnr "
 
                     con.Open()
@@ -840,6 +844,7 @@ Public Class sqlinstallation
                 Try
                     currentnumber.Clear()
                     Application.DoEvents()
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from gutschriftnr "
 
                     con.Open()
@@ -909,6 +914,7 @@ Public Class sqlinstallation
                 Try
                     currentnumber.Clear()
                     Application.DoEvents()
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from bestellnr "
 
                     con.Open()
@@ -982,6 +988,7 @@ Public Class sqlinstallation
                     Application.DoEvents()
                     ' kostenvoranschlag is truncated like the counter tables. All of its rows go,
                     ' and only the next ID survives in AUTO_INCREMENT.
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from kostenvoranschlag "
 
                     con.Open()
@@ -1052,6 +1059,7 @@ Public Class sqlinstallation
                     currentnumber.Clear()
                     Application.DoEvents()
                     ' Likewise, mahnung loses all its rows; only the next ID is carried over.
+                    updatelastnamber = 0
                     cmd.CommandText = "select * from mahnung "
 
                     con.Open()
@@ -1201,6 +1209,12 @@ Public Class sqlinstallation
                     If debug Then log("sql#242:: Datenbank 3.001 schon vorhanden" + vbNewLine + ex.Message)
                     sqlupdatelog.TextBox1.AppendText(vbNewLine & "Datenbank 3.001 schon vorhanden")
                 End Try
+
+                con = New MySqlConnection("Data Source=" & pw.sqlserver & ";UID=" & pw.sqluid _
+                                                  & ";Pwd=" & pw.sqlpasswort & ";Port=" & pw.sqlport & ";Protocol=" & pw.sqlprotocol _
+                                                  & ";SslMode=" & pw.sqlsslmode & ";Database=" & pw.sqldb _
+                                                  & ";Connection Timeout=" & pw.sqltimeout & ";")
+                cmd = New MySqlCommand(cmd.CommandText, con)
 
                 ' Shows the exception from the counter reset, not the one from the import just
                 ' tried.
