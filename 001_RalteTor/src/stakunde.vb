@@ -74,7 +74,7 @@ Public Class stakunde
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         ' Only "sqlce" and "mysql" are recognized. With any other value, cmd and con stay on the
@@ -281,6 +281,7 @@ Public Class stakunde
 
 
         Dim filed As New System.IO.StreamWriter(datwahl, True, System.Text.Encoding.UTF8)
+        Try
         ' The writer opened above appends. The delete at the top normally makes this the first
         ' line, but if that delete failed silently, a second header and its rows follow the old
         ' content.
@@ -296,22 +297,23 @@ Public Class stakunde
 
         For i As Integer = 0 To Me.DataGridView1.RowCount - 1
 
-            ' A cell holding Nothing makes ToString throw here and stops the export. The Excel
-            ' loop below writes an empty cell instead.
-            kbbez = DataGridView1.Rows(i).Cells(0).Value.ToString
-            kbbez1 = DataGridView1.Rows(i).Cells(1).Value.ToString
-            kbbez2 = DataGridView1.Rows(i).Cells(2).Value.ToString
-            kbbez3 = DataGridView1.Rows(i).Cells(3).Value.ToString
-            kbbez4 = DataGridView1.Rows(i).Cells(4).Value.ToString
-            kbbez5 = DataGridView1.Rows(i).Cells(5).Value.ToString
-            kbbez6 = DataGridView1.Rows(i).Cells(6).Value.ToString
+            ' A cell holding Nothing is written as an empty field, as in the Excel loop below.
+            kbbez = Convert.ToString(DataGridView1.Rows(i).Cells(0).Value).Replace("""", """""")
+            kbbez1 = Convert.ToString(DataGridView1.Rows(i).Cells(1).Value).Replace("""", """""")
+            kbbez2 = Convert.ToString(DataGridView1.Rows(i).Cells(2).Value).Replace("""", """""")
+            kbbez3 = Convert.ToString(DataGridView1.Rows(i).Cells(3).Value).Replace("""", """""")
+            kbbez4 = Convert.ToString(DataGridView1.Rows(i).Cells(4).Value).Replace("""", """""")
+            kbbez5 = Convert.ToString(DataGridView1.Rows(i).Cells(5).Value).Replace("""", """""")
+            kbbez6 = Convert.ToString(DataGridView1.Rows(i).Cells(6).Value).Replace("""", """""")
             ' Cells 0 to 6 follow the column creation order, not the display order, so dragging
             ' columns never shifts data away from the fixed header line. Fields are quoted and
             ' separated by semicolons.
             filed.WriteLine("""" + kbbez + """" + ";" + """" + kbbez1 + """" + ";" + """" + kbbez2 + """" + ";" + """" + kbbez3 + """" + ";" + """" + kbbez4 + """" + ";" + """" + kbbez5 + """" + ";" + """" + kbbez6 + """")
         Next
 
-        filed.Close()
+        Finally
+            filed.Close()
+        End Try
 
 
 
