@@ -290,8 +290,9 @@ Public Class stalieferant
         Dim gewinn As String = ""
         ' Unlike the spreadsheet loop, an empty cell is not caught here. Every row must have all
         ' seven values, or the exception leaves this handler before any mail is prepared.
+        Try
         For i = 0 To DataGridView1.RowCount - 1
-            lief = DataGridView1.Rows(i).Cells(0).Value.ToString()
+            lief = DataGridView1.Rows(i).Cells(0).Value.ToString().Replace("""", """""")
             netto = DataGridView1.Rows(i).Cells(1).Value.ToString()
             brutto = DataGridView1.Rows(i).Cells(2).Value.ToString()
             ek = DataGridView1.Rows(i).Cells(3).Value.ToString()
@@ -303,7 +304,9 @@ Public Class stalieferant
                             & """" & rabatt & """;" & """" & anzahl & """;" & """" & gewinn & """")
 
         Next
-        sSql2.Close()
+        Finally
+            sSql2.Close()
+        End Try
 
         Dim cellTxt As String = ""
 
