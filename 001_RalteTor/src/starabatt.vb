@@ -67,7 +67,7 @@ Public Class starabatt
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         ' The comparison is exact and case-sensitive. For any other value, cmd and con keep the
@@ -265,7 +265,7 @@ Public Class starabatt
         Application.DoEvents()
         ' The text file is opened in append mode, so if the delete above failed, the new rows
         ' follow the old content. UTF8 here writes a byte order mark.
-        Dim xwriter As StreamWriter = New StreamWriter(dateiname, True, System.Text.Encoding.UTF8)
+        Using xwriter As StreamWriter = New StreamWriter(dateiname, True, System.Text.Encoding.UTF8)
         ' Semicolon-separated and quoted. The header names are fixed text matching the designer
         ' headers.
         xwriter.WriteLine(Chr(34) & "Artikel" & Chr(34) & ";" & Chr(34) & "Artikelnummer" & Chr(34) & ";" & Chr(34) & "Netto" & Chr(34) & ";" & Chr(34) & "Brutto" & Chr(34) & ";" & Chr(34) & "EK" & Chr(34) & ";" & Chr(34) & "Rabatt" & Chr(34) & ";" & Chr(34) & "Anzahl" & Chr(34) & ";" & Chr(34) & "Gewinn" & Chr(34))
@@ -281,8 +281,8 @@ Public Class starabatt
             ' Cell indices 0 to 7 follow the designer column order, Artikel to Gewinn. A column
             ' added or moved in the designer must also be changed here and in the header line
             ' above.
-            Artikel = DataGridView1.Rows(intZeile).Cells(0).Value.ToString
-            Artikelnummer = DataGridView1.Rows(intZeile).Cells(1).Value.ToString
+            Artikel = DataGridView1.Rows(intZeile).Cells(0).Value.ToString.Replace(Chr(34), Chr(34) & Chr(34))
+            Artikelnummer = DataGridView1.Rows(intZeile).Cells(1).Value.ToString.Replace(Chr(34), Chr(34) & Chr(34))
             Netto = DataGridView1.Rows(intZeile).Cells(2).Value.ToString
             Brutto = DataGridView1.Rows(intZeile).Cells(3).Value.ToString
             Ek = DataGridView1.Rows(intZeile).Cells(4).Value.ToString
@@ -295,6 +295,7 @@ Public Class starabatt
 
         Next
         xwriter.Close()
+        End Using
 
 
         '
