@@ -195,7 +195,7 @@ Public Class starenner
                 Catch ex As Exception
                     cellinhalt = ""
                 End Try
-                writer1.WriteLine(String.Format("                   <ss:Data ss:Type=" & Chr(34) & "String" & Chr(34) & ">{0}</ss:Data>", cellinhalt))
+                writer1.WriteLine(String.Format("                   <ss:Data ss:Type=" & Chr(34) & "String" & Chr(34) & ">{0}</ss:Data>", System.Security.SecurityElement.Escape(cellinhalt)))
                 writer1.WriteLine("                </ss:Cell>")
             Next
             writer1.WriteLine("            </ss:Row>")
@@ -269,8 +269,8 @@ Public Class starenner
             ' (AllowUserToOrderColumns) does not change the file. Every cell must hold a value,
             ' because Nothing raises an exception that leaves the handler before any mail is
             ' prepared.
-            artikel = DataGridView1.Rows(l).Cells(0).Value.ToString
-            artikelnummer = DataGridView1.Rows(l).Cells(1).Value.ToString
+            artikel = DataGridView1.Rows(l).Cells(0).Value.ToString.Replace("""", """""")
+            artikelnummer = DataGridView1.Rows(l).Cells(1).Value.ToString.Replace("""", """""")
             netto = DataGridView1.Rows(l).Cells(2).Value.ToString
             brutto = DataGridView1.Rows(l).Cells(3).Value.ToString
             ek = DataGridView1.Rows(l).Cells(4).Value.ToString
@@ -317,7 +317,7 @@ Public Class starenner
                 Catch ex As Exception
                     cellinhalt = ""
                 End Try
-                writer1.WriteLine(String.Format("                   <ss:Data ss:Type=" & Chr(34) & "String" & Chr(34) & ">{0}</ss:Data>", cellinhalt))
+                writer1.WriteLine(String.Format("                   <ss:Data ss:Type=" & Chr(34) & "String" & Chr(34) & ">{0}</ss:Data>", System.Security.SecurityElement.Escape(cellinhalt)))
                 writer1.WriteLine("                </ss:Cell>")
             Next
             writer1.WriteLine("            </ss:Row>")
