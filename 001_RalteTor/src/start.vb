@@ -1426,6 +1426,7 @@ Public Class start
 
 
         '*********************UPDATE 3.80 *********************
+        l2 = ""
         Try
 
             cmd.CommandText = "select lix from formular where name = 'gesamtbetragvonlinks' "
@@ -1610,7 +1611,7 @@ Public Class start
         Dim bReturnValue As Boolean
 
         Try
-            Dim cn As New SqlCeConnection()
+            Using cn As New SqlCeConnection()
             cn.ConnectionString = "datasource = " & tempFile & " ; Database Password='DB_PASSWORD'"
             cn.Open()
 
@@ -1632,6 +1633,7 @@ Public Class start
                 bReturnValue = False
 
             End If
+            End Using
 
         Catch ex As Exception
             bReturnValue = False
