@@ -161,7 +161,8 @@ Public Class staterminal
                 File.Delete(v_excel)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' headertext2 new
         Dim v_data As String = ""
@@ -249,7 +250,8 @@ Public Class staterminal
                 File.Delete(v_excel)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Application.DoEvents()
@@ -271,15 +273,15 @@ Public Class staterminal
         Dim data_Gewinn As String = ""
 
         For i As Integer = 0 To Me.DataGridView1.RowCount - 1 Step 1
-            ' Every cell in columns 0 to 6 must hold a value. Nothing throws here and aborts the
-            ' export, leaving SR open.
-            data_Artikel = Me.DataGridView1.Rows(i).Cells(0).Value.ToString
-            data_Nummer = Me.DataGridView1.Rows(i).Cells(1).Value.ToString
-            data_Netto = Me.DataGridView1.Rows(i).Cells(2).Value.ToString
-            data_Brutto = Me.DataGridView1.Rows(i).Cells(3).Value.ToString
-            data_EK = Me.DataGridView1.Rows(i).Cells(4).Value.ToString
-            data_Anzahl = Me.DataGridView1.Rows(i).Cells(5).Value.ToString
-            data_Gewinn = Me.DataGridView1.Rows(i).Cells(6).Value.ToString
+            ' A cell in columns 0 to 6 whose Value is Nothing is written as an empty field.
+            ' Embedded double quotes are doubled.
+            data_Artikel = Convert.ToString(Me.DataGridView1.Rows(i).Cells(0).Value).Replace(Chr(34), Chr(34) & Chr(34))
+            data_Nummer = Convert.ToString(Me.DataGridView1.Rows(i).Cells(1).Value).Replace(Chr(34), Chr(34) & Chr(34))
+            data_Netto = Convert.ToString(Me.DataGridView1.Rows(i).Cells(2).Value).Replace(Chr(34), Chr(34) & Chr(34))
+            data_Brutto = Convert.ToString(Me.DataGridView1.Rows(i).Cells(3).Value).Replace(Chr(34), Chr(34) & Chr(34))
+            data_EK = Convert.ToString(Me.DataGridView1.Rows(i).Cells(4).Value).Replace(Chr(34), Chr(34) & Chr(34))
+            data_Anzahl = Convert.ToString(Me.DataGridView1.Rows(i).Cells(5).Value).Replace(Chr(34), Chr(34) & Chr(34))
+            data_Gewinn = Convert.ToString(Me.DataGridView1.Rows(i).Cells(6).Value).Replace(Chr(34), Chr(34) & Chr(34))
             SR.WriteLine("" & Chr(34) & data_Artikel & Chr(34) & ";" & Chr(34) & data_Nummer & Chr(34) & ";" & Chr(34) & data_Netto & Chr(34) & ";" & Chr(34) & data_Brutto & Chr(34) & ";" & Chr(34) & data_EK & Chr(34) & ";" & Chr(34) & data_Anzahl & Chr(34) & ";" & Chr(34) & data_Gewinn & Chr(34) & "")
         Next
         SR.Close()
