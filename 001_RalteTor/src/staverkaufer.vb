@@ -211,7 +211,7 @@ Public Class staverkaufer
 
     For i As Integer = 0 To DataGridView1.Columns.Count - 1
       xmldat.WriteLine("                <ss:Cell>")
-      xmldat.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", DataGridView1.Columns(i).HeaderText))
+      xmldat.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", System.Security.SecurityElement.Escape(DataGridView1.Columns(i).HeaderText)))
       xmldat.WriteLine("                </ss:Cell>")
     Next
     xmldat.WriteLine("            </ss:Row>")
@@ -232,7 +232,7 @@ Public Class staverkaufer
 
         ' This is the raw cell value, not the C2 display text, and every cell is typed String, so
         ' amounts arrive in Excel as text.
-        xmldat.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", zellinhalt))
+        xmldat.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", System.Security.SecurityElement.Escape(zellinhalt)))
         xmldat.WriteLine("                </ss:Cell>")
 
       Next
@@ -299,6 +299,7 @@ Public Class staverkaufer
     ' Append mode relies on the delete above. If that delete failed silently, new rows are added
     ' after the old content.
     Dim strVKV As New System.IO.StreamWriter(strdatei, True, System.Text.Encoding.UTF8)
+    Try
 
 
     ' Semicolon-separated with quoted fields. The header order must match cells 0 to 6 below.
@@ -316,20 +317,21 @@ Public Class staverkaufer
     For i As Integer = 0 To DataGridView1.RowCount - 1
 
       ' Cells are read by column index, not display order, so the CSV keeps the designer order
-      ' even after the user drags columns. Every cell must hold a value, because Value.ToString on
-      ' Nothing throws here.
-      artikel = DataGridView1.Rows(i).Cells(0).Value.ToString
-      artnummer = DataGridView1.Rows(i).Cells(1).Value.ToString
-      netto = DataGridView1.Rows(i).Cells(2).Value.ToString
-      brutto = DataGridView1.Rows(i).Cells(3).Value.ToString
-      ek = DataGridView1.Rows(i).Cells(4).Value.ToString
-      anzahl = DataGridView1.Rows(i).Cells(5).Value.ToString
-      gewinn = DataGridView1.Rows(i).Cells(6).Value.ToString
-      strVKV.WriteLine("""" + artikel + """;""" + artnummer + """;""" + netto + """;""" + brutto + """;""" + ek + """;""" + anzahl + """;""" + gewinn + """")
+      ' even after the user drags columns. An empty cell is written as an empty string.
+      artikel = Convert.ToString(DataGridView1.Rows(i).Cells(0).Value)
+      artnummer = Convert.ToString(DataGridView1.Rows(i).Cells(1).Value)
+      netto = Convert.ToString(DataGridView1.Rows(i).Cells(2).Value)
+      brutto = Convert.ToString(DataGridView1.Rows(i).Cells(3).Value)
+      ek = Convert.ToString(DataGridView1.Rows(i).Cells(4).Value)
+      anzahl = Convert.ToString(DataGridView1.Rows(i).Cells(5).Value)
+      gewinn = Convert.ToString(DataGridView1.Rows(i).Cells(6).Value)
+      strVKV.WriteLine("""" + artikel.Replace("""", """""") + """;""" + artnummer.Replace("""", """""") + """;""" + netto + """;""" + brutto + """;""" + ek + """;""" + anzahl + """;""" + gewinn + """")
 
     Next
 
-    strVKV.Close()
+    Finally
+      strVKV.Close()
+    End Try
 
 
     Dim zellinhalt As String = ""
@@ -366,7 +368,7 @@ Public Class staverkaufer
           zellinhalt = ""
         End Try
 
-        xmldat.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", zellinhalt))
+        xmldat.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", System.Security.SecurityElement.Escape(zellinhalt)))
         xmldat.WriteLine("                </ss:Cell>")
       Next
       xmldat.WriteLine("            </ss:Row>")
