@@ -192,7 +192,7 @@ Public Class staverkaufsart
                     ' This is Value.ToString, not the grid's C2 display format, so amounts are
                     ' exported unformatted. For example, 12.5 is written rather than the currency
                     ' string. A cell with no value becomes an empty string.
-                    zeile2 = Me.DataGridView1.Item(i, j).Value.ToString
+                    zeile2 = System.Security.SecurityElement.Escape(Me.DataGridView1.Item(i, j).Value.ToString)
                 Catch ex As Exception
                     zeile2 = ""
                 End Try
@@ -260,8 +260,8 @@ Public Class staverkaufsart
         Dim Column6 As String = ""
         Dim Column7 As String = ""
         For rowIndex As Integer = 0 To Me.DataGridView1.RowCount - 1
-            Column1 = Me.DataGridView1.Rows(rowIndex).Cells(0).Value.ToString ' erste Spalte
-            Column2 = Me.DataGridView1.Rows(rowIndex).Cells(1).Value.ToString ' zweite Spalte
+            Column1 = Me.DataGridView1.Rows(rowIndex).Cells(0).Value.ToString.Replace("""", """""") ' erste Spalte
+            Column2 = Me.DataGridView1.Rows(rowIndex).Cells(1).Value.ToString.Replace("""", """""") ' zweite Spalte
             Column3 = Me.DataGridView1.Rows(rowIndex).Cells(2).Value.ToString ' dritte Spalte
             Column4 = Me.DataGridView1.Rows(rowIndex).Cells(3).Value.ToString ' vierte Spalte
             Column5 = Me.DataGridView1.Rows(rowIndex).Cells(4).Value.ToString ' fünfte Spalte
@@ -312,7 +312,7 @@ Public Class staverkaufsart
                 outputFile.WriteLine("                <ss:Cell>")
 
                 Try
-                    zeile2 = Me.DataGridView1.Item(i, j).Value.ToString
+                    zeile2 = System.Security.SecurityElement.Escape(Me.DataGridView1.Item(i, j).Value.ToString)
                 Catch ex As Exception
                     zeile2 = ""
                 End Try
