@@ -195,7 +195,7 @@ Public Class stawarengruppe
         sw.WriteLine("            <ss:Row ss:StyleID=""1"">")
         For spalte As Integer = 0 To (DataGridView1.Columns.Count - 1)
             sw.WriteLine("                <ss:Cell>")
-            ' Header texts and cell values are inserted without XML escaping, so any & or < in
+            ' Header texts are inserted without XML escaping, so any & or < in
             ' them makes the workbook unreadable.
             sw.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", DataGridView1.Columns(spalte).HeaderText))
             sw.WriteLine("                </ss:Cell>")
@@ -216,7 +216,7 @@ Public Class stawarengruppe
                 Catch ex As Exception
                     value = ""
                 End Try
-                sw.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", value))
+                sw.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", System.Security.SecurityElement.Escape(value)))
                 sw.WriteLine("                </ss:Cell>")
             Next
             sw.WriteLine("            </ss:Row>")
@@ -283,7 +283,7 @@ Public Class stawarengruppe
         ' Unlike the Excel loop, nothing here catches a cell whose Value is Nothing: it throws,
         ' ends the handler before any mail is built, and leaves the CSV writer unclosed.
         For i = 0 To DataGridView1.RowCount - 1 Step +1
-            pid = DataGridView1.Rows(i).Cells(0).Value.ToString
+            pid = DataGridView1.Rows(i).Cells(0).Value.ToString.Replace("""", """""")
             pzahl = DataGridView1.Rows(i).Cells(1).Value.ToString
             pzahlx = DataGridView1.Rows(i).Cells(2).Value.ToString
             ekwert = DataGridView1.Rows(i).Cells(3).Value.ToString
@@ -292,8 +292,8 @@ Public Class stawarengruppe
             prozent = DataGridView1.Rows(i).Cells(6).Value.ToString
             ' Cells are read by index 0 to 6, which matches the header at 439 only while the
             ' designer column order stays unchanged. Reordering columns in the grid changes only
-            ' DisplayIndex, so the file keeps this order. Values are wrapped in double quotes and
-            ' not escaped, so a value with a double quote or line break splits the field.
+            ' DisplayIndex, so the file keeps this order. Values are wrapped in double quotes; quotes in
+            ' the group name are doubled, but a line break still splits the field.
             objStreamWriter.WriteLine("""" & pid & """" & ";" & """" & pzahl & """" & ";" & """" & pzahlx & """" & ";" & """" & ekwert & """" & ";" & """" & price & """" & ";" & """" & beschreibung & """" & ";" & """" & prozent & """")
         Next
         objStreamWriter.Close()
@@ -334,7 +334,7 @@ Public Class stawarengruppe
                 Catch ex As Exception
                     value = ""
                 End Try
-                sw.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", value))
+                sw.WriteLine(String.Format("                   <ss:Data ss:Type=""String"">{0}</ss:Data>", System.Security.SecurityElement.Escape(value)))
                 sw.WriteLine("                </ss:Cell>")
             Next
             sw.WriteLine("            </ss:Row>")
