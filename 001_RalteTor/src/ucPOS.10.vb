@@ -112,7 +112,7 @@ Partial Public Class ucPOS
             reader.Close()
             con2.Close()
 
-            lastid = idliste.Max
+            lastid = idliste.DefaultIfEmpty(0).Max
 
 
         Catch ex As Exception
@@ -259,7 +259,7 @@ Partial Public Class ucPOS
         Else
 
             ' The rate combo must also be filled, because the net split below depends on its text.
-            If TextBox1.Text = "" Or TextBox2.Text = "" Or TextBox3.Text = "" Or ComboBox1.Text = "" Then
+            If TextBox1.Text = "" Or TextBox2.Text = "" Or Not IsNumeric(TextBox2.Text) Or TextBox3.Text = "" Or ComboBox1.Text = "" Then
                 MsgBox("Bitte alle Felder ausfüllen.")
             Else
                 Dim gesamt As Double = 0
@@ -559,6 +559,9 @@ Partial Public Class ucPOS
             rabatt1 = DataGridView1.Item(12, i).Value
             bild = ""
             beschreibung = ""
+            barcode = ""
+            kategorie = "ohne Kategorie"
+            preisgruppe = 0
             Try
                 einzelpreis = CDbl(DataGridView1.Item(1, i).Value) - CDbl(DataGridView1.Item(6, i).Value) 'einzelpreis brutto
             Catch ex As Exception
@@ -577,8 +580,8 @@ Partial Public Class ucPOS
 
 
 
-            ' Without a matching article, bild and beschreibung stay empty, and preisgruppe and
-            ' kategorie keep their values from the previous row.
+            ' Without a matching article, bild, beschreibung and barcode stay empty, and
+            ' preisgruppe and kategorie keep their initial values.
             Try
                 cmd.Parameters.Clear()
                 cmd.CommandText = "select * from artikel where artikelnummer=@artikelnummer "
@@ -631,7 +634,7 @@ Partial Public Class ucPOS
                     End Try
                     Try
                         If IsDBNull(reader("ean")) = False Then
-                            barcode = CInt(reader("ean"))
+                            barcode = reader("ean").ToString
                         End If
                     Catch ex As Exception
 
