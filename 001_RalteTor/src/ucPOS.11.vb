@@ -114,10 +114,10 @@ Partial Public Class ucPOS
 
                 con.Close()
             Catch ex As Exception
+                con.Close()
                 ' Clearing the filter raises TextChanged again, which hides the panel and reloads
                 ' the full article list.
                 globalerartikelfilter.Text = ""
-                con.Close()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -132,6 +132,7 @@ Partial Public Class ucPOS
         ' values from the previously picked article.
         lblek.Text = ""
         lblbestand.Text = ""
+        lblmwst.Text = "0"
         Button1.Enabled = False
         Button1.Visible = False
         Label5.Visible = False
@@ -139,6 +140,7 @@ Partial Public Class ucPOS
         tbgeld.Visible = False
         tbanzahl.Visible = False
         PictureBox1.Visible = False
+        PictureBox1.ImageLocation = ""
 
         tbartikel.Text = ""
         tbbeschreibung.Text = ""
@@ -430,7 +432,8 @@ Partial Public Class ucPOS
             reader.Close()
             con.Close()
         Catch
-
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
         End Try
 
 
