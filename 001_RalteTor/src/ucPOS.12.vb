@@ -9,13 +9,15 @@ Partial Public Class ucPOS
         ' a decimal comma, like N2 output in a German culture.
         lblek.Text = "0,00"
         lblbestand.Text = "0"
+        lblmwst.Text = "0"
+        PictureBox1.ImageLocation = ""
         Try
             Application.DoEvents()
             cmd.Parameters.Clear()
             Dim idParameter As Common.DbParameter = cmd.CreateParameter()
             idParameter.ParameterName = "@id"
             ' The first grid cell holds the article id. An empty cell throws here and drops to the
-            ' outer Catch, which only closes the connection.
+            ' outer Catch, which clears the article and leaves the sale button disabled.
             idParameter.Value = dgv2.CurrentRow.Cells(0).Value.ToString
             cmd.Parameters.Add(idParameter)
             cmd.CommandText = "select * from artikel where id=@id "
@@ -115,9 +117,14 @@ Partial Public Class ucPOS
             con.Close()
         Catch ex As Exception
             con.Close()
-
+            tbartikel.Text = ""
+            tbgeld.Text = ""
+            lblartikelid.Text = ""
+            Button1.Enabled = False
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
-        ' Sale fields are revealed even when the query failed or found no row.
+        ' Sale fields are revealed even when the query found no row.
         Button1.Enabled = True
         Button1.Visible = True
         Label5.Visible = True
