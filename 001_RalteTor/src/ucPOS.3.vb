@@ -72,7 +72,7 @@ Partial Public Class ucPOS
         Catch ex As Exception
 
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
 
         End Try
 
@@ -512,7 +512,7 @@ Partial Public Class ucPOS
 
             Dim strstartsw As String = sAppPath & "ucpos-1.ini"
             ' True lets StreamReader detect the encoding from a byte order mark.
-            Dim sr As New StreamReader(strstartsw, True)
+            Using sr As New StreamReader(strstartsw, True)
 
 
             For i = 0 To dgv2.ColumnCount - 1
@@ -522,6 +522,7 @@ Partial Public Class ucPOS
             Next
 
             sr.Close()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -530,7 +531,7 @@ Partial Public Class ucPOS
         Try
 
             Dim strstartsw As String = sAppPath & "ucpos-2.ini"
-            Dim sr As New StreamReader(strstartsw, True)
+            Using sr As New StreamReader(strstartsw, True)
 
             For i = 0 To DataGridView1.ColumnCount - 1
 
@@ -539,6 +540,7 @@ Partial Public Class ucPOS
             Next
 
             sr.Close()
+            End Using
         Catch ex As Exception
 
         End Try
