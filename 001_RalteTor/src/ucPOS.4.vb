@@ -32,6 +32,8 @@ Partial Public Class ucPOS
             ' article's values.
             lblek.Text = "0,00"
             lblbestand.Text = "0"
+            lblmwst.Text = "0"
+            PictureBox1.ImageLocation = ""
 
             Try
                 Application.DoEvents()
@@ -604,6 +606,7 @@ Partial Public Class ucPOS
         Dim z As Integer = Asc(e.KeyChar)
         If z < 48 OrElse z > 57 Then
             If z <> 44 AndAlso z <> 45 AndAlso z <> 8 Then
+                e.Handled = True
 
             End If
 
