@@ -213,6 +213,7 @@ Partial Public Class ucPOS
             lblartikelid.Text = "1"
             lblek.Text = ""
             lblbestand.Text = ""
+            lblmwst.Text = "0"
             Button1.Enabled = False
             Button1.Visible = False
             Label5.Visible = False
@@ -261,6 +262,8 @@ Partial Public Class ucPOS
                     Try
                         If IsDBNull(reader.Item("Bild")) = False Then
                             PictureBox1.ImageLocation = reader.Item("Bild")
+                        Else
+                            PictureBox1.ImageLocation = ""
                         End If
                         log("Bild: " & PictureBox1.ImageLocation)
                     Catch ex As Exception
