@@ -103,6 +103,8 @@ Partial Public Class ucPOS
                 con.Close()
                 reader.Close()
                 MsgBox(ex.Message)
+                Me.Cursor = Cursors.Default
+                Button5.Enabled = True
                 Exit Sub
             End Try
 
@@ -1312,7 +1314,7 @@ Partial Public Class ucPOS
                 If barcodestr1 <> "" Then
 
                     Try
-                        Using bmp = New Bitmap(barco1d.Draw(barcodestr1, 48))
+                        Using img = barco1d.Draw(barcodestr1, 48), bmp = New Bitmap(img)
 
                             printer.SetAlignment(EscPosPrinter.Alignment.Left)
                             printer.PrintImage(bmp)
@@ -1384,9 +1386,9 @@ Partial Public Class ucPOS
                 printer.WriteLine(steuersatz3 & "%    " & mwsttemp9.ToString("c2") & "   " & (nettotemp9 - mwsttemp9).ToString("c2") & "   " & nettotemp9.ToString("c2"))
             End If
 
-            ' The 0 % row prints only when count0 is 1 and count7, count8 and count9 are all 0,
-            ' i.e. no line matched a configured rate. Its tax column is always 0.
-            If Not (count0 = count9 Or count0 = count8 Or count0 = count7) Then
+            ' The 0 % row prints when count0 is 1 and no configured rate is itself "0", as those
+            ' lines already appear on that rate's row. Its tax column is always 0.
+            If Not (steuersatz1 = "0" Or steuersatz2 = "0" Or steuersatz3 = "0") Then
                 If count0 = 1 Then
                     printer.WriteLine("0%    " & bruttotemp7.ToString("c2") & "    " & (bruttotemp7 - bruttotemp7).ToString("c2") & "   " & bruttotemp7.ToString("c2"))
                 End If
@@ -1403,7 +1405,7 @@ Partial Public Class ucPOS
                 printer.WriteLine(steuersatz3 & "%    " & mwsttemp9.ToString("n2") & "EUR  " & (nettotemp9 - mwsttemp9).ToString("n2") & "EUR  " & nettotemp9.ToString("n2") & "EUR")
             End If
 
-            If Not (count0 = count9 Or count0 = count8 Or count0 = count7) Then
+            If Not (steuersatz1 = "0" Or steuersatz2 = "0" Or steuersatz3 = "0") Then
                 If count0 = 1 Then
                     printer.WriteLine("0%    " & bruttotemp7.ToString("n2") & "EUR   " & (bruttotemp7 - bruttotemp7).ToString("n2") & "EUR  " & bruttotemp7.ToString("n2") & "EUR")
                 End If
@@ -1440,8 +1442,8 @@ Partial Public Class ucPOS
             ' With no amount entered, the gross is printed as given and 0 as change, matching the
             ' kgeld and rgeld fallbacks stored above.
             If tbkundengeld.Text <> "" Then
-                printer.WriteLine("Geld gegeben: " & Convert.ToDouble(tbkundengeld.Text).ToString("c2"))
-                printer.WriteLine("Geld retour:  " & Convert.ToDouble(tbrückgeld.Text).ToString("c2"))
+                printer.WriteLine("Geld gegeben: " & CDbl(kgeld).ToString("c2"))
+                printer.WriteLine("Geld retour:  " & CDbl(rgeld).ToString("c2"))
             Else
                 printer.WriteLine("Geld gegeben: " & CDbl(lblbrutto.Text).ToString("c2"))
                 Dim test As Double = 0.0
@@ -1449,8 +1451,8 @@ Partial Public Class ucPOS
             End If
         Else
             If tbkundengeld.Text <> "" Then
-                printer.WriteLine("Geld gegeben: " & Convert.ToDouble(tbkundengeld.Text).ToString("n2") & "EUR")
-                printer.WriteLine("Geld retour:  " & Convert.ToDouble(tbrückgeld.Text).ToString("n2") & "EUR")
+                printer.WriteLine("Geld gegeben: " & CDbl(kgeld).ToString("n2") & "EUR")
+                printer.WriteLine("Geld retour:  " & CDbl(rgeld).ToString("n2") & "EUR")
             Else
                 printer.WriteLine("Geld gegeben: " & CDbl(lblbrutto.Text).ToString("n2") & "EUR")
                 Dim test As Double = 0.0
@@ -1502,7 +1504,7 @@ Partial Public Class ucPOS
         If checkbarcode = True Then
             Dim strBarcode As String = count.ToString
             Try
-                Using bmp = New Bitmap(barco1d.Draw(strBarcode, 96))
+                Using img = barco1d.Draw(strBarcode, 96), bmp = New Bitmap(img)
 
                     printer.SetAlignment(EscPosPrinter.Alignment.Center)
                     printer.PrintImage(bmp)
