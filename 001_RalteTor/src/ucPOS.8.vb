@@ -72,7 +72,7 @@ Partial Public Class ucPOS
     Private Sub restgeld()
         Try
             ' CDbl follows the current culture. Empty text, a lone "-" or a doubled comma throws,
-            ' and the catch leaves the change field and its colour as they were.
+            ' and the catch clears the change field and resets its colour.
             Dim kgeld As Double = CDbl(tbkundengeld.Text)
             Dim bgeld As Double = CDbl(lblbrutto.Text)
             ' Example: paid 20, total 17,5 gives 2,50 in green; paid 15 gives -2,50 in coral.
@@ -84,7 +84,8 @@ Partial Public Class ucPOS
                 tbrückgeld.BackColor = Color.LimeGreen
             End If
         Catch ex As Exception
-
+            tbrückgeld.Text = ""
+            tbrückgeld.BackColor = Color.Empty
         End Try
     End Sub
 
