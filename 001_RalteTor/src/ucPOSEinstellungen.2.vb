@@ -3,11 +3,14 @@ Partial Public Class ucPOSEinstellungen
 
     Public reader2 As Common.DbDataReader
 
+    Private imTagesabfrage As Boolean
+
     ''' <summary>
     ''' Reloads the whole panel for the grid's current row. Column 3 holds the closing date, column
     ''' 5 is compared with it to pick the display mode, and column 1 holds the cashier.
     ''' </summary>
     Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
+        If imTagesabfrage Then Return
         sAppPath = System.IO.Path.GetDirectoryName _
    (System.Reflection.Assembly.GetExecutingAssembly.Location)
         ' Without the trailing backslash, appending the file name would produce a sibling path
@@ -149,7 +152,9 @@ Partial Public Class ucPOSEinstellungen
 
                 Try
                     cmd.CommandText = "select * from kassenbuch where kasseaufdate =  @datum  and pid=@pid"
+                    imTagesabfrage = True
                     Application.DoEvents()
+                    imTagesabfrage = False
 
 
                     reader = cmd.ExecuteReader()
@@ -172,9 +177,13 @@ Partial Public Class ucPOSEinstellungen
                             End If
 
                         End If
+                        bsamt = 0.0
                         If Not IsDBNull(reader("gesamtbrutto")) Then
                             bprix = CDbl(reader("gesamtbrutto"))
-                            bbrutto = CDbl(reader("gesamtbrutto"))
+                            If Not bontext = bontext2 Then
+                                bbrutto = CDbl(reader("gesamtbrutto")) + bbrutto
+                                bsamt = CDbl(reader("gesamtbrutto"))
+                            End If
                         End If
 
                         If Not IsDBNull(reader("artikel")) Then
@@ -220,7 +229,9 @@ Partial Public Class ucPOSEinstellungen
 
                 Try
                     cmd.CommandText = "select * from kassenbuch where kasseaufdate =  @datum  and pid=@pid"
+                    imTagesabfrage = True
                     Application.DoEvents()
+                    imTagesabfrage = False
 
                     reader = cmd.ExecuteReader()
                     While reader.Read()
@@ -304,7 +315,7 @@ Partial Public Class ucPOSEinstellungen
 
             tbx.Text = rowcount.ToString
             ' Net is gross minus the three tax sums. In the whole-receipt branch the taxes stay 0,
-            ' so net equals the last gross read.
+            ' so net equals the summed gross.
             lblnetto.Text = (bbrutto - steuern1 - steuern2 - steuern3).ToString("c2")
             lblbrutto.Text = bbrutto.ToString("c2")
             lblsteuer1.Text = steuern1.ToString("c2")
