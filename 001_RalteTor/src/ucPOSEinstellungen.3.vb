@@ -56,13 +56,14 @@ Partial Public Class ucPOSEinstellungen
             End While
             reader.Close()
             con2.Close()
-            ' An empty list makes Max throw, so a cashier with no EC rows falls into the catch and
-            ' gets id 0.
-            letzteid = allids.Max()
+            ' A cashier with no EC rows gets id 0.
+            If allids.Count > 0 Then letzteid = allids.Max() Else letzteid = 0
         Catch ex As Exception
             con2.Close()
             reader.Close()
             letzteid = 0
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         'Get old kassenbestand 
         Try
@@ -92,6 +93,8 @@ Partial Public Class ucPOSEinstellungen
             con2.Close()
         Catch ex As Exception
             con2.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The stored balance is negated so the booking cancels it, e.g. a balance of 250.5 is
         ' booked with a price of -250.5.
@@ -124,8 +127,9 @@ Partial Public Class ucPOSEinstellungen
         Catch ex As Exception
             con.Close()
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' The label shows the new EC balance even if the insert failed.
+        ' The label shows the new EC balance once the insert succeeded.
         Label21.Text = CStr(0)
 
     End Sub
