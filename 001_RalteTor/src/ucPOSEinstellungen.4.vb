@@ -22,7 +22,11 @@ Partial Public Class ucPOSEinstellungen
         End If
 
         ' Printing needs an end time in cell 5; a register that is still open has none.
-        If DataGridView1.CurrentRow.Cells(5).Value.ToString = "" Then
+        If DataGridView1.CurrentRow Is Nothing Then
+            MsgBox("Bitte Kasse auswählen.")
+            Exit Sub
+        End If
+        If Convert.ToString(DataGridView1.CurrentRow.Cells(5).Value) = "" Then
             MsgBox("Die Kasse ist noch nicht beendet.")
             Exit Sub
         End If
