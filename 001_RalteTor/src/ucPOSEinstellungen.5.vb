@@ -163,6 +163,7 @@ Partial Public Class ucPOSEinstellungen
             Try
                 Dim huhu As Date = CDate(Form1.UcPOS1.lblkasseaufdate.Text)
                 Dim kasseaufdate As Date
+                Dim sitzunggefunden As Boolean = False
                 Try
                     con.Open()
                     reader = cmd.ExecuteReader
@@ -196,19 +197,20 @@ Partial Public Class ucPOSEinstellungen
                     con.Close()
 
                     ' The highest id is the newest session with this open time. On an empty list
-                    ' Max throws, the message is shown with the prefix kls, and id stays 0 for the
-                    ' updates below.
+                    ' Max throws, the message is shown with the prefix kls, and the till stays open.
                     id = idliste.Max
+                    sitzunggefunden = True
 
                 Catch ex As Exception
                     MsgBox("kls" & ex.Message)
                     reader.Close()
                     con.Close()
                 End Try
+                If Not sitzunggefunden Then Exit Try
 
                 con.Open()
-                ' With no where clause, every row in kasselokal is marked closed.
-                cmd.CommandText = "update kasselokal SET kasseauf = '0'  "
+                ' Only this till's row in kasselokal is marked closed.
+                cmd.CommandText = "update kasselokal SET kasseauf = '0' where pid=@pid  "
 
                 cmd.ExecuteNonQuery()
                 cmd.CommandText = "update kasselokalspeicher SET barbestand = @barbestand where id = '" & id & "'  "
