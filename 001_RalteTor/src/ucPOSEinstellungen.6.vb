@@ -17,6 +17,7 @@ Partial Public Class ucPOSEinstellungen
 
         If ComboBox1.Text = "" Then
             MsgBox("Bitte erst einen Bondrucker auswählen")
+            Exit Sub
         End If
 
         ' The date is parsed with CDate further down, so an empty field stops the method here.
@@ -1037,7 +1038,7 @@ Partial Public Class ucPOSEinstellungen
                                 ' as an EAN-13 symbol, and 48 is the bar height passed to Draw. If
                                 ' the encoder rejects a value, the item prints without a barcode
                                 ' and no message.
-                                Using eanbarcode As New Bitmap(BarcodeDrawFactory.Draw(ean, 48))
+                                Using drawnean As Image = BarcodeDrawFactory.Draw(ean, 48), eanbarcode As New Bitmap(drawnean)
 
                                     bonprinter.SetAlignment(BonPrinterUtilities.EscPosPrinter.Alignment.Left)
                                     bonprinter.PrintImage(eanbarcode)
@@ -1182,7 +1183,7 @@ Partial Public Class ucPOSEinstellungen
                             If ean <> "" Then
 
                                 Try
-                                    Using eanbarcode As New Bitmap(BarcodeDrawFactory.Draw(ean, 48))
+                                    Using drawnean As Image = BarcodeDrawFactory.Draw(ean, 48), eanbarcode As New Bitmap(drawnean)
 
                                         bonprinter.SetAlignment(BonPrinterUtilities.EscPosPrinter.Alignment.Left)
                                         bonprinter.PrintImage(eanbarcode)
@@ -1288,13 +1289,12 @@ Partial Public Class ucPOSEinstellungen
             End If
 
 
-            ' The nested checks come down to one rule: the 0% line prints only when no item
-            ' matched steuer1, steuer2 or steuer3. On a receipt that mixes 0% and taxed items, no
-            ' 0% line appears.
+            ' The nested checks skip the 0% line only when a configured rate is itself "0", as
+            ' those items already appear on that rate's line.
             If bcbruttozero = 1 Then
-                If bcbruttozero <> bcsteuer3 Then
-                    If bcbruttozero <> bcsteuer2 Then
-                        If bcbruttozero <> bcsteuer1 Then
+                If steuer3 <> "0" Then
+                    If steuer2 <> "0" Then
+                        If steuer1 <> "0" Then
                             If bcbruttozero = 1 Then
 
                                 bonprinter.WriteLine("0%    " & brutto3.ToString("c2") & "    " & (bruttoszero - brutto3).ToString("c2") & "   " & bruttoszero.ToString("c2"))
@@ -1324,9 +1324,9 @@ Partial Public Class ucPOSEinstellungen
 
 
             If bcbruttozero = 1 Then
-                If bcbruttozero <> bcsteuer3 Then
-                    If bcbruttozero <> bcsteuer2 Then
-                        If bcbruttozero <> bcsteuer1 Then
+                If steuer3 <> "0" Then
+                    If steuer2 <> "0" Then
+                        If steuer1 <> "0" Then
                             If bcbruttozero = 1 Then
 
                                 bonprinter.WriteLine("0%    " & brutto3.ToString("n2") & "EUR   " & (bruttoszero - brutto3).ToString("n2") & "EUR  " & bruttoszero.ToString("n2") & "EUR")
@@ -1440,7 +1440,7 @@ Partial Public Class ucPOSEinstellungen
             Dim bonbarcode As String = bonnummer
 
             Try
-                Using eanbarcode As New Bitmap(BarcodeDrawFactory.Draw(bonbarcode, 96))
+                Using drawnbon As Image = BarcodeDrawFactory.Draw(bonbarcode, 96), eanbarcode As New Bitmap(drawnbon)
 
                     bonprinter.SetAlignment(BonPrinterUtilities.EscPosPrinter.Alignment.Center)
                     bonprinter.PrintImage(eanbarcode)
