@@ -39,8 +39,8 @@ Partial Public Class ucPOSEinstellungen
         For row = 0 To DataGridView1.RowCount - 1
             ' Columns 3 and 5 are compared as text, so values such as 5 and 5.0 do not count as
             ' matching.
-            Dim a As String = DataGridView1.Rows(row).Cells(3).Value.ToString()
-            finish = DataGridView1.Rows(row).Cells(5).Value.ToString()
+            Dim a As String = Convert.ToString(DataGridView1.Rows(row).Cells(3).Value)
+            finish = Convert.ToString(DataGridView1.Rows(row).Cells(5).Value)
             If a = finish Then
                 ' The grid must have at least ten columns, since column 9 is coloured too.
                 DataGridView1.Rows(row).Cells(3).Style.BackColor = Color.PaleGreen
