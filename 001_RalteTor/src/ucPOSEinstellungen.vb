@@ -77,7 +77,7 @@ Partial Public Class ucPOSEinstellungen
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         ' lokaleid stays Nothing when the settings row or its column is missing, and every pid
         ' filter below then uses an empty string instead.
@@ -333,6 +333,7 @@ Partial Public Class ucPOSEinstellungen
         Catch ex As Exception
             con.Close()
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' Each field is updated separately and without a transaction, so a failure partway leaves
         ' the earlier columns already written.
@@ -370,6 +371,7 @@ Partial Public Class ucPOSEinstellungen
         Catch ex As Exception
             con.Close()
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MsgBox("Daten gespeichert.")
         ' The running POS control is updated directly, so the new settings take effect without
