@@ -80,7 +80,7 @@ Public Class ucallg
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         ' Only "sqlce" and "mysql" are recognised. The adapters and select commands are created in
@@ -258,6 +258,8 @@ Public Class ucallg
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
         End Try
         TextBox3.Text = ""
 
@@ -308,8 +310,9 @@ Public Class ucallg
 
         Try
             System.Windows.Forms.Application.DoEvents()
-            ' Only the order screen's list is rebuilt here.
+            ' Both the order screen and the customer screen lists are rebuilt here.
             Form1.Ucauftragzwei.ZahlungsbedingungenComboBox.Items.Clear()
+            Form1.Uckundenverwaltung1.ZahlungsbedingungenComboBox.Items.Clear()
             System.Windows.Forms.Application.DoEvents()
             cmd.CommandText = "select * from zahlungsbedingungen "
             con.Open()
@@ -317,6 +320,7 @@ Public Class ucallg
             Do While reader.Read()
                 If IsDBNull(reader("Feld1")) = False Then
                     Form1.Ucauftragzwei.ZahlungsbedingungenComboBox.Items.Add(reader("Feld1"))
+                    Form1.Uckundenverwaltung1.ZahlungsbedingungenComboBox.Items.Add(reader("Feld1"))
                 End If
 
             Loop
@@ -427,6 +431,7 @@ Public Class ucallg
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                con.Close()
             End Try
         Else
             Try
@@ -443,6 +448,7 @@ Public Class ucallg
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                con.Close()
             End Try
         End If
 
