@@ -149,7 +149,12 @@ Partial Public Class ucartikelverwaltung
                 End Try
 
             Else
-                neuepreisgrup = PreisgruppeComboBox.Text
+                Try
+                    neuepreisgrup = PreisgruppeComboBox.Text
+                Catch ex As Exception
+                    MsgBox("Fehler beim Preis. Bitte kontrollieren Sie den Preis.")
+                    Exit Sub
+                End Try
             End If
         Else
             Try
@@ -320,6 +325,7 @@ Partial Public Class ucartikelverwaltung
 
 
             Catch ex As Exception
+                con.Close()
 
                 ' Any exception in this block, including one from the refresh, is reported with
                 ' this duplicate-number hint.
@@ -428,9 +434,9 @@ Partial Public Class ucartikelverwaltung
                 myOleDbDataAdapter.Fill(myDataSet, "artikel")
 
 
-                DataGridView1.Columns(5).DefaultCellStyle.Format = "N2"
                 DataGridView1.DataSource = myDataSet
                 DataGridView1.DataMember = "artikel"
+                DataGridView1.Columns(5).DefaultCellStyle.Format = "N2"
 
                 Form3.DataGridView1.DataSource = myDataSet
                 Form3.DataGridView1.DataMember = "artikel"
@@ -438,10 +444,17 @@ Partial Public Class ucartikelverwaltung
                 Form1.Ucauftragzwei.ArtikelDataGridView.DataSource = myDataSet
                 Form1.Ucauftragzwei.ArtikelDataGridView.DataMember = "artikel"
 
+                Form1.UserInventur2.ArtikelDataGridView.DataSource = myDataSet
+                Form1.UserInventur2.ArtikelDataGridView.DataMember = "artikel"
+
+                Form1.Ucreparatur1.dgvartikel.DataSource = myDataSet
+                Form1.Ucreparatur1.dgvartikel.DataMember = "artikel"
+
                 con.Close()
 
 
             Catch ex As Exception
+                con.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -553,6 +566,7 @@ Partial Public Class ucartikelverwaltung
 
                 con.Close()
             Catch ex As Exception
+                con.Close()
                 MsgBox(ex.Message)
             End Try
 
