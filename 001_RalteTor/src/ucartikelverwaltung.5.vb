@@ -430,6 +430,8 @@ Partial Public Class ucartikelverwaltung
         WarenbestandTextBox.Text = ""
         EinkaufspreisTextBox.Text = ""
         PreisgruppeComboBox.Text = ""
+        SteuergruppeComboBox.Text = ""
+        lblbruttowert.Text = ""
         cbeinheit.Text = ""
         tbean.Text = ""
         cbkat.Text = ""
@@ -488,8 +490,7 @@ Partial Public Class ucartikelverwaltung
                     PreisgruppeComboBox.Text = CDbl(CStr(reader.Item("Preisgruppe"))).ToString("N10")
                     Try
                         ' Gross price is net * (1 + rate / 100), so 10 at 19 % gives 11,90.
-                        ' lblbruttowert is not cleared above, so if the rate can't be converted it
-                        ' keeps the value from the last article.
+                        ' If the rate can't be converted, lblbruttowert stays cleared.
                         lblbruttowert.Text = CDbl(CDbl(reader.Item("Preisgruppe")) * (1 + SteuergruppeComboBox.Text / 100)).ToString("c2")
                     Catch ex As Exception
 
@@ -553,7 +554,7 @@ Partial Public Class ucartikelverwaltung
             PictureBox1.ImageLocation = BildLabel1.Text
 
         Catch ex As Exception
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             con.Close()
             Exit Sub
 
@@ -592,7 +593,7 @@ Partial Public Class ucartikelverwaltung
                 ' This cuts the text to two digits after the last comma, so "11,904" (comma at 2,
                 ' length 2 + 2 + 1 = 5) becomes "11,90". If the text is shorter than that,
                 ' Substring throws and the text stays unchanged.
-                PreisgruppeComboBox.Text = PreisgruppeComboBox.Text.Substring(0, (PreisgruppeComboBox.Text.LastIndexOf(",") + 2 + 1))
+                If PreisgruppeComboBox.Text.Contains(",") Then PreisgruppeComboBox.Text = PreisgruppeComboBox.Text.Substring(0, (PreisgruppeComboBox.Text.LastIndexOf(",") + 2 + 1))
             Catch ex As Exception
 
             End Try
@@ -606,8 +607,8 @@ Partial Public Class ucartikelverwaltung
 
                 Dim Einkaufspreis As Double = 0
 
-                Dim ust As Double = 0
-                ' ust stays 0 unless the rate is above 0, and a rate of 19 gives 1.19. Empty or
+                Dim ust As Double = 1
+                ' ust stays 1 unless the rate is above 0, and a rate of 19 gives 1.19. Empty or
                 ' non-numeric rate text throws here, and the empty Catch leaves the labels as they
                 ' were.
                 If SteuergruppeComboBox.Text > 0 Then ust = CDbl(SteuergruppeComboBox.Text) / 100 + 1
@@ -663,7 +664,7 @@ Partial Public Class ucartikelverwaltung
         Try
             Dim Einkaufspreis As Double = 0
 
-            Dim ust As Double = 0
+            Dim ust As Double = 1
             If SteuergruppeComboBox.Text > 0 Then ust = CDbl(SteuergruppeComboBox.Text) / 100 + 1
 
 
@@ -699,7 +700,7 @@ Partial Public Class ucartikelverwaltung
 
         Try
 
-            PreisgruppeComboBox.Text = PreisgruppeComboBox.Text.Substring(0, (PreisgruppeComboBox.Text.LastIndexOf(",") + 2 + 1))
+            If CheckBox2.Checked AndAlso PreisgruppeComboBox.Text.Contains(",") Then PreisgruppeComboBox.Text = PreisgruppeComboBox.Text.Substring(0, (PreisgruppeComboBox.Text.LastIndexOf(",") + 2 + 1))
         Catch ex As Exception
 
         End Try
@@ -713,7 +714,7 @@ Partial Public Class ucartikelverwaltung
 
             Dim Einkaufspreis As Double = 0
 
-            Dim ust As Double = 0
+            Dim ust As Double = 1
             If SteuergruppeComboBox.Text > 0 Then ust = CDbl(SteuergruppeComboBox.Text) / 100 + 1
 
 
