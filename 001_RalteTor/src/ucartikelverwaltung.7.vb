@@ -8,7 +8,7 @@ Partial Public Class ucartikelverwaltung
             Exit Sub
 
         End If
-        If TextBox2.Text = "" Then
+        If TextBox2.Text = "" OrElse Not IsNumeric(TextBox2.Text) Then
             TextBox2.BackColor = Color.Red
             TextBox2.Focus()
             Exit Sub
@@ -19,6 +19,7 @@ Partial Public Class ucartikelverwaltung
         ' Label24 holds the stock plus the incoming quantity, computed in TextBox2_TextChanged. It
         ' must be copied into the stock field before Button1 runs, and the inputs cleared only
         ' afterwards.
+        TextBox2_TextChanged(TextBox2, EventArgs.Empty)
         WarenbestandTextBox.Text = Label24.Text
 
 
@@ -116,8 +117,8 @@ Partial Public Class ucartikelverwaltung
         Catch ex As Exception
             ' Clearing the box raises TextChanged again and reruns the query with an empty filter.
             ' If that also fails, the text is already empty, so no further event fires.
-            TextBox3.Text = ""
             con.Close()
+            TextBox3.Text = ""
             MsgBox(ex.Message)
         End Try
     End Sub
