@@ -709,7 +709,7 @@ Partial Class ucartikelverwaltung
         Me.OpenFileDialog1.DefaultExt = "JPG; JPEG; BMP; GIF; PNG; TIF; TIFF"
         Me.OpenFileDialog1.Filter = "Alle Bilddateien (*.jpg *.jpeg *.gif  *.png  *.bmp  *.tiff)|*.jpg; *.jpeg;*.gif;*." & _
     "png;*.bmp;*.tif;*.tiff"
-        Me.OpenFileDialog1.InitialDirectory = "system.Environment.GetFolderPath(System.Environment.SpecialFolder.MyComputer)"
+        Me.OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyComputer)
         Me.OpenFileDialog1.Title = "Bild auswählen:"
         '
         'Button1
