@@ -186,7 +186,7 @@ Public Class ucbackup
         cmd = New System.Data.SqlServerCe.SqlCeCommand(cmd.CommandText, con)
 
         Dim abackupzeit As DateTime
-        abackupzeit = Nothing
+        abackupzeit = DateTimePicker1.Value
         Dim autobackup As String = "0"
         Dim autobackupNetz As String = "0"
         Try
@@ -206,7 +206,7 @@ Public Class ucbackup
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         DateTimePicker1.Value = abackupzeit
         ' Only the exact string "1" checks a box. Null or any other value leaves it as designed.
@@ -390,6 +390,7 @@ Public Class ucbackup
         Catch ex As Exception
             con.Close()
             MsgBox("Es ist folgender Fehler beim abspeichern des Automatischen Backup aufgetreten:" & vbCrLf & ex.Message)
+            Exit Sub
         End Try
         MsgBox("Automatisches Backup gespeichert." & vbCrLf & "Bitte starten Sie das Programm neu, um die Einstellung zu übernehmen.")
     End Sub
@@ -498,6 +499,10 @@ Public Class ucbackup
                 Exit Sub
             End Try
 
+            Try
+                SFTP1.Disconnect()
+            Catch ex As Exception
+            End Try
 
             MsgBox("Verbindung erfolgreich getestet.")
         End If
@@ -522,6 +527,8 @@ Public Class ucbackup
             con.Close()
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
+            cmd.Parameters.Clear()
+            Exit Sub
         End Try
         ' Removes the last @wert so later string-built commands on the shared cmd run without a
         ' leftover parameter.
@@ -644,11 +651,12 @@ Public Class ucbackup
 
             End If
         Catch ez As Exception
+            MsgBox(ez.Message)
         End Try
 
         ' ## Netzwerkdatensicherung herunterladen
-        SFTP2.Connect()
         Try
+            SFTP2.Connect()
             If SFTP2.FileExists("raltetornetzwerk.sql") Then
                 SFTP2.DownloadFileAsync(AppDomain.CurrentDomain.BaseDirectory() & "\sicherung\onlinesicherungnetzwerks.sql", "raltetornetzwerk.sql")
                 Do While (SFTP2.IsBusy)
@@ -666,6 +674,7 @@ Public Class ucbackup
                 End If
             End If
         Catch ez As Exception
+            MsgBox(ez.Message)
         End Try
 
 
