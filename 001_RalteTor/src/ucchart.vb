@@ -9,9 +9,9 @@ Public Class ucchart
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Chart1.Series.Add("Balcken")
-        Chart1.Series.Add("Linien")
-        Chart1.Series.Add("Area")
+        If Chart1.Series.FindByName("Balcken") Is Nothing Then Chart1.Series.Add("Balcken")
+        If Chart1.Series.FindByName("Linien") Is Nothing Then Chart1.Series.Add("Linien")
+        If Chart1.Series.FindByName("Area") Is Nothing Then Chart1.Series.Add("Area")
 
         ' Lookups by name must match the names added above exactly.
         Chart1.Series("Balcken").ChartType = SeriesChartType.Column

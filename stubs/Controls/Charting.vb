@@ -47,6 +47,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Return Me.First(Function(s) s.Name = name)
             End Get
         End Property
+        Public Function FindByName(name As String) As Series
+            Return Me.FirstOrDefault(Function(s) s.Name = name)
+        End Function
         Protected Overrides Sub InsertItem(index As Integer, item As Series)
             item.Owner = Owner
             MyBase.InsertItem(index, item)
