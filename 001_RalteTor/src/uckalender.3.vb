@@ -168,8 +168,9 @@ Partial Public Class uckalender
 
         For Each SelCalendarItem In Calendar1.SelectedItems
             SelCalendarItem.BackColor = Color.DodgerBlue
-            If pw.debug = True Then log("uckale#76:: Kalender:Terminfarbe in Blau geändert")
+            Calendar1.Invalidate(SelCalendarItem)
         Next
+        If pw.debug = True Then log("uckale#76:: Kalender:Terminfarbe in Blau geändert")
         Dim ikz As Integer = 0
         Dim pczeitspanne As Integer = 0
         Dim bpc As Boolean = False
@@ -602,7 +603,6 @@ Partial Public Class uckalender
             con.Close()
             MsgBox(ex.Message)
         End Try
-        MsgBox(ikz)
         Try
             con.Open()
             cmd.Parameters.Clear()
