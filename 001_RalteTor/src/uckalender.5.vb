@@ -347,7 +347,7 @@ Partial Public Class uckalender
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         sAppPath = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
@@ -403,7 +403,7 @@ Partial Public Class uckalender
         ' matches formats that end in a 24-hour time with seconds.
         If sdd.Substring(sdd.Length - 8) = "00:00:00" Then
             Try
-                e.Item.StartDate.AddSeconds(1)
+                e.Item.StartDate = e.Item.StartDate.AddSeconds(1)
             Catch ex As Exception
             End Try
         End If
@@ -434,10 +434,11 @@ Partial Public Class uckalender
                         "," & "'" & 2 & "'" & _
                     " ) "
             AddTextParameter(cmd, "@termintext", e.Item.Subject)
-            ' An insert failure is ignored without a message, so the item stays in the view with
+            ' An insert failure is shown in a message box, and the item stays in the view with
             ' no matching row.
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         ' Parameters are cleared so the next command on cmd does not inherit @termintext.
         cmd.Parameters.Clear()
