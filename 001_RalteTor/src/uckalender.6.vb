@@ -492,7 +492,7 @@ Partial Public Class uckalender
         s1 = CStr(min Mod 60)
         min = (min - s1) / 60
         s2 = CStr(min Mod 60)
-        min = (min - s1 - s2) / 60
+        min = (min - s2) / 60
         s3 = CStr(min Mod 60)
 
         ' Each part is padded to two digits.
