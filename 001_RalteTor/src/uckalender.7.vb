@@ -125,6 +125,9 @@ Partial Public Class uckalender
         If pc Then
             pcerinnern(zeitspannes)
         End If
+        If sms Then
+            smserinnern(zeitspannes)
+        End If
         If email Then
             emailerinnern(zeitspannes)
         End If
@@ -227,9 +230,9 @@ Partial Public Class uckalender
         start = Now.AddDays(-(Now.Day) + 1)
 
         MonthView1.ViewStart = start 'Set view to the start date of the month.
-        ' ende becomes the last day of the month before the one that Now + 32 days falls in. On 10
-        ' March, 11 April minus 11 days gives 31 March.
-        ende = Now.AddDays(32)
+        ' ende becomes the day before the first day of the next month. On 10 March, 1 April minus
+        ' 1 day gives 31 March.
+        ende = start.AddMonths(1)
         ende = ende.AddDays(-(ende.Day)) 'Set the selection to the last day of the month.
         MonthView1.SetSelectionRange(start, ende)
 
@@ -457,6 +460,14 @@ Partial Public Class uckalender
             Case DayOfWeek.Thursday
                 start = Now.Subtract(New TimeSpan(3, 0, 0, 0))
                 ende = Now.AddDays(+2)
+                MonthView1.SetSelectionRange(start, ende)
+            Case DayOfWeek.Friday
+                start = Now.Subtract(New TimeSpan(4, 0, 0, 0))
+                ende = Now.AddDays(+1)
+                MonthView1.SetSelectionRange(start, ende)
+            Case DayOfWeek.Saturday
+                start = Now.Subtract(New TimeSpan(5, 0, 0, 0))
+                ende = Now.AddDays(+0)
                 MonthView1.SetSelectionRange(start, ende)
         End Select
         ' Same offset rule as in the month view; keep it in step with the other copies.
