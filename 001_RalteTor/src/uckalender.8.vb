@@ -158,7 +158,7 @@ Partial Public Class uckalender
             PlaceItems()
         Catch ex As Exception
             MsgBox("ae-> " & ex.Message)
-            reader2.Close()
+            If reader2 IsNot Nothing Then reader2.Close()
             con2.Close()
         End Try
 
@@ -295,7 +295,8 @@ Partial Public Class uckalender
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
         End Try
 
     End Sub
