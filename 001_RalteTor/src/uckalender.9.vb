@@ -162,7 +162,7 @@ Partial Public Class uckalender
         Try
             reader = cmd.ExecuteReader
             Do While reader.Read
-                If Not IsDBNull(reader("zeitspanne")) Then
+                If Not IsDBNull(reader("termintext")) Then
                     termintext = reader("termintext")
                 End If
                 If Not IsDBNull(reader("minutensms")) Then
