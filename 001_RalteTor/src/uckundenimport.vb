@@ -155,15 +155,20 @@ Partial Public Class uckundenimport
             ComboBox8.Text = ""
             ComboBox9.Text = ""
             ComboBox10.Text = ""
+            Dim weitere() As ComboBox = {ComboBox11, ComboBox12, ComboBox13, ComboBox14, ComboBox15, ComboBox16, ComboBox17, ComboBox18, ComboBox19, ComboBox20, ComboBox21, ComboBox22, ComboBox23, ComboBox24, ComboBox25, ComboBox26, ComboBox27, ComboBox28, ComboBox29, ComboBox30, ComboBox31, ComboBox32, ComboBox33, cbmobil}
+            For Each cb As ComboBox In weitere
+                cb.Items.Clear()
+                cb.Text = ""
+            Next
             ' Resets the progress bar and the counter label left over from any earlier run.
             ProgressBar1.Value = 0
             Label31.Text = 0
             ' Any error here is swallowed, and the lists stay cleared and empty.
             Try
-                Dim Arr() As String = Replace(Replace(tbline1.Text, ComboBox2.Text, "|"), ComboBox4.Text, "").Split("|"c)
-                ' The loop stops at Length - 2, so the last field is not listed: "a;b;c" offers "a
-                ' #0" and "b  #1". The ComboBox4 handler lists all fields.
-                For e0 As Integer = 0 To Arr.Length - 2
+                Dim Arr() As String = tbline3.Text.Split("|"c)
+                ' The loop runs to Length - 1, so every field is listed: "a;b;c" offers "a  #0",
+                ' "b  #1" and "c  #2", as the ComboBox4 handler does.
+                For e0 As Integer = 0 To Arr.Length - 1
                     ComboBox3.Items.Add(Arr(e0) & "  #" & e0)
                     ComboBox5.Items.Add(Arr(e0) & "  #" & e0)
                     ComboBox6.Items.Add(Arr(e0) & "  #" & e0)
@@ -171,6 +176,9 @@ Partial Public Class uckundenimport
                     ComboBox8.Items.Add(Arr(e0) & "  #" & e0)
                     ComboBox9.Items.Add(Arr(e0) & "  #" & e0)
                     ComboBox10.Items.Add(Arr(e0) & "  #" & e0)
+                    For Each cb As ComboBox In weitere
+                        cb.Items.Add(Arr(e0) & "  #" & e0)
+                    Next
                 Next
 
             Catch ex As Exception
@@ -220,6 +228,7 @@ Partial Public Class uckundenimport
         ComboBox31.Items.Clear()
         ComboBox32.Items.Clear()
         ComboBox33.Items.Clear()
+        cbmobil.Items.Clear()
 
 
         ComboBox3.Text = ""
@@ -264,7 +273,7 @@ Partial Public Class uckundenimport
         Try
             ' The split on "|" relies on the separator having been mapped to "|" in the line
             ' above.
-            Dim Arr() As String = Replace(Replace(tbline1.Text, ComboBox2.Text, "|"), ComboBox4.Text, "").Split("|"c)
+            Dim Arr() As String = tbline3.Text.Split("|"c)
             ' Every field is listed, so "a;b;c" gives "a  #0", "b  #1" and "c  #2". The number
             ' after "#" is the zero-based position of the field in the split line.
             For e0 As Integer = 0 To Arr.Length - 1
