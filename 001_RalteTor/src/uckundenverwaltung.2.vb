@@ -2,6 +2,8 @@ Imports System.Data.SqlServerCe
 Partial Public Class uckundenverwaltung
     Inherits System.Windows.Forms.UserControl
 
+    Private geladeneKundeID As Object
+
     Private Sub PLZTextBox_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles PLZTextBox.TextChanged
 
         ' An empty postcode leaves Button4 in whatever state it had. Any other text enables
@@ -49,8 +51,8 @@ Partial Public Class uckundenverwaltung
                 reader5.Close()
                 con5.Close()
             Catch ex2 As Exception
+                If reader5 IsNot Nothing Then reader5.Close()
                 con5.Close()
-                reader5.Close()
             End Try
 
         End If
@@ -147,7 +149,8 @@ Partial Public Class uckundenverwaltung
             cmd.Parameters.Clear()
             ' The customer is identified by the ID in the first cell of the grid's current row,
             ' not by the clicked cell.
-            cmd.Parameters.AddWithValue("@id", DataGridView1.CurrentRow.Cells(0).Value)
+            geladeneKundeID = DataGridView1.CurrentRow.Cells(0).Value
+            cmd.Parameters.AddWithValue("@id", geladeneKundeID)
             con.Open()
             reader = cmd.ExecuteReader()
             cmd.Parameters.Clear()
@@ -467,11 +470,11 @@ Partial Public Class uckundenverwaltung
 
             Try
                 con.Open()
-                ' The row deleted is the one selected in the grid, matched by its ID in the first
-                ' cell. The customer number shown on the form is not used for this.
+                ' The row deleted is the one last loaded into the form from the grid, matched by
+                ' its ID. The customer number shown on the form is not used for this.
                 cmd.CommandText = "delete from kunden where ID = @id"
                 cmd.Parameters.Clear()
-                cmd.Parameters.AddWithValue("@id", DataGridView1.CurrentRow.Cells(0).Value)
+                cmd.Parameters.AddWithValue("@id", geladeneKundeID)
                 If cmd.ExecuteNonQuery() > 0 Then
                     MsgBox("Kunde wurde gelöscht.")
                 End If
@@ -479,6 +482,7 @@ Partial Public Class uckundenverwaltung
                 Application.DoEvents()
                 con.Close()
             Catch ex As Exception
+                con.Close()
                 MsgBox("Es trat ein Fehler auf. War evtl kein Kunde ausgewählt?" & ex.Message)
             End Try
 

@@ -57,6 +57,7 @@ Partial Public Class uckundenverwaltung
         ' Cells(0) is taken as the record ID. With no current row or an empty first cell, nothing
         ' is loaded and the fields stay cleared.
         If DataGridView1.CurrentRow IsNot Nothing AndAlso Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value) <> "" Then
+            geladeneKundeID = DataGridView1.CurrentRow.Cells(0).Value
 
 
             Try
