@@ -47,6 +47,20 @@ Partial Public Class uckundenverwaltung
         BLZTextBox.Text = ""
         tbskonto.Text = ""
         KontonummerTextBox.Text = ""
+        ZahlungsbedingungenComboBox.Text = ""
+        tbname2.Text = ""
+        tbname3.Text = ""
+        tbanrede.Text = ""
+        tbtelefon2.Text = ""
+        tbhandy.Text = ""
+        tbhandy2.Text = ""
+        tbfax2.Text = ""
+        tbemail2.Text = ""
+        tbgeburtstag.Text = ""
+        tbnation.Text = ""
+        tbkreditrahmen.Text = ""
+        tbbaustelle.Text = ""
+        tbbemerkung.Text = ""
         Label2.Visible = False
 
         Dim pfad As String
@@ -163,6 +177,8 @@ Partial Public Class uckundenverwaltung
                 con.Close()
 
             Catch ex As Exception
+                MsgBox("Fehler: " & ex.Message & ex.StackTrace)
+                con.Close()
             End Try
 
             ' The list is reloaded whether or not the delete succeeded, since the Catch above lets
