@@ -804,7 +804,7 @@ Partial Class uckundenverwaltung
         '
         'tbskonto
         '
-        Me.tbskonto.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Rabatt", True))
+        Me.tbskonto.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "skonto", True))
         Me.tbskonto.Location = New System.Drawing.Point(427, 310)
         Me.tbskonto.MaxLength = 2
         Me.tbskonto.Name = "tbskonto"
