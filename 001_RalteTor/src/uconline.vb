@@ -89,7 +89,7 @@ Public Class uconline
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
 
         End Try
         If kbon <> "" Then
@@ -189,7 +189,7 @@ Public Class uconline
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         If benutzer <> "" And passwort <> "" Then
             passwort = clsHash.HashString(passwort, clsHash.HASH.SHA512).ToLower()
@@ -264,7 +264,7 @@ Public Class uconline
                         con.Close()
                     Catch ex As Exception
                         con.Close()
-                        reader.Close()
+                        If reader IsNot Nothing Then reader.Close()
                         MsgBox(ex.Message)
                     End Try
                     Try
@@ -326,6 +326,7 @@ Public Class uconline
 
         Dim lid As String = ""
         Dim datum As Date = Now
+        Dim fehler As Boolean = False
 
         Dim fahrer As String = ""
         Dim von As String = ""
@@ -367,7 +368,7 @@ Public Class uconline
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         If benutzer <> "" And passwort <> "" Then
             passwort = clsHash.HashString(passwort, clsHash.HASH.SHA512).ToLower()
@@ -431,7 +432,7 @@ Public Class uconline
                             Try
                                 datum = CDate(column.Value)
                             Catch ex As Exception
-
+                                fehler = True
                             End Try
                         End If
 
@@ -456,14 +457,14 @@ Public Class uconline
                             Try
                                 einzahlung = CDbl(column.Value).ToString("n2")
                             Catch ex As Exception
-
+                                If column.Value <> "" Then fehler = True
                             End Try
                         End If
                         If column.Key = "wechselgeld" Then
                             Try
                                 wechselgeld = CDbl(column.Value).ToString("n2")
                             Catch ex As Exception
-
+                                If column.Value <> "" Then fehler = True
                             End Try
                         End If
 
@@ -471,7 +472,7 @@ Public Class uconline
                             Try
                                 steuer = CDbl(column.Value).ToString("n2")
                             Catch ex As Exception
-
+                                If column.Value <> "" Then fehler = True
                             End Try
                         End If
                         If column.Key = "entnahme" Then
@@ -479,7 +480,7 @@ Public Class uconline
                                 ausgabe = CDbl(column.Value).ToString("n2")
                                 ausgabegesamt = ausgabegesamt + CDbl(ausgabe)
                             Catch ex As Exception
-
+                                If column.Value <> "" Then fehler = True
                             End Try
                         End If
                         If column.Key = "einnahme" Then
@@ -487,7 +488,7 @@ Public Class uconline
                                 einnahme = CDbl(column.Value).ToString("n2")
                                 einnahmegesamt = einnahmegesamt + CDbl(einnahme)
                             Catch ex As Exception
-
+                                If column.Value <> "" Then fehler = True
                             End Try
                         End If
 
@@ -498,7 +499,12 @@ Public Class uconline
 
 
                     Next
-                    DataGridView1.Rows.Add(lid, datum, benutzer, text, fahrer, von, nach, einzahlung, wechselgeld, steuer, einnahme, ausgabe, abgerechnet)
+                    If fehler Then
+                        MsgBox("Datensatz " & lid & " konnte nicht gelesen werden und wurde nicht übernommen.")
+                    Else
+                        DataGridView1.Rows.Add(lid, datum, benutzer, text, fahrer, von, nach, einzahlung, wechselgeld, steuer, einnahme, ausgabe, abgerechnet)
+                    End If
+                    fehler = False
                     lid = ""
                     benutzer = ""
                     text = ""
@@ -538,6 +544,7 @@ Public Class uconline
                 Try
 
                     Dim results As MySqlLib3.MySqlLib.ResultCollection = db.Query("delete " & " FROM `daten` where id='" & current & "' ")
+                    DataGridView1.Rows.RemoveAt(e.RowIndex)
 
 
                 Catch ex As MySqlLib3.MySqlLib.ScriptException
@@ -547,8 +554,6 @@ Public Class uconline
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Allgemeiner Fehler")
                 End Try
-
-                DataGridView1.Rows.RemoveAt(e.RowIndex)
 
             End If
         End If
@@ -588,6 +593,7 @@ Public Class uconline
                 Dim ausgabe As String = DataGridView1.Rows(I).Cells(11).Value.ToString
 
                 Try
+                    If con.State <> Data.ConnectionState.Open Then con.Open()
                     ParameterSetzen("@benutzer", user)
                     ParameterSetzen("@fahrer", fahrer)
                     ParameterSetzen("@text", text)
