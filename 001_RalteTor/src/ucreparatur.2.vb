@@ -223,6 +223,7 @@ Partial Public Class ucreparatur
             Me.dgvkunden.DataMember = "kunden"
             con.Close()
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -240,6 +241,7 @@ Partial Public Class ucreparatur
             Me.dgvartikel.DataMember = "artikel"
             con.Close()
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -259,7 +261,7 @@ Partial Public Class ucreparatur
             reader.Close()
             con.Close()
         Catch ex As Exception
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             con.Close()
             ' On failure the default user below is not set.
             Exit Sub
