@@ -158,12 +158,14 @@ Partial Public Class ucreparatur
 
         End If
 
+        Dim opened As Boolean = False
         Try
             Application.DoEvents()
             cmd.CommandText = "select * from artikel where ID = @id"
             ' Column 9 of the article grid holds the row ID.
             SetQueryParameter(cmd, "@id", dgvartikel.CurrentRow.Cells(9).Value)
             con.Open()
+            opened = True
             reader = cmd.ExecuteReader()
             While reader.Read()
                 If Not IsDBNull(reader("artikelnummer")) Then
@@ -192,6 +194,10 @@ Partial Public Class ucreparatur
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If opened Then
+                If reader IsNot Nothing Then reader.Close()
+                con.Close()
+            End If
             MsgBox(ex.Message)
             Exit Sub
         End Try
@@ -220,11 +226,13 @@ Partial Public Class ucreparatur
 
         dbfile = sAppPath & "db.sdf"
 
+        Dim opened As Boolean = False
         Try
             Application.DoEvents()
             cmd.CommandText = "select * from artikel where Artikelnummer = @artikelnummer"
             SetQueryParameter(cmd, "@artikelnummer", ArtikelnummerTextBox.Text)
             con.Open()
+            opened = True
             reader = cmd.ExecuteReader()
             While reader.Read()
                 If Not IsDBNull(reader("artikelnummer")) Then
@@ -248,6 +256,10 @@ Partial Public Class ucreparatur
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If opened Then
+                If reader IsNot Nothing Then reader.Close()
+                con.Close()
+            End If
             ArtikelTextBox.Text = ""
             BeschreibungTextBox.Text = ""
             PreisgruppeTextBox.Text = ""
@@ -349,8 +361,8 @@ Partial Public Class ucreparatur
             tbtelefon.Text = ""
             tbemail.Text = ""
             MsgBox(ex.Message)
-            con2.Close()
-            reader2.Close()
+            If reader2 IsNot Nothing Then reader2.Close()
+            If con2 IsNot Nothing Then con2.Close()
         End Try
 
     End Sub
