@@ -55,17 +55,16 @@ Partial Public Class ucreparatur
             rabattpreis = CDbl((CDbl(PreisgruppeTextBox.Text) * anzahl - CDbl(PreisgruppeTextBox.Text) * anzahl / 100 * CDbl(RabattTextBox.Text)).ToString("N10"))
             rabattbetrag = CDbl((CDbl(PreisgruppeTextBox.Text) * anzahl / 100 * CDbl(RabattTextBox.Text)).ToString("N10"))
 
+            ' Gross = price * qty * (1 + rate/100) * (1 - discount/100). With a rate of 19 in the
+            ' example: 23.80 - 2.38 = 21.42.
+            tmp2 = CDbl((((100 + CDbl(SteuergruppeComboBox.Text)) / 100 * CDbl(PreisgruppeTextBox.Text) * anzahl) - ((100 + CDbl(SteuergruppeComboBox.Text)) / 100 * CDbl(PreisgruppeTextBox.Text) * anzahl) / 100 * CDbl(RabattTextBox.Text)).ToString("N10"))
+
             ' The running totals are raised before the row is written, so an exception further
             ' down leaves them already changed.
             tmp = CDbl((CDbl(gesamtpreislabel.Text) + rabattpreis).ToString("N10"))
             textgesamtpreislabel = tmp.ToString("N2")
             gesamtpreislabel.Text = textgesamtpreislabel
             tbnetto.Text = textgesamtpreislabel
-
-
-            ' Gross = price * qty * (1 + rate/100) * (1 - discount/100). With a rate of 19 in the
-            ' example: 23.80 - 2.38 = 21.42.
-            tmp2 = CDbl((((100 + CDbl(SteuergruppeComboBox.Text)) / 100 * CDbl(PreisgruppeTextBox.Text) * anzahl) - ((100 + CDbl(SteuergruppeComboBox.Text)) / 100 * CDbl(PreisgruppeTextBox.Text) * anzahl) / 100 * CDbl(RabattTextBox.Text)).ToString("N10"))
 
             tmp = CDbl(tbrgbetrag.Text) + tmp2
             textgesamtpreislabel = tmp.ToString("N2")
@@ -170,8 +169,11 @@ Partial Public Class ucreparatur
                     ' catalogue therefore yields Max = 0 and number 1.
                     Dim numbers(dgvartikel.Rows.Count) As Integer
                     Dim i As Integer
+                    Dim wert As Integer
                     For i = 0 To dgvartikel.Rows.Count - 1
-                        numbers(i) = dgvartikel.Item(0, i).Value
+                        If Integer.TryParse(Convert.ToString(dgvartikel.Item(0, i).Value), wert) Then
+                            numbers(i) = wert
+                        End If
                     Next
                     Array.Sort(numbers)
 
@@ -233,6 +235,8 @@ Partial Public Class ucreparatur
                     con.Close()
                 Catch ex As Exception
                     MsgBox("Ein Fehler beim Anlegen des Artikels ist aufgetreten." & vbNewLine & vbNewLine & "Genaue Fehlermeldung:" & vbNewLine & ex.Message)
+                Finally
+                    con.Close()
                 End Try
             End If
         End If
