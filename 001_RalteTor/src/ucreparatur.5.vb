@@ -15,6 +15,8 @@ Partial Public Class ucreparatur
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
 
+        Button3.Enabled = False
+        Try
         Dim kundennummer As Integer
         Dim maxrep As Integer = 1
         Dim reparaturautofill As Integer = 1
@@ -317,8 +319,7 @@ Partial Public Class ucreparatur
         Try
             Application.DoEvents()
             ' reparaturautofill still holds kdnrstart when the new-customer path ran. If
-            ' reparaturstart is NULL or cannot be read, that customer start value becomes the
-            ' order start.
+            ' reparaturstart is NULL, that customer start value becomes the order start.
             cmd.CommandText = "select * from einstellungen "
             con.Open()
             reader = cmd.ExecuteReader
@@ -330,7 +331,9 @@ Partial Public Class ucreparatur
             reader.Close()
             con.Close()
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
+            reparaturautofill = 1
         End Try
         ' Example: last stored value 2041 and start 1000 gives 2042. An empty table falls back to
         ' 1 and then to the start value 1000.
@@ -536,6 +539,7 @@ Partial Public Class ucreparatur
                 con.Close()
             Catch ex As Exception
                 MsgBox("Fehler -1 beim abspeichern als Update Reparaturauftrag: " & ex.Message)
+                con.Close()
                 cmd.Parameters.Clear()
 
             End Try
@@ -608,14 +612,14 @@ Partial Public Class ucreparatur
             ' happens for a new order, where nothing matches.
             cmd.CommandText = "Delete from reparatur where auftragsnummer= '" & reparaturnummer & "'"
             cmd.ExecuteNonQuery()
-            tbkdnr.Text = reparaturnummer
+            tbkdnr.Text = kundennr
             con.Close()
         Catch ex As Exception
             con.Close()
             MsgBox(ex.Message)
         End Try
 
-        tbkdnr.Text = reparaturnummer
+        tbkdnr.Text = kundennr
         con.Open()
         ' The connection stays open for the whole loop and is closed once after it. With an empty
         ' grid the loop runs zero times, and the order keeps no part rows.
@@ -2075,6 +2079,9 @@ Partial Public Class ucreparatur
 
         gesamtpreislabel.Text = "0"
 
+        Finally
+            Button3.Enabled = True
+        End Try
     End Sub
 
     ''' <summary>
