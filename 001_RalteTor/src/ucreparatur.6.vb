@@ -118,6 +118,7 @@ Partial Public Class ucreparatur
                 con.Close()
 
             Catch ex As Exception
+                con.Close()
                 MsgBox(ex.Message)
             End Try
         Else
@@ -145,6 +146,7 @@ Partial Public Class ucreparatur
 
                 con.Close()
             Catch ex As Exception
+                con.Close()
                 ' Clearing the box fires TextChanged again, which reloads the unfiltered list.
                 globalerartikelfilter.Text = ""
                 MsgBox(ex.Message)
@@ -181,6 +183,7 @@ Partial Public Class ucreparatur
                 con.Close()
 
             Catch ex As Exception
+                con.Close()
                 MsgBox(ex.Message)
             End Try
         Else
@@ -204,6 +207,7 @@ Partial Public Class ucreparatur
 
                 con.Close()
             Catch ex As Exception
+                con.Close()
                 ' On failure the search box is cleared without a message, and the full customer
                 ' list is loaded again.
                 globalekundensuche.Text = ""
@@ -339,17 +343,17 @@ Partial Public Class ucreparatur
                     tbort.Items.Add(searchort)
                 End While
 
+                reader5.Close()
+                con5.Close()
+
                 ' Setting the text fires tbort_TextChanged, which fetches the area code. With
                 ' several rows the last town wins. If a row has a null town, the previous name is
                 ' added to the list again. If there are no rows, the town is cleared.
                 tbort.Text = searchort
 
-                reader5.Close()
-                con5.Close()
-
             Catch ex As Exception
                 con5.Close()
-                reader5.Close()
+                If reader5 IsNot Nothing Then reader5.Close()
             End Try
         End If
 
@@ -390,7 +394,7 @@ Partial Public Class ucreparatur
 
             Catch ex As Exception
                 con5.Close()
-                reader5.Close()
+                If reader5 IsNot Nothing Then reader5.Close()
             End Try
         End If
     End Sub
@@ -443,7 +447,7 @@ Partial Public Class ucreparatur
 
             Catch ex As Exception
                 con5.Close()
-                reader5.Close()
+                If reader5 IsNot Nothing Then reader5.Close()
             End Try
         End If
     End Sub
@@ -465,6 +469,7 @@ Partial Public Class ucreparatur
 
             con.Close()
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -486,6 +491,7 @@ Partial Public Class ucreparatur
 
             con.Close()
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -509,6 +515,7 @@ Partial Public Class ucreparatur
 
             con.Close()
         Catch ex As Exception
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
