@@ -55,7 +55,7 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         ' For any value other than "sqlce" or "mysql", cmd and con stay as created above and
         ' myOleDbSelectCommand stays Nothing. The fill below then fails inside its Try and the
@@ -134,12 +134,13 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             ' file, a short file or a non-numeric line ends the loop in the catch. The remaining
             ' columns then keep their designer widths.
             Dim filename As String = sAppPath + "ucrepa.ini"
-            Dim sr As New System.IO.StreamReader(filename, True)
-            Dim i As Integer
-            For i = 0 To DataGridView1.ColumnCount - 1
-                DataGridView1.Columns(i).Width = sr.ReadLine()
-            Next
-            sr.Close()
+            Using sr As New System.IO.StreamReader(filename, True)
+                Dim i As Integer
+                For i = 0 To DataGridView1.ColumnCount - 1
+                    DataGridView1.Columns(i).Width = sr.ReadLine()
+                Next
+                sr.Close()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -182,6 +183,7 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
                 cmd.ExecuteNonQuery()
                 con.Close()
             Catch ex As Exception
+                con.Close()
                 MsgBox(ex.Message)
             End Try
             ' The list is reloaded even when the delete failed, so the grid always shows the
@@ -327,7 +329,7 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             reader.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             MsgBox("1" & ex.Message)
         End Try
         Try
@@ -423,7 +425,7 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
         Catch ex As Exception
             MsgBox(ex.Message)
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         ' Removes @auftragsnummer so later queries on the shared cmd run without it.
         cmd.Parameters.Clear()
@@ -596,8 +598,8 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
                 ' Reading bild sits in its own Try. A missing column or a failed conversion keeps
                 ' the previous value, and the row is still added.
                 Try
-                    If Not IsDBNull(reader("bild")) Then
-                        bild = reader("bild")
+                    If Not IsDBNull(reader("artikelbild")) Then
+                        bild = reader("artikelbild")
                     End If
                 Catch ex As Exception
                 End Try
@@ -633,6 +635,8 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
         End Try
         cmd.Parameters.Clear()
@@ -697,6 +701,8 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -782,6 +788,8 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
         End Try
         Try
@@ -852,6 +860,8 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -1004,6 +1014,8 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             con.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
         End Try
         Doc.Write(1.5, 21.5, 20, 27, material)
@@ -1093,7 +1105,7 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             reader.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
         'Datenabruf Einstellungen
@@ -1115,7 +1127,7 @@ System.Reflection.Assembly.GetExecutingAssembly().Location)
             reader.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
         'Datenübergabe an Label und Textfelder im SMS Fenster
