@@ -82,8 +82,9 @@ Partial Public Class ucuebersicht
             reader = cmd.ExecuteReader
             While reader.Read
                 ' These fields are not reset for each row; only kdnr is cleared at the end of the
-                ' loop. A DBNull column therefore keeps the value from the previous row, including
-                ' rechnungsdatum, which the date test relies on.
+                ' loop. A DBNull column therefore keeps the value from the previous row, except for
+                ' the amounts and bezahlt, which fall back to 0, and rechnungsdatum, which falls
+                ' back to an empty date that the date test rejects.
                 If Not IsDBNull(reader.Item("id")) Then auftrgnr = reader.Item("id")
                 If Not IsDBNull(reader.Item("rechnungsnummer")) Then rgnr = reader.Item("rechnungsnummer")
                 If Not IsDBNull(reader.Item("firma")) Then firma = reader.Item("firma")
@@ -94,16 +95,14 @@ Partial Public Class ucuebersicht
                 If Not IsDBNull(reader.Item("plz")) Then plz = reader.Item("plz")
                 If Not IsDBNull(reader.Item("ort")) Then ort = reader.Item("ort")
                 If Not IsDBNull(reader.Item("land")) Then land = reader.Item("land")
-                If Not IsDBNull(reader.Item("gesamtnetto")) Then gesnetto = reader.Item("gesamtnetto")
-                If Not IsDBNull(reader.Item("gesamtsteuer")) Then gessteuer = reader.Item("gesamtsteuer")
-                If Not IsDBNull(reader.Item("rechnungsdatum")) Then aa = reader.Item("rechnungsdatum")
-                If Not IsDBNull(reader.Item("bezahlt")) Then bezahlt = reader.Item("bezahlt")
+                If Not IsDBNull(reader.Item("gesamtnetto")) Then gesnetto = reader.Item("gesamtnetto") Else gesnetto = 0
+                If Not IsDBNull(reader.Item("gesamtsteuer")) Then gessteuer = reader.Item("gesamtsteuer") Else gessteuer = 0
+                If Not IsDBNull(reader.Item("rechnungsdatum")) Then aa = reader.Item("rechnungsdatum") Else aa = Nothing
+                If Not IsDBNull(reader.Item("bezahlt")) Then bezahlt = reader.Item("bezahlt") Else bezahlt = 0
 
-                ' A row counts only if its date is strictly after the start of the first day, so a
-                ' document stamped at exactly 00:00:00 on that day is left out. The end bound is
-                ' widened by one day on top of the 23:59:59 set above. For example, picking day D
-                ' as the end admits documents up to 23:59:59 on D+1.
-                If aa > dtstart And aa <= dtend.AddDays(1) Then
+                ' A row counts if its date lies from 00:00:00 of the first day up to 23:59:59 of
+                ' the last day, as set above.
+                If aa >= dtstart And aa <= dtend Then
 
                     Try
                         ' This first lookup requires an exact match on last name, first name, zip
@@ -189,10 +188,9 @@ Partial Public Class ucuebersicht
                     Form7.DGV.Rows(c).Cells(14).Value = aa
                     Form7.DGV.Rows(c).Cells(17).Value = kdnr
 
-                    ' In VB a block-level variable without an initializer keeps its value from the
-                    ' previous loop pass. If no auftragbezahlt row matches, the last found payment
-                    ' date, or Date's default on the first pass, is shown.
-                    Dim bezahltdatum As Date
+                    ' The payment date starts empty on every loop pass. If no auftragbezahlt row
+                    ' matches, the payment date cell stays blank.
+                    Dim bezahltdatum As Object = Nothing
                     Dim bezahltmit1 As String = ""
 
                     ' A nonzero bezahlt marks the document as paid. The payment date and method
@@ -246,6 +244,8 @@ Partial Public Class ucuebersicht
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox("fehler1.." & ex.Message & vbNewLine & ex.StackTrace)
         End Try
         Cursor = Cursors.Default
@@ -334,7 +334,8 @@ Partial Public Class ucuebersicht
             auftragzweiDataGridView.DataMember = "auftragzwei"
             con.Close()
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' The count is taken from the grid after binding.
         lblanzahl.Text = auftragzweiDataGridView.RowCount.ToString
@@ -419,7 +420,8 @@ Partial Public Class ucuebersicht
             auftragzweiDataGridView.DataMember = "auftragzwei"
             con.Close()
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         lblanzahl.Text = auftragzweiDataGridView.RowCount.ToString
 
@@ -501,7 +503,8 @@ Partial Public Class ucuebersicht
             auftragzweiDataGridView.DataMember = "auftragzwei"
             con.Close()
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         lblanzahl.Text = auftragzweiDataGridView.RowCount.ToString
 
@@ -582,7 +585,8 @@ Partial Public Class ucuebersicht
             auftragzweiDataGridView.DataMember = "auftragzwei"
             con.Close()
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         lblanzahl.Text = auftragzweiDataGridView.RowCount.ToString
 
