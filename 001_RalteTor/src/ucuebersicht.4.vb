@@ -79,6 +79,8 @@ Partial Public Class ucuebersicht
             con.Close()
 
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         ' This runs after the Try, so the count is updated even when the query fails; it then
         ' counts whatever the grid already held.
@@ -165,8 +167,8 @@ Partial Public Class ucuebersicht
 
                 ' Clearing the box raises TextChanged again with empty text, which reloads the
                 ' full table.
-                globalekundensuche.Text = ""
                 con.Close()
+                globalekundensuche.Text = ""
 
             End Try
         End If
