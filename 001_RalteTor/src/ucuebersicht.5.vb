@@ -48,7 +48,8 @@ Partial Public Class ucuebersicht
 
 
         Catch ex As Exception
-
+            con.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -358,21 +359,29 @@ Partial Public Class ucuebersicht
 
 
                 ' The values must follow the column order of DataGridView2 (16 columns). The line
-                ' total here is (unit price minus money discount) times quantity, for example (10
-                ' - 2) * 3 = 24.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) - CType(srabati, Double)) * igetx, sbruppo, srabatti, srabati, optimage, einheitt, ean, kategoriestring)
+                ' total here is unit price times quantity minus money discount, for example 10 * 3
+                ' - 2 = 28.
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(srabati, Double), sbruppo, srabatti, srabati, optimage, einheitt, ean, kategoriestring)
                 sNr = sNr + 1
 
 
                 ' These fields are cleared after each line so that a NULL column in the next row
-                ' leaves them empty.
+                ' leaves them empty, or 0 for price and discount.
                 kategoriestring = ""
                 einheitt = ""
                 srabatti = ""
                 sgeldsteuer = ""
                 optimage = ""
                 ean = ""
-                sgeldsteuer = ""
+                sartikelnr = ""
+                sartikel = ""
+                sbeschreibung = ""
+                snpreis = "0"
+                sanzahl = ""
+                ssteuer = ""
+                sbruppo = ""
+                srabati = "0"
+                igetx = 0
             End While
 
             ' Gross equals tax sum plus net sum, for example 28 + 5.32 = 33.32. "#,###0.00" adds
@@ -390,6 +399,8 @@ Partial Public Class ucuebersicht
         Catch ex As Exception
             ' Any failure while reading shows its message. The item entry fields below are still
             ' reset afterwards.
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
 
         End Try
