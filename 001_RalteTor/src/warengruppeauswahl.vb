@@ -30,7 +30,11 @@ Public Class warengruppeauswahl
     ''' existing row has exactly that name.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        pw.warengruppeauswahl = ComboBox1.Text
+        If ComboBox1.Text = "" Then
+            pw.warengruppeauswahl = "ohne Kategorie"
+        Else
+            pw.warengruppeauswahl = ComboBox1.Text
+        End If
         Dim anzahl As Integer = 0
         Try
             Dim sWarengruppe As String = ""
@@ -56,46 +60,48 @@ Public Class warengruppeauswahl
             Catch ex2 As Exception
 
             End Try
+            Try
+                con.Close()
+            Catch ex2 As Exception
+
+            End Try
             ' On a read failure nothing is inserted and the dialog stays open, but
             ' pw.warengruppeauswahl already holds the entered text.
             Exit Sub
         End Try
-        Dim dbdatei As String = ""
         Dim sAppPath As String = ""
         sAppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
         If (Not sAppPath.EndsWith("\")) Then
             sAppPath = sAppPath & "\"
         End If
-        ' New categories get kat.png beside the executable as their picture.
-        dbdatei = sAppPath & "kat.png"
-        If pw.sqlauswahl = "mysql" Then
-            ' MySQL treats a backslash in a string literal as an escape, so the path is doubled
-            ' there. SQL Server Compact takes backslashes literally.
-            dbdatei = dbdatei.Replace("\", "\\")
-        Else
-            dbdatei = dbdatei
-        End If
 
-        If anzahl = 0 Then
+        If anzahl = 0 AndAlso ComboBox1.Text <> "" Then
 
             Try
                 con.Open()
                 cmd.Parameters.Clear()
-                cmd.CommandText = "insert into kategorie (kategorie, kategoriebild) values (@kategorie ,'" & dbdatei & "' ) "
+                cmd.CommandText = "insert into kategorie (kategorie, kategoriebild) values (@kategorie , @kategoriebild ) "
                 Dim pKategorie As DbParameter = cmd.CreateParameter()
                 pKategorie.ParameterName = "@kategorie"
                 pKategorie.Value = ComboBox1.Text
                 cmd.Parameters.Add(pKategorie)
+                ' New categories get kat.png beside the executable as their picture.
+                Dim pBild As DbParameter = cmd.CreateParameter()
+                pBild.ParameterName = "@kategoriebild"
+                pBild.Value = sAppPath & "kat.png"
+                cmd.Parameters.Add(pBild)
                 cmd.ExecuteNonQuery()
                 cmd.Parameters.Clear()
                 con.Close()
             Catch ex As Exception
                 cmd.Parameters.Clear()
                 con.Close()
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
 
             ' The four category lists in other forms are refilled from the table so they show the
-            ' new entry. This also runs when the insert failed.
+            ' new entry.
             Kategorien.cbkat.Items.Clear()
             Form1.Ucartikelverwaltung2.cbkat.Items.Clear()
             Kategorien.cbkatumb.Items.Clear()
