@@ -79,7 +79,7 @@ Partial Class weitereeinstellungen
         '
         'tbsteuer1
         '
-        Me.tbsteuer1.Location = New System.Drawing.Point(132, 111)
+        Me.tbsteuer1.Location = New System.Drawing.Point(132, 82)
         Me.tbsteuer1.MaxLength = 4
         Me.tbsteuer1.Name = "tbsteuer1"
         Me.tbsteuer1.Size = New System.Drawing.Size(28, 21)
@@ -87,7 +87,7 @@ Partial Class weitereeinstellungen
         '
         'tbsteuer2
         '
-        Me.tbsteuer2.Location = New System.Drawing.Point(132, 82)
+        Me.tbsteuer2.Location = New System.Drawing.Point(132, 111)
         Me.tbsteuer2.MaxLength = 4
         Me.tbsteuer2.Name = "tbsteuer2"
         Me.tbsteuer2.Size = New System.Drawing.Size(28, 21)
