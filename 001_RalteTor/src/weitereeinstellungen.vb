@@ -53,7 +53,7 @@ Public Class weitereeinstellungen
         Catch ex As Exception
 
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
         ' If sqlauswahl is neither "sqlce" nor "mysql", cmd and con stay bound to the local file
         ' from above, so the values below come from db.sdf.
@@ -125,6 +125,7 @@ Public Class weitereeinstellungen
         Catch ex As Exception
 
             MsgBox(ex.Message)
+            If reader IsNot Nothing Then reader.Close()
             con.Close()
         End Try
     End Sub
@@ -187,6 +188,7 @@ Public Class weitereeinstellungen
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
         ' The lists are rebuilt from the text boxes even when saving failed. They always hold four
         ' entries, so a rate of 0 is listed twice.
