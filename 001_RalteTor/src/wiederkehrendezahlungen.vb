@@ -127,7 +127,7 @@ Public Class wiederkehrendezahlungen
             con.Close()
         Catch ex As Exception
             con.Close()
-            reader.Close()
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
 
@@ -605,7 +605,7 @@ Public Class wiederkehrendezahlungen
 
                 ' The argument order must match the column order of DataGridView2. count numbers
                 ' the positions from 0.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(count, artikelnummer, artikel, beschreibung, npreis, anzahl, prosteuer, geldsteuer, (CDbl(npreis) - CDbl(geldrabatt)) * ianzahl, bpreis, prorabatt, geldrabatt, bild, einheit, ean, kategorie)
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(count, artikelnummer, artikel, beschreibung, npreis, anzahl, prosteuer, geldsteuer, (CDbl(npreis) * ianzahl) - CDbl(geldrabatt), bpreis, prorabatt, geldrabatt, bild, einheit, ean, kategorie)
                 count = count + 1
                 ' Only these fields are cleared after each row. The fields not cleared here
                 ' (artikel, artikelnummer, beschreibung, npreis, anzahl, ianzahl, prosteuer,
@@ -630,6 +630,8 @@ Public Class wiederkehrendezahlungen
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -963,7 +965,7 @@ Public Class wiederkehrendezahlungen
 
                 gesamtbrutto = gesamtbrutto + ((CDbl(npreis) * ianzahl) - CDbl(geldrabatt))
 
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(count, artikelnummer, artikel, beschreibung, npreis, anzahl, prosteuer, geldsteuer, (CDbl(npreis) - CDbl(geldrabatt)) * ianzahl, bpreis, prorabatt, geldrabatt, bild, einheit, ean, kategorie)
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(count, artikelnummer, artikel, beschreibung, npreis, anzahl, prosteuer, geldsteuer, (CDbl(npreis) * ianzahl) - CDbl(geldrabatt), bpreis, prorabatt, geldrabatt, bild, einheit, ean, kategorie)
                 count = count + 1
                 ' As in the other menu item, fields not cleared here carry over into the next row
                 ' when its column is NULL.
@@ -984,6 +986,8 @@ Public Class wiederkehrendezahlungen
             reader.Close()
             con.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            con.Close()
             MsgBox(ex.Message)
         End Try
 
