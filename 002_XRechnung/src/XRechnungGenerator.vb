@@ -192,7 +192,7 @@ Module XRechnungGenerator
             If String.IsNullOrEmpty(hausnummer_kaeufer) Then
                 ' Hausnummer(Käufer) fehlt
                 MessageBox.Show("Das Feld 'Käuferhausnummer(Kunde)' enthält keine Daten.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-
+                Form1.fehler = 1
                 Exit Sub
             End If
 
@@ -218,11 +218,17 @@ Module XRechnungGenerator
             End If
 
             ' Länder konvertieren
-            Dim sellerCountry = GetCountryCode(land_verkaeufer)
-            ' GetCountryCode throws an ArgumentException for an unknown country name. It is not
-            ' caught here, so Main ends with an exception instead of a message box, and
-            ' Form1.fehler is not set.
-            Dim buyerCountry = GetCountryCode(land_kaeufer)
+            Dim sellerCountry, buyerCountry As ZUGFeRD.CountryCodes
+            ' GetCountryCode throws an ArgumentException for an unknown country name. It is
+            ' caught here, shown in a message box, and Form1.fehler is set.
+            Try
+                sellerCountry = GetCountryCode(land_verkaeufer)
+                buyerCountry = GetCountryCode(land_kaeufer)
+            Catch ex As ArgumentException
+                MessageBox.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Form1.fehler = 1
+                Exit Sub
+            End Try
 
             ' Rechnungsobjekt erstellen
             Dim descriptor = ZUGFeRD.InvoiceDescriptor.CreateInvoice(rechnungsnummer, rechnungsdatum_verkaeufer, ZUGFeRD.CurrencyCodes.EUR)
@@ -364,8 +370,8 @@ Module XRechnungGenerator
                         Else
                             taxCategoryCode = ZUGFeRD.TaxCategoryCodes.Z ' Nullsatz
                         End If
-                        ' Gross is summed line by line from the same unrounded values, so
-                        ' grossTotal always equals netTotal + taxTotal.
+                        ' Gross is summed line by line here and set again from the rounded
+                        ' per-rate tax total after the loop.
                         grossTotal += gesamtBetragOhneMwSt + einzelbetrag_mwst 'Bruttobetrag
 
                         ' Position hinzufügen (Gesamtbetrag der Position netto)
@@ -386,6 +392,7 @@ Module XRechnungGenerator
 
             End Using ' Beendet das SQL-Command-Objekt
             ' Steuern (TradeTax) hinzufügen
+            taxTotal = 0D
             For Each taxEntry In taxSummary
                 Dim tax As New ZUGFeRD.Tax
                 tax.TypeCode = ZUGFeRD.TaxTypes.VAT
@@ -395,8 +402,10 @@ Module XRechnungGenerator
                 tax.Percent = taxEntry.Key               ' Steuersatz
                 ' The basis is the summed net of all lines at this rate.
                 tax.BasisAmount = taxEntry.Value         ' Gesamtbetrag ohne MwSt.
+                taxTotal += Math.Round(taxEntry.Value * taxEntry.Key / 100, 2, MidpointRounding.AwayFromZero)
                 descriptor.Taxes.Add(tax)
             Next
+            grossTotal = netTotal + taxTotal
 
             ' Steuerfreie Positionen hinzufügen, falls vorhanden
             If taxZeroAmount > 0 Then
@@ -430,8 +439,7 @@ Module XRechnungGenerator
             saveFileDialog.Title = "XRechnung speichern"
             saveFileDialog.FileName = "XRechnung_" & rechnungsnummer & ".xml"
 
-            ' Cancelling the dialog ends the whole application through Application.Exit, without
-            ' setting Form1.fehler.
+            ' Cancelling the dialog skips the export and sets Form1.fehler.
             If saveFileDialog.ShowDialog() = DialogResult.OK Then
                 ' The file is written only after the user confirms a path, and nothing is written
                 ' before this point.
@@ -440,7 +448,7 @@ Module XRechnungGenerator
                 descriptor.Save(path, ZUGFeRD.ZUGFeRDVersion.Version22, ZUGFeRD.Profile.XRechnung)
             Else
                 ' Abbruch, wenn kein Speicherort angegeben wurde
-                Application.Exit()
+                Form1.fehler = 1
             End If
 
         End Using
