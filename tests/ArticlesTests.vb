@@ -3,10 +3,10 @@ Imports System.Reflection
 Imports System.Data.SqlServerCe
 Imports RalteTor
 
-' Artikelverwaltung, Warengruppen, Meldebestand, Inventur, Datenexport, Listenfenster (issue 16).
+' Artikelverwaltung, Warengruppen, Meldebestand, Inventur, Datenexport, Listenfenster.
 ' Meldungen beantwortet ein Timer mit "Ja"; Eingabe- und Speicherdialoge füllt er mit den Werten aus "antworten".
 <Collection("Datenbank")>
-Public Class Articles16Tests
+Public Class ArticlesTests
     Implements IDisposable
     Private ReadOnly meldungen As New List(Of String)
     Private ReadOnly antworten As New Dictionary(Of String, String)

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports RalteTor
 
 <Collection("Datenbank")>
-Public Class Settings17Tests
+Public Class SettingsDatabaseTests
     <Fact>
     Public Sub Form10BringtAlteDatenbankAufDenStand()
         NeueDb("ALTER TABLE auftrag DROP COLUMN projektnummer; DELETE FROM formular WHERE name = 'falz1'; DELETE FROM formularmahnung WHERE name = 'falz1';" &

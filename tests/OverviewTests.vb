@@ -2,9 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports RalteTor
 
-' Auftragsübersicht (ucuebersicht) und Auswertung (Form7), issue 11. Meldungen beantwortet ein Timer mit Ja/OK; Druck: Vorschaufenster der VPE.
+' Auftragsübersicht (ucuebersicht) und Auswertung (Form7). Meldungen beantwortet ein Timer mit Ja/OK; Druck: Vorschaufenster der VPE.
 <Collection("Datenbank")>
-Public Class Overview11Tests
+Public Class OverviewTests
     Implements IDisposable
     Private Const Belege As String =
         "INSERT INTO auftrag (rechnungsnummer, art, firma, nachname, artikel, npreis, anzahl, prosteuer, geldsteuer, geldrabatt, rechnungsdatum) VALUES " &

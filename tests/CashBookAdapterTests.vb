@@ -1,7 +1,7 @@
 Imports RalteTor
 
 <Collection("Datenbank")>
-Public Class DataSets16Tests
+Public Class CashBookAdapterTests
     <Fact>
     Public Sub KassenbuchAdapterSpeichertAendertUndLiest()
         NeueDbImOrdner("ds16")

@@ -3,7 +3,7 @@ Imports System.Windows.Forms.Calendar
 Imports RalteTor
 
 <Collection("Datenbank")>
-Public Class Settings21Tests
+Public Class RemindersTests
     <Fact>
     Public Sub SmsUndErinnerungsadresseWerdenGespeichertUndGeladen()
         NeueDb("")

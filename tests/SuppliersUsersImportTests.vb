@@ -2,10 +2,10 @@ Imports System.IO
 Imports System.Reflection
 Imports RalteTor
 
-' Bildschirme Lieferanten, Benutzerverwaltung/Anmeldung, Boneinstellungen, Stammdaten, Artikelimport (issue 12).
+' Bildschirme Lieferanten, Benutzerverwaltung/Anmeldung, Boneinstellungen, Stammdaten, Artikelimport.
 ' Meldungen (MsgBox) beantwortet ein Timer mit "Ja" und merkt sich ihren Text.
 <Collection("Datenbank")>
-Public Class Screens12Tests
+Public Class SuppliersUsersImportTests
     Implements IDisposable
     Private ReadOnly meldungen As New List(Of String)
     Private ReadOnly uhr As Timer

@@ -3,9 +3,9 @@ Imports System.Reflection
 Imports System.Text
 Imports RalteTor
 
-' Gebietsschema de_DE.UTF-8 (README, .ci/run), ganze Werte auf gedruckten Listen, Startseite nach "Benutzer wechseln" (issue 22).
+' Gebietsschema de_DE.UTF-8 (README, .ci/run), ganze Werte auf gedruckten Listen, Startseite nach "Benutzer wechseln".
 <Collection("Datenbank")>
-Public Class Issue22Tests
+Public Class LocaleAndStartPageTests
     Implements IDisposable
     Private ReadOnly meldungen As New List(Of String)
     Private ReadOnly wache As Timer = Antworten(meldungen, True)

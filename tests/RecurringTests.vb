@@ -1,9 +1,9 @@
 Imports System.Reflection
 Imports RalteTor
 
-' Wiederkehrende Zahlungen (issue 23): im Auftragseditor markieren, aus der Liste als neuen Beleg erstellen; Drucken aus Übersicht und Form7 ändert nichts.
+' Wiederkehrende Zahlungen: im Auftragseditor markieren, aus der Liste als neuen Beleg erstellen; Drucken aus Übersicht und Form7 ändert nichts.
 <Collection("Datenbank")>
-Public Class Recurring23Tests
+Public Class RecurringTests
     Implements IDisposable
     Private Const Beleg As String =
         "INSERT INTO auftrag (rechnungsnummer, art, firma, artikel, npreis, anzahl, prosteuer, geldsteuer, bpreis, geldrabatt, rechnungsdatum) VALUES ('7', 'Rechnung', 'Kunde GmbH', 'Wartung', '100', '1', '19', '19', '119', '0', '2026-03-02 10:00:00');" &
@@ -101,7 +101,7 @@ Public Class Recurring23Tests
         Assert.Equal(vorher, Sql(Alles))
     End Sub
 
-    ' Issue 26: with no document chosen the loader's message stops printing too.
+    ' With no document chosen the loader's message stops printing too.
     <Fact>
     Public Sub DruckenOhneAuswahlDrucktNichts()
         NeueDb(Beleg)

@@ -3,10 +3,10 @@ Imports System.Reflection
 Imports System.Data.SqlServerCe
 Imports RalteTor
 
-' Finanzzentrale (issue 13): Artikelstatistik, Finanzauswertung, Eingangsrechnungen, Barentnahme, Kassenbuch online.
+' Finanzzentrale: Artikelstatistik, Finanzauswertung, Eingangsrechnungen, Barentnahme, Kassenbuch online.
 ' Meldungen (MsgBox) beantwortet ein Timer und merkt sich ihren Text.
 <Collection("Datenbank")>
-Public Class Finance13Tests
+Public Class FinanceTests
     Implements IDisposable
     Private ReadOnly meldungen As New List(Of String)
     Private ReadOnly uhr As Timer

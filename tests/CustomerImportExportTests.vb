@@ -1,10 +1,10 @@
 Imports System.IO
 Imports RalteTor
 
-' Slips seen when the jobs were run (issue 20, items 2 to 4): customer import, customer export, company switch.
+' Jobs as the user runs them: customer import, customer export, company switch.
 ' Meldungen beantwortet der Timer aus TestHilfe mit Ja bzw. OK.
 <Collection("Datenbank")>
-Public Class Slips20bTests
+Public Class CustomerImportExportTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose

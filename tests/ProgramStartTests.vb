@@ -2,9 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports RalteTor
 
-' Issue 20, items 1, 5 and 6: the program started as RalteTor.exe starts, its screens clicked as a user clicks them.
+' The program started as RalteTor.exe starts, its screens clicked as a user clicks them.
 <Collection("Datenbank")>
-Public Class Slips20aTests
+Public Class ProgramStartTests
     Implements IDisposable
     ' An invoice as the order editor saves it: 49,90 x 3 at 7 % with 10 % discount, 100 x 2 at 19 %.
     Private Const Rechnung As String =
@@ -117,7 +117,7 @@ Public Class Slips20aTests
         Assert.Contains("14 Tage netto", bedingungen.Items.Cast(Of Object).Select(Function(o) o.ToString()))
     End Sub
 
-    ' Issue 26: the article screen clears the editor's payment terms; the editor reads them again when it is shown.
+    ' The article screen clears the editor's payment terms; the editor reads them again when it is shown.
     <Fact>
     Public Sub ArtikelbildschirmLaesstZahlungsbedingungenImAuftragseditor()
         Start("INSERT INTO zahlungsbedingungen (Feld1) VALUES ('14 Tage 2% Skonto (<Skontobetrag>)');")

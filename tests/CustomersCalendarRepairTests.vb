@@ -6,10 +6,10 @@ Imports System.Windows.Forms.Calendar
 Imports MySql.Data.MySqlClient
 Imports RalteTor
 
-' Kunden, Kundenimport, Terminkalender, Reparaturaufträge (issue 15). Modale Meldungen und Dialoge bestätigt ein Timer (OK/Yes).
+' Kunden, Kundenimport, Terminkalender, Reparaturaufträge. Modale Meldungen und Dialoge bestätigt ein Timer (OK/Yes).
 ' SMS- und eMail-Gateway: stubs/servers/start.sh (Nachrichten in $STUB_RUN/sms), MySQL auf 127.0.0.1:3307, Drucker PDF (cups-pdf).
 <Collection("Datenbank")>
-Public Class Screens15Tests
+Public Class CustomersCalendarRepairTests
     Implements IDisposable
     Private Shared ReadOnly Nachrichten As String = Path.Combine(If(Environment.GetEnvironmentVariable("STUB_RUN"), "/tmp/raltetor-stubs"), "sms")
     Private ReadOnly meldungen As New List(Of String)
