@@ -40,24 +40,24 @@ Partial Public Class Form9
         ' Maps the German display name to the layout table. Text that matches none of the eight
         ' names stays unchanged and is used directly as the table name. If it names no table,
         ' every statement below fails, and the message at the end reports it.
-        Dim ablatrix As String = cbformularauswahl.Text
+        Dim formulartabelle As String = cbformularauswahl.Text
         Dim fehler As String = ""
-        If ablatrix = "Rechnung" Then
-            ablatrix = "formular"
-        ElseIf ablatrix = "Angebot" Then
-            ablatrix = "formularangebot"
-        ElseIf ablatrix = "Auftragsbestätigung" Then
-            ablatrix = "formularauftragsbestaetigung"
-        ElseIf ablatrix = "Lieferschein" Then
-            ablatrix = "formularlieferschein"
-        ElseIf ablatrix = "Gutschrift" Then
-            ablatrix = "formulargutschrift"
-        ElseIf ablatrix = "Bestellung" Then
-            ablatrix = "formularbestellung"
-        ElseIf ablatrix = "Kostenvoranschlag" Then
-            ablatrix = "formularkostenvoranschlag"
-        ElseIf ablatrix = "Mahnung" Then
-            ablatrix = "formularmahnung"
+        If formulartabelle = "Rechnung" Then
+            formulartabelle = "formular"
+        ElseIf formulartabelle = "Angebot" Then
+            formulartabelle = "formularangebot"
+        ElseIf formulartabelle = "Auftragsbestätigung" Then
+            formulartabelle = "formularauftragsbestaetigung"
+        ElseIf formulartabelle = "Lieferschein" Then
+            formulartabelle = "formularlieferschein"
+        ElseIf formulartabelle = "Gutschrift" Then
+            formulartabelle = "formulargutschrift"
+        ElseIf formulartabelle = "Bestellung" Then
+            formulartabelle = "formularbestellung"
+        ElseIf formulartabelle = "Kostenvoranschlag" Then
+            formulartabelle = "formularkostenvoranschlag"
+        ElseIf formulartabelle = "Mahnung" Then
+            formulartabelle = "formularmahnung"
         End If
 
 
@@ -82,7 +82,7 @@ Partial Public Class Form9
             con.Open()
             ' The separator is free text and goes through ExecuteWithText. All numeric and
             ' checkbox values below are concatenated into the SQL instead.
-            ExecuteWithText("update " & ablatrix & " set lix = @text   where name = 'abstrennzeichen' ", abstrennzeichen.Text)
+            ExecuteWithText("update " & formulartabelle & " set lix = @text   where name = 'abstrennzeichen' ", abstrennzeichen.Text)
             con.Close()
             If pw.debug = True Then
                 log("F9#2357:: abstrennzeichen in DB einstellungen aktualisiert")
@@ -104,7 +104,7 @@ Partial Public Class Form9
             ' text is "12,5".
             Dim zweiy As Double = Convert.ToDouble(Decimal.Divide(numgesamtbetragvonlinks.Value, 10D))
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & zweiy & "'   where name = 'gesamtbetragvonlinks' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & zweiy & "'   where name = 'gesamtbetragvonlinks' "
 
             cmd.ExecuteNonQuery()
             con.Close()
@@ -125,12 +125,12 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numproduktbildx.Text & "'   where name = 'produktbild' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numproduktbildx.Text & "'   where name = 'produktbild' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & produktbildgroesse.Text & "'   where name = 'produktbild' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & produktbildgroesse.Text & "'   where name = 'produktbild' "
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbproduktbild.Checked & "'   where name = 'produktbild' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbproduktbild.Checked & "'   where name = 'produktbild' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -151,18 +151,18 @@ Partial Public Class Form9
             ' matches no row changes nothing and raises no error. A missing or renumbered row
             ' therefore loses that setting without any message. Only 'empfaengervat' is inserted
             ' when absent.
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numlogoliobx.Text & "'   where ID = 1 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numlogoliobx.Text & "'   where ID = 1 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numlogolioby.Text & "'   where ID = 1 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numlogolioby.Text & "'   where ID = 1 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set rex = '" & numlogoreobx.Text & "'   where ID = 1 "
+            cmd.CommandText = "update " & formulartabelle & " set rex = '" & numlogoreobx.Text & "'   where ID = 1 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set rey = '" & numlogoreoby.Text & "'   where ID = 1 "
+            cmd.CommandText = "update " & formulartabelle & " set rey = '" & numlogoreoby.Text & "'   where ID = 1 "
             cmd.ExecuteNonQuery()
             ' cb receives the Boolean as text, "True" or "False", as in most blocks below. Rows
             ' written through nboollsbn hold "0" or "1" instead, so cb mixes both forms within one
             ' table.
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cblogo.Checked & "'   where ID = 1 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cblogo.Checked & "'   where ID = 1 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -181,13 +181,13 @@ Partial Public Class Form9
             ' If one UPDATE in a block throws, the columns already written for that row stay
             ' changed and the remaining ones are skipped. The Catch only closes the connection.
             ' The same holds for every multi-statement block here.
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsleistex.Text & "'   where ID = 2 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsleistex.Text & "'   where ID = 2 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsleistey.Text & "'   where ID = 2 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsleistey.Text & "'   where ID = 2 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsgroesse.Text & "'   where ID = 2 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsgroesse.Text & "'   where ID = 2 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbabsenderleiste.Checked & "'   where ID = 2 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbabsenderleiste.Checked & "'   where ID = 2 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -206,11 +206,11 @@ Partial Public Class Form9
             con.Open()
             ' Recipient rows ID 3 to 7 store position and size only. This dialog never writes
             ' their cb.
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numfirmax.Text & "'   where ID = 3 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numfirmax.Text & "'   where ID = 3 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numfirmay.Text & "'   where ID = 3 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numfirmay.Text & "'   where ID = 3 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numfirmagroesse.Text & "'   where ID = 3 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numfirmagroesse.Text & "'   where ID = 3 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -226,11 +226,11 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numnamex.Text & "'   where ID = 4 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numnamex.Text & "'   where ID = 4 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numnamey.Text & "'   where ID = 4 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numnamey.Text & "'   where ID = 4 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numnamegroesse.Text & "'   where ID = 4 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numnamegroesse.Text & "'   where ID = 4 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -247,11 +247,11 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numstrx.Text & "'   where ID = 5 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numstrx.Text & "'   where ID = 5 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numstry.Text & "'   where ID = 5 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numstry.Text & "'   where ID = 5 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numstrgroesse.Text & "'   where ID = 5 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numstrgroesse.Text & "'   where ID = 5 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -268,11 +268,11 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numstadtx.Text & "'   where ID = 6 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numstadtx.Text & "'   where ID = 6 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numstadty.Text & "'   where ID = 6 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numstadty.Text & "'   where ID = 6 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numstadtgroesse.Text & "'   where ID = 6 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numstadtgroesse.Text & "'   where ID = 6 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -289,11 +289,11 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numlandx.Text & "'   where ID = 7 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numlandx.Text & "'   where ID = 7 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numlandy.Text & "'   where ID = 7 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numlandy.Text & "'   where ID = 7 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numlandgroesse.Text & "'   where ID = 7 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numlandgroesse.Text & "'   where ID = 7 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -310,13 +310,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsfirmax.Text & "'   where ID = 8 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsfirmax.Text & "'   where ID = 8 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsfirmay.Text & "'   where ID = 8 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsfirmay.Text & "'   where ID = 8 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsfirmagroesse.Text & "'   where ID = 8 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsfirmagroesse.Text & "'   where ID = 8 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox1.Checked & "'   where ID = 8 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox1.Checked & "'   where ID = 8 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -332,13 +332,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsnamex.Text & "'   where ID = 9 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsnamex.Text & "'   where ID = 9 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsnamey.Text & "'   where ID = 9 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsnamey.Text & "'   where ID = 9 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsnamegroesse.Text & "'   where ID = 9 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsnamegroesse.Text & "'   where ID = 9 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox2.Checked & "'   where ID = 9 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox2.Checked & "'   where ID = 9 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -354,13 +354,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsstrx.Text & "'   where ID = 10 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsstrx.Text & "'   where ID = 10 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsstry.Text & "'   where ID = 10 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsstry.Text & "'   where ID = 10 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsstrgroesse.Text & "'   where ID = 10 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsstrgroesse.Text & "'   where ID = 10 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox3.Checked & "'   where ID = 10 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox3.Checked & "'   where ID = 10 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -377,13 +377,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numeabsstadtx.Text & "'   where ID = 11 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numeabsstadtx.Text & "'   where ID = 11 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numeabsstadty.Text & "'   where ID = 11 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numeabsstadty.Text & "'   where ID = 11 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsstadtgroesse.Text & "'   where ID = 11 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsstadtgroesse.Text & "'   where ID = 11 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox4.Checked & "'   where ID = 11 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox4.Checked & "'   where ID = 11 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -399,13 +399,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabslandx.Text & "'   where ID = 12 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabslandx.Text & "'   where ID = 12 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabslandy.Text & "'   where ID = 12 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabslandy.Text & "'   where ID = 12 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabslandgroesse.Text & "'   where ID = 12 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabslandgroesse.Text & "'   where ID = 12 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox5.Checked & "'   where ID = 12 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox5.Checked & "'   where ID = 12 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -422,13 +422,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabstelx.Text & "'   where ID = 13 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabstelx.Text & "'   where ID = 13 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabstely.Text & "'   where ID = 13 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabstely.Text & "'   where ID = 13 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabstelgroesse.Text & "'   where ID = 13 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabstelgroesse.Text & "'   where ID = 13 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox10.Checked & "'   where ID = 13 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox10.Checked & "'   where ID = 13 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -445,13 +445,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsfaxx.Text & "'   where ID = 14 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsfaxx.Text & "'   where ID = 14 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsfaxy.Text & "'   where ID = 14 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsfaxy.Text & "'   where ID = 14 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsfaxgroesse.Text & "'   where ID = 14 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsfaxgroesse.Text & "'   where ID = 14 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox9.Checked & "'   where ID = 14 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox9.Checked & "'   where ID = 14 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -467,13 +467,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsemailx.Text & "'   where ID = 15 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsemailx.Text & "'   where ID = 15 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsemaily.Text & "'   where ID = 15 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsemaily.Text & "'   where ID = 15 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsemailgroesse.Text & "'   where ID = 15 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsemailgroesse.Text & "'   where ID = 15 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox8.Checked & "'   where ID = 15 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox8.Checked & "'   where ID = 15 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -490,13 +490,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsinternetx.Text & "'   where ID = 16 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsinternetx.Text & "'   where ID = 16 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsinternety.Text & "'   where ID = 16 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsinternety.Text & "'   where ID = 16 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsinternetgroesse.Text & "'   where ID = 16 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsinternetgroesse.Text & "'   where ID = 16 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox7.Checked & "'   where ID = 16 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox7.Checked & "'   where ID = 16 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -512,13 +512,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsbankx.Text & "'   where ID = 17 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsbankx.Text & "'   where ID = 17 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsbanky.Text & "'   where ID = 17 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsbanky.Text & "'   where ID = 17 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsbankgroesse.Text & "'   where ID = 17 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsbankgroesse.Text & "'   where ID = 17 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox6.Checked & "'   where ID = 17 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox6.Checked & "'   where ID = 17 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -535,13 +535,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsblzx.Text & "'   where ID = 18 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsblzx.Text & "'   where ID = 18 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsblzy.Text & "'   where ID = 18 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsblzy.Text & "'   where ID = 18 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsblzgroesse.Text & "'   where ID = 18 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsblzgroesse.Text & "'   where ID = 18 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox15.Checked & "'   where ID = 18 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox15.Checked & "'   where ID = 18 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -557,13 +557,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabskontox.Text & "'   where ID = 19 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabskontox.Text & "'   where ID = 19 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabskontoy.Text & "'   where ID = 19 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabskontoy.Text & "'   where ID = 19 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabskontogroesse.Text & "'   where ID = 19 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabskontogroesse.Text & "'   where ID = 19 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox14.Checked & "'   where ID = 19 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox14.Checked & "'   where ID = 19 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -580,13 +580,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsibanx.Text & "'   where ID = 20 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsibanx.Text & "'   where ID = 20 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsibany.Text & "'   where ID = 20 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsibany.Text & "'   where ID = 20 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsibangroesse.Text & "'   where ID = 20 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsibangroesse.Text & "'   where ID = 20 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox13.Checked & "'   where ID = 20 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox13.Checked & "'   where ID = 20 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -603,13 +603,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsbicx.Text & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsbicx.Text & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsbicy.Text & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsbicy.Text & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsbicgroesse.Text & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsbicgroesse.Text & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox12.Checked & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox12.Checked & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -626,13 +626,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabskundenrx.Text & "'   where ID = 22 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabskundenrx.Text & "'   where ID = 22 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabskundenry.Text & "'   where ID = 22 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabskundenry.Text & "'   where ID = 22 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabskundenrgroesse.Text & "'   where ID = 22 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabskundenrgroesse.Text & "'   where ID = 22 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox11.Checked & "'   where ID = 22 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox11.Checked & "'   where ID = 22 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -649,13 +649,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsdatumx.Text & "'   where ID = 23 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsdatumx.Text & "'   where ID = 23 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsdatumy.Text & "'   where ID = 23 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsdatumy.Text & "'   where ID = 23 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsdatumgroesse.Text & "'   where ID = 23 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsdatumgroesse.Text & "'   where ID = 23 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox16.Checked & "'   where ID = 23 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox16.Checked & "'   where ID = 23 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -670,13 +670,13 @@ Partial Public Class Form9
         End Try
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsrgnrx.Text & "'   where ID = 24 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsrgnrx.Text & "'   where ID = 24 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsrgnry.Text & "'   where ID = 24 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsrgnry.Text & "'   where ID = 24 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsrgnrgroesse.Text & "'   where ID = 24 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsrgnrgroesse.Text & "'   where ID = 24 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox17.Checked & "'   where ID = 24 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox17.Checked & "'   where ID = 24 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -692,13 +692,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsstnrx.Text & "'   where ID = 25 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsstnrx.Text & "'   where ID = 25 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsstnry.Text & "'   where ID = 25 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsstnry.Text & "'   where ID = 25 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsstnrgroesse.Text & "'   where ID = 25 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsstnrgroesse.Text & "'   where ID = 25 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox19.Checked & "'   where ID = 25 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox19.Checked & "'   where ID = 25 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -714,13 +714,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsustidx.Text & "'   where ID = 26 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsustidx.Text & "'   where ID = 26 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsustidy.Text & "'   where ID = 26 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsustidy.Text & "'   where ID = 26 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsustidgroesse.Text & "'   where ID = 26 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsustidgroesse.Text & "'   where ID = 26 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox18.Checked & "'   where ID = 26 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox18.Checked & "'   where ID = 26 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -737,18 +737,18 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabstext1x.Text & "'   where ID = 27 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabstext1x.Text & "'   where ID = 27 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabstext1y.Text & "'   where ID = 27 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabstext1y.Text & "'   where ID = 27 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabstext1groesse.Text & "'   where ID = 27 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabstext1groesse.Text & "'   where ID = 27 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox23.Checked & "'   where ID = 27 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox23.Checked & "'   where ID = 27 "
             cmd.ExecuteNonQuery()
 
             ' The free text is written last, through ExecuteWithText, on the same open connection.
             ' Its parameter is cleared again before the next block builds its own command text.
-            ExecuteWithText("update " & ablatrix & " set text = @text   where ID = 27 ", abstb1.Text)
+            ExecuteWithText("update " & formulartabelle & " set text = @text   where ID = 27 ", abstb1.Text)
             con.Close()
             If pw.debug = True Then
                 log("F9#3160:: abstext1 in DB einstellungen aktualisiert")
@@ -764,16 +764,16 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabstext2x.Text & "'   where ID = 28 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabstext2x.Text & "'   where ID = 28 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabstext2y.Text & "'   where ID = 28 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabstext2y.Text & "'   where ID = 28 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabstext2groesse.Text & "'   where ID = 28 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabstext2groesse.Text & "'   where ID = 28 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox22.Checked & "'   where ID = 28 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox22.Checked & "'   where ID = 28 "
             cmd.ExecuteNonQuery()
 
-            ExecuteWithText("update " & ablatrix & " set text = @text   where ID = 28 ", abstb2.Text)
+            ExecuteWithText("update " & formulartabelle & " set text = @text   where ID = 28 ", abstb2.Text)
             con.Close()
             If pw.debug = True Then
                 log("F9#3194:: abstext2 in DB einstellungen aktualisiert")
@@ -788,16 +788,16 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabstext3x.Text & "'   where ID = 29 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabstext3x.Text & "'   where ID = 29 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabstext3y.Text & "'   where ID = 29 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabstext3y.Text & "'   where ID = 29 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabstext3groesse.Text & "'   where ID = 29 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabstext3groesse.Text & "'   where ID = 29 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox21.Checked & "'   where ID = 29 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox21.Checked & "'   where ID = 29 "
             cmd.ExecuteNonQuery()
 
-            ExecuteWithText("update " & ablatrix & " set text = @text   where ID = 29 ", abstb3.Text)
+            ExecuteWithText("update " & formulartabelle & " set text = @text   where ID = 29 ", abstb3.Text)
             con.Close()
             If pw.debug = True Then
                 log("F9#3227:: abstext3 in DB einstellungen aktualisiert")
@@ -812,16 +812,16 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabstext4x.Text & "'   where ID = 30 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabstext4x.Text & "'   where ID = 30 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabstext4y.Text & "'   where ID = 30 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabstext4y.Text & "'   where ID = 30 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabstext4groesse.Text & "'   where ID = 30 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabstext4groesse.Text & "'   where ID = 30 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox20.Checked & "'   where ID = 30 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox20.Checked & "'   where ID = 30 "
             cmd.ExecuteNonQuery()
 
-            ExecuteWithText("update " & ablatrix & " set text = @text   where ID = 30 ", abstb4.Text)
+            ExecuteWithText("update " & formulartabelle & " set text = @text   where ID = 30 ", abstb4.Text)
             con.Close()
             If pw.debug = True Then
                 log("F9#3260:: abstext4 in DB einstellungen aktualisiert")
@@ -838,7 +838,7 @@ Partial Public Class Form9
         ' 36.
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox24.Checked & "'   where ID = 37 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox24.Checked & "'   where ID = 37 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -854,7 +854,7 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox25.Checked & "'   where ID = 38 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox25.Checked & "'   where ID = 38 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -870,13 +870,13 @@ Partial Public Class Form9
 
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabsbicx.Text & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabsbicx.Text & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabsbicy.Text & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabsbicy.Text & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabsbicgroesse.Text & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabsbicgroesse.Text & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox12.Checked & "'   where ID = 21 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox12.Checked & "'   where ID = 21 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -891,13 +891,13 @@ Partial Public Class Form9
         End Try
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabslieferbedx.Text & "'   where ID = 39 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabslieferbedx.Text & "'   where ID = 39 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabslieferbedy.Text & "'   where ID = 39 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabslieferbedy.Text & "'   where ID = 39 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numabslieferbedgroesse.Text & "'   where ID = 39 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numabslieferbedgroesse.Text & "'   where ID = 39 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox26.Checked & "'   where ID = 39 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox26.Checked & "'   where ID = 39 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -912,15 +912,15 @@ Partial Public Class Form9
         End Try
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numrgdaten.Text & "'   where ID = 40 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numrgdaten.Text & "'   where ID = 40 "
             cmd.ExecuteNonQuery()
             ' liy for ID 40 comes from numrgdatenrand.Value rather than .Text, so it is the
             ' control's Decimal formatted in the current culture.
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numrgdatenrand.Value & "'   where ID = 40 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numrgdatenrand.Value & "'   where ID = 40 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & artikeldatengroesse.Text & "'   where ID = 40 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & artikeldatengroesse.Text & "'   where ID = 40 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbartikeldaten.Checked & "'   where ID = 40 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbartikeldaten.Checked & "'   where ID = 40 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -935,13 +935,13 @@ Partial Public Class Form9
         End Try
         Try
             con.Open()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numabskundennummerx.Text & "'   where ID = 41 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numabskundennummerx.Text & "'   where ID = 41 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numabskundennummery.Text & "'   where ID = 41 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numabskundennummery.Text & "'   where ID = 41 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numabskundennummergroesse.Text & "'   where ID = 41 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numabskundennummergroesse.Text & "'   where ID = 41 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox28.Checked & "'   where ID = 41 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox28.Checked & "'   where ID = 41 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -963,12 +963,12 @@ Partial Public Class Form9
         Try
             con.Open()
             ' The rabatt row gets cb, lix and groesse but no liy.
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbrabatt.Checked & "'   where ID = 31 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbrabatt.Checked & "'   where ID = 31 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numrabattx.Text & "'   where ID = 31 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numrabattx.Text & "'   where ID = 31 "
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & rabattgroesse.Text & "'   where ID = 31 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & rabattgroesse.Text & "'   where ID = 31 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -992,7 +992,7 @@ Partial Public Class Form9
             Else
                 nboollsbn = "1"
             End If
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where ID = 32 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where ID = 32 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1014,7 +1014,7 @@ Partial Public Class Form9
             Else
                 nboollsbn = "1"
             End If
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where ID = 33 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where ID = 33 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1037,7 +1037,7 @@ Partial Public Class Form9
             Else
                 nboollsbn = "1"
             End If
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where ID = 34 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where ID = 34 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1060,7 +1060,7 @@ Partial Public Class Form9
             Else
                 nboollsbn = "1"
             End If
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where ID = 35 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where ID = 35 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1083,7 +1083,7 @@ Partial Public Class Form9
             Else
                 nboollsbn = "1"
             End If
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where ID = 36 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where ID = 36 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1107,13 +1107,13 @@ Partial Public Class Form9
             Else
                 nboollsbn = "0"
             End If
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where ID = 43 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where ID = 43 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numvatx.Text & "'   where ID = 43 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numvatx.Text & "'   where ID = 43 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numvaty.Text & "'   where ID = 43 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numvaty.Text & "'   where ID = 43 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numvatgroesse.Text & "'   where ID = 43 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numvatgroesse.Text & "'   where ID = 43 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1137,13 +1137,13 @@ Partial Public Class Form9
             Else
                 nboollsbn = "0"
             End If
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where ID = 44 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where ID = 44 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numprojektx.Text & "'   where ID = 44 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numprojektx.Text & "'   where ID = 44 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numprojekty.Text & "'   where ID = 44 "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numprojekty.Text & "'   where ID = 44 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numprojektgroesse.Text & "'   where ID = 44 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numprojektgroesse.Text & "'   where ID = 44 "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1174,13 +1174,13 @@ Partial Public Class Form9
                 Form1.Ucauftragzwei.leeresextratextfeld.Visible = False
             End If
             ' leeresextratextfeld, falz1 and falz2 store "1"/"0" in cb, not "True"/"False".
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where name = 'leeresextratextfeld' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where name = 'leeresextratextfeld' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & extratextfeldx.Text & "'   where name = 'leeresextratextfeld' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & extratextfeldx.Text & "'   where name = 'leeresextratextfeld' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & extratextfeldy.Text & "'   where name = 'leeresextratextfeld' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & extratextfeldy.Text & "'   where name = 'leeresextratextfeld' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & extratextfeldgroesse.Text & "'   where name = 'leeresextratextfeld' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & extratextfeldgroesse.Text & "'   where name = 'leeresextratextfeld' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1208,21 +1208,21 @@ Partial Public Class Form9
             ' Both fold marks share one checkbox and one horizontal value. For these two rows lix
             ' receives Numfalz1y and Numfalz2y, and liy receives Numfalzx. This is the reverse of
             ' the lix/liy use in the other blocks.
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where name = 'falz1' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where name = 'falz1' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & nboollsbn & "'   where name = 'falz2' "
-            cmd.ExecuteNonQuery()
-
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numfalz1y.Value & "'   where name = 'falz1' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & nboollsbn & "'   where name = 'falz2' "
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numfalz2y.Value & "'   where name = 'falz2' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numfalz1y.Value & "'   where name = 'falz1' "
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numfalzx.Value & "'   where name = 'falz1' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numfalz2y.Value & "'   where name = 'falz2' "
             cmd.ExecuteNonQuery()
 
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numfalzx.Value & "'   where name = 'falz2' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numfalzx.Value & "'   where name = 'falz1' "
+            cmd.ExecuteNonQuery()
+
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numfalzx.Value & "'   where name = 'falz2' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1245,11 +1245,11 @@ Partial Public Class Form9
 
             ' The row fields pos, kategorie, artnr, menge, einzelpreissteuer and einzelpreis store
             ' lix, groesse and cb only; none of them gets a liy here.
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numposx.Text & "'   where name = 'pos' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numposx.Text & "'   where name = 'pos' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & posgroesse.Text & "'   where name = 'pos' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & posgroesse.Text & "'   where name = 'pos' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbpos.Checked & "'   where name = 'pos' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbpos.Checked & "'   where name = 'pos' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1268,11 +1268,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & kategoriex.Text & "'   where name = 'kategorie' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & kategoriex.Text & "'   where name = 'kategorie' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & kategoriegroesse.Text & "'   where name = 'kategorie' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & kategoriegroesse.Text & "'   where name = 'kategorie' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox27.Checked & "'   where name = 'kategorie' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox27.Checked & "'   where name = 'kategorie' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1291,11 +1291,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & artnrx.Text & "'   where name = 'artnr' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & artnrx.Text & "'   where name = 'artnr' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & artnrgroesse.Text & "'   where name = 'artnr' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & artnrgroesse.Text & "'   where name = 'artnr' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox33.Checked & "'   where name = 'artnr' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox33.Checked & "'   where name = 'artnr' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1314,11 +1314,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & nummengex.Text & "'   where name = 'menge' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & nummengex.Text & "'   where name = 'menge' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & mengegroesse.Text & "'   where name = 'menge' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & mengegroesse.Text & "'   where name = 'menge' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbmenge.Checked & "'   where name = 'menge' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbmenge.Checked & "'   where name = 'menge' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1338,14 +1338,14 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numeinzelsteuerx.Text & "'   where name = 'einzelpreissteuer' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numeinzelsteuerx.Text & "'   where name = 'einzelpreissteuer' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & einzelsteuergroesse.Text & "'   where name = 'einzelpreissteuer' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & einzelsteuergroesse.Text & "'   where name = 'einzelpreissteuer' "
             cmd.ExecuteNonQuery()
             ' This row takes cbeinzelsteuer.Checked as "True"/"False". The ID 36 row stores the
             ' same checkbox inverted as "0"/"1", so the two rows hold opposite-looking values for
             ' one state.
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbeinzelsteuer.Checked & "'   where name = 'einzelpreissteuer' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbeinzelsteuer.Checked & "'   where name = 'einzelpreissteuer' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1364,13 +1364,13 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numpreisx.Text & "'   where name = 'einzelpreis' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numpreisx.Text & "'   where name = 'einzelpreis' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & preisgroesse.Text & "'   where name = 'einzelpreis' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & preisgroesse.Text & "'   where name = 'einzelpreis' "
             cmd.ExecuteNonQuery()
             ' The einzelpreis row gets cbpreis as "True"/"False", while ID 35 received the same
             ' checkbox inverted before being overwritten further down.
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbpreis.Checked & "'   where name = 'einzelpreis' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbpreis.Checked & "'   where name = 'einzelpreis' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1394,11 +1394,11 @@ Partial Public Class Form9
             ' so its "True"/"False" from cbgesamtpreisprozeile replaces the inverted "0"/"1"
             ' written there. Swapping the two blocks would change which checkbox ends up stored
             ' for ID 35.
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numgesamtpreisprozeilex.Text & "'   where ID = 35 "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numgesamtpreisprozeilex.Text & "'   where ID = 35 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & gesamtpreisprozeilegroesse.Text & "'   where ID = 35 "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & gesamtpreisprozeilegroesse.Text & "'   where ID = 35 "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbgesamtpreisprozeile.Checked & "'   where ID = 35 "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbgesamtpreisprozeile.Checked & "'   where ID = 35 "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1419,11 +1419,11 @@ Partial Public Class Form9
 
 
             ' This row stores cb, groesse and liy but no lix.
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbArtikeldatenbeschreibung.Checked & "'   where name = 'artikeldatenbeschreibung' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbArtikeldatenbeschreibung.Checked & "'   where name = 'artikeldatenbeschreibung' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & artikelbeschreibunggroesse.Value & "'   where name = 'artikeldatenbeschreibung' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & artikelbeschreibunggroesse.Value & "'   where name = 'artikeldatenbeschreibung' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numartikelbeschreibungrandy.Value & "'   where name = 'artikeldatenbeschreibung' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numartikelbeschreibungrandy.Value & "'   where name = 'artikeldatenbeschreibung' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1442,11 +1442,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numzeilenabstandx.Value & "'   where name = 'zeilenabstand' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numzeilenabstandx.Value & "'   where name = 'zeilenabstand' "
             cmd.ExecuteNonQuery()
             ' Two separate rows are written in one block. A failure on zeilenabstand also skips
             ' artikelanzahl.
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numanzahlartikelx.Value & "'   where name = 'artikelanzahl' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numanzahlartikelx.Value & "'   where name = 'artikelanzahl' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1465,7 +1465,7 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbkompletterrahmen.Checked & "'   where name = 'rahmen' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbkompletterrahmen.Checked & "'   where name = 'rahmen' "
             cmd.ExecuteNonQuery()
 
 
@@ -1485,9 +1485,9 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numuntereliniex.Value & "'   where name = 'rahmenunten' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numuntereliniex.Value & "'   where name = 'rahmenunten' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbunterelinie.Checked & "'   where name = 'rahmenunten' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbunterelinie.Checked & "'   where name = 'rahmenunten' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1506,10 +1506,10 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & Numgroessezusammenrechnung.Value & "'   where name = 'schriftgroesseendbetrag' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & Numgroessezusammenrechnung.Value & "'   where name = 'schriftgroesseendbetrag' "
             cmd.ExecuteNonQuery()
             ' fett holds the Boolean as "True"/"False", like cb in most rows.
-            cmd.CommandText = "update " & ablatrix & " set fett = '" & cbfett.Checked & "'   where name = 'schriftgroesseendbetrag' "
+            cmd.CommandText = "update " & formulartabelle & " set fett = '" & cbfett.Checked & "'   where name = 'schriftgroesseendbetrag' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1527,11 +1527,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numeinheitgroesse.Value & "'   where name = 'einheit' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numeinheitgroesse.Value & "'   where name = 'einheit' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numeinheitx.Value & "'   where name = 'einheit' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numeinheitx.Value & "'   where name = 'einheit' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbeinheit.Checked & "'   where name = 'einheit' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbeinheit.Checked & "'   where name = 'einheit' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1548,7 +1548,7 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbunterstreichen.Checked & "'   where name = 'unterstreichen' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbunterstreichen.Checked & "'   where name = 'unterstreichen' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1569,7 +1569,7 @@ Partial Public Class Form9
 
 
             ' The unit text is free text, so it is bound as @text rather than concatenated.
-            ExecuteWithText("update " & ablatrix & " set text = @text   where name = 'einheittext' ", tbeinheittext.Text)
+            ExecuteWithText("update " & formulartabelle & " set text = @text   where name = 'einheittext' ", tbeinheittext.Text)
 
             con.Close()
             If pw.debug = True Then
@@ -1586,9 +1586,9 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numgesamtbruttounterstreichendicke.Value & "'   where name = 'gesamtbruttounterstreichen' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numgesamtbruttounterstreichendicke.Value & "'   where name = 'gesamtbruttounterstreichen' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbgesamtbruttounterstrichen.Checked & "'   where name = 'gesamtbruttounterstreichen' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbgesamtbruttounterstrichen.Checked & "'   where name = 'gesamtbruttounterstreichen' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1609,11 +1609,11 @@ Partial Public Class Form9
 
             ' Each extra line stores groesse and liy with its own checkbox; no lix is written for
             ' them.
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numextraliniedicke1.Value & "'   where name = 'extralinie1' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numextraliniedicke1.Value & "'   where name = 'extralinie1' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numextralinievonoben1.Value & "'   where name = 'extralinie1' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numextralinievonoben1.Value & "'   where name = 'extralinie1' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbextralinie1.Checked & "'   where name = 'extralinie1' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbextralinie1.Checked & "'   where name = 'extralinie1' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1632,11 +1632,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numextraliniedicke2.Value & "'   where name = 'extralinie2' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numextraliniedicke2.Value & "'   where name = 'extralinie2' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numextralinievonoben2.Value & "'   where name = 'extralinie2' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numextralinievonoben2.Value & "'   where name = 'extralinie2' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbextralinie2.Checked & "'   where name = 'extralinie2' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbextralinie2.Checked & "'   where name = 'extralinie2' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1654,11 +1654,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numextraliniedicke3.Value & "'   where name = 'extralinie3' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numextraliniedicke3.Value & "'   where name = 'extralinie3' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numextralinievonoben3.Value & "'   where name = 'extralinie3' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numextralinievonoben3.Value & "'   where name = 'extralinie3' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbextralinie3.Checked & "'   where name = 'extralinie3' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbextralinie3.Checked & "'   where name = 'extralinie3' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1676,11 +1676,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numextraliniedicke4.Value & "'   where name = 'extralinie4' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numextraliniedicke4.Value & "'   where name = 'extralinie4' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numextralinievonoben4.Value & "'   where name = 'extralinie4' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numextralinievonoben4.Value & "'   where name = 'extralinie4' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbextralinie4.Checked & "'   where name = 'extralinie4' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbextralinie4.Checked & "'   where name = 'extralinie4' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1698,7 +1698,7 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbdynamic.Checked & "'   where name = 'dynamic' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbdynamic.Checked & "'   where name = 'dynamic' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1716,13 +1716,13 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & nummitarbeiterx.Text & "'   where name = 'mitarbeiter' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & nummitarbeiterx.Text & "'   where name = 'mitarbeiter' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & nummitarbeitery.Text & "'   where name = 'mitarbeiter' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & nummitarbeitery.Text & "'   where name = 'mitarbeiter' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & mitarbeitergroesse.Text & "'   where name = 'mitarbeiter' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & mitarbeitergroesse.Text & "'   where name = 'mitarbeiter' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox34.Checked & "'   where name = 'mitarbeiter' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox34.Checked & "'   where name = 'mitarbeiter' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1739,13 +1739,13 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numempfaengertelefonx.Text & "'   where name = 'empfaengertelefon' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numempfaengertelefonx.Text & "'   where name = 'empfaengertelefon' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numempfaengertelefony.Text & "'   where name = 'empfaengertelefon' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numempfaengertelefony.Text & "'   where name = 'empfaengertelefon' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numempfaengertelefongroesse.Text & "'   where name = 'empfaengertelefon' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numempfaengertelefongroesse.Text & "'   where name = 'empfaengertelefon' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox35.Checked & "'   where name = 'empfaengertelefon' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox35.Checked & "'   where name = 'empfaengertelefon' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1762,13 +1762,13 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numempfaengermobilx.Text & "'   where name = 'empfaengermobil' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numempfaengermobilx.Text & "'   where name = 'empfaengermobil' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & numempfaengermobily.Text & "'   where name = 'empfaengermobil' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & numempfaengermobily.Text & "'   where name = 'empfaengermobil' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & numempfaengermobilgroesse.Text & "'   where name = 'empfaengermobil' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numempfaengermobilgroesse.Text & "'   where name = 'empfaengermobil' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox36.Checked & "'   where name = 'empfaengermobil' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox36.Checked & "'   where name = 'empfaengermobil' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1786,11 +1786,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & Numlochx.Text & "'   where name = 'lochmarke' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & Numlochx.Text & "'   where name = 'lochmarke' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set liy = '" & Numlochy.Text & "'   where name = 'lochmarke' "
+            cmd.CommandText = "update " & formulartabelle & " set liy = '" & Numlochy.Text & "'   where name = 'lochmarke' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbloch.Checked & "'   where name = 'lochmarke' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbloch.Checked & "'   where name = 'lochmarke' "
             cmd.ExecuteNonQuery()
             con.Close()
             If pw.debug = True Then
@@ -1809,11 +1809,11 @@ Partial Public Class Form9
             con.Open()
 
 
-            cmd.CommandText = "update " & ablatrix & " set lix = '" & numeinzelpreisx.Text & "'   where name = 'nureinzelpreis' "
+            cmd.CommandText = "update " & formulartabelle & " set lix = '" & numeinzelpreisx.Text & "'   where name = 'nureinzelpreis' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set groesse = '" & einzelpreisgroesse.Text & "'   where name = 'nureinzelpreis' "
+            cmd.CommandText = "update " & formulartabelle & " set groesse = '" & einzelpreisgroesse.Text & "'   where name = 'nureinzelpreis' "
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update " & ablatrix & " set cb = '" & cbeinzelpreis.Checked & "'   where name = 'nureinzelpreis' "
+            cmd.CommandText = "update " & formulartabelle & " set cb = '" & cbeinzelpreis.Checked & "'   where name = 'nureinzelpreis' "
             cmd.ExecuteNonQuery()
 
             con.Close()
@@ -1833,22 +1833,22 @@ Partial Public Class Form9
             ' ExecuteScalar returns Nothing when the table has no 'empfaengervat' row. The INSERT
             ' then creates the row, with rex, rey and fett set to '0', so the first save on an
             ' older table adds the field.
-            cmd.CommandText = "SELECT name" & " FROM " & ablatrix & " WHERE name = 'empfaengervat'"
+            cmd.CommandText = "SELECT name" & " FROM " & formulartabelle & " WHERE name = 'empfaengervat'"
             If cmd.ExecuteScalar() IsNot Nothing Then
-                cmd.CommandText = "update " & ablatrix & " set lix = '" & numempfaengervatx.Text & "'   where name = 'empfaengervat' "
+                cmd.CommandText = "update " & formulartabelle & " set lix = '" & numempfaengervatx.Text & "'   where name = 'empfaengervat' "
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = "update " & ablatrix & " set liy = '" & numempfaengervaty.Text & "'   where name = 'empfaengervat' "
+                cmd.CommandText = "update " & formulartabelle & " set liy = '" & numempfaengervaty.Text & "'   where name = 'empfaengervat' "
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = "update " & ablatrix & " set groesse = '" & numempfaengervatgroesse.Text & "'   where name = 'empfaengervat' "
+                cmd.CommandText = "update " & formulartabelle & " set groesse = '" & numempfaengervatgroesse.Text & "'   where name = 'empfaengervat' "
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = "update " & ablatrix & " set cb = '" & CheckBox_Empfaenger_VAT.Checked & "'   where name = 'empfaengervat' "
+                cmd.CommandText = "update " & formulartabelle & " set cb = '" & CheckBox_Empfaenger_VAT.Checked & "'   where name = 'empfaengervat' "
                 cmd.ExecuteNonQuery()
 
             Else
                 ' The insert path takes .Value from the numeric controls, while the update path
                 ' takes .Text. Both end up as quoted text in the statement; the Decimal values are
                 ' formatted with the current culture.
-                cmd.CommandText = "insert into " & ablatrix & " (name, lix, liy, rex, rey, fett, groesse, cb) values('empfaengervat','" & numempfaengervatx.Value & "', '" & numempfaengervaty.Value & "','0','0','0', '" & numempfaengervatgroesse.Value & "', '" & CheckBox_Empfaenger_VAT.Checked & "')"
+                cmd.CommandText = "insert into " & formulartabelle & " (name, lix, liy, rex, rey, fett, groesse, cb) values('empfaengervat','" & numempfaengervatx.Value & "', '" & numempfaengervaty.Value & "','0','0','0', '" & numempfaengervatgroesse.Value & "', '" & CheckBox_Empfaenger_VAT.Checked & "')"
                 cmd.ExecuteNonQuery()
             End If
 
