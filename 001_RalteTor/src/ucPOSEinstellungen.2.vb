@@ -89,7 +89,7 @@ Partial Public Class ucPOSEinstellungen
         Dim bbrutto As Double = 0.0
         Dim bezeichnung As String = ""
         Dim zahlweise As String = ""
-        Dim barbety As Double = 0.0
+        Dim barsumme As Double = 0.0
         Dim ecbety As Double = 0.0
         Dim bsamt As Double = 0.0
         Dim gesamtnetto As Double = 0.0
@@ -197,7 +197,7 @@ Partial Public Class ucPOSEinstellungen
                         ' Only the exact texts "Bar" and "EC" are summed. Any other payment type
                         ' appears in the receipt text but in neither total.
                         If zahlweise = "Bar" Then
-                            barbety += bsamt
+                            barsumme += bsamt
                         ElseIf zahlweise = "EC" Then
                             ecbety += bsamt
                         End If
@@ -209,7 +209,7 @@ Partial Public Class ucPOSEinstellungen
 
                     End While
 
-                    lblzbar.Text = barbety.ToString("c2")
+                    lblzbar.Text = barsumme.ToString("c2")
                     lblzec.Text = ecbety.ToString("c2")
 
                     reader.Close()
@@ -286,7 +286,7 @@ Partial Public Class ucPOSEinstellungen
                             zahlweise = reader("zahlart")
                         End If
                         If zahlweise = "Bar" Then
-                            barbety += bsamt
+                            barsumme += bsamt
                         ElseIf zahlweise = "EC" Then
                             ecbety += bsamt
                         End If
@@ -298,7 +298,7 @@ Partial Public Class ucPOSEinstellungen
 
                     End While
 
-                    lblzbar.Text = barbety.ToString("c2")
+                    lblzbar.Text = barsumme.ToString("c2")
                     lblzec.Text = ecbety.ToString("c2")
                     reader.Close()
                     con.Close()
