@@ -90,7 +90,7 @@ Partial Public Class ucPOSEinstellungen
         Dim bezeichnung As String = ""
         Dim zahlweise As String = ""
         Dim barsumme As Double = 0.0
-        Dim ecbety As Double = 0.0
+        Dim ecsumme As Double = 0.0
         Dim bsamt As Double = 0.0
         Dim gesamtnetto As Double = 0.0
 
@@ -199,7 +199,7 @@ Partial Public Class ucPOSEinstellungen
                         If zahlweise = "Bar" Then
                             barsumme += bsamt
                         ElseIf zahlweise = "EC" Then
-                            ecbety += bsamt
+                            ecsumme += bsamt
                         End If
 
                         tbzbon.AppendText("1" & "    " & bezeichnung & "  /  " & nprix.ToString("c2") & "  /  " & bprix.ToString("c2") & "  /  " & zahlweise & vbNewLine)
@@ -210,7 +210,7 @@ Partial Public Class ucPOSEinstellungen
                     End While
 
                     lblzbar.Text = barsumme.ToString("c2")
-                    lblzec.Text = ecbety.ToString("c2")
+                    lblzec.Text = ecsumme.ToString("c2")
 
                     reader.Close()
                     con.Close()
@@ -288,7 +288,7 @@ Partial Public Class ucPOSEinstellungen
                         If zahlweise = "Bar" Then
                             barsumme += bsamt
                         ElseIf zahlweise = "EC" Then
-                            ecbety += bsamt
+                            ecsumme += bsamt
                         End If
 
                         tbzbon.AppendText(menge & "    " & bezeichnung & "  /  " & preis.ToString("c2") & "  /  " & bbrutto.ToString("c2") & "  /  " & zahlweise & vbNewLine)
@@ -299,7 +299,7 @@ Partial Public Class ucPOSEinstellungen
                     End While
 
                     lblzbar.Text = barsumme.ToString("c2")
-                    lblzec.Text = ecbety.ToString("c2")
+                    lblzec.Text = ecsumme.ToString("c2")
                     reader.Close()
                     con.Close()
 
