@@ -20,7 +20,7 @@ Partial Public Class ucPOSEinstellungen
         Dim rowcount As Integer = 0
 
 
-        Dim nprix As Double = 0.0
+        Dim zeilennetto As Double = 0.0
         Dim bprix As Double = 0.0
 
         Dim steuern1 As Double = 0.0
@@ -167,7 +167,7 @@ Partial Public Class ucPOSEinstellungen
                         End If
 
                         If Not IsDBNull(reader("gesamtnetto")) Then
-                            nprix = CDbl(reader("gesamtnetto"))
+                            zeilennetto = CDbl(reader("gesamtnetto"))
                             ' bontext2 holds the previous row's receipt number, so a receipt's net
                             ' total is counted once per run of consecutive rows. For example, rows
                             ' A, A, B with net 10, 10, 5 give 15. This relies on the rows of one
@@ -202,7 +202,7 @@ Partial Public Class ucPOSEinstellungen
                             ecsumme += bsamt
                         End If
 
-                        tbzbon.AppendText("1" & "    " & bezeichnung & "  /  " & nprix.ToString("c2") & "  /  " & bprix.ToString("c2") & "  /  " & zahlweise & vbNewLine)
+                        tbzbon.AppendText("1" & "    " & bezeichnung & "  /  " & zeilennetto.ToString("c2") & "  /  " & bprix.ToString("c2") & "  /  " & zahlweise & vbNewLine)
 
                         bontext2 = bontext
 
@@ -243,7 +243,7 @@ Partial Public Class ucPOSEinstellungen
                         End If
 
                         If Not IsDBNull(reader("gesamtnetto")) Then
-                            nprix = CDbl(reader("gesamtnetto"))
+                            zeilennetto = CDbl(reader("gesamtnetto"))
                             If Not bontext = bontext2 Then
                                 gesamtnetto = CDbl(reader("gesamtnetto")) + gesamtnetto
                             End If
