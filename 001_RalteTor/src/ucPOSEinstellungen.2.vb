@@ -21,7 +21,7 @@ Partial Public Class ucPOSEinstellungen
 
 
         Dim zeilennetto As Double = 0.0
-        Dim bprix As Double = 0.0
+        Dim zeilenbrutto As Double = 0.0
 
         Dim steuern1 As Double = 0.0
         Dim steuern2 As Double = 0.0
@@ -179,7 +179,7 @@ Partial Public Class ucPOSEinstellungen
                         End If
                         bsamt = 0.0
                         If Not IsDBNull(reader("gesamtbrutto")) Then
-                            bprix = CDbl(reader("gesamtbrutto"))
+                            zeilenbrutto = CDbl(reader("gesamtbrutto"))
                             If Not bontext = bontext2 Then
                                 bbrutto = CDbl(reader("gesamtbrutto")) + bbrutto
                                 bsamt = CDbl(reader("gesamtbrutto"))
@@ -202,7 +202,7 @@ Partial Public Class ucPOSEinstellungen
                             ecsumme += bsamt
                         End If
 
-                        tbzbon.AppendText("1" & "    " & bezeichnung & "  /  " & zeilennetto.ToString("c2") & "  /  " & bprix.ToString("c2") & "  /  " & zahlweise & vbNewLine)
+                        tbzbon.AppendText("1" & "    " & bezeichnung & "  /  " & zeilennetto.ToString("c2") & "  /  " & zeilenbrutto.ToString("c2") & "  /  " & zahlweise & vbNewLine)
 
                         bontext2 = bontext
 
@@ -250,7 +250,7 @@ Partial Public Class ucPOSEinstellungen
 
                         End If
                         If Not IsDBNull(reader("gesamtbrutto")) Then
-                            bprix = CDbl(reader("gesamtbrutto"))
+                            zeilenbrutto = CDbl(reader("gesamtbrutto"))
                         End If
                         If Not IsDBNull(reader("gesamtsteuer1")) Then
                             steuern1 = CDbl(reader("gesamtsteuer1")) + steuern1
