@@ -113,7 +113,7 @@ Partial Public Class ucuebersicht
         Dim sanzahl As String = ""
         Dim ssteuer As String = ""
         Dim sgeldsteuer As String = ""
-        Dim sbruppo As String = ""
+        Dim sbpreis As String = ""
         Dim srabatti As String = ""
         Dim srabati As String = ""
         Dim optimage As String = ""
@@ -268,7 +268,7 @@ Partial Public Class ucuebersicht
                 End If
 
                 If Not reader("bpreis") Is DBNull.Value Then
-                    sbruppo = CType(reader("bpreis"), String)
+                    sbpreis = CType(reader("bpreis"), String)
                 End If
 
                 If Not reader("prorabatt") Is DBNull.Value Then
@@ -361,7 +361,7 @@ Partial Public Class ucuebersicht
                 ' The values must follow the column order of DataGridView2 (16 columns). The line
                 ' total here is unit price times quantity minus money discount, for example 10 * 3
                 ' - 2 = 28.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(srabati, Double), sbruppo, srabatti, srabati, optimage, einheitt, ean, kategoriestring)
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(srabati, Double), sbpreis, srabatti, srabati, optimage, einheitt, ean, kategoriestring)
                 sNr = sNr + 1
 
 
@@ -379,7 +379,7 @@ Partial Public Class ucuebersicht
                 snpreis = "0"
                 sanzahl = ""
                 ssteuer = ""
-                sbruppo = ""
+                sbpreis = ""
                 srabati = "0"
                 igetx = 0
             End While
