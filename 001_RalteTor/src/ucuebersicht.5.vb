@@ -114,7 +114,7 @@ Partial Public Class ucuebersicht
         Dim ssteuer As String = ""
         Dim sgeldsteuer As String = ""
         Dim sbpreis As String = ""
-        Dim srabatti As String = ""
+        Dim sprorabatt As String = ""
         Dim srabati As String = ""
         Dim optimage As String = ""
         Dim zahlung As Double = 0
@@ -272,7 +272,7 @@ Partial Public Class ucuebersicht
                 End If
 
                 If Not reader("prorabatt") Is DBNull.Value Then
-                    srabatti = CType(reader("prorabatt"), String)
+                    sprorabatt = CType(reader("prorabatt"), String)
                 End If
 
                 If Not reader("geldrabatt") Is DBNull.Value Then
@@ -361,7 +361,7 @@ Partial Public Class ucuebersicht
                 ' The values must follow the column order of DataGridView2 (16 columns). The line
                 ' total here is unit price times quantity minus money discount, for example 10 * 3
                 ' - 2 = 28.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(srabati, Double), sbpreis, srabatti, srabati, optimage, einheitt, ean, kategoriestring)
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(srabati, Double), sbpreis, sprorabatt, srabati, optimage, einheitt, ean, kategoriestring)
                 sNr = sNr + 1
 
 
@@ -369,7 +369,7 @@ Partial Public Class ucuebersicht
                 ' leaves them empty, or 0 for price and discount.
                 kategoriestring = ""
                 einheitt = ""
-                srabatti = ""
+                sprorabatt = ""
                 sgeldsteuer = ""
                 optimage = ""
                 ean = ""
