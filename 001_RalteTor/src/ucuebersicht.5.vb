@@ -115,7 +115,7 @@ Partial Public Class ucuebersicht
         Dim sgeldsteuer As String = ""
         Dim sbpreis As String = ""
         Dim sprorabatt As String = ""
-        Dim srabati As String = ""
+        Dim sgeldrabatt As String = ""
         Dim optimage As String = ""
         Dim zahlung As Double = 0
         Dim sts As Double = 0
@@ -276,7 +276,7 @@ Partial Public Class ucuebersicht
                 End If
 
                 If Not reader("geldrabatt") Is DBNull.Value Then
-                    srabati = CType(reader("geldrabatt"), String)
+                    sgeldrabatt = CType(reader("geldrabatt"), String)
                 End If
 
                 If Not reader("bild") Is DBNull.Value Then
@@ -355,13 +355,13 @@ Partial Public Class ucuebersicht
 
                 ' The net total adds, per line, unit price times quantity minus the money
                 ' discount. For example, price 10, quantity 3 and discount 2 add 28.
-                zahlung = zahlung + ((CType(snpreis, Double) * igetx) - CType(srabati, Double))
+                zahlung = zahlung + ((CType(snpreis, Double) * igetx) - CType(sgeldrabatt, Double))
 
 
                 ' The values must follow the column order of DataGridView2 (16 columns). The line
                 ' total here is unit price times quantity minus money discount, for example 10 * 3
                 ' - 2 = 28.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(srabati, Double), sbpreis, sprorabatt, srabati, optimage, einheitt, ean, kategoriestring)
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(sgeldrabatt, Double), sbpreis, sprorabatt, sgeldrabatt, optimage, einheitt, ean, kategoriestring)
                 sNr = sNr + 1
 
 
@@ -380,7 +380,7 @@ Partial Public Class ucuebersicht
                 sanzahl = ""
                 ssteuer = ""
                 sbpreis = ""
-                srabati = "0"
+                sgeldrabatt = "0"
                 igetx = 0
             End While
 
