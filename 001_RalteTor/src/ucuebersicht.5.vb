@@ -125,7 +125,7 @@ Partial Public Class ucuebersicht
         Dim kategoriestring As String = ""
 
 
-        Dim igetx As Double = 0
+        Dim menge As Double = 0
 
 
         ' The database file is expected next to the executing assembly. The trailing backslash is
@@ -241,9 +241,9 @@ Partial Public Class ucuebersicht
                     ' A quantity of 0 gives a line total of 0. Any other value is used as the
                     ' multiplier as it is.
                     If CType(sanzahl, Double) = 0 Then
-                        igetx = 0
+                        menge = 0
                     Else
-                        igetx = CType(sanzahl, Double)
+                        menge = CType(sanzahl, Double)
                     End If
 
                 End If
@@ -355,13 +355,13 @@ Partial Public Class ucuebersicht
 
                 ' The net total adds, per line, unit price times quantity minus the money
                 ' discount. For example, price 10, quantity 3 and discount 2 add 28.
-                zahlung = zahlung + ((CType(snpreis, Double) * igetx) - CType(sgeldrabatt, Double))
+                zahlung = zahlung + ((CType(snpreis, Double) * menge) - CType(sgeldrabatt, Double))
 
 
                 ' The values must follow the column order of DataGridView2 (16 columns). The line
                 ' total here is unit price times quantity minus money discount, for example 10 * 3
                 ' - 2 = 28.
-                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * igetx) - CType(sgeldrabatt, Double), sbpreis, sprorabatt, sgeldrabatt, optimage, einheitt, ean, kategoriestring)
+                Form1.Ucauftragzwei.DataGridView2.Rows.Add(sNr, sartikelnr, sartikel, sbeschreibung, snpreis, sanzahl, ssteuer, sgeldsteuer, (CType(snpreis, Double) * menge) - CType(sgeldrabatt, Double), sbpreis, sprorabatt, sgeldrabatt, optimage, einheitt, ean, kategoriestring)
                 sNr = sNr + 1
 
 
@@ -381,7 +381,7 @@ Partial Public Class ucuebersicht
                 ssteuer = ""
                 sbpreis = ""
                 sgeldrabatt = "0"
-                igetx = 0
+                menge = 0
             End While
 
             ' Gross equals tax sum plus net sum, for example 28 + 5.32 = 33.32. "#,###0.00" adds
