@@ -263,7 +263,7 @@ Partial Public Class Form1
     Private Sub PictureBox19_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox19.Click
         ' Stays "0" when no user row matches, when the column is NULL or when the query fails, so
         ' in all those cases access is refused.
-        Dim boner As String = "0"
+        Dim bonrecht As String = "0"
         Try
             cmd.Parameters.Clear()
             Dim userParam As DbParameter = cmd.CreateParameter()
@@ -281,7 +281,7 @@ Partial Public Class Form1
                 If Not IsDBNull(reader("boneinstellungen")) Then
                     ' The column value is turned into text. Any value other than "0", for example
                     ' "1", grants access.
-                    boner = reader("boneinstellungen")
+                    bonrecht = reader("boneinstellungen")
                 End If
             End While
             reader.Close()
@@ -295,7 +295,7 @@ Partial Public Class Form1
         End Try
 
         ' Checked after the connection is closed, so a refusal never leaves it open.
-        If boner = "0" Then
+        If bonrecht = "0" Then
             MsgBox("Sie haben für diesen Programmpunkt keine Berechtigung.")
             Exit Sub
         End If
