@@ -345,7 +345,7 @@ FileIO.RecycleOption.DeletePermanently)
     Private Sub PictureBox11_Click(sender As Object, e As EventArgs) Handles PictureBox11.Click
         ' "0" means no right. A failed query also leaves "0", so then only the user shown as
         ' "Admin" gets in.
-        Dim zwisp As String = "0"
+        Dim backuprecht As String = "0"
         Try
             Application.DoEvents()
             ' Uses the shared cmd and con, whichever provider they currently belong to.
@@ -362,7 +362,7 @@ FileIO.RecycleOption.DeletePermanently)
             ' With several matching rows, the last non-null backupp value wins.
             While reader.Read()
                 If Not IsDBNull(reader("backupp")) Then
-                    zwisp = reader("backupp")
+                    backuprecht = reader("backupp")
                 End If
 
 
@@ -378,7 +378,7 @@ FileIO.RecycleOption.DeletePermanently)
             con.Close()
             MsgBox("Fehler: " & ex.Message & ex.StackTrace)
         End Try
-        If zwisp = "0" Then
+        If backuprecht = "0" Then
             ' The Admin bypass compares the displayed user name exactly, including case.
             If Start2.lbluser.Text <> "Admin" Then
                 MsgBox("Sie haben für diesen Programmpunkt keine Berechtigung.")
