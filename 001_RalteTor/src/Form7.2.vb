@@ -263,7 +263,7 @@ Partial Public Class ucuebersicht
         End Try
 
         Application.DoEvents()
-        Dim atombool As Boolean = False
+        Dim belegdatumzeigen As Boolean = False
         Try
             Application.DoEvents()
             ' Every settings row is read. The last non-null q wins, and if none is found the flag
@@ -276,7 +276,7 @@ Partial Public Class ucuebersicht
             While reader.Read() = True
 
                 If IsDBNull(reader("q")) = False Then
-                    atombool = reader("q")
+                    belegdatumzeigen = reader("q")
                 End If
 
             End While
@@ -289,7 +289,7 @@ Partial Public Class ucuebersicht
         End Try
         ' When the flag is set, the stored document date is shown. datum is still Now if the
         ' document had no date or no rows.
-        If atombool = True Then
+        If belegdatumzeigen = True Then
 
             Form1.Ucauftragzwei.Label29.Visible = True
             Form1.Ucauftragzwei.DateTimePicker1.Value = datum
