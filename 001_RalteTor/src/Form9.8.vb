@@ -3014,7 +3014,7 @@ Partial Public Class Form9
             Doc.Line(2, liY1, 19.7, liY1)
         End If
 
-        Dim ree As String = ""
+        Dim mitarbeitername As String = ""
         Try
             ' The employee name comes from the users row that matches the user name shown in
             ' Form1's status label. The parameters are cleared before and after because cmd is
@@ -3028,7 +3028,7 @@ Partial Public Class Form9
             While (reader.Read() = True)
 
                 If Not IsDBNull(reader("rgname")) Then
-                    ree = reader("rgname")
+                    mitarbeitername = reader("rgname")
                 End If
 
             End While
@@ -3036,7 +3036,7 @@ Partial Public Class Form9
             con.Close()
 
         Catch ex As Exception
-            ' A failure here is not logged. ree stays empty, and the line then prints
+            ' A failure here is not logged. mitarbeitername stays empty, and the line then prints
             ' "Mitarbeiter:" alone.
             con.Close()
         End Try
@@ -3081,7 +3081,7 @@ Partial Public Class Form9
 
         If ok = True Then
             ' No space follows the colon, so rgname is printed directly after "Mitarbeiter:".
-            Doc.Write(liX1, liY1, 22, 30, "Mitarbeiter:" & ree)
+            Doc.Write(liX1, liY1, 22, 30, "Mitarbeiter:" & mitarbeitername)
         End If
 
         ' Restores the pen size saved before the line blocks, so later drawing on this Doc starts
