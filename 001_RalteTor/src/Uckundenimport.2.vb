@@ -185,7 +185,7 @@ Partial Public Class uckundenimport
             For i = 0 To lblanzahldatensätze.Text - 1 Step 1 'Lies von 1. bis letztem Datensatz - startet bei 0 
                 Dim s1 As String = sr.ReadLine
                 Dim satz As String()
-                Dim a78 As String = ""
+                Dim vorhandeneKundennummer As String = ""
 
                 ' Order matters: the separator becomes |, then the ComboBox4 text is removed, then
                 ' the line is split on |. With "," and a quote sign, "Meier, GmbH",Berlin becomes
@@ -468,20 +468,20 @@ Partial Public Class uckundenimport
                             reader = cmd.ExecuteReader
 
                             While reader.Read
-                                ' A null Kundennummer leaves a78 unchanged.
-                                If Not IsDBNull(reader.Item("Kundennummer")) Then a78 = reader.Item("Kundennummer")
+                                ' A null Kundennummer leaves vorhandeneKundennummer unchanged.
+                                If Not IsDBNull(reader.Item("Kundennummer")) Then vorhandeneKundennummer = reader.Item("Kundennummer")
 
                             End While
                             reader.Close()
 
                             'Konvertiert einen Wert in den Datentyp Integer.
                             Dim rc As Integer
-                            ' CInt is what decides between update and insert here. If a78 is empty
+                            ' CInt is what decides between update and insert here. If vorhandeneKundennummer is empty
                             ' or not a number, it throws and the Catch below adds the line as a
                             ' new customer. A customer number like K100 therefore always goes to
-                            ' the insert. a78 is set only when the select returns a non-null
+                            ' the insert. vorhandeneKundennummer is set only when the select returns a non-null
                             ' number.
-                            rc = CInt(a78)
+                            rc = CInt(vorhandeneKundennummer)
 
 
                             ' Every column is overwritten, one statement each, whether or not its
