@@ -162,7 +162,7 @@ Partial Public Class ucreparatur
                 End If
 
                 dbfile = sAppPath & "db.sdf"
-                Dim freiertmp As Integer = 0
+                Dim neueArtikelnummer As Integer = 0
 
                 Try
                     ' The upper bound is Rows.Count, giving one extra slot that stays 0. An empty
@@ -177,13 +177,13 @@ Partial Public Class ucreparatur
                     Next
                     Array.Sort(numbers)
 
-                    ' Any failure while reading the numbers leaves freiertmp at 0.
-                    freiertmp = numbers.Max + 1
+                    ' Any failure while reading the numbers leaves neueArtikelnummer at 0.
+                    neueArtikelnummer = numbers.Max + 1
 
                 Catch ex As Exception
 
                 End Try
-                ArtikelnummerTextBox.Text = freiertmp
+                ArtikelnummerTextBox.Text = neueArtikelnummer
                 Try
                     con.Open()
                     cmd.Parameters.Clear()
@@ -191,7 +191,7 @@ Partial Public Class ucreparatur
                     ' is fixed. Only the six parameters come from the form.
                     cmd.CommandText = "insert into artikel (artikel, artikelnummer, beschreibung,steuergruppe,preisgruppe,lieferantennummer,bild,ekpreis,warenbestand,einheit) values (@artikel ,@artikelnummer , @beschreibung,@steuergruppe ,@preisgruppe ,'' ,'folder_delete_256.png','' ,'',@einheit ) "
                     AddInsertParameter("@artikel", ArtikelTextBox.Text)
-                    AddInsertParameter("@artikelnummer", CStr(freiertmp))
+                    AddInsertParameter("@artikelnummer", CStr(neueArtikelnummer))
                     AddInsertParameter("@beschreibung", BeschreibungTextBox.Text)
                     AddInsertParameter("@steuergruppe", SteuergruppeComboBox.Text)
                     AddInsertParameter("@preisgruppe", PreisgruppeTextBox.Text)
