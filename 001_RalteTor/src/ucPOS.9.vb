@@ -1421,7 +1421,7 @@ Partial Public Class ucPOS
         'kassenlade auslösen starten
         Dim kass1 As String = "2"
         Dim schalt As Boolean = True
-        Dim kasssonn As Byte
+        Dim kassenladeontime As Byte
         Dim kasssaus As Byte
 
         Try
@@ -1436,7 +1436,7 @@ Partial Public Class ucPOS
                 ' ontime and offtime must fit in a Byte (0 to 255). A larger value throws, the
                 ' catch shows the message, and fields not yet read keep 0.
                 If IsDBNull(reader("ontime")) = False Then
-                    kasssonn = reader("ontime")
+                    kassenladeontime = reader("ontime")
                 End If
                 If IsDBNull(reader("offtime")) = False Then
                     kasssaus = reader("offtime")
@@ -1462,7 +1462,7 @@ Partial Public Class ucPOS
         ' same job as the receipt. It is added only when ecauf is set for this terminal.
         Try
             If daten = True Then
-                esc.SendDrawerKickoutPulse(schalt, kasssonn, kasssaus)
+                esc.SendDrawerKickoutPulse(schalt, kassenladeontime, kasssaus)
             End If
         Catch ex As Exception
         End Try
