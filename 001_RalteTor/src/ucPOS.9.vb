@@ -1422,7 +1422,7 @@ Partial Public Class ucPOS
         Dim kass1 As String = "2"
         Dim schalt As Boolean = True
         Dim kassenladeontime As Byte
-        Dim kasssaus As Byte
+        Dim kassenladeofftime As Byte
 
         Try
             Application.DoEvents()
@@ -1439,7 +1439,7 @@ Partial Public Class ucPOS
                     kassenladeontime = reader("ontime")
                 End If
                 If IsDBNull(reader("offtime")) = False Then
-                    kasssaus = reader("offtime")
+                    kassenladeofftime = reader("offtime")
                 End If
 
             End While
@@ -1462,7 +1462,7 @@ Partial Public Class ucPOS
         ' same job as the receipt. It is added only when ecauf is set for this terminal.
         Try
             If daten = True Then
-                esc.SendDrawerKickoutPulse(schalt, kassenladeontime, kasssaus)
+                esc.SendDrawerKickoutPulse(schalt, kassenladeontime, kassenladeofftime)
             End If
         Catch ex As Exception
         End Try
