@@ -1419,7 +1419,7 @@ Partial Public Class ucPOS
         esc.CutPaper(True)
 
         'kassenlade auslösen starten
-        Dim kass1 As String = "2"
+        Dim kassenladepin As String = "2"
         Dim schalt As Boolean = True
         Dim kassenladeontime As Byte
         Dim kassenladeofftime As Byte
@@ -1431,7 +1431,7 @@ Partial Public Class ucPOS
             reader = cmd.ExecuteReader
             While reader.Read
                 If IsDBNull(reader("pin")) = False Then
-                    kass1 = reader("pin")
+                    kassenladepin = reader("pin")
                 End If
                 ' ontime and offtime must fit in a Byte (0 to 255). A larger value throws, the
                 ' catch shows the message, and fields not yet read keep 0.
@@ -1454,7 +1454,7 @@ Partial Public Class ucPOS
 
         ' pin "2" gives False for the first argument. "2" is also the value when no kassenlade row
         ' exists. Any other pin gives True.
-        If kass1 = "2" Then
+        If kassenladepin = "2" Then
             schalt = False
         End If
 
