@@ -1278,11 +1278,11 @@ Partial Public Class ucPOS
         Dim count9 As Integer = 0
         Dim count0 As Integer = 0
 
-        Dim barco1d As Code128BarcodeDraw
+        Dim barcodezeichner As Code128BarcodeDraw
         ' Code128 with checksum is used both for the article EAN and for the receipt number. The
         ' second argument to Draw is the maximum bar height: 48 for items, 96 for the receipt
         ' number.
-        barco1d = BarcodeDrawFactory.Code128WithChecksum
+        barcodezeichner = BarcodeDrawFactory.Code128WithChecksum
 
         For i = 0 To DataGridView1.Rows.Count - 1
 
@@ -1314,7 +1314,7 @@ Partial Public Class ucPOS
                 If barcodestr1 <> "" Then
 
                     Try
-                        Using img = barco1d.Draw(barcodestr1, 48), bmp = New Bitmap(img)
+                        Using img = barcodezeichner.Draw(barcodestr1, 48), bmp = New Bitmap(img)
 
                             printer.SetAlignment(EscPosPrinter.Alignment.Left)
                             printer.PrintImage(bmp)
@@ -1504,7 +1504,7 @@ Partial Public Class ucPOS
         If checkbarcode = True Then
             Dim strBarcode As String = count.ToString
             Try
-                Using img = barco1d.Draw(strBarcode, 96), bmp = New Bitmap(img)
+                Using img = barcodezeichner.Draw(strBarcode, 96), bmp = New Bitmap(img)
 
                     printer.SetAlignment(EscPosPrinter.Alignment.Center)
                     printer.PrintImage(bmp)
