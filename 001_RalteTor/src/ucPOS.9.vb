@@ -1396,13 +1396,13 @@ Partial Public Class ucPOS
         esc.WriteLine()
         ' The receipt number is printed as a centred Code 128 barcode (height argument 96).
         If nummerfett = True Then
-            Dim nummeder As String = kassenbonnummer
+            Dim bonnummertext As String = kassenbonnummer
             Try
-                Using img As New System.Drawing.Bitmap(barcodevar.Draw(nummeder, 96))
+                Using img As New System.Drawing.Bitmap(barcodevar.Draw(bonnummertext, 96))
                     esc.SetAlignment(EscPosPrinter.Alignment.Center)
                     esc.PrintImage(img)
                     Application.DoEvents()
-                    esc.WriteLine(nummeder)
+                    esc.WriteLine(bonnummertext)
                 End Using
             Catch ex As Exception
             End Try
