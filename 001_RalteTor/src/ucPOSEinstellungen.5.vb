@@ -161,7 +161,7 @@ Partial Public Class ucPOSEinstellungen
 
 
             Try
-                Dim huhu As Date = CDate(Form1.UcPOS1.lblkasseaufdate.Text)
+                Dim geoeffnetam As Date = CDate(Form1.UcPOS1.lblkasseaufdate.Text)
                 Dim kasseaufdate As Date
                 Dim sitzunggefunden As Boolean = False
                 Try
