@@ -40,7 +40,7 @@ Partial Public Class ucPOS
         If pw.sqlauswahl = "sqlce" Then
             Try
 
-                cmd2.CommandText = Convert.ToString("select id from kassenbonnummer ")
+                cmd2.CommandText = "select id from kassenbonnummer "
 
                 con2.Open()
                 reader = cmd2.ExecuteReader
@@ -78,7 +78,7 @@ Partial Public Class ucPOS
 
             Try
                 Application.DoEvents()
-                cmd.CommandText = Convert.ToString("select kassenbonnummer from kassenbonnummer where id='" & count2 & "'")
+                cmd.CommandText = "select kassenbonnummer from kassenbonnummer where id='" & count2 & "'"
 
                 con.Open()
                 reader = cmd.ExecuteReader
@@ -119,7 +119,7 @@ Partial Public Class ucPOS
                     con.Open()
 
                     ' Only the generated id is needed from this row.
-                    cmd.CommandText = Convert.ToString("insert into kassenbonnummer (kassenbonnummer) values ('0')")
+                    cmd.CommandText = "insert into kassenbonnummer (kassenbonnummer) values ('0')"
                     cmd.ExecuteNonQuery()
 
                     ' LAST_INSERT_ID is scoped to the connection, so the insert and this select
@@ -127,7 +127,7 @@ Partial Public Class ucPOS
                     ' auto-increment id of the placeholder row becomes the receipt number, and its
                     ' kassenbonnummer column stays '0'. If anything fails here, count stays 0 and
                     ' the sale continues as receipt 0.
-                    cmd.CommandText = Convert.ToString("SELECT LAST_INSERT_ID()")
+                    cmd.CommandText = "SELECT LAST_INSERT_ID()"
                     Dim lid As Int32 = CType(cmd.ExecuteScalar(), Int32)
                     count = lid
 
@@ -212,7 +212,7 @@ Partial Public Class ucPOS
                 Try
                     con2.Open()
                     cmd2.Parameters.Clear()
-                    cmd2.CommandText = Convert.ToString("select * from artikel where Artikelnummer = @artikelnummer")
+                    cmd2.CommandText = "select * from artikel where Artikelnummer = @artikelnummer"
                     ' The stock lookup goes by article number (column 5), not by article id.
                     ParameterAnhaengen(cmd2, "@artikelnummer", DataGridView1.Item(5, i).Value.ToString)
                     log(cmd2.CommandText)
@@ -278,7 +278,7 @@ Partial Public Class ucPOS
                         log("Warenbestand abspeichern")
                         con2.Open()
                         cmd2.Parameters.Clear()
-                        cmd2.CommandText = Convert.ToString("UPDATE artikel SET Warenbestand = @warenbestand   where Artikelnummer = @artikelnummer ")
+                        cmd2.CommandText = "UPDATE artikel SET Warenbestand = @warenbestand   where Artikelnummer = @artikelnummer "
                         ParameterAnhaengen(cmd2, "@warenbestand", CStr(nbestand))
                         ParameterAnhaengen(cmd2, "@artikelnummer", DataGridView1.Item(5, i).Value.ToString)
                         log(cmd2.CommandText)
@@ -308,7 +308,7 @@ Partial Public Class ucPOS
                     ' last balance of 100.00 and lines of 5.00 and 3.50 store rows with 105.00 and
                     ' 108.50. With no earlier row, Max throws, the lookup on id 0 finds nothing
                     ' and the balance starts at 0.
-                    cmd2.CommandText = Convert.ToString("select id from kassenbuch where kassierer = @kassierer and zahlart = 'Bar' and pid = @pid")
+                    cmd2.CommandText = "select id from kassenbuch where kassierer = @kassierer and zahlart = 'Bar' and pid = @pid"
                     ParameterAnhaengen(cmd2, "@kassierer", lblkassierername.Text)
                     ParameterAnhaengen(cmd2, "@pid", CStr(lokaleid))
 
@@ -343,7 +343,7 @@ Partial Public Class ucPOS
                 log("jetzt den Kassenbestand dieser ID auslesen")
                 Try
                     con2.Open()
-                    cmd2.CommandText = Convert.ToString("select kassenbestand from kassenbuch where id = '" & maxid & "' ")
+                    cmd2.CommandText = "select kassenbestand from kassenbuch where id = '" & maxid & "' "
                     reader2 = cmd2.ExecuteReader
 
                     Do While reader2.Read()
@@ -397,7 +397,7 @@ Partial Public Class ucPOS
                 Try
                     log("Eintrag ins Kassenbuch (drücken auf den grünen BAR Button): ")
 
-                    cmd.CommandText = Convert.ToString("insert into kassenbuch (datum, kassenbonnummer, artikel,preis,anzahl,gesamt,artikelnummer,steuer,artikelid,gesamtnetto,gesamtbrutto,gesamtsteuer1,gesamtsteuer2,gesamtsteuer3, kassierernr, kassierer, kasseaufdate, zahlart,kassenbestand,pid,gegeben,rueckgeld) values (@datum , @kassenbonnummer , @artikel, @preis, @anzahl, @gesamt, @artikelnummer, @steuer, @artikelid, @gesamtnetto, @gesamtbrutto, @gesamtsteuer1, @gesamtsteuer2, @gesamtsteuer3, @kassierernr, @kassierer, @kasseauf  ,'Bar' , @kassenbestand, @pid, @gegeben, @rueckgeld) ")
+                    cmd.CommandText = "insert into kassenbuch (datum, kassenbonnummer, artikel,preis,anzahl,gesamt,artikelnummer,steuer,artikelid,gesamtnetto,gesamtbrutto,gesamtsteuer1,gesamtsteuer2,gesamtsteuer3, kassierernr, kassierer, kasseaufdate, zahlart,kassenbestand,pid,gegeben,rueckgeld) values (@datum , @kassenbonnummer , @artikel, @preis, @anzahl, @gesamt, @artikelnummer, @steuer, @artikelid, @gesamtnetto, @gesamtbrutto, @gesamtsteuer1, @gesamtsteuer2, @gesamtsteuer3, @kassierernr, @kassierer, @kasseauf  ,'Bar' , @kassenbestand, @pid, @gegeben, @rueckgeld) "
                     cmd.Parameters.Clear()
                     ' parameters and para2 are the same two objects for the whole sale and are
                     ' re-added after every Clear. Every kassenbuch and statistik row of this sale
@@ -517,7 +517,7 @@ Partial Public Class ucPOS
 
                     ' art 'POS', zahlart 'BAR' and an empty kunde are fixed. belegnummer holds the
                     ' same receipt number as kassenbuch.kassenbonnummer.
-                    cmd.CommandText = Convert.ToString("insert into statistik (datum, artikelnummer, artikel,anzahl,nettoeinzeln,nettogesamt,steuerprozent,steuergeld,brutto,bruttogesamt,warenbestand,rabattprozent,rabattgeld, art, kunde, zahlart, belegnummer, terminal, verkaeufer, ek, ekgesamt, kategorie, lieferant ) values (@datum , @artikelnummer , @artikel, @anzahl, @nettoeinzeln, @nettogesamt, @steuerprozent, @steuergeld, @brutto, @bruttogesamt, @warenbestand, @rabattprozent, @rabattgeld, 'POS', '', 'BAR', @belegnummer, @terminal, @verkaeufer, @ek, @ekgesamt, @kategorie, @lieferant) ")
+                    cmd.CommandText = "insert into statistik (datum, artikelnummer, artikel,anzahl,nettoeinzeln,nettogesamt,steuerprozent,steuergeld,brutto,bruttogesamt,warenbestand,rabattprozent,rabattgeld, art, kunde, zahlart, belegnummer, terminal, verkaeufer, ek, ekgesamt, kategorie, lieferant ) values (@datum , @artikelnummer , @artikel, @anzahl, @nettoeinzeln, @nettogesamt, @steuerprozent, @steuergeld, @brutto, @bruttogesamt, @warenbestand, @rabattprozent, @rabattgeld, 'POS', '', 'BAR', @belegnummer, @terminal, @verkaeufer, @ek, @ekgesamt, @kategorie, @lieferant) "
                     cmd.Parameters.Clear()
                     cmd.Parameters.Add(parameters)
                     ParameterAnhaengen(cmd, "@artikelnummer", DataGridView1.Item(5, i).Value.ToString)
@@ -567,7 +567,7 @@ Partial Public Class ucPOS
         ' gross from lblbrutto is added here, independent of the kassenbuch rows.
         Try
             cmd.Parameters.Clear()
-            cmd.CommandText = Convert.ToString("select * from kasselokalspeicher where pid=@pid")
+            cmd.CommandText = "select * from kasselokalspeicher where pid=@pid"
             ParameterAnhaengen(cmd, "@pid", CStr(lokaleid))
             log(cmd.CommandText)
             con.Open()
@@ -598,7 +598,7 @@ Partial Public Class ucPOS
                         ' kasselokalspeicher. Only rows whose kasseaufdate text equals the label
                         ' text exactly are updated, so both must be formatted the same way.
                         ' Example: a stored 250.00 plus a sale of 23.80 becomes 273.80.
-                        cmd2.CommandText = Convert.ToString("UPDATE kasselokalspeicher SET gesamtbetrag = '" & (gbetrag + CDbl(lblbrutto.Text)) & "'  where id = '" & gid & "' ")
+                        cmd2.CommandText = "UPDATE kasselokalspeicher SET gesamtbetrag = '" & (gbetrag + CDbl(lblbrutto.Text)) & "'  where id = '" & gid & "' "
                         log(cmd2.CommandText)
                         cmd2.ExecuteNonQuery()
                         con2.Close()
@@ -634,7 +634,7 @@ Partial Public Class ucPOS
                     ' For sqlce this insert is the only place the number is stored, and the next
                     ' sale reads it back through the highest id. It must therefore run after count
                     ' is final. One row is written per grid line, all carrying the same number.
-                    cmd.CommandText = Convert.ToString("insert into kassenbonnummer ( kassenbonnummer) values ('" & count & "'  ) ")
+                    cmd.CommandText = "insert into kassenbonnummer ( kassenbonnummer) values ('" & count & "'  ) "
 
                     cmd.ExecuteNonQuery()
                     log(cmd.CommandText)
@@ -677,7 +677,7 @@ Partial Public Class ucPOS
         log("Lese Daten für den Kassenbon(Einstellungen) aus")
         Try
             Application.DoEvents()
-            cmd.CommandText = Convert.ToString("select * from einstellungen")
+            cmd.CommandText = "select * from einstellungen"
 
             con.Open()
             reader = cmd.ExecuteReader
@@ -821,7 +821,7 @@ Partial Public Class ucPOS
 
         Try
             Application.DoEvents()
-            cmd.CommandText = Convert.ToString("select * from bondruck")
+            cmd.CommandText = "select * from bondruck"
 
             con.Open()
             reader = cmd.ExecuteReader
@@ -1294,7 +1294,7 @@ Partial Public Class ucPOS
                     cmd2.Parameters.Clear()
                     ' The EAN is looked up by article id (column 7). A failed lookup or an empty
                     ' EAN prints the item without a barcode.
-                    cmd2.CommandText = Convert.ToString("select ean from artikel where id=@artikelid")
+                    cmd2.CommandText = "select ean from artikel where id=@artikelid"
                     ParameterAnhaengen(cmd2, "@artikelid", DataGridView1.Item(7, i).Value.ToString)
                     reader2 = cmd2.ExecuteReader
                     Do While reader2.Read()
@@ -1467,7 +1467,7 @@ Partial Public Class ucPOS
         ' name.
         Try
             cmd.Parameters.Clear()
-            cmd.CommandText = Convert.ToString("select * from users " & " where users= @users ")
+            cmd.CommandText = "select * from users " & " where users= @users "
             ParameterAnhaengen(cmd, "@users", Form1.tsslbluser.Text)
 
             con.Open()
@@ -1541,7 +1541,7 @@ Partial Public Class ucPOS
         Try
             Application.DoEvents()
             cmd.Parameters.Clear()
-            cmd.CommandText = Convert.ToString("select * from kassenlade where terminalid=@terminalid ")
+            cmd.CommandText = "select * from kassenlade where terminalid=@terminalid "
             ParameterAnhaengen(cmd, "@terminalid", CStr(lokaleid))
 
             con.Open()
@@ -1601,7 +1601,7 @@ Partial Public Class ucPOS
             myOleDbSelectCommand.Connection = con
             ' Refreshes the takings grid in the settings control, newest row first, so it shows
             ' the update made above.
-            myOleDbSelectCommand.CommandText = Convert.ToString("select * from kasselokalspeicher where pid= '" & lokaleid & "' order by id DESC")
+            myOleDbSelectCommand.CommandText = "select * from kasselokalspeicher where pid= '" & lokaleid & "' order by id DESC"
 
 
             myOleDbDataAdapter.SelectCommand = myOleDbSelectCommand
