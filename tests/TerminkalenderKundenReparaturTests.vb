@@ -9,7 +9,7 @@ Imports RalteTor
 ' Kunden, Kundenimport, Terminkalender, Reparaturaufträge. Modale Meldungen und Dialoge bestätigt ein Timer (OK/Yes).
 ' SMS- und eMail-Gateway: stubs/servers/start.sh (Nachrichten in $STUB_RUN/sms), MySQL auf 127.0.0.1:3307, Drucker PDF (cups-pdf).
 <Collection("Datenbank")>
-Public Class CustomersCalendarRepairTests
+Public Class TerminkalenderKundenReparaturTests
     Implements IDisposable
     Private Shared ReadOnly Nachrichten As String = Path.Combine(If(Environment.GetEnvironmentVariable("STUB_RUN"), "/tmp/raltetor-stubs"), "sms")
     Private ReadOnly meldungen As New List(Of String)
