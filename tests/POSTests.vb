@@ -54,6 +54,12 @@ Public Class POSTests
         K("Button1").PerformClick()
     End Sub
 
+    Private Sub Scanne(ByVal ean As String)
+        K("tbartnr").Text = ean
+        Ereignis(CType(K("tbartnr"), Control), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        K("Button1").PerformClick()
+    End Sub
+
     Private Shared Function Cp(ByVal s As String) As Byte()
         Return Text.Encoding.GetEncoding(1252).GetBytes(s)
     End Function
@@ -164,5 +170,69 @@ Public Class POSTests
         Ende()
         Assert.Equal("Bareinlage|Bareinlage: Wechselgeld|140", Sql("select kassenbonnummer, artikel, kassenbestand from kassenbuch where id = 2"))
         Assert.Equal("40|0", Sql("select kassenzunahme, kassenentnahme from kassenbestand"))
+    End Sub
+
+    <Fact>
+    Public Sub NurMinusAlsGegebenesGeldDrucktDenBonMitDemBetrag()
+        Kasse("")
+        Scanne("4006381333931")
+        K("Button2").PerformClick()
+        Dim vorher = Directory.GetFiles(Bonordner)
+        K("tbkundengeld").Text = "-"
+        K("Button5").PerformClick()
+        Dim nochOffen = K("Button5").Enabled
+        Ende()
+        Dim datei = NeueDatei(Bonordner, vorher, "*.bin")
+        Assert.NotNull(datei)
+        Dim bon = File.ReadAllBytes(datei)
+        Assert.True(Enthaelt(bon, Cp("Geld gegeben: 11,90")))
+        Assert.True(nochOffen)
+    End Sub
+
+    <Fact>
+    Public Sub NullProzentZeileStehtAufDemBonNebenAnderenSaetzen()
+        Kasse("UPDATE einstellungen SET steuersatz3 = '16'; INSERT INTO artikel (Artikel, Artikelnummer, Steuergruppe, Preisgruppe, EKPreis, Warenbestand, ean, kategorie) VALUES ('Zeitung', 102, '0', '3', '2', '10', 4000000000006, 'Getränke');")
+        Scanne("4006381333931")
+        Scanne("4000000000006")
+        K("Button2").PerformClick()
+        Dim vorher = Directory.GetFiles(Bonordner)
+        K("tbkundengeld").Text = "20"
+        K("Button5").PerformClick()
+        Ende()
+        Dim bon = File.ReadAllBytes(NeueDatei(Bonordner, vorher, "*.bin"))
+        Assert.True(Enthaelt(bon, Cp("19%    ")))
+        Assert.True(Enthaelt(bon, Cp("0%    3,00")))
+    End Sub
+
+    <Fact>
+    Public Sub BonZurRechnungUebernimmtEanUndGibtHandpostenKeineFremdenWerte()
+        Kasse("")
+        Scanne("4006381333931")
+        K("Button9").PerformClick()
+        K("TextBox1").Text = "Pfand"
+        K("TextBox2").Text = "1"
+        K("TextBox3").Text = "0,25"
+        K("ComboBox1").Text = "19"
+        K("Button11").PerformClick()
+        Assert.Equal(2, K("DataGridView1").Rows.Count)
+        K("Button12").PerformClick()
+        Dim zeilen = CType(Teil(Teil(haupt, "Ucauftragzwei"), "DataGridView2"), DataGridView).Rows
+        Dim ean = zeilen(0).Cells(14).Value, preis = zeilen(1).Cells(4).Value, kategorie = zeilen(1).Cells(15).Value
+        Ende()
+        Assert.Equal("4006381333931", ean)
+        Assert.Equal(0.0, CDbl(preis))
+        Assert.Equal("ohne Kategorie", kategorie)
+    End Sub
+
+    <Fact>
+    Public Sub KassenabschlussSchliesstNurDieseKasse()
+        Kasse("INSERT INTO kasselokal (kassierer, bondrucker, kasseauf, pid, tabellenansicht, touch, ecauf) VALUES ('Admin', 'Bondrucker', '1', '2', 'False', 'False', 'False');")
+        Ereignis(Teil(haupt, "PictureBox17"), "OnClick", EventArgs.Empty)
+        Teil(einst, "btnkassenstart").PerformClick()
+        Dim knopf = Teil(einst, "btnkassenstart").Text
+        Ende()
+        Assert.Equal("Starte Kasse", knopf)
+        Assert.Equal("0", Sql("select kasseauf from kasselokal where pid = '1'"))
+        Assert.Equal("1", Sql("select kasseauf from kasselokal where pid = '2'"))
     End Sub
 End Class

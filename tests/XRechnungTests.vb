@@ -34,10 +34,10 @@ Public Class XRechnungTests
         End Using
     End Sub
 
-    Private Sub Position(nr As String, zahlungsbedingungen As String, artikel As String, anzahl As String, steuer As String, preis As String, rabatt As String)
+    Private Sub Position(nr As String, zahlungsbedingungen As String, artikel As String, anzahl As String, steuer As String, preis As String, rabatt As String, Optional land As String = "DE")
         Sql("INSERT INTO auftrag (rechnungsnummer, art, rechnungsdatum, firma, vorname, nachname, strasse, hausnummer, plz, ort, land, zahlungsbedingungen, artikel, beschreibung, anzahl, prosteuer, npreis, prorabatt) " &
-            "VALUES (@p0, 'Rechnung', @p1, 'Kunde AG', 'Anna', 'Meier', 'Ringweg', '5', '80331', 'München', 'DE', @p2, @p3, @p3, @p4, @p5, @p6, @p7)",
-            nr, New Date(2026, 12, 1), zahlungsbedingungen, artikel, anzahl, steuer, preis, rabatt)
+            "VALUES (@p0, 'Rechnung', @p1, 'Kunde AG', 'Anna', 'Meier', 'Ringweg', '5', '80331', 'München', @p8, @p2, @p3, @p3, @p4, @p5, @p6, @p7)",
+            nr, New Date(2026, 12, 1), zahlungsbedingungen, artikel, anzahl, steuer, preis, rabatt, land)
     End Sub
 
     ' Runs the generator on its own UI thread in the test folder; a timer answers its dialogs (Save: the test folder; message boxes: OK).
@@ -112,6 +112,27 @@ Public Class XRechnungTests
         Position("XR-1002", "", "Beratung", "1", "19", "100", "0")
         Dim fehler As Integer
         Assert.Equal({"Fehler beim Erstellen der XRechnung!"}, Lauf(nr, fehler).Distinct())
+        Assert.Equal(1, fehler)
+        Assert.Empty(Directory.GetFiles(ordner, "*.xml"))
+    End Sub
+
+    <Fact>
+    Public Sub SummiertDieGerundetenSteuernJeSatz()
+        Position("XR-2001", "14 Tage netto", "Beratung", "1", "19", "33,33", "0")
+        Position("XR-2001", "14 Tage netto", "Fachbuch", "1", "7", "10,05", "0")
+        Dim fehler As Integer
+        Assert.Equal({"XRechnung speichern"}, Lauf("XR-2001", fehler).Distinct())
+        Assert.Equal(0, fehler)
+        Dim summen = XDocument.Load(Path.Combine(ordner, "XRechnung_XR-2001.xml"))...<ram:ApplicableHeaderTradeSettlement>.Single()
+        Assert.Equal({"6.33", "0.70"}, summen.<ram:ApplicableTradeTax>.<ram:CalculatedAmount>.Select(Function(e) e.Value))
+        Assert.Equal("43.38 7.03 50.41 50.41", String.Join(" ", summen...<ram:SpecifiedTradeSettlementHeaderMonetarySummation>.Elements().Where(Function(e) {"LineTotalAmount", "TaxTotalAmount", "GrandTotalAmount", "DuePayableAmount"}.Contains(e.Name.LocalName)).Select(Function(e) e.Value)))
+    End Sub
+
+    <Fact>
+    Public Sub UnbekanntesLandMeldetDenFehler()
+        Position("XR-2002", "14 Tage netto", "Beratung", "1", "19", "100", "0", "Japan")
+        Dim fehler As Integer
+        Assert.Equal({"Fehler"}, Lauf("XR-2002", fehler).Distinct())
         Assert.Equal(1, fehler)
         Assert.Empty(Directory.GetFiles(ordner, "*.xml"))
     End Sub
