@@ -205,6 +205,20 @@ Public Class POSTests
     End Sub
 
     <Fact>
+    Public Sub NullProzentZeileStehtAufDemEcBonNebenAnderenSaetzen()
+        Kasse("UPDATE einstellungen SET steuersatz3 = '16'; INSERT INTO artikel (Artikel, Artikelnummer, Steuergruppe, Preisgruppe, EKPreis, Warenbestand, ean, kategorie) VALUES ('Zeitung', 102, '0', '3', '2', '10', 4000000000006, 'Getränke');")
+        Scanne("4006381333931")
+        Scanne("4000000000006")
+        K("Button2").PerformClick()
+        Dim vorher = Directory.GetFiles(Bonordner)
+        K("Button7").PerformClick()
+        Ende()
+        Dim bon = File.ReadAllBytes(NeueDatei(Bonordner, vorher, "*.bin"))
+        Assert.True(Enthaelt(bon, Cp("19%    ")))
+        Assert.True(Enthaelt(bon, Cp("0%    3,00")))
+    End Sub
+
+    <Fact>
     Public Sub BonZurRechnungUebernimmtEanUndGibtHandpostenKeineFremdenWerte()
         Kasse("")
         Scanne("4006381333931")

@@ -1306,8 +1306,9 @@ Partial Public Class ucPOS
                 esc.WriteLine(steuersatz3 & "%    " & netto3.ToString("c2") & "   " & (steuer3 - netto3).ToString("c2") & "   " & (steuer3).ToString("c2"))
             End If
             If counter0 = 1 Then
-                ' The 0 % line is printed only when no item matched rates 1 to 3.
-                If counter0 = counter3 Or counter0 = counter2 Or counter0 = counter1 Then
+                ' The 0 % line is printed only when no configured rate is itself "0", as those
+                ' items already appear on that rate's line.
+                If steuersatz1 = "0" Or steuersatz2 = "0" Or steuersatz3 = "0" Then
                 Else
                     esc.WriteLine("0%    " & brutto1.ToString("c2") & "    " & (brutto2 - brutto1).ToString("c2") & "   " & (brutto2).ToString("c2"))
                 End If
@@ -1323,7 +1324,7 @@ Partial Public Class ucPOS
                 esc.WriteLine(steuersatz3 & "%    " & netto3.ToString("n2") & "EUR  " & (steuer3 - netto3).ToString("n2") & "EUR  " & (steuer3).ToString("n2") & "EUR")
             End If
             If counter0 = 1 Then
-                If counter0 = counter3 Or counter0 = counter2 Or counter0 = counter1 Then
+                If steuersatz1 = "0" Or steuersatz2 = "0" Or steuersatz3 = "0" Then
                 Else
                     esc.WriteLine("0%    " & brutto1.ToString("n2") & "EUR   " & (brutto2 - brutto1).ToString("n2") & "EUR  " & (brutto2).ToString("n2") & "EUR")
                 End If
