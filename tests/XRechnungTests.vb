@@ -129,6 +129,18 @@ Public Class XRechnungTests
     End Sub
 
     <Fact>
+    Public Sub KaeuferadresseIstDieEMailDesKunden()
+        Sql("INSERT INTO kunden (Kundennummer, Firma, eMail) VALUES (10001, 'Kunde AG', 'einkauf@kunde.example')")
+        Position("XR-3001", "14 Tage netto", "Beratung", "1", "19", "100", "0")
+        Sql("UPDATE auftrag SET kundennummer = '10001' WHERE rechnungsnummer = 'XR-3001'")
+        Dim fehler As Integer
+        Assert.Equal({"XRechnung speichern"}, Lauf("XR-3001", fehler).Distinct())
+        Dim x = XDocument.Load(Path.Combine(ordner, "XRechnung_XR-3001.xml"))
+        Assert.Equal("einkauf@kunde.example", x...<ram:BuyerTradeParty>...<ram:URIID>.Value)
+        Assert.Equal("info@muster.example", x...<ram:SellerTradeParty>.<ram:URIUniversalCommunication>.<ram:URIID>.Value)
+    End Sub
+
+    <Fact>
     Public Sub UnbekanntesLandMeldetDenFehler()
         Position("XR-2002", "14 Tage netto", "Beratung", "1", "19", "100", "0", "Japan")
         Dim fehler As Integer

@@ -47,7 +47,7 @@ Module XRechnungGenerator
             Dim auftragsReader As SqlServerCe.SqlCeDataReader = auftragsCommand.ExecuteReader()
 
             'rechnung_verkaeufer
-            Dim firma_kaeufer, strasse_kaeufer, hausnummer_kaeufer, plz_kaeufer, ort_kaeufer, land_kaeufer, zahlungsbedingungen_verkaeufer As String
+            Dim firma_kaeufer, strasse_kaeufer, hausnummer_kaeufer, plz_kaeufer, ort_kaeufer, land_kaeufer, zahlungsbedingungen_verkaeufer, kundennummer_kaeufer, email_kaeufer As String
             Dim rechnungsdatum_verkaeufer As Date
             ' The auftrag table holds one row per invoice line, so buyer data, date and payment
             ' terms are taken from the first matching row only. The positions query further down
@@ -65,6 +65,7 @@ Module XRechnungGenerator
                 ort_kaeufer = auftragsReader("ort").ToString()
                 land_kaeufer = auftragsReader("land").ToString()
                 zahlungsbedingungen_verkaeufer = auftragsReader("zahlungsbedingungen").ToString()
+                kundennummer_kaeufer = auftragsReader("kundennummer").ToString()
             End If
             ' With no matching row, zahlungsbedingungen_verkaeufer stays Nothing. VB treats
             ' Nothing = "" as True, so the payment-terms message also appears when the invoice
@@ -260,7 +261,12 @@ Module XRechnungGenerator
             descriptor.SetBuyer(firma_kaeufer, plz_kaeufer, ort_kaeufer, strasse_kaeufer + " " + hausnummer_kaeufer, buyerCountry, Nothing, Nothing)
 
             ' Elektronische Adresse des Käufers (BuyerEMailAddress)
-            descriptor.SetBuyerElectronicAddress(email_verkaeufer, ZUGFeRD.ElectronicAddressSchemeIdentifiers.EM)
+            ' It is the e-mail of the customer with the invoice's customer number, empty when the
+            ' customer has none.
+            Dim kundenCommand As New SqlServerCe.SqlCeCommand("SELECT eMail FROM kunden WHERE Kundennummer = @kundennummer", connection)
+            kundenCommand.Parameters.AddWithValue("@kundennummer", kundennummer_kaeufer)
+            email_kaeufer = Convert.ToString(kundenCommand.ExecuteScalar())
+            descriptor.SetBuyerElectronicAddress(email_kaeufer, ZUGFeRD.ElectronicAddressSchemeIdentifiers.EM)
 
             ' Kaufreferenz
             descriptor.ReferenceOrderNo = "ohne"
