@@ -180,8 +180,9 @@ Partial Public Class uckalender
             con.Open()
 
             cmd.Parameters.Clear()
-            ' 0 is the integer value of HatchStyle.Horizontal.
-            cmd.CommandText = "UPDATE kalender SET schraffur = '" & 0 & "'   where ID = '" & id & "' "
+            ' 0 stands for no hatch (new items and the remove command), so the horizontal hatch,
+            ' whose integer value is 0 as well, is stored by its name.
+            cmd.CommandText = "UPDATE kalender SET schraffur = 'Horizontal'   where ID = '" & id & "' "
             cmd.ExecuteNonQuery()
             con.Close()
         Catch ex As Exception

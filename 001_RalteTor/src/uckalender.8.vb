@@ -122,10 +122,11 @@ Partial Public Class uckalender
                     If item.BackColor = Color.FromArgb(&H0) Then item.BackColor = Color.FromArgb(&HFFC4DEFF)
                 End If
                 If IsDBNull(reader2("schraffur")) = False Then
-                    item.Pattern = CStr(reader2("schraffur"))
-                    ' Horizontal hatching is drawn without a pattern colour. Any other stored
-                    ' style is drawn in red.
-                    If item.Pattern = Drawing2D.HatchStyle.Horizontal Then
+                    item.Pattern = [Enum].Parse(GetType(Drawing2D.HatchStyle), CStr(reader2("schraffur")))
+                    ' 0 is drawn without a pattern colour: new items and the remove command store
+                    ' it. Any other stored style, also the horizontal hatch stored by its name, is
+                    ' drawn in red.
+                    If CStr(reader2("schraffur")) = "0" Then
                         item.PatternColor = Color.Empty
                     Else
                         item.PatternColor = Color.Red
