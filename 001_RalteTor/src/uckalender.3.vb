@@ -16,6 +16,23 @@ Partial Public Class uckalender
     End Sub
 
     ''' <summary>
+    ''' Writes wert into spalte of the row of every selected item, found by the item's own start,
+    ''' end and text. con must be open; the parameters are cleared afterwards.
+    ''' </summary>
+    Private Sub MarkierteSpeichern(ByVal spalte As String, ByVal wert As String)
+        For Each SelCalendarItem In Calendar1.SelectedItems
+            cmd.CommandText = "UPDATE kalender SET " & spalte & " = @wert where terminstart=@terminstart AND terminende=@terminende AND  termintext=@termintext"
+            cmd.Parameters.Clear()
+            KalenderParameter("@wert", wert)
+            KalenderParameter("@terminstart", GetTimestamp(SelCalendarItem.StartDate))
+            KalenderParameter("@terminende", GetTimestamp(SelCalendarItem.EndDate))
+            KalenderParameter("@termintext", If(SelCalendarItem.Subject, ""))
+            cmd.ExecuteNonQuery()
+        Next
+        cmd.Parameters.Clear()
+    End Sub
+
+    ''' <summary>
     ''' Switches to a 30-minute grid and scrolls so the view starts about an hour before the current
     ''' time.
     ''' </summary>
@@ -60,8 +77,8 @@ Partial Public Class uckalender
     ''' </summary>
     Private Sub RotToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RotToolStripMenuItem.Click
 
-        ' Every selected item changes on screen. Only the row matching itemstart, itemende and
-        ' itemtext is saved.
+        ' Every selected item changes on screen and is saved. The row matching itemstart, itemende
+        ' and itemtext gives the reminders that are set up again.
         For Each SelCalendarItem In Calendar1.SelectedItems
             SelCalendarItem.BackColor = Color.Red
             Calendar1.Invalidate(SelCalendarItem)
@@ -136,14 +153,13 @@ Partial Public Class uckalender
             con.Close()
             MsgBox(ex.Message)
         End Try
-        ' Runs whether or not the lookup succeeded, using whatever ikz holds.
+        ' Runs whether or not the lookup succeeded.
         Try
             con.Open()
             cmd.Parameters.Clear()
             ' The colour is stored as a signed ARGB integer. Color.Red.ToArgb() is &HFFFF0000,
             ' which is -65536.
-            cmd.CommandText = ("UPDATE kalender SET farbe = '" & Color.Red.ToArgb() & "'   where ID = '" & ikz & "' ")
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("farbe", Color.Red.ToArgb())
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -232,8 +248,7 @@ Partial Public Class uckalender
             con.Open()
             cmd.Parameters.Clear()
             ' Stores Color.DodgerBlue.ToArgb().
-            cmd.CommandText = ("UPDATE kalender SET farbe = '" & Color.DodgerBlue.ToArgb() & "'   where ID = '" & ikz & "' ")
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("farbe", Color.DodgerBlue.ToArgb())
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -320,8 +335,7 @@ Partial Public Class uckalender
         Try
             con.Open()
             cmd.Parameters.Clear()
-            cmd.CommandText = ("UPDATE kalender SET farbe = '" & Color.Green.ToArgb() & "'   where ID = '" & ikz & "' ")
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("farbe", Color.Green.ToArgb())
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -407,8 +421,7 @@ Partial Public Class uckalender
         Try
             con.Open()
             cmd.Parameters.Clear()
-            cmd.CommandText = ("UPDATE kalender SET farbe = '" & Color.Yellow.ToArgb() & "'   where ID = '" & ikz & "' ")
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("farbe", Color.Yellow.ToArgb())
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -506,8 +519,7 @@ Partial Public Class uckalender
                 cmd.Parameters.Clear()
                 ' Stores the ARGB value of the colour chosen in the dialog, which can include a
                 ' custom alpha.
-                cmd.CommandText = ("UPDATE kalender SET farbe = '" & ColorDialog1.Color.ToArgb() & "'   where ID = '" & ikz & "' ")
-                cmd.ExecuteNonQuery()
+                MarkierteSpeichern("farbe", ColorDialog1.Color.ToArgb())
                 con.Close()
             Catch ex As Exception
                 con.Close()
@@ -608,8 +620,7 @@ Partial Public Class uckalender
             cmd.Parameters.Clear()
 
             ' 2 is the value this handler stores in schraffur for the forward-diagonal hatch.
-            cmd.CommandText = ("UPDATE kalender SET schraffur = '" & 2 & "'   where ID = '" & ikz & "' ")
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("schraffur", 2)
             con.Close()
         Catch ex As Exception
             con.Close()

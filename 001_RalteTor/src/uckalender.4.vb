@@ -20,8 +20,8 @@ Partial Public Class uckalender
     End Sub
 
     ''' <summary>
-    ''' Sets a vertical red hatch on the selected items, stores it on the matching row and then
-    ''' sends the reminders set for that row.
+    ''' Sets a vertical red hatch on the selected items, stores it on their rows and then sends
+    ''' the reminders set for the row matching itemstart, itemende and itemtext.
     ''' </summary>
     Private Sub VerticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerticalToolStripMenuItem.Click
         ' Markierte Objekte x einfärben
@@ -94,12 +94,10 @@ Partial Public Class uckalender
         Try
             con.Open()
 
-            ' Clears the parameters left from the SELECT, because this statement has no
-            ' placeholders.
+            ' Clears the parameters left from the SELECT.
             cmd.Parameters.Clear()
             ' 1 is the integer value of HatchStyle.Vertical, the style set above.
-            cmd.CommandText = "UPDATE kalender SET schraffur = '" & 1 & "'   where ID = '" & id & "' "
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("schraffur", 1)
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -182,8 +180,7 @@ Partial Public Class uckalender
             cmd.Parameters.Clear()
             ' 0 stands for no hatch (new items and the remove command), so the horizontal hatch,
             ' whose integer value is 0 as well, is stored by its name.
-            cmd.CommandText = "UPDATE kalender SET schraffur = 'Horizontal'   where ID = '" & id & "' "
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("schraffur", "Horizontal")
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -262,8 +259,7 @@ Partial Public Class uckalender
 
             cmd.Parameters.Clear()
             ' 5 is the integer value of HatchStyle.DiagonalCross.
-            cmd.CommandText = "UPDATE kalender SET schraffur = '" & 5 & "'   where ID = '" & id & "' "
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("schraffur", 5)
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -341,8 +337,7 @@ Partial Public Class uckalender
             con.Open()
 
             cmd.Parameters.Clear()
-            cmd.CommandText = "UPDATE kalender SET schraffur = '0'   where ID = '" & id & "' "
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("schraffur", "0")
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -421,8 +416,7 @@ Partial Public Class uckalender
 
             cmd.Parameters.Clear()
             ' 37 is the integer value of HatchStyle.Wave.
-            cmd.CommandText = "UPDATE kalender SET schraffur = '" & 37 & "'   where ID = '" & id & "' "
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("schraffur", 37)
             con.Close()
         Catch ex As Exception
             con.Close()
@@ -500,8 +494,7 @@ Partial Public Class uckalender
 
             cmd.Parameters.Clear()
             ' 12 is the integer value of HatchStyle.Percent50.
-            cmd.CommandText = "UPDATE kalender SET schraffur = '" & 12 & "'   where ID = '" & id & "' "
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("schraffur", 12)
             con.Close()
         Catch ex As Exception
             con.Close()

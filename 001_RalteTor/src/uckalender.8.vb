@@ -326,8 +326,8 @@ Partial Public Class uckalender
         Dim itememail As Boolean = False
 
 
-        ' The row is found from the public fields itemstart, itemende and itemtext, not from the
-        ' selected items.
+        ' Every selected item is saved below. The reminders are set up again for the row found
+        ' from the public fields itemstart, itemende and itemtext.
         Dim itempstart As String = GetTimestamp(CDate(itemstart))
         Dim itemest As String = GetTimestamp(CDate(itemende))
 
@@ -388,13 +388,9 @@ Partial Public Class uckalender
 
         Try
             con.Open()
-            cmd.CommandText = "UPDATE kalender SET farbe = @farbe   where ID = @id "
-            cmd.Parameters.Clear()
             ' This stores the signed ARGB value of AliceBlue: FFF0F8FF is -984833, which loading
             ' reads back with Color.FromArgb.
-            SqlWertSetzen(cmd, "@farbe", CStr(Color.AliceBlue.ToArgb))
-            SqlWertSetzen(cmd, "@id", CStr(itemid))
-            cmd.ExecuteNonQuery()
+            MarkierteSpeichern("farbe", CStr(Color.AliceBlue.ToArgb))
 
 
             con.Close()
