@@ -257,4 +257,60 @@ Public Class TerminkalenderKundenReparaturTests
         Assert.Contains("body=Hallo, Ihr Reparaturauftrag Nr. " & grid.Rows(0).Cells(0).Value.ToString() & " zu Ihrem Gerät Notebook X200 ist fertig", text)
     End Sub
 
+    ' Markiert ein Objekt im Kalender (oder hebt die Markierung auf) wie ein Klick mit Strg.
+    Private Shared Sub Markiere(ByVal item As CalendarItem, Optional ByVal markiert As Boolean = True)
+        GetType(CalendarItem).GetProperty("Selected", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(item, markiert)
+        If markiert Then Ereignis(item.Calendar, "ItemSelected", New CalendarItemEventArgs(item))
+    End Sub
+
+    Private Shared Function NeuerTermin(ByVal cal As Calendar, ByVal beginn As Date, ByVal text As String) As CalendarItem
+        Dim item As New CalendarItem(cal) With {.StartDate = beginn, .EndDate = beginn.AddHours(1), .Subject = text}
+        cal.Items.Add(item)
+        Ereignis(cal, "ItemCreated", New CalendarItemCancelEventArgs(item))
+        Return item
+    End Function
+
+    ' Eine horizontale Schraffur ist nach dem Neuladen noch da, eine entfernte nicht.
+    <Fact>
+    Public Sub HorizontaleSchraffurBleibtNachDemNeuladen()
+        Dim uc = Zeige(New uckalender())
+        Dim cal = CType(Teil(uc, "Calendar1"), Calendar)
+        Dim beginn = Date.Today.AddHours(10)
+        Dim schraffiert = NeuerTermin(cal, beginn, "Lieferung")
+        Dim ohne = NeuerTermin(cal, beginn.AddHours(2), "Abholung")
+        Markiere(schraffiert)
+        CType(Teil(uc, "HorizontalToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+        Markiere(schraffiert, False)
+        Markiere(ohne)
+        CType(Teil(uc, "HorizontalToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+        CType(Teil(uc, "NichtsToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+
+        Dim cal2 = CType(Teil(Zeige(New uckalender()), "Calendar1"), Calendar)
+        Dim geladen = cal2.Items.Single(Function(i) i.Subject = "Lieferung")
+        Assert.Equal(Drawing.Drawing2D.HatchStyle.Horizontal, geladen.Pattern)
+        Assert.Equal(Color.Red, geladen.PatternColor)
+        Assert.Equal(Color.Empty, cal2.Items.Single(Function(i) i.Subject = "Abholung").PatternColor)
+    End Sub
+
+    ' Farbe und Schraffur gelten nach dem Neuladen für alle markierten Termine, nicht nur für den zuletzt gewählten.
+    <Fact>
+    Public Sub FarbeUndSchraffurFuerMehrereMarkierteTermine()
+        Dim uc = Zeige(New uckalender())
+        Dim cal = CType(Teil(uc, "Calendar1"), Calendar)
+        Dim beginn = Date.Today.AddHours(9)
+        Dim erster = NeuerTermin(cal, beginn, "Aufmass Schulz")
+        Dim zweiter = NeuerTermin(cal, beginn.AddHours(3), "Montage Schulz")
+        Markiere(erster)
+        Markiere(zweiter)
+        CType(Teil(uc, "RotToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+        CType(Teil(uc, "VerticalToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+
+        Dim cal2 = CType(Teil(Zeige(New uckalender()), "Calendar1"), Calendar)
+        For Each betreff In {"Aufmass Schulz", "Montage Schulz"}
+            Dim geladen = cal2.Items.Single(Function(i) i.Subject = betreff)
+            Assert.Equal(Color.Red.ToArgb(), geladen.BackColor.ToArgb())
+            Assert.Equal(Drawing.Drawing2D.HatchStyle.Vertical, geladen.Pattern)
+        Next
+    End Sub
+
 End Class
