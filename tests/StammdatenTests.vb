@@ -62,4 +62,28 @@ Public Class StammdatenTests
         Assert.Equal(0L, Wert("select count(*) from kunden where Firma = '" & angezeigt & "'"))
         Assert.Equal(1L, Wert("select count(*) from kunden"))
     End Sub
+
+    ' Kunden wie "neuen Kunden anlegen" sie speichert: ohne letzterAuftrag. Die Kundenliste (Form2) übernimmt sie ganz.
+    <Fact>
+    Public Sub KundenlisteUebernimmtKundenOhneLetztenAuftragGanz()
+        Dim spalten = "insert into kunden (Kundennummer, Firma, Nachname, Vorname, Strasse, Hausnummer, PLZ, Stadt, Land, Zusatz, Telefon, Fax, eMail, Internet, LAStrasse, LAHausnummer, LAPLZ, LAStadt, LALand, LAZusatz, Preisgruppe, Rabatt, Zahlungsbedingungen, Sonstiges, angelegt, Bank, BLZ, Kontonummer, skonto) values ('"
+        Wert(spalten & "1001', 'Holz Berg GmbH', 'Berg', '', '', '', '34117', '', '', '', '', '', '', '', '', '', '', '', '', '', '1', '0', '', '', '2026-01-05 00:00:00', 'Sparkasse', '', '', '3')")
+        Wert(spalten & "1002', 'Maler Klein', 'Klein', '', '', '', '34119', '', '', '', '', '', '', '', '', '', '', '', '', '', '1', '0', '', '', '2026-02-01 00:00:00', 'Volksbank', '', '', '2')")
+        Forms.GetType().GetProperty("Form1").SetValue(Forms, Nothing)
+        Dim f1 = CType(Standard("Form1"), Form)
+        f1.Show()
+        Dim kunden = CType(Teil(f1, "Uckundenverwaltung1"), Control)
+        kunden.Visible = True
+        Application.DoEvents()
+        Klick(kunden, "Button3")
+        Dim f2 = CType(Standard("Form2"), Form)
+        Dim g2 = CType(Teil(f2, "DataGridView2"), DataGridView)
+        For Each z In {New With {.zeile = 1, .handler = "DataGridView2_KeyUp", .bank = "Volksbank", .skonto = "2"}, New With {.zeile = 0, .handler = "DataGridView2_CellMouseClick", .bank = "Sparkasse", .skonto = "3"}}
+            g2.CurrentCell = g2.Rows(z.zeile).Cells(1)
+            f2.GetType().GetMethod(z.handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f2, {Nothing, If(z.zeile = 1, New KeyEventArgs(Keys.Down), Nothing)})
+            Assert.Equal(z.bank, Inhalt(kunden, "BankTextBox"))
+            Assert.Equal(z.skonto, Inhalt(kunden, "tbskonto"))
+        Next
+        f2.Close()
+    End Sub
 End Class
