@@ -86,4 +86,20 @@ Public Class StammdatenTests
         Next
         f2.Close()
     End Sub
+
+    <Fact>
+    Public Sub NeuerKundeBehaeltZweitenNamenAnredeGeburtstagKreditrahmenUndBemerkung()
+        Dim uc = Zeige(New uckundenverwaltung())
+        Klick(uc, "Button1")
+        Setze(uc, "NachnameTextBox", "Meier")
+        Setze(uc, "PLZTextBox", "34117")
+        Setze(uc, "tbname2", "Holzbau")
+        Setze(uc, "tbanrede", "Herr")
+        Setze(uc, "tbgeburtstag", "01.02.1970")
+        Setze(uc, "tbkreditrahmen", "5000")
+        Setze(uc, "tbbemerkung", "nur vormittags")
+        Klick(uc, "btnkundenspeichern")
+        Assert.Contains("Kunde wurde angelegt.", meldungen)
+        Assert.Equal("Holzbau|Herr|01.02.1970|5000|nur vormittags", Sql("select namezwei, anrede, geburtstag, kreditrahmen, bemerkung from kunden"))
+    End Sub
 End Class
