@@ -102,4 +102,44 @@ Public Class StammdatenTests
         Assert.Contains("Kunde wurde angelegt.", meldungen)
         Assert.Equal("Holzbau|Herr|01.02.1970|5000|nur vormittags", Sql("select namezwei, anrede, geburtstag, kreditrahmen, bemerkung from kunden"))
     End Sub
+
+    <Fact>
+    Public Sub UeberschreibenTrifftDenAngezeigtenKunden()
+        Wert("insert into kunden (Kundennummer, Firma, Nachname, PLZ, Telefon) values ('1001', 'Holz Berg GmbH', 'Berg', '34117', '111')")
+        Wert("insert into kunden (Kundennummer, Firma, Nachname, PLZ, Telefon) values ('1002', 'Maler Klein', 'Klein', '34119', '222')")
+        Dim uc = Zeige(New uckundenverwaltung())
+        Dim grid = CType(Teil(uc, "DataGridView1"), DataGridView)
+        grid.CurrentCell = grid.Rows(0).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellMouseEventArgs(1, 0, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+        Dim angezeigt = Inhalt(uc, "KundennummerTextBox")
+        ' die Pfeiltaste bewegt nur die aktuelle Zeile, das Formular zeigt weiter den geladenen Kunden
+        grid.CurrentCell = grid.Rows(1).Cells(1)
+        Application.DoEvents()
+        Setze(uc, "TelefonTextBox", "999")
+        Klick(uc, "btnkundenspeichern")
+        Assert.Equal("1002", angezeigt)
+        Assert.Equal("1001|111|Holz Berg GmbH" & vbLf & "1002|999|Maler Klein", Sql("select Kundennummer, Telefon, Firma from kunden order by Kundennummer"))
+    End Sub
+
+    <Fact>
+    Public Sub UeberschreibenTrifftDenInDerKundenlisteGewaehltenKunden()
+        Wert("insert into kunden (Kundennummer, Firma, Nachname, PLZ, Telefon) values ('1001', 'Holz Berg GmbH', 'Berg', '34117', '111')")
+        Wert("insert into kunden (Kundennummer, Firma, Nachname, PLZ, Telefon) values ('1002', 'Maler Klein', 'Klein', '34119', '222')")
+        Forms.GetType().GetProperty("Form1").SetValue(Forms, Nothing)
+        Dim f1 = CType(Standard("Form1"), Form)
+        f1.Show()
+        Dim kunden = CType(Teil(f1, "Uckundenverwaltung1"), Control)
+        kunden.Visible = True
+        Application.DoEvents()
+        Klick(kunden, "Button3")
+        Dim f2 = CType(Standard("Form2"), Form)
+        Dim g2 = CType(Teil(f2, "DataGridView2"), DataGridView)
+        g2.CurrentCell = g2.Rows(0).Cells(1)
+        f2.GetType().GetMethod("DataGridView2_CellMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f2, {Nothing, Nothing})
+        f2.Close()
+        Assert.Equal("1001", Inhalt(kunden, "KundennummerTextBox"))
+        Setze(kunden, "TelefonTextBox", "999")
+        Klick(kunden, "btnkundenspeichern")
+        Assert.Equal("1001|999|Holz Berg GmbH" & vbLf & "1002|222|Maler Klein", Sql("select Kundennummer, Telefon, Firma from kunden order by Kundennummer"))
+    End Sub
 End Class

@@ -148,6 +148,7 @@ Public Class Form2
             ' If no row matches the ID, the loop body never runs and the editor keeps what it
             ' showed before.
             While reader.Read()
+                Form1.Uckundenverwaltung1.geladeneKundeID = idParameter.Value
                 ' A NULL column is skipped, so its editor field keeps its previous text.
                 If IsDBNull(reader("Kundennummer")) = False Then Form1.Uckundenverwaltung1.KundennummerTextBox.Text = reader("Kundennummer")
                 If IsDBNull(reader("Firma")) = False Then Form1.Uckundenverwaltung1.FirmaTextBox.Text = reader("Firma")
@@ -243,6 +244,7 @@ Public Class Form2
                 reader = cmd.ExecuteReader()
 
                 While reader.Read()
+                    Form1.Uckundenverwaltung1.geladeneKundeID = idParameter.Value
                     If IsDBNull(reader("Kundennummer")) = False Then Form1.Uckundenverwaltung1.KundennummerTextBox.Text = reader("Kundennummer")
                     If IsDBNull(reader("Firma")) = False Then Form1.Uckundenverwaltung1.FirmaTextBox.Text = reader("Firma")
                     If IsDBNull(reader("nachname")) = False Then Form1.Uckundenverwaltung1.NachnameTextBox.Text = reader("nachname")

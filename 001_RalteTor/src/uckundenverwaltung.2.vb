@@ -2,7 +2,7 @@ Imports System.Data.SqlServerCe
 Partial Public Class uckundenverwaltung
     Inherits System.Windows.Forms.UserControl
 
-    Private geladeneKundeID As Object
+    Friend geladeneKundeID As Object
 
     Private Sub PLZTextBox_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles PLZTextBox.TextChanged
 

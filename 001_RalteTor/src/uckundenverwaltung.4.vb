@@ -266,95 +266,95 @@ Partial Public Class uckundenverwaltung
                 dbfile = sAppPath & "db.sdf"
                 con.Open()
                 Try
-                    ' Each column is written by its own statement, keyed by the ID in the first
-                    ' cell of the grid's current row, with no transaction. An exception part-way
+                    ' Each column is written by its own statement, keyed by the ID of the customer
+                    ' last loaded into the form, with no transaction. An exception part-way
                     ' leaves the earlier columns already changed. Kundennummer goes first, so if
                     ' that statement fails no other column has been touched.
-                    cmd.CommandText = "UPDATE kunden SET Kundennummer = " & SqlEinzelwert(KundennummerTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Kundennummer = " & SqlEinzelwert(KundennummerTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Firma = " & SqlEinzelwert(FirmaTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Firma = " & SqlEinzelwert(FirmaTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Nachname = " & SqlEinzelwert(NachnameTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Nachname = " & SqlEinzelwert(NachnameTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Vorname = " & SqlEinzelwert(VornameTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Vorname = " & SqlEinzelwert(VornameTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Strasse = " & SqlEinzelwert(StrasseTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Strasse = " & SqlEinzelwert(StrasseTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Hausnummer = " & SqlEinzelwert(HausnummerTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Hausnummer = " & SqlEinzelwert(HausnummerTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET PLZ = " & SqlEinzelwert(PLZTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET PLZ = " & SqlEinzelwert(PLZTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Stadt = " & SqlEinzelwert(StadtTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Stadt = " & SqlEinzelwert(StadtTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Land = " & SqlEinzelwert(LandTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Land = " & SqlEinzelwert(LandTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Zusatz = " & SqlEinzelwert(ZusatzTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Zusatz = " & SqlEinzelwert(ZusatzTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Telefon = " & SqlEinzelwert(TelefonTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Telefon = " & SqlEinzelwert(TelefonTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Fax = " & SqlEinzelwert(FaxTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Fax = " & SqlEinzelwert(FaxTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET eMail = " & SqlEinzelwert(EMailTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET eMail = " & SqlEinzelwert(EMailTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Internet = " & SqlEinzelwert(InternetTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Internet = " & SqlEinzelwert(InternetTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET LAStrasse = " & SqlEinzelwert(LAStrasseTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET LAStrasse = " & SqlEinzelwert(LAStrasseTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET LAHausnummer = " & SqlEinzelwert(LAHausnummerTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET LAHausnummer = " & SqlEinzelwert(LAHausnummerTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET LAPLZ = " & SqlEinzelwert(LAPLZTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET LAPLZ = " & SqlEinzelwert(LAPLZTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET LAStadt = " & SqlEinzelwert(LAStadtTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET LAStadt = " & SqlEinzelwert(LAStadtTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET LALand = " & SqlEinzelwert(LALandTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET LALand = " & SqlEinzelwert(LALandTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET LAZusatz = " & SqlEinzelwert(LAZusatzTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET LAZusatz = " & SqlEinzelwert(LAZusatzTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Preisgruppe = " & SqlEinzelwert(PreisgruppeComboBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Preisgruppe = " & SqlEinzelwert(PreisgruppeComboBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Rabatt = " & SqlEinzelwert(RabattTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Rabatt = " & SqlEinzelwert(RabattTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Zahlungsbedingungen = " & SqlEinzelwert(ZahlungsbedingungenComboBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Zahlungsbedingungen = " & SqlEinzelwert(ZahlungsbedingungenComboBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Sonstiges = " & SqlEinzelwert(SonstigesTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Sonstiges = " & SqlEinzelwert(SonstigesTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
 
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Bank = " & SqlEinzelwert(BankTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Bank = " & SqlEinzelwert(BankTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET BLZ = " & SqlEinzelwert(BLZTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET BLZ = " & SqlEinzelwert(BLZTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET Kontonummer = " & SqlEinzelwert(KontonummerTextBox.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET Kontonummer = " & SqlEinzelwert(KontonummerTextBox.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
 
-                    cmd.CommandText = "UPDATE kunden SET vat = " & SqlEinzelwert(tbvat.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET vat = " & SqlEinzelwert(tbvat.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET skonto = " & SqlEinzelwert(tbskonto.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET skonto = " & SqlEinzelwert(tbskonto.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET namezwei = " & SqlEinzelwert(tbname2.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET namezwei = " & SqlEinzelwert(tbname2.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET namedrei = " & SqlEinzelwert(tbname3.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET namedrei = " & SqlEinzelwert(tbname3.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET anrede = " & SqlEinzelwert(tbanrede.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET anrede = " & SqlEinzelwert(tbanrede.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET telefonzwei = " & SqlEinzelwert(tbtelefon2.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET telefonzwei = " & SqlEinzelwert(tbtelefon2.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET handy = " & SqlEinzelwert(tbhandy.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET handy = " & SqlEinzelwert(tbhandy.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET handyzwei = " & SqlEinzelwert(tbhandy2.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET handyzwei = " & SqlEinzelwert(tbhandy2.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET faxzwei = " & SqlEinzelwert(tbfax2.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET faxzwei = " & SqlEinzelwert(tbfax2.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET emailzwei = " & SqlEinzelwert(tbemail2.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET emailzwei = " & SqlEinzelwert(tbemail2.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET geburtstag = " & SqlEinzelwert(tbgeburtstag.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET geburtstag = " & SqlEinzelwert(tbgeburtstag.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET nation = " & SqlEinzelwert(tbnation.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET nation = " & SqlEinzelwert(tbnation.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET kreditrahmen = " & SqlEinzelwert(tbkreditrahmen.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET kreditrahmen = " & SqlEinzelwert(tbkreditrahmen.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET baustelle = " & SqlEinzelwert(tbbaustelle.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET baustelle = " & SqlEinzelwert(tbbaustelle.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     cmd.ExecuteNonQuery()
-                    cmd.CommandText = "UPDATE kunden SET bemerkung = " & SqlEinzelwert(tbbemerkung.Text) & "  where ID = " & DataGridView1.CurrentRow.Cells(0).Value.ToString & ""
+                    cmd.CommandText = "UPDATE kunden SET bemerkung = " & SqlEinzelwert(tbbemerkung.Text) & "  where ID = " & geladeneKundeID.ToString & ""
                     ' The success message depends only on the row count of this last statement,
                     ' not on the earlier column updates.
                     If (cmd.ExecuteNonQuery() > 0) Then
@@ -385,8 +385,8 @@ Partial Public Class uckundenverwaltung
                     Form1.Ucreparatur1.dgvkunden.DataSource = myDataSet3
                     Form1.Ucreparatur1.dgvkunden.DataMember = "kunden"
                 Catch up As Exception
-                    ' Every exception in the overwrite block, including a missing current row,
-                    ' lands here and shows the same message.
+                    ' Every exception in the overwrite block, including no loaded customer, lands
+                    ' here and shows the same message.
                     MsgBox("Updatefehler! Bitte verwenden Sie eine andere Kundennummer, da diese schon vergeben ist. ")
 
 
