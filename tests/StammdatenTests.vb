@@ -66,9 +66,9 @@ Public Class StammdatenTests
     ' Kunden wie "neuen Kunden anlegen" sie speichert: ohne letzterAuftrag. Die Kundenliste (Form2) übernimmt sie ganz.
     <Fact>
     Public Sub KundenlisteUebernimmtKundenOhneLetztenAuftragGanz()
-        Dim spalten = "insert into kunden (Kundennummer, Firma, Nachname, Vorname, Strasse, Hausnummer, PLZ, Stadt, Land, Zusatz, Telefon, Fax, eMail, Internet, LAStrasse, LAHausnummer, LAPLZ, LAStadt, LALand, LAZusatz, Preisgruppe, Rabatt, Zahlungsbedingungen, Sonstiges, angelegt, Bank, BLZ, Kontonummer, skonto) values ('"
-        Wert(spalten & "1001', 'Holz Berg GmbH', 'Berg', '', '', '', '34117', '', '', '', '', '', '', '', '', '', '', '', '', '', '1', '0', '', '', '2026-01-05 00:00:00', 'Sparkasse', '', '', '3')")
-        Wert(spalten & "1002', 'Maler Klein', 'Klein', '', '', '', '34119', '', '', '', '', '', '', '', '', '', '', '', '', '', '1', '0', '', '', '2026-02-01 00:00:00', 'Volksbank', '', '', '2')")
+        Dim spalten = "insert into kunden (Kundennummer, Firma, Nachname, Vorname, Strasse, Hausnummer, PLZ, Stadt, Land, Zusatz, Telefon, Fax, eMail, Internet, LAStrasse, LAHausnummer, LAPLZ, LAStadt, LALand, LAZusatz, Preisgruppe, Rabatt, Zahlungsbedingungen, Sonstiges, angelegt, Bank, BLZ, Kontonummer, skonto, vat) values ('"
+        Wert(spalten & "1001', 'Holz Berg GmbH', 'Berg', '', '', '', '34117', '', '', '', '', '', '', '', '', '', '', '', '', '', '1', '0', '', '', '2026-01-05 00:00:00', 'Sparkasse', '', '', '3', 'DE111')")
+        Wert(spalten & "1002', 'Maler Klein', 'Klein', '', '', '', '34119', '', '', '', '', '', '', '', '', '', '', '', '', '', '1', '0', '', '', '2026-02-01 00:00:00', 'Volksbank', '', '', '2', 'DE222')")
         Forms.GetType().GetProperty("Form1").SetValue(Forms, Nothing)
         Dim f1 = CType(Standard("Form1"), Form)
         f1.Show()
@@ -78,11 +78,12 @@ Public Class StammdatenTests
         Klick(kunden, "Button3")
         Dim f2 = CType(Standard("Form2"), Form)
         Dim g2 = CType(Teil(f2, "DataGridView2"), DataGridView)
-        For Each z In {New With {.zeile = 1, .handler = "DataGridView2_KeyUp", .bank = "Volksbank", .skonto = "2"}, New With {.zeile = 0, .handler = "DataGridView2_CellMouseClick", .bank = "Sparkasse", .skonto = "3"}}
+        For Each z In {New With {.zeile = 1, .handler = "DataGridView2_KeyUp", .bank = "Volksbank", .skonto = "2", .vat = "DE222"}, New With {.zeile = 0, .handler = "DataGridView2_CellMouseClick", .bank = "Sparkasse", .skonto = "3", .vat = "DE111"}}
             g2.CurrentCell = g2.Rows(z.zeile).Cells(1)
             f2.GetType().GetMethod(z.handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f2, {Nothing, If(z.zeile = 1, New KeyEventArgs(Keys.Down), Nothing)})
             Assert.Equal(z.bank, Inhalt(kunden, "BankTextBox"))
             Assert.Equal(z.skonto, Inhalt(kunden, "tbskonto"))
+            Assert.Equal(z.vat, Inhalt(kunden, "tbvat"))
         Next
         f2.Close()
     End Sub

@@ -198,6 +198,7 @@ Public Class Form2
                 If IsDBNull(reader("baustelle")) = False Then Form1.Uckundenverwaltung1.tbbaustelle.Text = reader("baustelle")
                 If IsDBNull(reader("bemerkung")) = False Then Form1.Uckundenverwaltung1.tbbemerkung.Text = reader("bemerkung")
                 If IsDBNull(reader("skonto")) = False Then Form1.Uckundenverwaltung1.tbskonto.Text = reader("skonto")
+                If IsDBNull(reader("vat")) = False Then Form1.Uckundenverwaltung1.tbvat.Text = reader("vat")
             End While
             reader.Close()
             con.Close()
@@ -288,6 +289,7 @@ Public Class Form2
                     If IsDBNull(reader("baustelle")) = False Then Form1.Uckundenverwaltung1.tbbaustelle.Text = reader("baustelle")
                     If IsDBNull(reader("bemerkung")) = False Then Form1.Uckundenverwaltung1.tbbemerkung.Text = reader("bemerkung")
                     If IsDBNull(reader("skonto")) = False Then Form1.Uckundenverwaltung1.tbskonto.Text = reader("skonto")
+                    If IsDBNull(reader("vat")) = False Then Form1.Uckundenverwaltung1.tbvat.Text = reader("vat")
                 End While
                 reader.Close()
                 con.Close()
