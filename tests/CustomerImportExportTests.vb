@@ -90,4 +90,22 @@ Public Class CustomerImportExportTests
             File.Delete(Path.Combine(Programmordner, "firma", "Zweitfirma20b.zip"))
         End Try
     End Sub
+
+    ' "vorhandene aktualisieren" legt 20006 neu an: mit dem zugeordneten Skonto.
+    <Fact>
+    Public Sub KundenimportAktualisierenLegtNeuenKundenMitSkontoAn()
+        NeueDb("INSERT INTO kunden (Kundennummer, Firma, Nachname, skonto) VALUES (20001, 'Alt GmbH', 'Alt', '2');")
+        Dim csv = Path.Combine(Path.GetTempPath(), "kunden31.csv")
+        File.WriteAllText(csv, "Kdnr;Firma;Name;Skonto" & vbCrLf & "20001;Bau & Co;Schulz;2" & vbCrLf & "20006;Neu AG;Neumann;3" & vbCrLf, Text.Encoding.Default)
+        Using t = Antworten(New List(Of String), True)
+            Dim uc = Zeige(New uckundenimport())
+            uc.dateiwaehlen(csv)
+            Waehle(uc, "ComboBox1", 1) : Waehle(uc, "ComboBox2", 0) : Waehle(uc, "ComboBox4", 0)
+            Waehle(uc, "ComboBox32", 0) : Waehle(uc, "ComboBox3", 1) : Waehle(uc, "ComboBox5", 2) : Waehle(uc, "ComboBox33", 3)
+            CType(Teil(uc, "RadioButton2"), RadioButton).Checked = True
+            Klick(uc, "Button1")
+        End Using
+        Assert.Equal("Neu AG|3", Sql("select Firma, skonto from kunden where Kundennummer = 20006"))
+    End Sub
+
 End Class
