@@ -108,4 +108,23 @@ Public Class CustomerImportExportTests
         Assert.Equal("Neu AG|3", Sql("select Firma, skonto from kunden where Kundennummer = 20006"))
     End Sub
 
+    ' Ohne zugeordnete Kundennummer bricht "hinzufügen" ab und lässt die Datei nicht offen.
+    <Fact>
+    Public Sub KundenimportOhneKundennummerSchliesstDieDatei()
+        NeueDb()
+        Dim csv = Path.Combine(Path.GetTempPath(), "kunden31b.csv")
+        File.WriteAllText(csv, "Kdnr;Firma;Name" & vbCrLf & "20006;Neu AG;Neumann" & vbCrLf, Text.Encoding.Default)
+        Dim liste As New List(Of String)
+        Using t = Antworten(liste, True)
+            Dim uc = Zeige(New uckundenimport())
+            uc.dateiwaehlen(csv)
+            Waehle(uc, "ComboBox1", 1) : Waehle(uc, "ComboBox2", 0) : Waehle(uc, "ComboBox4", 0)
+            Waehle(uc, "ComboBox3", 1) : Waehle(uc, "ComboBox5", 2)
+            Klick(uc, "Button1")
+        End Using
+        Assert.Contains("Bitte ordnen Sie dem Feld Kundennummer etwas zu.", liste)
+        Using p = Process.Start(New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Assert.DoesNotContain(csv, p.StandardOutput.ReadToEnd())
+        End Using
+    End Sub
 End Class

@@ -609,6 +609,7 @@ Partial Public Class uckundenimport
                             ' only this line. Lines already added stay.
                             MsgBox("Bitte ordnen Sie dem Feld Kundennummer etwas zu.")
                             con.Close()
+                            sr.Close()
                             Exit Sub
                         End If
 
