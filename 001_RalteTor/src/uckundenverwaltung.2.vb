@@ -470,8 +470,9 @@ Partial Public Class uckundenverwaltung
 
             Try
                 con.Open()
-                ' The row deleted is the one last loaded into the form from the grid, matched by
-                ' its ID. The customer number shown on the form is not used for this.
+                ' The row deleted is the one last loaded into the form from the grid or the
+                ' customer list, matched by its ID. The customer number shown on the form is not
+                ' used for this.
                 cmd.CommandText = "delete from kunden where ID = @id"
                 cmd.Parameters.Clear()
                 cmd.Parameters.AddWithValue("@id", geladeneKundeID)
