@@ -107,6 +107,17 @@ Public Class ArticlesTests
     End Sub
 
     <Fact>
+    Public Sub ArtikelnummernNeuVergebenBehaeltArtikelWennKopierenScheitert()
+        ZweiArtikel()
+        Dim uc = Zeige(New ucartikelverwaltung())
+        antworten("Artikelnummern beginnen bei?") = "100"
+        ' The new table is gone before the rows are copied into it, so the copy fails.
+        AddHandler CType(Teil(uc, "TextBox4"), TextBox).TextChanged, Sub(s, e) If CType(s, TextBox).Text.EndsWith("Neue Daten hineinkopieren") Then Wert("drop table artikelneu")
+        uc.GetType().GetMethod("Button7_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc, {Nothing, EventArgs.Empty})
+        Assert.Equal(2L, Wert("select count(*) from artikel"))
+    End Sub
+
+    <Fact>
     Public Sub MeldebestandListetArtikelUnterMindestbestandUndDruckt()
         ZweiArtikel()
         Dim ordner = Pdfordner()

@@ -162,6 +162,7 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
             Cursor = Cursors.WaitCursor
             Dim zeile As Integer = 0
             Dim artikelnummer As String = Nothing
+            Dim kopiert As Boolean = False
             sAppPath = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
             If Not sAppPath.EndsWith("\") Then sAppPath &= "\"
 
@@ -281,6 +282,7 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
                         ' order above; ID is not copied on SQL CE.
                         cmd.CommandText = " INSERT INTO artikelneu SELECT Artikel,Artikelnummer,Beschreibung,Steuergruppe,Preisgruppe,Bild,EKPreis,Warenbestand,Inventurjahr,Lieferantennummer,einheit,ean,kategorie,kategoriebild,meldebestand FROM artikel "
                         cmd.ExecuteNonQuery()
+                        kopiert = True
                         con.Close()
                     Catch ex As Exception
                         con.Close()
@@ -306,6 +308,7 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
                         ' the MySQL CREATE TABLE, so existing IDs are kept.
                         cmd.CommandText = " INSERT INTO artikelneu SELECT Artikel,Artikelnummer,Beschreibung,Steuergruppe,Preisgruppe,Bild,EKPreis,Warenbestand,Inventurjahr,Lieferantennummer,id,einheit,ean,kategorie,kategoriebild,meldebestand FROM artikel "
                         cmd.ExecuteNonQuery()
+                        kopiert = True
                         con.Close()
                     Catch ex As Exception
                         con.Close()
@@ -320,6 +323,12 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
             End If
 
 
+            ' Without the copied rows artikel is kept; dropping it below would lose every article.
+            If Not kopiert Then
+                Panel3.Visible = False
+                Cursor = Cursors.Default
+                Exit Sub
+            End If
             TextBox4.AppendText(vbNewLine & "id - autoinkrement hinzufügen")
             If pw.sqlauswahl = "sqlce" Then
                 Try
