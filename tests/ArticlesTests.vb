@@ -98,12 +98,14 @@ Public Class ArticlesTests
     Public Sub ArtikelnummernWerdenNeuVergeben()
         ZweiArtikel()
         Wert("update artikel set Artikelnummer = 17 where Artikel = 'Zange'")
+        Wert("update artikel set keinwarenbestandabziehen = 'ja' where Artikel = 'Zange'")
         Dim uc = Zeige(New ucartikelverwaltung())
         antworten("Artikelnummern beginnen bei?") = "100"
         uc.GetType().GetMethod("Button7_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(uc, {Nothing, EventArgs.Empty})
         Assert.Equal(101L, Wert("select Artikelnummer from artikel where Artikel = 'Zange'"))
         Assert.Equal("Werkzeug", Wert("select kategorie from artikel where Artikelnummer = 100"))
         Assert.Contains("Artikelnummern erneuern wurde durchgeführt.", meldungen)
+        Assert.Equal("ja", Wert("select keinwarenbestandabziehen from artikel where Artikelnummer = 101"))
     End Sub
 
     <Fact>

@@ -270,7 +270,7 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
                     con.Open()
                     ' Artikelnummer is bigint in the new table, so every copied number must be
                     ' numeric; the renumbering above makes all non-empty numbers digit-only.
-                    cmd.CommandText = " create TABLE [artikelneu]([Artikel] [nvarchar](4000), [Artikelnummer] [bigint], [Beschreibung] [nvarchar](4000), [Steuergruppe] [nvarchar](4000), [Preisgruppe] [nvarchar](4000), [Bild] [nvarchar](4000), [EKPreis] [nvarchar](4000), [Warenbestand] [nvarchar](4000), [Inventurjahr] [nvarchar](4000), [Lieferantennummer] [nvarchar](4000), [einheit] [nvarchar](4000), [ean] [nvarchar](4000), [kategorie] [nvarchar](4000), [kategoriebild] [nvarchar](4000), [meldebestand] [nvarchar](4000) )"
+                    cmd.CommandText = " create TABLE [artikelneu]([Artikel] [nvarchar](4000), [Artikelnummer] [bigint], [Beschreibung] [nvarchar](4000), [Steuergruppe] [nvarchar](4000), [Preisgruppe] [nvarchar](4000), [Bild] [nvarchar](4000), [EKPreis] [nvarchar](4000), [Warenbestand] [nvarchar](4000), [Inventurjahr] [nvarchar](4000), [Lieferantennummer] [nvarchar](4000), [einheit] [nvarchar](4000), [ean] [nvarchar](4000), [kategorie] [nvarchar](4000), [kategoriebild] [nvarchar](4000), [meldebestand] [nvarchar](4000), [Lieferanten] [nvarchar](4000), [keinwarenbestandabziehen] [nvarchar](4000) )"
                     cmd.ExecuteNonQuery()
                     con.Close()
                     TextBox4.AppendText(vbNewLine & "Neue Daten hineinkopieren")
@@ -280,7 +280,7 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
                         con.Open()
                         ' No column list is given, so the SELECT order must match the CREATE TABLE
                         ' order above; ID is not copied on SQL CE.
-                        cmd.CommandText = " INSERT INTO artikelneu SELECT Artikel,Artikelnummer,Beschreibung,Steuergruppe,Preisgruppe,Bild,EKPreis,Warenbestand,Inventurjahr,Lieferantennummer,einheit,ean,kategorie,kategoriebild,meldebestand FROM artikel "
+                        cmd.CommandText = " INSERT INTO artikelneu SELECT Artikel,Artikelnummer,Beschreibung,Steuergruppe,Preisgruppe,Bild,EKPreis,Warenbestand,Inventurjahr,Lieferantennummer,einheit,ean,kategorie,kategoriebild,meldebestand,Lieferanten,keinwarenbestandabziehen FROM artikel "
                         cmd.ExecuteNonQuery()
                         kopiert = True
                         con.Close()
@@ -296,7 +296,7 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
             ElseIf pw.sqlauswahl = "mysql" Then
                 Try
                     con.Open()
-                    cmd.CommandText = " CREATE TABLE IF NOT EXISTS `artikelneu` (`Artikel` text,`Artikelnummer` bigint(20) DEFAULT NULL,`Beschreibung` text,`Steuergruppe` text,`Preisgruppe` text, `Bild` text, `EKPreis` text,`Warenbestand` text,`Inventurjahr` text,`Lieferantennummer` text,`ID` bigint(20) NOT NULL AUTO_INCREMENT,`einheit` text,`ean` text,`kategorie` text,`kategoriebild` text,`meldebestand` text, PRIMARY KEY (`ID`))"
+                    cmd.CommandText = " CREATE TABLE IF NOT EXISTS `artikelneu` (`Artikel` text,`Artikelnummer` bigint(20) DEFAULT NULL,`Beschreibung` text,`Steuergruppe` text,`Preisgruppe` text, `Bild` text, `EKPreis` text,`Warenbestand` text,`Inventurjahr` text,`Lieferantennummer` text,`ID` bigint(20) NOT NULL AUTO_INCREMENT,`einheit` text,`ean` text,`kategorie` text,`kategoriebild` text,`meldebestand` text,`Lieferanten` text,`keinwarenbestandabziehen` text, PRIMARY KEY (`ID`))"
                     cmd.ExecuteNonQuery()
                     con.Close()
                     TextBox4.AppendText(vbNewLine & "Neue Daten hineinkopieren")
@@ -306,7 +306,7 @@ Dieser Vorgang kann nicht abgebrochen werden!", MsgBoxStyle.YesNo, "Artikelnumme
                         con.Open()
                         ' Here id is copied as the eleventh value, matching the position of ID in
                         ' the MySQL CREATE TABLE, so existing IDs are kept.
-                        cmd.CommandText = " INSERT INTO artikelneu SELECT Artikel,Artikelnummer,Beschreibung,Steuergruppe,Preisgruppe,Bild,EKPreis,Warenbestand,Inventurjahr,Lieferantennummer,id,einheit,ean,kategorie,kategoriebild,meldebestand FROM artikel "
+                        cmd.CommandText = " INSERT INTO artikelneu SELECT Artikel,Artikelnummer,Beschreibung,Steuergruppe,Preisgruppe,Bild,EKPreis,Warenbestand,Inventurjahr,Lieferantennummer,id,einheit,ean,kategorie,kategoriebild,meldebestand,Lieferanten,keinwarenbestandabziehen FROM artikel "
                         cmd.ExecuteNonQuery()
                         kopiert = True
                         con.Close()
