@@ -198,6 +198,22 @@ Public Class ArticlesTests
     End Sub
 
     <Fact>
+    Public Sub InventurGeaendertSetztBestandDesGezaehltenArtikels()
+        ZweiArtikel()
+        Dim uc = Zeige(New UserInventur())
+        CType(Teil(uc, "cbjahr"), ComboBox).SelectedItem = "2024"
+        Setze(uc, "tbartikelnummer", "2")
+        Setze(uc, "tbwarenbestand", "9")
+        Klick(uc, "Button2")
+        ' The count row of Zange has ID 1, Hammer's artikel ID.
+        Zeile(uc, "InventurDataGridView", "InventurDataGridView_CellClick", 0)
+        Setze(uc, "tbwarenbestand", "12")
+        Klick(uc, "Button2")
+        Assert.Equal("12", Wert("select Warenbestand from artikel where Artikel = 'Zange'"))
+        Assert.Equal("3", Wert("select Warenbestand from artikel where Artikel = 'Hammer'"))
+    End Sub
+
+    <Fact>
     Public Sub KundenUndArtikelAlsTextDateiExportiert()
         ZweiArtikel()
         Wert("insert into kunden (Firma, Nachname, Stadt, Kundennummer) values ('Holz Berg GmbH', 'Berg', 'Kassel', '1001')")

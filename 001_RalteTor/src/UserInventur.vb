@@ -551,7 +551,8 @@ Partial Public Class UserInventur
                                 Me.Cursor = Cursors.WaitCursor
                                 Application.DoEvents()
                                 ' In edit mode lblid holds the inventur row ID set by
-                                ' InventurDataGridView_CellClick. The old count row is deleted and
+                                ' InventurDataGridView_CellClick, and lblid.Tag the ID of the
+                                ' counted article. The old count row is deleted and
                                 ' committed on its own, before and outside the Try below, so it is
                                 ' not rolled back if the insert fails.
                                 If lblaaenderung.Visible = True Then
@@ -579,7 +580,7 @@ Partial Public Class UserInventur
                                     parameters.ParameterName = "@Warenbestand"
                                     parameters.Value = tbwarenbestand.Text
                                     cmd.Parameters.Add(parameters)
-                                    AddParam(cmd, "@id", lblid.Text)
+                                    AddParam(cmd, "@id", If(lblaaenderung.Visible, lblid.Tag, lblid.Text))
 
 
                                     cmd.ExecuteNonQuery()
@@ -925,7 +926,8 @@ Partial Public Class UserInventur
                 End If
                 If IsDBNull(reader("ID")) = False Then
                     ' This replaces the artikel ID that tbartikelnummer_TextChanged wrote into
-                    ' lblid with the inventur row ID.
+                    ' lblid with the inventur row ID. lblid.Tag keeps the artikel ID for Button2.
+                    lblid.Tag = lblid.Text
                     lblid.Text = rowIndex
                     Try
                         checkid = CType(reader("ID"), Integer)
