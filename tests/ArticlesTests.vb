@@ -214,6 +214,19 @@ Public Class ArticlesTests
     End Sub
 
     <Fact>
+    Public Sub InventurEingabeInAnderesSuchfeldBleibtStehen()
+        ZweiArtikel()
+        Dim uc = Zeige(New UserInventur())
+        Setze(uc, "tbartikelnummer", "1")
+        Setze(uc, "tbean", "4")
+        Assert.Equal("4", Inhalt(uc, "tbean"))
+        Setze(uc, "tbean", "4006381333955")
+        Setze(uc, "tbartikelnummer", "1")
+        Assert.Equal("1", Inhalt(uc, "tbartikelnummer"))
+        Assert.Equal("Hammer", Inhalt(uc, "lblartikel"))
+    End Sub
+
+    <Fact>
     Public Sub KundenUndArtikelAlsTextDateiExportiert()
         ZweiArtikel()
         Wert("insert into kunden (Firma, Nachname, Stadt, Kundennummer) values ('Holz Berg GmbH', 'Berg', 'Kassel', '1001')")

@@ -755,7 +755,7 @@ Partial Public Class UserInventur
         lblvk.Text = ""
         PictureBox1.ImageLocation = ""
         lblaaenderung.Visible = False
-        tbean.Text = ""
+        If tbartikelnummer.Text <> "" Then tbean.Text = ""
         tbwarenbestand.Text = ""
         lblvkbrutto.Visible = False
         Dim checkid As Integer = 0
@@ -1250,8 +1250,8 @@ Partial Public Class UserInventur
     End Sub
 
     ''' <summary>
-    ''' Looks the article up by EAN on every change of the text. tbartikelnummer is emptied and is
-    ''' not refilled from the found row.
+    ''' Looks the article up by EAN on every change of the text. A non-empty EAN empties
+    ''' tbartikelnummer, which is not refilled from the found row.
     ''' </summary>
     Private Sub tbean_TextChanged(sender As System.Object, e As System.EventArgs) Handles tbean.TextChanged
         lblinventurjahr.Visible = False
@@ -1270,7 +1270,7 @@ Partial Public Class UserInventur
         lblvk.Text = ""
         PictureBox1.ImageLocation = ""
         lblaaenderung.Visible = False
-        tbartikelnummer.Text = ""
+        If tbean.Text <> "" Then tbartikelnummer.Text = ""
         tbwarenbestand.Text = ""
         lblvkbrutto.Visible = False
         Dim checkid As Integer = 0
