@@ -156,6 +156,25 @@ Public Class ArticlesTests
     End Sub
 
     <Fact>
+    Public Sub WarengruppeNichtAngelegtWirdGemeldet()
+        Sql("create trigger gesperrt before insert on kategorie begin select raise(abort, 'Warengruppen gesperrt'); end")
+        ' The picture dialog is cancelled, so the group gets kat.png.
+        AddHandler uhr.Tick, Sub()
+                                 For Each fo In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Text = "Bild für die Kategorie wählen").ToList()
+                                     fo.DialogResult = DialogResult.Cancel
+                                 Next
+                             End Sub
+        Dim f = CType(Standard("Kategorien"), Form)
+        f.Show()
+        Application.DoEvents()
+        Setze(f, "tbkat", "Schrauben")
+        Klick(f, "Button2")
+        f.Close()
+        Assert.Contains(meldungen, Function(m) m.Contains("Warengruppen gesperrt"))
+        Assert.NotEqual("Schrauben", Inhalt(f, "lblkat"))
+    End Sub
+
+    <Fact>
     Public Sub InventurZaehlenLoeschenExportierenVergleichenKopieren()
         ZweiArtikel()
         Dim uc = Zeige(New UserInventur())

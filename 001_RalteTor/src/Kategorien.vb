@@ -259,8 +259,7 @@ Public Class Kategorien
             MsgBox(ex.Message)
         End Try
 
-        ' If the insert fails, the error is not shown, and the lists below are still rebuilt from
-        ' the table.
+        ' If the insert fails, the error is shown and the name stays in tbkat; nothing below runs.
         Try
             con.Open()
             cmd.CommandText = "insert into kategorie (kategorie, kategoriebild) values (@kategorie, @kategoriebild) "
@@ -274,7 +273,8 @@ Public Class Kategorien
 
         Catch ex As Exception
             con.Close()
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' These lists on other screens are cleared and refilled from the same query, so they stay
