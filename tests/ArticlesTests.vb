@@ -306,4 +306,22 @@ Public Class ArticlesTests
         Klick(f, "Button1")
         Assert.Equal("100", Inhalt(auftrag, "PreisgruppeTextBox"))
     End Sub
+
+    <Fact>
+    Public Sub BruttopreisNichtLesbarUeberschreibtPreisNicht()
+        Dim auftrag = Teil(Standard("Form1"), "Ucauftragzwei")
+        Setze(auftrag, "SteuergruppeComboBox", "19")
+        Setze(auftrag, "PreisgruppeTextBox", "50")
+        Dim f = CType(Standard("bruttoeingeben"), Form)
+        f.Show()
+        Setze(f, "TextBox1", "1,2,3")
+        Klick(f, "Button1")
+        Assert.Equal("50", Inhalt(auftrag, "PreisgruppeTextBox"))
+        Setze(auftrag, "SteuergruppeComboBox", "neunzehn")
+        Setze(f, "TextBox1", "119")
+        f.GetType().GetMethod("TextBox1_KeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, New KeyPressEventArgs(ChrW(13))})
+        Assert.Equal("50", Inhalt(auftrag, "PreisgruppeTextBox"))
+        Assert.Equal(2, meldungen.Count)
+        f.Close()
+    End Sub
 End Class

@@ -11,13 +11,14 @@ Public Class bruttoeingeben
         steuersatz = 0
         auftragssummebrutto = 0
         Try
-            ' The combo text must be numeric. If it isn't, the catch also skips the gross
-            ' conversion, so 0 is written.
+            ' The combo text and the gross price must be numeric. If one isn't, the error is
+            ' shown and the price field is left as it is.
             steuersatz = Form1.Ucauftragzwei.SteuergruppeComboBox.Text
             auftragssummebrutto = CDbl(TextBox1.Text)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' Removes the tax from the gross price, e.g. 119 at rate 19 gives 119 / 119 * 100 = 100.
         preiseingabe = auftragssummebrutto / (100 + steuersatz) * 100
@@ -53,7 +54,8 @@ Public Class bruttoeingeben
                 preisBrutto = CDbl(TextBox1.Text)
 
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             preisNetto = preisBrutto / (100 + sevessteuter) * 100
