@@ -10,7 +10,8 @@ End Class
 <Collection("XRechnung")>
 Public Class XRechnungTests
     Implements IDisposable
-    Private ReadOnly ordner As String = Path.Combine(Path.GetTempPath(), "xr-" & Guid.NewGuid().ToString("N"))
+    ' One folder for the class, made anew for each test: Mono's save dialog opens in the last folder used, which must exist.
+    Private Shared ReadOnly ordner As String = Path.Combine(Path.GetTempPath(), "xr-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
         Directory.CreateDirectory(ordner)
