@@ -83,11 +83,20 @@ Public Class CustomerImportExportTests
                     End Using
                     Assert.Equal(ziel = "Erstfirma20b.zip", File.ReadAllBytes(logo).SequenceEqual(eigenes))
                 Next
+                ' Eine leere Vorlage hat keine Einstellungen: das Eintragen des Namens scheitert, und es entsteht kein Archiv.
+                File.WriteAllBytes(Path.Combine(Programmordner, "sicherung", "db.sdf"), {})
+                Using f As New firmawechseln()
+                    f.Show()
+                    Setze(f, "TextBox1", "Drittfirma33")
+                    Klick(f, "Button2")
+                End Using
+                Assert.False(File.Exists(Path.Combine(Programmordner, "firma", "Drittfirma33.zip")))
             End Using
         Finally
             File.WriteAllBytes(logo, blank)
             File.Delete(Path.Combine(Programmordner, "firma", "Erstfirma20b.zip"))
             File.Delete(Path.Combine(Programmordner, "firma", "Zweitfirma20b.zip"))
+            File.Delete(Path.Combine(Programmordner, "firma", "Drittfirma33.zip"))
         End Try
     End Sub
 

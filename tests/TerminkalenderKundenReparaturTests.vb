@@ -124,6 +124,10 @@ Public Class TerminkalenderKundenReparaturTests
             Klick(uc, "Button1")
             Dim log = Inhalt(Standard("importfehler"), "tberror")
             Assert.Contains("!!! Hinzufügen fehlerhaft: Kundennr:K17", log)
+            ' "aktualisieren": nach der gescheiterten Zeile K17 wird 20003 noch geschrieben.
+            CType(Teil(uc, "RadioButton2"), RadioButton).Checked = True
+            Klick(uc, "Button1")
+            Assert.Contains("Update erfolgreich: Kundennr:20003", Inhalt(Standard("importfehler"), "tberror"))
             Using con As New MySqlConnection(verbindung & ";Database=" & db)
                 con.Open()
                 Assert.Equal(3L, New MySqlCommand("select count(*) from kunden", con).ExecuteScalar())
@@ -231,8 +235,10 @@ Public Class TerminkalenderKundenReparaturTests
         Setze(rep, "tbplz", "20095")
         Setze(rep, "tbmobil", "01701112233")
         Setze(rep, "tbgeraet", "Notebook X200")
+        CType(Teil(rep, "dgvauftrag"), DataGridView).Rows.Add(1, "A1", "Akku", "", "50", "1", "19", "9.5", "50", "59.5", "10", "5", "", "Stk")
         Klick(rep, "Button3")
         Assert.Equal("17b", Wert("select hausnummer from reparaturauftrag"))
+        Assert.Equal("10|5", Sql("select prabatt, rabatt from reparaturauftrag"))
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot f1 AndAlso x.Visible AndAlso Not fenster.Contains(x)).ToList()
             fenster.Add(f)
         Next

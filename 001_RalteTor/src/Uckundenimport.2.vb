@@ -639,6 +639,7 @@ Partial Public Class uckundenimport
                 Catch ex As Exception
                     importfehler.tberror.AppendText(vbCrLf & i & " !!! Hinzufügen fehlerhaft bei folgendem Befehl: " & cmd.CommandText & vbCrLf & vbCrLf)
                     errcount = errcount + 1
+                    con.Close()
 
                 End Try
 

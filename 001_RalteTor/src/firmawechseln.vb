@@ -242,6 +242,7 @@ Public Class firmawechseln
         Catch ex As Exception
             MsgBox(ex.Message)
             sqlconn.Close()
+            Exit Sub
         End Try
 
 
@@ -264,8 +265,8 @@ Public Class firmawechseln
                 zip.Password = "@r8UU-2!dfgo)hdmm--1t6Z4"
 
                 Try
-                    ' Missing template files are skipped, so the archive can end up without a
-                    ' database.
+                    ' A missing template db.sdf has already stopped at the update above; a
+                    ' missing logo is skipped.
                     zip.AddFile(pfad & "sicherung\db.sdf", "")
                 Catch ex As Exception
 

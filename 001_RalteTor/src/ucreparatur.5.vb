@@ -431,8 +431,8 @@ Partial Public Class ucreparatur
             preis = CStr(dgvauftrag.Item(4, zahl).Value)
             anzahl = CStr(dgvauftrag.Item(5, zahl).Value)
             steuer = CStr(dgvauftrag.Item(6, zahl).Value)
-            prabatt = CStr(dgvauftrag.Item(9, zahl).Value)
-            rabatt = CStr(dgvauftrag.Item(10, zahl).Value)
+            prabatt = CStr(dgvauftrag.Item(10, zahl).Value)
+            rabatt = CStr(dgvauftrag.Item(11, zahl).Value)
 
         Catch ex As Exception
         End Try
